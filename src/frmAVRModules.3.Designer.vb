@@ -1,0 +1,50 @@
+Partial Class frmAVRModules
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel120 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox47 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel121 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox46 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel122 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox45 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Panel123 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox44 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents TextBox41 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel124 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox43 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel125 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents TextBox43 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel126 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents TextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel127 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox40 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents TextBox45 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents btnDigitalOutput340 As System.Windows.Forms.Button
+    Friend WithEvents btnOn As System.Windows.Forms.Button
+    Friend WithEvents panlSettingAndAI330 As System.Windows.Forms.Panel
+    Friend WithEvents btnScanAIPMU As System.Windows.Forms.Button
+    Friend WithEvents btnGetDataFromPMU As System.Windows.Forms.Button
+    Friend WithEvents mainPanl330 As System.Windows.Forms.Panel
+    Friend WithEvents PanlDO330 As System.Windows.Forms.Panel
+    Friend WithEvents Panel69 As System.Windows.Forms.Panel
+    Friend WithEvents Panel85 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents btnOff As System.Windows.Forms.Button
+    Friend WithEvents Panel70 As System.Windows.Forms.Panel
+    Friend WithEvents panlButton330 As System.Windows.Forms.Panel
+    Friend WithEvents btnDigitalOutput330 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmAVRModules
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel33 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1000 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents panlSetting320 As System.Windows.Forms.Panel
+    Friend WithEvents btnScanSetingDI As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel66 As System.Windows.Forms.Panel
+    Friend WithEvents Panel63 As System.Windows.Forms.Panel
+    Friend WithEvents lblAO_MB_Starting_add_DI As System.Windows.Forms.Label
+    Friend WithEvents txtAO_MB_Starting_add_DI As System.Windows.Forms.TextBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Panel64 As System.Windows.Forms.Panel
+    Friend WithEvents lblAI_MB_Starting_add_DI As System.Windows.Forms.Label
+    Friend WithEvents txtAI_MB_Starting_add_DI As System.Windows.Forms.TextBox
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Panel65 As System.Windows.Forms.Panel
+    Friend WithEvents lblDI_MB_Starting_add As System.Windows.Forms.Label
+    Friend WithEvents txtDI_MB_Starting_add As System.Windows.Forms.TextBox
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Panel59 As System.Windows.Forms.Panel
+    Friend WithEvents lblDI_Debounce15 As System.Windows.Forms.Label
+    Friend WithEvents txtDI_Debounce15 As System.Windows.Forms.TextBox
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+End Class

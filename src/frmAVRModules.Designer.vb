@@ -1,0 +1,49 @@
+Partial Class frmAVRModules
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblNTC_Resistance As System.Windows.Forms.Label
+    Friend WithEvents lblSB_ModePMU As System.Windows.Forms.Label
+    Friend WithEvents txtSB_ModePMU As System.Windows.Forms.TextBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Panel97 As System.Windows.Forms.Panel
+    Friend WithEvents lblResetBatteryHealth As System.Windows.Forms.Label
+    Friend WithEvents txtResetBatteryHealth As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Panel95 As System.Windows.Forms.Panel
+    Friend WithEvents Panel98 As System.Windows.Forms.Panel
+    Friend WithEvents lblColibration As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lbBatteryvoltage As System.Windows.Forms.Label
+    Friend WithEvents txtMoltiMetrValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblOffsetPMU As System.Windows.Forms.Label
+    Friend WithEvents txtOffsetPMU As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Panel96 As System.Windows.Forms.Panel
+    Friend WithEvents lblBatteryvoltage As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Panel99 As System.Windows.Forms.Panel
+    Friend WithEvents lblParityPMU As System.Windows.Forms.Label
+    Friend WithEvents txtparityPMU As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Panel101 As System.Windows.Forms.Panel
+    Friend WithEvents Panel103 As System.Windows.Forms.Panel
+    Friend WithEvents lblMB_AddressPMU As System.Windows.Forms.Label
+    Friend WithEvents txtMB_AddressPMU As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Panel105 As System.Windows.Forms.Panel
+    Friend WithEvents lblBaudRatePMU As System.Windows.Forms.Label
+    Friend WithEvents txtBaudRatePMU As System.Windows.Forms.TextBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Panel107 As System.Windows.Forms.Panel
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Panel109 As System.Windows.Forms.Panel
+    Friend WithEvents lbltemperature As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents TextBox47 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents panlDI330 As System.Windows.Forms.Panel
+    Friend WithEvents btnScanPMU As System.Windows.Forms.Button
+    Friend WithEvents Panel71 As System.Windows.Forms.Panel
+    Friend WithEvents Panel75 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmDigitalInput
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label216 As Label
+    Friend WithEvents Panel50 As Panel
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents lblNumberOfPage As Label
+    Friend WithEvents lblPage As Label
+    Friend WithEvents Panel54 As Panel
+    Friend WithEvents Panel21 As Panel
+    Friend WithEvents Panel1024 As Panel
+    Friend WithEvents Panel75 As Panel
+    Friend WithEvents Panel76 As Panel
+    Friend WithEvents Label124 As Label
+    Friend WithEvents PictureBox25 As PictureBox
+    Friend WithEvents Label224 As Label
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents Panel1025 As Panel
+    Friend WithEvents Panel78 As Panel
+    Friend WithEvents Panel79 As Panel
+    Friend WithEvents Label125 As Label
+    Friend WithEvents PictureBox26 As PictureBox
+    Friend WithEvents Label225 As Label
+    Friend WithEvents TextBox18 As TextBox
+    Friend WithEvents Panel1018 As Panel
+    Friend WithEvents Panel57 As Panel
+    Friend WithEvents Panel58 As Panel
+    Friend WithEvents Label118 As Label
+    Friend WithEvents PictureBox19 As PictureBox
+    Friend WithEvents Label218 As Label
+    Friend WithEvents TextBox11 As TextBox
+    Friend WithEvents Panel1026 As Panel
+    Friend WithEvents Panel81 As Panel
+    Friend WithEvents Panel82 As Panel
+    Friend WithEvents Label126 As Label
+    Friend WithEvents PictureBox27 As PictureBox
+    Friend WithEvents Label226 As Label
+    Friend WithEvents TextBox19 As TextBox
+    Friend WithEvents Panel1027 As Panel
+    Friend WithEvents Panel84 As Panel
+    Friend WithEvents Panel85 As Panel
+    Friend WithEvents Label127 As Label
+    Friend WithEvents PictureBox28 As PictureBox
+    Friend WithEvents Label227 As Label
+    Friend WithEvents TextBox20 As TextBox
+    Friend WithEvents Panel1019 As Panel
+    Friend WithEvents Panel60 As Panel
+    Friend WithEvents Panel61 As Panel
+    Friend WithEvents Label119 As Label
+    Friend WithEvents PictureBox20 As PictureBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmDigitalInput
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1028 As System.Windows.Forms.Panel
+    Friend WithEvents Panel87 As System.Windows.Forms.Panel
+    Friend WithEvents Panel88 As System.Windows.Forms.Panel
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox29 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1029 As System.Windows.Forms.Panel
+    Friend WithEvents Panel90 As System.Windows.Forms.Panel
+    Friend WithEvents Panel91 As System.Windows.Forms.Panel
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox30 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1020 As System.Windows.Forms.Panel
+    Friend WithEvents Panel63 As System.Windows.Forms.Panel
+    Friend WithEvents Panel64 As System.Windows.Forms.Panel
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1030 As System.Windows.Forms.Panel
+    Friend WithEvents Panel93 As System.Windows.Forms.Panel
+    Friend WithEvents Panel94 As System.Windows.Forms.Panel
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox31 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1031 As System.Windows.Forms.Panel
+    Friend WithEvents Panel96 As System.Windows.Forms.Panel
+    Friend WithEvents Panel97 As System.Windows.Forms.Panel
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox32 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1021 As System.Windows.Forms.Panel
+    Friend WithEvents Panel66 As System.Windows.Forms.Panel
+    Friend WithEvents Panel67 As System.Windows.Forms.Panel
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1023 As System.Windows.Forms.Panel
+    Friend WithEvents Panel72 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmDigitalInput
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel73 As System.Windows.Forms.Panel
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1022 As System.Windows.Forms.Panel
+    Friend WithEvents Panel69 As System.Windows.Forms.Panel
+    Friend WithEvents Panel70 As System.Windows.Forms.Panel
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox36 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox48 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Panel149 As System.Windows.Forms.Panel
+    Friend WithEvents Panel148 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1047 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel146 As System.Windows.Forms.Panel
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox47 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel145 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1046 As System.Windows.Forms.Panel
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox46 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Panel139 As System.Windows.Forms.Panel
+    Friend WithEvents Panel140 As System.Windows.Forms.Panel
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox45 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel143 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1045 As System.Windows.Forms.Panel
+    Friend WithEvents Panel142 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1032 As System.Windows.Forms.Panel
+    Friend WithEvents Panel99 As System.Windows.Forms.Panel
+    Friend WithEvents Panel100 As System.Windows.Forms.Panel
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox33 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel108 As System.Windows.Forms.Panel
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+End Class

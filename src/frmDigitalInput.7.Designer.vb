@@ -1,0 +1,50 @@
+Partial Class frmDigitalInput
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1012 As System.Windows.Forms.Panel
+    Friend WithEvents Panel38 As System.Windows.Forms.Panel
+    Friend WithEvents Panel39 As System.Windows.Forms.Panel
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1013 As System.Windows.Forms.Panel
+    Friend WithEvents Panel41 As System.Windows.Forms.Panel
+    Friend WithEvents Panel42 As System.Windows.Forms.Panel
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1014 As System.Windows.Forms.Panel
+    Friend WithEvents Panel44 As System.Windows.Forms.Panel
+    Friend WithEvents Panel45 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1006 As System.Windows.Forms.Panel
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Panel1007 As System.Windows.Forms.Panel
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button129 As System.Windows.Forms.Button
+    Friend WithEvents Button128 As System.Windows.Forms.Button
+    Friend WithEvents Button112 As System.Windows.Forms.Button
+    Friend WithEvents Button108 As System.Windows.Forms.Button
+    Friend WithEvents Button127 As System.Windows.Forms.Button
+    Friend WithEvents Button115 As System.Windows.Forms.Button
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1040 As System.Windows.Forms.Panel
+    Friend WithEvents Panel127 As System.Windows.Forms.Panel
+    Friend WithEvents Panel128 As System.Windows.Forms.Panel
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmDigitalInput
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnBackToHome As FormChangeButton
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents btnBackToHome1 As FormChangeButton
+    Friend WithEvents Panel109 As System.Windows.Forms.Panel
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox39 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Panel119 As System.Windows.Forms.Panel
+    Friend WithEvents Panel118 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1038 As System.Windows.Forms.Panel
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Panel116 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1037 As System.Windows.Forms.Panel
+    Friend WithEvents Panel114 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox38 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox37 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Panel112 As System.Windows.Forms.Panel
+    Friend WithEvents Panel111 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1036 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Panel55 As System.Windows.Forms.Panel
+    Friend WithEvents Panel53 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1017 As System.Windows.Forms.Panel
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Panel51 As System.Windows.Forms.Panel
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1039 As System.Windows.Forms.Panel
+    Friend WithEvents Panel122 As System.Windows.Forms.Panel
+    Friend WithEvents Panel123 As System.Windows.Forms.Panel
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox40 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1016 As System.Windows.Forms.Panel
+End Class

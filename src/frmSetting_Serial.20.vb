@@ -1,0 +1,380 @@
+Partial Public Class frmSetting_Serial
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Pattern for option 0, repeated for the options below: option i uses label 48 + i, primary
+    ''' RadioButton(98 + 2i), secondary RadioButton(97 + 2i) and btnInv(49 + i). For option 3 that
+    ''' gives label 51, RadioButton104, RadioButton103 and btnInv52.
+    ''' </summary>
+    Private Sub OnPrimaryOption0Checked(sender As Object, e As EventArgs) Handles RadioButton98.CheckedChanged
+        ' CheckedChanged fires for the radio being cleared as well as the one being set. This
+        ' guard lets only the newly set radio write, so one switch makes one device write.
+        If RadioButton98.Checked Then
+            _statusText = GetLabelText(48) 'this procedure check and get value of part of control point as dynamic
+            ' The primary choice sends the "STP5_CNTRL_0" control with this option's low value.
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(0))
+            ' In write mode the guide is coloured with the channel code. Otherwise 0 is passed in
+            ' place of the code.
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Secondary choice of option 0. It follows the same flow as the primary choice but sends
+    ''' "STP5_CNTRL" with HighValues(0).
+    ''' </summary>
+    Private Sub OnSecondaryOption0Checked(sender As Object, e As EventArgs) Handles RadioButton97.CheckedChanged
+        If RadioButton97.Checked Then
+            _statusText = GetLabelText(48) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(0))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This is a click handler with no checked guard, so every click writes to the device again.
+    ''' </summary>
+    Private Sub ApplyInverseOption0(sender As Object, e As EventArgs) Handles btnInv49.Click
+        _statusText = GetLabelText(48)  'this procedure check and get value of part of control point as dynamic
+        ' ideantifyInverce gets the channel code and the option index. Only the literal result
+        ' "invers" takes the inverse path; any other result falls back to the low-value write.
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 0) = "invers" Then ' check feedback as inverce logic
+            ' The inverse path sends the "invers" control with the high value. Both branches pass
+            ' the channel code as the first argument, where the radio handlers pass the channel
+            ' address.
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(0))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(0))
+        End If
+        ' Unlike the radio handlers, this recolours with the channel code whatever _statusText2
+        ' holds.
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 1: label 49, LowValues(1), same flow as option 0.
+    ''' </summary>
+    Private Sub OnPrimaryOption1Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton100.CheckedChanged
+        If RadioButton100.Checked Then
+            _statusText = GetLabelText(49) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(1))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Option 1 secondary: label 49, HighValues(1).
+    ''' </summary>
+    Private Sub OnSecondaryOption1Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton99.CheckedChanged
+        If RadioButton99.Checked Then
+            _statusText = GetLabelText(49) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(1))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inverse for option 1. ideantifyInverce gets option index 1, and the write uses HighValues(1)
+    ''' or LowValues(1).
+    ''' </summary>
+    Private Sub ApplyInverseOption1(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv50.Click
+        _statusText = GetLabelText(49)  'this procedure check and get value of part of control point as dynamic
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 1) = "invers" Then ' check feedback as inverce logic
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(1))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(1))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 2: label 50, LowValues(2).
+    ''' </summary>
+    Private Sub OnPrimaryOption2Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton102.CheckedChanged
+        If RadioButton102.Checked Then
+            _statusText = GetLabelText(50) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(2))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Option 2 secondary: label 50, HighValues(2).
+    ''' </summary>
+    Private Sub OnSecondaryOption2Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton101.CheckedChanged
+        If RadioButton101.Checked Then
+            _statusText = GetLabelText(50) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(2))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inverse for option 2, index 2 throughout.
+    ''' </summary>
+    Private Sub ApplyInverseOption2(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv51.Click
+        _statusText = GetLabelText(50)  'this procedure check and get value of part of control point as dynamic
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 2) = "invers" Then ' check feedback as inverce logic
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(2))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(2))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 3: label 51, LowValues(3).
+    ''' </summary>
+    Private Sub OnPrimaryOption3Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton104.CheckedChanged
+        If RadioButton104.Checked Then
+            _statusText = GetLabelText(51) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(3))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Option 3 secondary: label 51, HighValues(3).
+    ''' </summary>
+    Private Sub OnSecondaryOption3Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton103.CheckedChanged
+        If RadioButton103.Checked Then
+            _statusText = GetLabelText(51) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(3))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inverse for option 3, index 3 throughout.
+    ''' </summary>
+    Private Sub ApplyInverseOption3(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv52.Click
+        _statusText = GetLabelText(51)  'this procedure check and get value of part of control point as dynamic
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 3) = "invers" Then ' check feedback as inverce logic
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(3))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(3))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 4: label 52, LowValues(4).
+    ''' </summary>
+    Private Sub OnPrimaryOption4Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton106.CheckedChanged
+        If RadioButton106.Checked Then
+            _statusText = GetLabelText(52) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(4))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Option 4 secondary: label 52, HighValues(4).
+    ''' </summary>
+    Private Sub OnSecondaryOption4Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton105.CheckedChanged
+        If RadioButton105.Checked Then
+            _statusText = GetLabelText(52) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(4))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inverse for option 4, index 4 throughout.
+    ''' </summary>
+    Private Sub ApplyInverseOption4(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv53.Click
+        _statusText = GetLabelText(52)  'this procedure check and get value of part of control point as dynamic
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 4) = "invers" Then ' check feedback as inverce logic
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(4))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(4))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 5: label 53, LowValues(5).
+    ''' </summary>
+    Private Sub OnPrimaryOption5Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton108.CheckedChanged
+        If RadioButton108.Checked Then
+            _statusText = GetLabelText(53) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(5))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Option 5 secondary: label 53, HighValues(5).
+    ''' </summary>
+    Private Sub OnSecondaryOption5Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton107.CheckedChanged
+        If RadioButton107.Checked Then
+            _statusText = GetLabelText(53) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(5))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inverse for option 5, index 5 throughout.
+    ''' </summary>
+    Private Sub ApplyInverseOption5(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv54.Click
+        _statusText = GetLabelText(53)  'this procedure check and get value of part of control point as dynamic
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 5) = "invers" Then ' check feedback as inverce logic
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(5))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(5))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 6: label 54, LowValues(6).
+    ''' </summary>
+    Private Sub OnPrimaryOption6Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton110.CheckedChanged
+        If RadioButton110.Checked Then
+            _statusText = GetLabelText(54) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(6))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Option 6 secondary: label 54, HighValues(6).
+    ''' </summary>
+    Private Sub OnSecondaryOption6Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton109.CheckedChanged
+        If RadioButton109.Checked Then
+            _statusText = GetLabelText(54) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(6))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inverse for option 6, index 6 throughout.
+    ''' </summary>
+    Private Sub ApplyInverseOption6(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv55.Click
+        _statusText = GetLabelText(54)  'this procedure check and get value of part of control point as dynamic
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 6) = "invers" Then ' check feedback as inverce logic
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(6))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(6))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 7: label 55, LowValues(7).
+    ''' </summary>
+    Private Sub OnPrimaryOption7Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton112.CheckedChanged
+        If RadioButton112.Checked Then
+            _statusText = GetLabelText(55) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(7))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Option 7 secondary: label 55, HighValues(7), the highest HighValues index read here.
+    ''' </summary>
+    Private Sub OnSecondaryOption7Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton111.CheckedChanged
+        If RadioButton111.Checked Then
+            _statusText = GetLabelText(55) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(7))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inverse for option 7, index 7 throughout.
+    ''' </summary>
+    Private Sub ApplyInverseOption7(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv56.Click
+        _statusText = GetLabelText(55)  'this procedure check and get value of part of control point as dynamic
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 7) = "invers" Then ' check feedback as inverce logic
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(7))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(7))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    ''' <summary>
+    ''' Option 8: label 56 and LowValues(8). This is the highest LowValues index read, so LowValues
+    ''' needs nine entries.
+    ''' </summary>
+    Private Sub OnPrimaryOption8Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton114.CheckedChanged
+        If RadioButton114.Checked Then
+            _statusText = GetLabelText(56) 'this procedure check and get value of part of control point as dynamic
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(8))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel) 'Update Lable Guide Color
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+End Class
