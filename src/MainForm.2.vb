@@ -171,7 +171,7 @@ Partial Public Class MainForm
             _connectionStatusText = StringTable.StringTable.GetString(195098)
             If TypeOfConnection = StringTable.StringTable.GetString(3136) Then
                 DirectCast(ModbusRtu, MfgControl.AdvancedHMI.Drivers.Modbus.RTU.ModbusRTU).CloseConnection()
-                TmrGetDataOfPrams.Stop()
+                ConnectionTimer.Stop()
                 ' Disconnect re-initialises the driver with an empty port name, so it is no longer
                 ' tied to the serial port the user picked.
                 ModbusRtuComInti("", Convert.ToInt32(cmbBaudRate.Text), setParity(cmbParity.Text), setStopBits(cmbStopBits.Text), Convert.ToInt32(cmbDatabits.Text), Convert.ToInt32(StringTable.StringTable.GetString(195418)))
@@ -180,7 +180,7 @@ Partial Public Class MainForm
                 WriteLogText(_logCategory, _connectionLogMessage)
             Else
 
-                TmrGetDataOfPrams.Stop()
+                ConnectionTimer.Stop()
                 ' For TCP, disconnect empties the IP address and points the driver at port 500 and
                 ' unit 248.
                 ModbusTCP_IPInti(500, "", CStr(248))

@@ -12,7 +12,7 @@ Partial Public Class MainForm
 
         End Try
 
-        AnimatButtonRightMainFroModifitate.Start()
+        ConnectionTimer.Start()
         lblSituationConnection.ForeColor = Color.Green
         ' Setting this caption raises TextChanged, and UpdateControlsForConnection then enables
         ' the page buttons. The caption must stay the exact 195466 string that handler compares
@@ -46,7 +46,7 @@ Partial Public Class MainForm
 
         End Try
 
-        AnimatButtonRightMainFroModifitate.Start()
+        ConnectionTimer.Start()
         lblSituationConnection.ForeColor = Color.Green
         ' As in ShowConnectedView, this caption enables the page buttons through TextChanged.
         lblSituationConnection.Text = StringTable.GetString(195466)
@@ -78,7 +78,7 @@ Partial Public Class MainForm
 
         End Try
 
-        AnimatButtonRightMainFroModifitate.Start()
+        ConnectionTimer.Start()
         lblSituationConnection.ForeColor = Color.Green
         lblSituationConnection.Text = StringTable.GetString(195466)
         btnConnect.Text = StringTable.GetString(195098)
@@ -108,7 +108,7 @@ Partial Public Class MainForm
 
         End Try
 
-        AnimatButtonRightMainFroModifitate.Start()
+        ConnectionTimer.Start()
         lblSituationConnection.ForeColor = Color.Green
         lblSituationConnection.Text = StringTable.GetString(195466)
         btnConnect.Text = StringTable.GetString(195098)
@@ -245,7 +245,7 @@ Partial Public Class MainForm
             Dim openWiche = New frmDigitalInputLight()
             openWiche.SetingOrMainForm = StringTable.GetString(12464)
             OpenWichePage = StringTable.GetString(195676)
-            AnimatButtonRightMainFroModifitate.Stop()
+            ConnectionTimer.Stop()
             ' Clearing the user name and resetting the access level makes the next blink tick
             ' match neither branch until a status event arms it again.
             _activeUserName = ""
@@ -292,7 +292,7 @@ Partial Public Class MainForm
                 Dim openWiche = New frmDigitalOutputLight()
                 openWiche.SetingOrMainForm = StringTable.GetString(12464)
                 OpenWichePage = StringTable.GetString(195704)
-                AnimatButtonRightMainFroModifitate.Stop()
+                ConnectionTimer.Stop()
                 _activeUserName = ""
                 _activeAccessLevel = StringTable.GetString(216)
                 openWiche.ShowDialog()
@@ -319,7 +319,7 @@ Partial Public Class MainForm
             Dim openWiche = New frmAnalogInputLight()
             openWiche.SetingOrMainForm = StringTable.GetString(12464)
             OpenWichePage = StringTable.GetString(195734)
-            AnimatButtonRightMainFroModifitate.Stop()
+            ConnectionTimer.Stop()
             _activeUserName = ""
             _activeAccessLevel = StringTable.GetString(216)
             openWiche.ShowDialog()
@@ -352,14 +352,14 @@ Partial Public Class MainForm
             btnSetting.Cursor = Cursors.AppStarting
             If TypeOfConnection = StringTable.GetString(3136) Then
                 Dim openWiche = New frmSetting_Serial()
-                AnimatButtonRightMainFroModifitate.Stop()
+                ConnectionTimer.Stop()
                 _activeUserName = ""
                 _activeAccessLevel = StringTable.GetString(216)
                 openWiche.ShowDialog()
 
             Else
                 Dim openWiche = New frmSetting_TCPIP()
-                AnimatButtonRightMainFroModifitate.Stop()
+                ConnectionTimer.Stop()
                 _activeUserName = ""
                 _activeAccessLevel = StringTable.GetString(216)
                 openWiche.ShowDialog()
@@ -391,7 +391,7 @@ Partial Public Class MainForm
             panluserAndPassExport.Visible = False
             Dim Port As String = cmbPorts.Text
             btnCallibration.Cursor = Cursors.AppStarting
-            AnimatButtonRightMainFroModifitate.Stop()
+            ConnectionTimer.Stop()
             Dim openWiche = New frmCalibration()
             OpenWichePage = StringTable.GetString(195760)
             openWiche.ShowDialog()
@@ -425,7 +425,7 @@ Partial Public Class MainForm
             btnDigitalInput.Cursor = Cursors.AppStarting
 
             Dim openWiche = New frmImportAndExpourt()
-            AnimatButtonRightMainFroModifitate.Stop()
+            ConnectionTimer.Stop()
             _activeUserName = ""
             _activeAccessLevel = StringTable.GetString(216)
             openWiche.ShowDialog()
@@ -451,7 +451,7 @@ Partial Public Class MainForm
                         btnDigitaloutput.Cursor = Cursors.AppStarting
                         Dim openWiche = New frmDigitalOutputLight()
                         openWiche.SetingOrMainForm = StringTable.GetString(12464)
-                        AnimatButtonRightMainFroModifitate.Stop()
+                        ConnectionTimer.Stop()
                         _activeUserName = ""
                         _activeAccessLevel = StringTable.GetString(216)
                         ' Marking the level here lets later clicks on btnDigitaloutput skip the
@@ -486,7 +486,7 @@ Partial Public Class MainForm
                         btnSetting.Cursor = Cursors.AppStarting
                         If TypeOfConnection = StringTable.GetString(3136) Then
                             Dim openWiche = New frmSetting_Serial()
-                            AnimatButtonRightMainFroModifitate.Stop()
+                            ConnectionTimer.Stop()
                             _activeUserName = ""
                             _activeAccessLevel = StringTable.GetString(216)
                             ' TimeOfPassWordForSetting unlocks the settings and import/export
@@ -498,7 +498,7 @@ Partial Public Class MainForm
 
                         Else
                             Dim openWiche = New frmSetting_TCPIP()
-                            AnimatButtonRightMainFroModifitate.Stop()
+                            ConnectionTimer.Stop()
                             _activeUserName = ""
                             _activeAccessLevel = StringTable.GetString(216)
                             TimeOfPassWordForSetting = StringTable.GetString(195856)

@@ -347,7 +347,7 @@ Partial Public Class MainForm
             If TypeOfConnection = "Ethernet" Then
 
                 For index = 0 To Me._logEntries.Count - 1
-                    _pendingWrites.Add(CType(get_ModbusRtu(), MfgControl.AdvancedHMI.Drivers.Modbus.ModbusBase).Read(_logEntries(index)))
+                    _pendingWrites.Add(CType(ModbusRtu, MfgControl.AdvancedHMI.Drivers.Modbus.ModbusBase).Read(_logEntries(index)))
                     ' Each read is followed by a 50 ms pause on the calling thread, so 20
                     ' addresses block for at least one second.
                     Thread.Sleep(50)

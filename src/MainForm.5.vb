@@ -23,14 +23,14 @@ Partial Public Class MainForm
                     ' The loop runs _logEntries.Count times, so PLCAddress and ValueList must
                     ' each hold at least that many entries, paired by index.
                     For i As Integer = 0 To _logEntries.Count - 1
-                        get_ModbusRtu().Write(PLCAddress(i), ValueList(i))
+                        ModbusRtu.Write(PLCAddress(i), ValueList(i))
                         ' There is a 50 ms pause after each register write, so 20 pairs take
                         ' about one second before the final write.
                         Thread.Sleep(50)
                     Next
                     ' This final write is reached only when every write in the loop has
                     ' succeeded.
-                    get_ModbusRtu().Write("Y44440", "1258")
+                    ModbusRtu.Write("Y44440", "1258")
                 Else
                     For i As Integer = 0 To _logEntries.Count - 1
                         GetModbusTcpCom().Write(PLCAddress(i), ValueList(i))
@@ -205,7 +205,7 @@ Partial Public Class MainForm
             OpenWichePage = "Digital Input"
             ' The cycle timer is stopped before the modal form opens and is not restarted in
             ' this handler.
-            GetCycleTimer().Stop()
+            ConnectionTimer.Stop()
             ' The user name is cleared and the access level reset to "NAN" each time a screen
             ' opens without a login.
             _activeUserName = ""
@@ -236,7 +236,7 @@ Partial Public Class MainForm
             Dim frmAiL As New frmAnalogInputLight
             frmAiL.SetingOrMainForm = "MainForm"
             OpenWichePage = "Analog Input"
-            GetCycleTimer().Stop()
+            ConnectionTimer.Stop()
             _activeUserName = ""
 
             _activeAccessLevel = "NAN"
@@ -280,7 +280,7 @@ Partial Public Class MainForm
                 Dim frmDOL As New frmDigitalOutputLight
                 frmDOL.SetingOrMainForm = "MainForm"
                 OpenWichePage = "Digital Output"
-                GetCycleTimer().Stop()
+                ConnectionTimer.Stop()
                 _activeUserName = ""
                 _activeAccessLevel = "NAN"
                 frmDOL.ShowDialog()
@@ -325,7 +325,7 @@ Partial Public Class MainForm
             ' Any connection type other than "Serial" opens the TCP/IP settings form.
             If TypeOfConnection = "Serial" Then
                 Dim frm As New frmSetting_Serial
-                GetCycleTimer().Stop()
+                ConnectionTimer.Stop()
                 _activeUserName = ""
                 _activeAccessLevel = "NAN"
                 frm.ShowDialog()
@@ -334,7 +334,7 @@ Partial Public Class MainForm
                 WindowState = FormWindowState.Normal
             Else
                 Dim frm As New frmSetting_TCPIP
-                GetCycleTimer().Stop()
+                ConnectionTimer.Stop()
                 _activeUserName = ""
                 _activeAccessLevel = "NAN"
 
@@ -370,7 +370,7 @@ Partial Public Class MainForm
             btnCallibration.Cursor = Cursors.AppStarting
             ' Unlike the other screens, calibration keeps the current user name and access
             ' level.
-            GetCycleTimer().Stop()
+            ConnectionTimer.Stop()
             Dim frmCal As New frmCalibration
             OpenWichePage = "Calibration"
             frmCal.ShowDialog()
@@ -416,7 +416,7 @@ Partial Public Class MainForm
             Dim selectedPort As String = cmbPorts.Text
             btnDigitalInput.Cursor = Cursors.AppStarting
             Dim frmImExport As New frmImportAndExpourt
-            GetCycleTimer().Stop()
+            ConnectionTimer.Stop()
             _activeUserName = ""
             _activeAccessLevel = "NAN"
             frmImExport.ShowDialog()

@@ -12,7 +12,7 @@ Partial Public Class frmAVRModules
     Public StopBits As String = ""
     Public Version As String = "AVR1.2.04"
     ' Port Selection variables 
-    Private _modbusClient As New MODBUS
+    Private _modbusClient As New SerialLine.MODBUS
     Private _serialPort As New SerialPort
     Private _dataFormat As String = ""
     Private _fc3Result As String = ""

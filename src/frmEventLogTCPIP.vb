@@ -11,7 +11,7 @@ Imports MfgControl.AdvancedHMI.Drivers
 
 Public Class frmEventLogTCPIP
 
-    Dim mb As MODBUS = New MODBUS
+    Dim mb As SerialLine.MODBUS = New SerialLine.MODBUS
     ''' <summary>
     ''' The port name, and IPAddr below, are copied once when the form is created. Later changes on
     ''' the main form are not seen here.

@@ -5,7 +5,7 @@ Imports App.Images
 Public Class frmImportAndExpourt
 #Region "Variables"
 #Region "ConnectTo_PLC"
-    Dim sp As New MODBUS
+    Dim sp As New SerialLine.MODBUS
     ''' <summary>
     ''' These fields are read once when the form is created, so later changes on the main form are
     ''' not seen here. TCP always uses _port, 502, not the main form's port box.
@@ -82,14 +82,14 @@ Public Class frmImportAndExpourt
     ''' Errors while handing the connection back are swallowed, so the form always closes.
     ''' </summary>
     Private Sub frmImportAndExpourt_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        My.Forms.MainForm.BackgroundWorker1.Start()
+        My.Forms.MainForm.ConnectionTimer.Start()
         My.Forms.Splash.timer = 0
         If _typeOfConnection = "COM" Then
             Try
                 sp.Close()
 
                 My.Forms.MainForm.ModbusRtuComInti(_sPortName, Convert.ToInt32(My.Forms.MainForm.cmbBaudRate.Text), My.Forms.MainForm.setParity(My.Forms.MainForm.cmbParity.Text), My.Forms.MainForm.setStopBits(My.Forms.MainForm.cmbStopBits.Text), Convert.ToInt32(My.Forms.MainForm.cmbDatabits.Text), 247)
-                My.Forms.MainForm.BackgroundWorker1.Start()
+                My.Forms.MainForm.ConnectionTimer.Start()
                 My.Forms.MainForm.Show()
             Catch ex As Exception
 
@@ -98,7 +98,7 @@ Public Class frmImportAndExpourt
             Try
                 Disconnect()
                 My.Forms.MainForm.ModbusTCP_IPInti(Convert.ToInt32(My.Forms.MainForm.txtPort.Text), My.Forms.MainForm.txtIP.Text, 247)
-                My.Forms.MainForm.BackgroundWorker1.Start()
+                My.Forms.MainForm.ConnectionTimer.Start()
                 My.Forms.MainForm.Show()
             Catch ex As Exception
 

@@ -414,5 +414,32 @@ Friend Module ImageResources
             Return CType(obj, System.Drawing.Bitmap)
         End Get
     End Property
+    Friend ReadOnly Property PicRtu() As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("PicRtu", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property A5100() As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("A5100", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property ConnectButtonImage() As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("ConnectButtonImage", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property _4984_ProgramUserSystemuserprogramuseraddaccount_icon__1_() As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("_4984_ProgramUserSystemuserprogramuseraddaccount_icon__1_", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
 End Module
 End Namespace
