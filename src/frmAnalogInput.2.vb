@@ -15,14 +15,14 @@ Partial Public Class frmAnalogInput
     ''' These initializers run before InitializeComponent and read the splash and main forms, so
     ''' both must already exist when this form is created.
     ''' </summary>
-    Public LogFileName As String = AppHost.AppServices.Forms.Splash.LogFileName
-    Private _connectionType As String = AppHost.AppServices.Forms.MainForm.TypeOfConnection
+    Public LogFileName As String = My.Forms.Splash.LogFileName
+    Private _connectionType As String = My.Forms.MainForm.TypeOfConnection
     ''' <summary>
     ''' Throws FormatException during construction if the main form's analog input label does not
     ''' hold a whole number.
     ''' </summary>
-    Private _addressCount As Integer = Convert.ToInt32(AppHost.AppServices.Forms.MainForm.lblAI.Text)
-    Private _appVersion As String = AppHost.AppServices.Forms.Splash.Version
+    Private _addressCount As Integer = Convert.ToInt32(My.Forms.MainForm.lblAI.Text)
+    Private _appVersion As String = My.Forms.Splash.Version
     Private _connectionState As Integer = 0
     Private _retryCount As Integer = 0
     Private _connectStep As Integer = 0

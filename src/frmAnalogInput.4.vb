@@ -18,7 +18,7 @@ Partial Public Class frmAnalogInput
         ' The log is emptied before the new page is loaded, so its entries start fresh for that
         ' page.
         _messageLog.Clear()
-        setTextBox()
+        ClearAnalogInput()
         SetPageFromName(but.Text)
         ClearTextBox()
         UpdateTextBox()
@@ -39,10 +39,10 @@ Partial Public Class frmAnalogInput
         UpdateButtonVisibility(_addressCount)
         Button400.BackColor = Color.Green
         Text = "Modbus List: " & _appVersion
-        GetRefreshTimer().Start()
+        GetConnectionTimer().Start()
         GetTimerForScan().Start()
 
-        AButtonColor(1)
+        SetplTabel(1)
         HidenHomeButton(SetingOrMainForm)
         SetPageFromName(StringTable.GetString(11174))
         _logMessage = "Modbus List Start: "

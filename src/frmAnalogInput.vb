@@ -108,4 +108,34 @@ Partial Public Class frmAnalogInput
     ''' </summary>
     Dim _connectionMode As String
     Dim _logMessage As String
+
+    ' The drivers and timers InitializeComponent creates, on the fields that hold them.
+    Friend Sub SetModbusRtuDriver(value As AdvancedHMIDrivers.ModbusRTUCom)
+        ModbusRTU = value
+    End Sub
+    Friend Function GetModbusRtuDriver() As AdvancedHMIDrivers.ModbusRTUCom
+        Return ModbusRTU
+    End Function
+    Friend Sub SetModbusTcp(value As AdvancedHMIDrivers.ModbusTCPCom)
+        ModbusTCP_IP = value
+    End Sub
+    Friend Function GetModbusTcp() As AdvancedHMIDrivers.ModbusTCPCom
+        Return ModbusTCP_IP
+    End Function
+    Friend Sub SetConnectionTimer(value As System.Windows.Forms.Timer)
+        ConnectionTimer = value
+    End Sub
+    Friend Function GetConnectionTimer() As System.Windows.Forms.Timer
+        Return ConnectionTimer
+    End Function
+    Friend Sub SetTimerForScan(value As System.Windows.Forms.Timer)
+        TimerForScan = value
+    End Sub
+    Friend Function GetTimerForScan() As System.Windows.Forms.Timer
+        Return TimerForScan
+    End Function
+    ' SetPageFromName's name for SetplTabel (.6.vb), which shows a page's panels and channel numbers.
+    Private Sub DefineVisibility(page As Integer)
+        SetplTabel(page)
+    End Sub
 End Class

@@ -11,7 +11,7 @@ Partial Public Class frmAnalogInputLight
     ''' </summary>
     Private Sub OnFormShown(ByVal sender As Object, ByVal e As System.EventArgs)
         If _initialized Then
-            If ConnectionType = clscommons.Modbus Then
+            If ConnectionType = StringTable.GetString(3136) Then
                 ModbusRtuComInti("", Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
             Else
                 ModbusTCP_IPInti(502, "", 247)
@@ -25,7 +25,7 @@ Partial Public Class frmAnalogInputLight
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
 
         DB()
-        If ConnectionType = clscommons.Modbus Then
+        If ConnectionType = StringTable.GetString(3136) Then
             ' Driver settings are applied here, before cannectionState binds the meters to that
             ' driver.
             ModbusRtuComInti(MainForm.cmbPorts.Text, Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
@@ -37,7 +37,7 @@ Partial Public Class frmAnalogInputLight
         ' Marks the first page button as active when the form opens.
         Button400.BackColor = Color.Green
         Me.Text = "  Analog Input:  " & AppVersion
-        BackA1N5e6j().Start()
+        ConnectionTimer.Start()
 
         ShowLabelRange(1)
         HidenHomeButton(SetingOrMainForm)
@@ -52,13 +52,13 @@ Partial Public Class frmAnalogInputLight
 
         ' When opened from the main form, that form was hidden at load. Its BackA1N5e6j is
         ' restarted and the form shown again.
-        If SetingOrMainForm = clscommons.mainForm Then
-            BackA1N5e6j().Stop()
-            MainForm.BackA1N5e6j().Start()
+        If SetingOrMainForm = StringTable.GetString(12464) Then
+            ConnectionTimer.Stop()
+            MainForm.ConnectionTimer.Start()
             MainForm.Show()
 
         Else
-            BackA1N5e6j().Stop()
+            ConnectionTimer.Stop()
         End If
         _deviceAddress = "Closed"
         WriteLogText(ConfigPath, _deviceAddress)
@@ -70,11 +70,11 @@ Partial Public Class frmAnalogInputLight
         ' Any other value matches no case and leaves btnHome and cmbTime as they were.
         Select Case Where
 
-            Case clscommons.mainForm
+            Case StringTable.GetString(12464)
                 MainForm.Hide()
                 btnHome.Enabled = True
                 cmbTime.SelectedIndex = 0
-            Case clscommons.setingForm
+            Case StringTable.GetString(12548)
                 btnHome.Enabled = False
                 cmbTime.SelectedIndex = 1
 
@@ -112,7 +112,7 @@ Partial Public Class frmAnalogInputLight
         ' All sixteen meters share the one driver selected by the connection type.
         Dim panelMeterName() As AdvancedHMIControls.DigitalPanelMeter = {DigitalPanelMeter1, DigitalPanelMeter2, DigitalPanelMeter3, DigitalPanelMeter4, DigitalPanelMeter5, DigitalPanelMeter6, DigitalPanelMeter7, DigitalPanelMeter8, DigitalPanelMeter9, DigitalPanelMeter10, DigitalPanelMeter11, DigitalPanelMeter12, DigitalPanelMeter13, DigitalPanelMeter14, DigitalPanelMeter15, DigitalPanelMeter16}
 
-        If type = clscommons.Modbus Then
+        If type = StringTable.GetString(3136) Then
             For i As Integer = 0 To panelMeterName.Length - 1
                 panelMeterName(i).ComComponent = ModbusRTU
             Next

@@ -47,5 +47,28 @@ Partial Public Class frmAnalogInputLight
 
 #End Region
 
+    ' The driver and the timer InitializeComponent creates, on the fields that hold them.
+    Friend Sub SetModbusTcpIp(value As AdvancedHMIDrivers.ModbusTCPCom)
+        ModbusTCP_IP = value
+    End Sub
+    Friend Function GetModbusTcpIp() As AdvancedHMIDrivers.ModbusTCPCom
+        Return ModbusTCP_IP
+    End Function
+    Friend Sub SetConnectionTimer(value As System.Windows.Forms.Timer)
+        ConnectionTimer = value
+    End Sub
+    Friend Function GetConnectionTimer() As System.Windows.Forms.Timer
+        Return ConnectionTimer
+    End Function
+
+    ''' <summary>The hidden strings .5.vb reads as Multilang.ResMngr.GetString("lngN"): StringTable.GetString(N).</summary>
+    Friend Class Multilang
+        Friend Class ResMngr
+            Friend Shared Function GetString(key As String) As String
+                Return StringTable.GetString(CInt(key.Substring(3)))
+            End Function
+        End Class
+    End Class
+
 End Class
 #End Region 'frmAnalogInputLight class

@@ -15,7 +15,7 @@ Partial Public Class frmCalibration
     ''' </summary>
     Private Sub HandleVisibilityChanged(sender As Object, e As EventArgs)
         If _formShown Then
-            If _connectionType = RTU_TESTER.PortType.RTU Then
+            If _connectionType = StringTable.GetString(3136) Then
                 ' Convert.ToInt32 throws FormatException if the baud rate or data bits box does
                 ' not hold a whole number.
                 ModbusRtuComInti("", Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
@@ -32,7 +32,7 @@ Partial Public Class frmCalibration
 
     Private Sub ConnectDevice(sender As Object, e As EventArgs)
         'Set the compinent names
-        If _connectionType = RTU_TESTER.PortType.RTU Then
+        If _connectionType = StringTable.GetString(3136) Then
             lblId.ComComponent = GetModbusRTU()
             ModbusRtuComInti(MainForm.cmbPorts.Text, Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
         Else
@@ -45,7 +45,7 @@ Partial Public Class frmCalibration
         cannectionState(_connectionType)
 
         Me.Text = "Calibration " & AppVersion
-        timer1.Start()
+        ConnectionTimer.Start()
         MainForm.Hide()
         setRadioButton()
         _logMessage = "This is Calibration"

@@ -195,14 +195,14 @@ Partial Public Class frmCalibration
                 _logMessage = "Debug Model Back To Operating Model Successfully."
                 WriteLogText(log, _logMessage)
             End If
-            MakeSureBackNormalModel.Stop()
-            MainForm.MakeSureBackNormalModel.Start()
+            ConnectionTimer.Stop()
+            MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _logMessage = "Calibration Successfully Closed."
             WriteLogText(log, _logMessage)
         Else
-            MakeSureBackNormalModel.Stop()
-            MainForm.MakeSureBackNormalModel.Start()
+            ConnectionTimer.Stop()
+            MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _logMessage = "Calibration Successfully Closed."
             WriteLogText(log, _logMessage)
@@ -377,11 +377,11 @@ Partial Public Class frmCalibration
         If btnStart1.Text = "Start" Then
             Splash.timer = 0
             ' Splash.Timer3 is stopped while capturing and restarted when capture stops.
-            Splash.Timer3.Stop()
+            Splash.timerForClose.Stop()
             StartScan("Start")
         Else
             Splash.timer = 0
-            Splash.Timer3.Start()
+            Splash.timerForClose.Start()
             StartScan("Stop")
             ClearHoldMax()
         End If

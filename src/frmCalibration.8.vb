@@ -370,7 +370,7 @@ Partial Public Class frmCalibration
         Else
             Units = "SaveFileINCalibration"
             panlLBSSettings.Visible = False
-            DisplayGainAndOffset()
+            RestartScanTimer()
         End If
     End Sub
 

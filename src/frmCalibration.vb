@@ -242,4 +242,41 @@ Partial Public Class frmCalibration
     Private _deviceType As String
 #End Region
 
+    ' The drivers InitializeComponent creates, on the fields that hold them.
+    Friend Function GetModbusRTU() As AdvancedHMIDrivers.ModbusRTUCom
+        Return ModbusRTU
+    End Function
+    Friend Function GetModbusDriver() As AdvancedHMIDrivers.ModbusTCPCom
+        Return ModbusTCP_IP
+    End Function
+
+    ' The hidden string .6.vb stores in _statusText.
+    Private Const AI0 As String = "$Lang[AI0]"
+
+    ''' <summary>The factory DC offsets ResetDCOffset (.6.vb) writes, hidden strings.</summary>
+    Friend Class CFAddress
+        Public Const Channel0_dc_offset As String = "$Lang[Channel0_dc_offset]"
+        Public Const Channel1_dc_offset As String = "$Lang[Channel1_dc_offset]"
+        Public Const Channel2_dc_offset As String = "$Lang[Channel2_dc_offset]"
+        Public Const Channel3_dc_offset As String = "$Lang[Channel3_dc_offset]"
+        Public Const Channel4_dc_offset As String = "$Lang[Channel4_dc_offset]"
+        Public Const Channel5_dc_offset As String = "$Lang[Channel5_dc_offset]"
+        Public Const Channel6_dc_offset As String = "$Lang[Channel6_dc_offset]"
+        Public Const Channel7_dc_offset As String = "$Lang[Channel7_dc_offset]"
+        Public Const Channel8_dc_offset As String = "$Lang[Channel8_dc_offset]"
+        Public Const Channel9_dc_offset As String = "$Lang[Channel9_dc_offset]"
+        Public Const Channel10_dc_offset As String = "$Lang[Channel10_dc_offset]"
+        Public Const Channel11_dc_offset As String = "$Lang[Channel11_dc_offset]"
+        Public Const Channel12_dc_offset As String = "$Lang[Channel12_dc_offset]"
+        Public Const Channel13_dc_offset As String = "$Lang[Channel13_dc_offset]"
+        Public Const Channel14_dc_offset As String = "$Lang[Channel14_dc_offset]"
+    End Class
+
+    ''' <summary>
+    ''' Called by OnAnalogLabelClick (.5.vb) on every AI reading. This form has no panel meter for it
+    ''' to update (lblAI0..14 show the reading themselves), so it does nothing.
+    ''' </summary>
+    Private Sub UpdateDigitalPanelMeter(name As String, value As String)
+    End Sub
+
 End Class

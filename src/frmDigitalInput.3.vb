@@ -56,12 +56,12 @@ Partial Public Class frmDigitalInput
             If _connectionType = "RTU" Then
 
 
-                MainForm.GetBackgroundWorker().Start()
+                MainForm.ConnectionTimer.Start()
                 MainForm.Show()
                 ThreadAbort()
 
             Else
-                MainForm.GetBackgroundWorker().Start()
+                MainForm.ConnectionTimer.Start()
                 MainForm.Show()
                 ThreadAbort()
 

@@ -51,7 +51,7 @@ Partial Public Class frmDigitalInput
         UpdateTextBox()
         ' This sets the shared Splash timer back to 0 on each page click, as the interval selector
         ' also does.
-        AppHost.AppServices.Forms.Splash.timer = 0
+        My.Forms.Splash.timer = 0
     End Sub
 
     ''' <summary>
@@ -341,7 +341,7 @@ Partial Public Class frmDigitalInput
 
     Private Sub OnTimeSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbTime.SelectedIndexChanged
 
-        AppHost.AppServices.Forms.Splash.timer = 0
+        My.Forms.Splash.timer = 0
 
         ' SelectedIndex is -1 when nothing is selected, and in that case the interval is left
         ' alone.

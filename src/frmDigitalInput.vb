@@ -104,4 +104,19 @@ Partial Public Class frmDigitalInput
     Private _fileName As String
     Private SavedLines() As String
 
+    ' The drivers and the timers InitializeComponent creates, on the fields that hold them; the
+    ' timer the code starts and stops as its background worker is ConnectionTimer.
+    Friend Function GetModbusRtu() As AdvancedHMIDrivers.ModbusRTUCom
+        Return ModbusRTU
+    End Function
+    Friend Function GetModbusTcp() As AdvancedHMIDrivers.ModbusTCPCom
+        Return ModbusTcp
+    End Function
+    Friend Function GetScanTimer() As System.Windows.Forms.Timer
+        Return ScanTimer
+    End Function
+    Friend Function GetBackgroundWorker() As System.Windows.Forms.Timer
+        Return ConnectionTimer
+    End Function
+
 End Class

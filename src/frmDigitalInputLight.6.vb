@@ -107,7 +107,7 @@ Partial Public Class frmDigitalInputLight
     Public Sub WriteLogText(ByVal Path As String, ByVal value As String)
 
         GetTimeAndDate() 'date ******************************************************************************************************************************************
-        Dim LogFile As StreamWriter = AppHost.AppServices.Computer.FileSystem.OpenTextFileWriter(Path & LogFileName, True)
+        Dim LogFile As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path & LogFileName, True)
         ' The timestamp is written directly in front of value with no separator. The writer
         ' appends rather than overwrites.
         LogFile.WriteLine(Timestamp & value) 'write data to a file
@@ -144,7 +144,7 @@ Partial Public Class frmDigitalInputLight
         Else
             'This part is to create a new file with the default values
             Dim dataFile As System.IO.StreamWriter
-            dataFile = AppHost.AppServices.Computer.FileSystem.OpenTextFileWriter(DataFolderPath & DataFileName, True)
+            dataFile = My.Computer.FileSystem.OpenTextFileWriter(DataFolderPath & DataFileName, True)
             For i As Integer = 0 To DefaultValues.Length - 1
                 dataFile.WriteLine(DefaultValues(i))
             Next
@@ -234,11 +234,11 @@ Partial Public Class frmDigitalInputLight
         ' Both branches append value as one line; an existing file is never truncated here.
         If Not System.IO.File.Exists(Path & DataFileName) Then
             System.IO.File.Create(Path & DataFileName).Dispose()
-            Dim Txt As StreamWriter = AppHost.AppServices.Computer.FileSystem.OpenTextFileWriter(Path & DataFileName, True)
+            Dim Txt As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path & DataFileName, True)
             Txt.WriteLine(value)
             Txt.Close()
         Else
-            Dim Txt As StreamWriter = AppHost.AppServices.Computer.FileSystem.OpenTextFileWriter(Path & DataFileName, True)
+            Dim Txt As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path & DataFileName, True)
             Txt.WriteLine(value)
             Txt.Close()
         End If

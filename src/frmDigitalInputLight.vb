@@ -57,4 +57,41 @@ Partial Public Class frmDigitalInputLight
     Dim _stationId As Integer
     Dim _lowWord As Integer
     Dim _highWord As Integer
+
+    ' The drivers and the timers InitializeComponent creates, on the fields that hold them; the code
+    ' calls the serial driver Modbus or GetModbusDriver2, the TCP one ModbusTCP or GetModbusDriver.
+    Friend Sub SetModbusDriver(value As AdvancedHMIDrivers.ModbusRTUCom)
+        ModbusRTU = value
+    End Sub
+    Friend Sub SetModbusDriver(value As AdvancedHMIDrivers.ModbusTCPCom)
+        ModbusTCP_IP = value
+    End Sub
+    Friend Function GetModbusDriver2() As AdvancedHMIDrivers.ModbusRTUCom
+        Return ModbusRTU
+    End Function
+    Friend Function GetModbusDriver() As AdvancedHMIDrivers.ModbusTCPCom
+        Return ModbusTCP_IP
+    End Function
+    Friend ReadOnly Property Modbus As AdvancedHMIDrivers.ModbusRTUCom
+        Get
+            Return ModbusRTU
+        End Get
+    End Property
+    Friend ReadOnly Property ModbusTCP As AdvancedHMIDrivers.ModbusTCPCom
+        Get
+            Return ModbusTCP_IP
+        End Get
+    End Property
+    Friend Sub SetConnectionTimer(value As System.Windows.Forms.Timer)
+        ConnectionTimer = value
+    End Sub
+    Friend Function GetConnectionTimer() As System.Windows.Forms.Timer
+        Return ConnectionTimer
+    End Function
+    Friend Sub SetScanTimer(value As System.Windows.Forms.Timer)
+        TimerForScan = value
+    End Sub
+    Friend Function GetScanTimer() As System.Windows.Forms.Timer
+        Return TimerForScan
+    End Function
 End Class

@@ -37,7 +37,7 @@ Partial Public Class frmDigitalOutput
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
 
     Dim _formInitialized As Boolean : Public SetingOrMainForm As String
-    Dim _logMessage As String : Dim TotalItemCount As Integer
+    Dim _logMessage As String
 
 
     ''' <summary>

@@ -50,4 +50,28 @@ Partial Public Class frmDigitalOutput
         End Try
     End Sub
 
+    ' The drivers and the timer InitializeComponent creates, on the fields that hold them.
+    Friend Sub SetModbusRtuCom(value As AdvancedHMIDrivers.ModbusRTUCom)
+        ModbusRTU = value
+    End Sub
+    Friend Function GetModbusRtuCom() As AdvancedHMIDrivers.ModbusRTUCom
+        Return ModbusRTU
+    End Function
+    Friend Sub SetModbusTcp(value As AdvancedHMIDrivers.ModbusTCPCom)
+        ModbusTCP_IP = value
+    End Sub
+    Friend Function GetModbusTcp() As AdvancedHMIDrivers.ModbusTCPCom
+        Return ModbusTCP_IP
+    End Function
+    Friend Sub SetConnectionTimer(value As System.Windows.Forms.Timer)
+        ConnectionTimer = value
+    End Sub
+    Friend Function GetConnectionTimer() As System.Windows.Forms.Timer
+        Return ConnectionTimer
+    End Function
+    ' The hidden-string lookup under the name frmDigitalOutput.3.vb calls it by.
+    Private Function Language_option(id As Integer) As String
+        Return StringTable.GetString(id)
+    End Function
+
 End Class

@@ -99,4 +99,30 @@ Partial Public Class frmDigitalOutputLight
 
 	Dim _counter As Integer
 
+    ' The drivers and the timer InitializeComponent creates, on the fields that hold them; the code
+    ' calls the serial driver ModbusRTU1.
+    Friend Sub SetModbusRtuCom(value As AdvancedHMIDrivers.ModbusRTUCom)
+        ModbusRTU = value
+    End Sub
+    Friend Function GetModbusRtuCom() As AdvancedHMIDrivers.ModbusRTUCom
+        Return ModbusRTU
+    End Function
+    Friend ReadOnly Property ModbusRTU1 As AdvancedHMIDrivers.ModbusRTUCom
+        Get
+            Return ModbusRTU
+        End Get
+    End Property
+    Friend Sub SetModbusTcpCom(value As AdvancedHMIDrivers.ModbusTCPCom)
+        ModbusTCP_IP = value
+    End Sub
+    Friend Function GetModbusTcpCom() As AdvancedHMIDrivers.ModbusTCPCom
+        Return ModbusTCP_IP
+    End Function
+    Friend Sub SetConnectionTimer(value As System.Windows.Forms.Timer)
+        ConnectionTimer = value
+    End Sub
+    Friend Function GetConnectionTimer() As System.Windows.Forms.Timer
+        Return ConnectionTimer
+    End Function
+
 End Class

@@ -12,6 +12,18 @@ Partial Public Class frmSetting_Serial
     ''' </summary>
     Private _statusText2 As String
 
+    Private Const FileName30Interval As String = "$Lang[FileName30Interval]"
+    Private Const FileName60Interval As String = "$Lang[FileName60Interval]"
+    Private Const FileName90Interval As String = "$Lang[FileName90Interval]"
+    Private Const FileName120Interval As String = "$Lang[FileName120Interval]"
+    Private Const FileName150Interval As String = "$Lang[FileName150Interval]"
+    Private Const FileName180Interval As String = "$Lang[FileName180Interval]"
+    Private Const FileName210Interval As String = "$Lang[FileName210Interval]"
+    Private Const FileName240Interval As String = "$Lang[FileName240Interval]"
+    Private Const FileName270Interval As String = "$Lang[FileName270Interval]"
+    Private Const FileName300Interval As String = "$Lang[FileName300Interval]"
+    Private Const FileName330Interval As String = "$Lang[FileName330Interval]"
+
     Public Sub SetLabelsAndTextBoxsForOtherPanel(ByRef numberOfSlave As Integer)
         ' In VB "+" binds tighter than "&", so numberOfSlave + 1 is added as a number before it is
         ' joined to the text. The zero-based index is shown one-based.

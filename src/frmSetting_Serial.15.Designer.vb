@@ -36,6 +36,9 @@ Partial Class frmSetting_Serial
     Friend WithEvents txtDeadBand20 As AdvancedHMIControls.KeyboardInput
     Friend WithEvents lblDeadBand20 As AdvancedHMIControls.BasicLabel
     Friend WithEvents cmbDeadBand20 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand19 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand19 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand19 As System.Windows.Forms.ComboBox
     Friend WithEvents Panel159 As System.Windows.Forms.Panel
 #End Region
 End Class

@@ -144,4 +144,87 @@ Partial Class frmSetting_Serial
                 Next
         End Select
     End Sub
+
+    ''' <summary>
+    ''' Reads the register at PLCAddress, sets or clears one bit of it and writes it back, so the
+    ''' other bits keep the state they had when it was read. A LowValues mask (one bit set) is
+    ''' ORed in to set its bit; a HighValues mask (every bit but one) is ANDed to clear it. The
+    ''' slot handlers pass a different flag text with each pair of masks, so the mask decides.
+    ''' </summary>
+    Public Sub ReadAndWritevalueForDI_AI(ByVal PLCAddress As Integer, _
+                                         ByVal DisOrEnOrInv As String, _
+                                         ByVal ValueForAndOr As Integer)
+        Dim registerValue As Integer
+        Dim Value As Integer
+        Try
+            ' Registers arrive as signed 16-bit values, so negatives are shifted into 0..65535
+            ' before the mask is applied, e.g. -1 becomes 65535.
+            registerValue = Convert.ToInt32(GetModbusRtu().Read(PLCAddress.ToString))
+            If registerValue < 0 Then
+                registerValue = registerValue + 65536
+            End If
+
+            If Array.IndexOf(HighValues, ValueForAndOr) >= 0 Then
+                Value = registerValue And ValueForAndOr
+            Else
+                Value = registerValue Or ValueForAndOr
+            End If
+            ' Back to the signed range before writing, e.g. 40000 becomes 40000 - 65536 = -25536.
+            If Value > 32767 Then Value = Value - 65536
+
+            GetModbusRtu().Write(PLCAddress.ToString, Value.ToString)
+            LogAddressValue(PLCAddress.ToString, Value.ToString)
+            ' Any exception from the read, the mask or the write skips the write and the log entry,
+            ' and no error is reported.
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Index 0 maps to Label600 and index 111 to Label711. Any other index throws
+    ''' IndexOutOfRangeException.
+    ''' </summary>
+    Private Function GetLabelText(ByRef j As Integer) As String
+        Dim labels() As Label = New Label() _
+                                 {Label600, Label601, Label602, Label603, Label604, Label605, Label606, _
+                                 Label607, Label608, Label609, Label610, Label611, Label612, Label613, _
+                                 Label614, Label615, Label616, Label617, Label618, Label619, Label620, _
+                                 Label621, Label622, Label623, Label624, Label625, Label626, Label627, _
+                                 Label628, Label629, Label630, Label631, Label632, Label633, Label634, _
+                                 Label635, Label636, Label637, Label638, Label639, Label640, Label641, _
+                                 Label642, Label643, Label644, Label645, Label646, Label647, Label648, _
+                                 Label649, Label650, Label651, Label652, Label653, Label654, Label655, _
+                                 Label656, Label657, Label658, Label659, Label660, Label661, Label662, _
+                                 Label663, Label664, Label665, Label666, Label667, Label668, Label669, _
+                                 Label670, Label671, Label672, Label673, Label674, Label675, Label676, _
+                                 Label677, Label678, Label679, Label680, Label681, Label682, Label683, _
+                                 Label684, Label685, Label686, Label687, Label688, Label689, Label690, _
+                                 Label691, Label692, Label693, Label694, Label695, Label696, Label697, _
+                                 Label698, Label699, Label700, Label701, Label702, Label703, Label704, _
+                                 Label705, Label706, Label707, Label708, Label709, Label710, Label711}
+        Return labels(j).Text
+    End Function
+
+    ''' <summary>
+    ''' Returns "1" if bit number Bit of the register at Address is set, and "0" otherwise.
+    ''' </summary>
+    Public Function ideantifyInverce(ByVal Address As Integer, ByVal Bit As Integer) As String
+        Dim registerValue As Integer
+        Try
+            ' If the read fails, registerValue stays 0 and the bit is reported as "0".
+            registerValue = Convert.ToInt32(GetModbusRtu().Read(CStr(Address)))
+            If registerValue < 0 Then
+                registerValue = registerValue + 65536
+            End If
+        Catch ex As Exception
+        End Try
+
+        Dim StrInvOrEnorDis As String = Convert16bitsString(Convert.ToString(registerValue, 2))
+        ' The rightmost character is bit 0.
+        If CStr(StrInvOrEnorDis(StrInvOrEnorDis.Length - 1 - Bit)) = "1" Then
+            Return "1"
+        Else
+            Return "0"
+        End If
+    End Function
 End Class

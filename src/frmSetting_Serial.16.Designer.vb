@@ -1,6 +1,15 @@
 Partial Class frmSetting_Serial
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents txtDeadBand9 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand9 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand9 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand8 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand8 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand8 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand7 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand7 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand7 As System.Windows.Forms.ComboBox
     Friend WithEvents txtDeadBand6 As AdvancedHMIControls.KeyboardInput
     Friend WithEvents lblDeadBand6 As AdvancedHMIControls.BasicLabel
     Friend WithEvents cmbDeadBand6 As System.Windows.Forms.ComboBox

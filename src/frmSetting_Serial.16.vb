@@ -2,6 +2,8 @@ Partial Public Class frmSetting_Serial
     Inherits System.Windows.Forms.Form
 
     Private _statusText As String
+    Private Const Flash As String = "$Lang[Flash]"
+    Private Const noFlash As String = "$Lang[noFlash]"
 
 
 ''' <summary>

@@ -1,6 +1,12 @@
 Partial Public Class frmSetting_Serial
     Inherits Form
 
+    Private Const _ONSTR As String = "$Lang[_ONSTR]"
+    Private Const _OPSTR As String = "$Lang[_OPSTR]"
+    Private Const FIXPOINT_STATUS_ As String = "$Lang[FIXPOINT_STATUS_]"
+    Private Const ERRORSTART_STATUS_ As String = "$Lang[ERRORSTART_STATUS_]"
+    Private Const MON_EN_INV_ As String = "$Lang[MON_EN_INV_]"
+
 #Region "DVC Pointer 1"
     ''' <summary>
     ''' Inversion toggle for channel 0. Every channel n uses the same mapping: label text 64 + n,

@@ -1,6 +1,14 @@
 Partial Public Class frmSetting_Serial
     Inherits System.Windows.Forms.Form
 
+    Private NotInheritable Class mTpaForEnumString
+        Public Const STS As String = "$Lang[STS]"
+        Public Const RDO As String = "$Lang[RDO]"
+        Public Const INVRDO As String = "$Lang[INVRDO]"
+        Public Const WR As String = "$Lang[WR]"
+        Public Const DIOUT As String = "$Lang[DIOUT]"
+    End Class
+
     ''' <summary>
     ''' High option for channel 1, which uses label 81 and HighValues(1).
     ''' </summary>

@@ -9,6 +9,12 @@ Imports System.Math
 Partial Public Class frmSetting_Serial
     Inherits Form
 
+    Private Const ADC_IM As String = "$Lang[ADC_IM]"
+    Private Const RES_COIL As String = "$Lang[RES_COIL]"
+    Private Const REG_STATUS_COIL As String = "$Lang[REG_STATUS_COIL]"
+    Private Const REG_STATUS_COIL_FC4 As String = "$Lang[REG_STATUS_COIL_FC4]"
+    Private Const REG_SET_COIL_FC4 As String = "$Lang[REG_SET_COIL_FC4]"
+
 #Region "DIGITAL INPUT , COIL"
 
 

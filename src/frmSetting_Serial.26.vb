@@ -5,6 +5,8 @@ Partial Public Class frmSetting_Serial
     Inherits System.Windows.Forms.Form
 
     Dim _selectedValue As Integer
+    Private Const LabelNormalStatus As String = "$Lang[LabelNormalStatus]"
+    Private Const LabelInvertStatus As String = "$Lang[LabelInvertStatus]"
     ''' <summary>
     ''' The invert button for slot 9. Slot n reads label text n + 96 (slot 9 reads label 105) and
     ''' array index n. The same holds for slots 10 to 15.

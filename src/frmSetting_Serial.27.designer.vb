@@ -39,4 +39,6 @@ Partial Class frmSetting_Serial
     Public WithEvents Section_Trip As System.Windows.Forms.PictureBox
     Public WithEvents EF As System.Windows.Forms.PictureBox
     Public WithEvents C As System.Windows.Forms.PictureBox
+    Public WithEvents B As System.Windows.Forms.PictureBox
+    Public WithEvents A As System.Windows.Forms.PictureBox
 End Class

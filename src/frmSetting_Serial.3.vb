@@ -31,6 +31,13 @@ Partial Public Class frmSetting_Serial
     Dim _logEntry As String
     Dim historyDisplayAutoConfigCmb As String
 
+    Private Const ModbusCrytoCurrentForceAddress As String = "$Lang[ModbusCrytoCurrentForceAddress]"
+    Private Const CnG_Reset_Mapping_Ques As String = "$Lang[CnG_Reset_Mapping_Ques]"
+    Private Const CnG_Reset_Mapping_title As String = "$Lang[CnG_Reset_Mapping_title]"
+    Private Const CnG_Settings As String = "$Lang[CnG_Settings]"
+    Private Const MainFormTitle As String = "$Lang[MainFormTitle]"
+    Private Const SysConfig As String = "$Lang[SysConfig]"
+
     Private Sub HandleFormShown(sender As Object, e As EventArgs)
         ' The first call only records that the window has been shown. Each later call reapplies
         ' the main window's serial settings with an empty port name and then stops communications.
@@ -57,15 +64,15 @@ Partial Public Class frmSetting_Serial
             End If
             ' Both branches stop this window's timer and hand control back to MainForm, reversing
             ' the hide and start done when the session began.
-            btnShow.Stop()
-            MainForm.btnShow.Start()
+            ConnectionTimer.Stop()
+            MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _logEntry = "Close Form IO setting"
             WriteLogText(_logSource, _logEntry)
 
         Else
-            btnShow.Stop()
-            MainForm.btnShow.Start()
+            ConnectionTimer.Stop()
+            MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _logEntry = "Close Form IO setting"
             WriteLogText(_logSource, _logEntry)
@@ -122,7 +129,7 @@ Partial Public Class frmSetting_Serial
         Me.Text = MainFormTitle & Splash.lblVersion.Text
 
         MainForm.Hide()
-        btnShow.Start()
+        ConnectionTimer.Start()
         _logEntry = "Passcode Form Load"
         WriteLogText(_logSource, _logEntry)
 

@@ -22,6 +22,7 @@ Partial Class frmSetting_Serial
     Friend WithEvents cmbStopBits1 As System.Windows.Forms.ComboBox
     Friend WithEvents cmbParity1 As System.Windows.Forms.ComboBox
     Friend WithEvents cmbBaudRate1 As System.Windows.Forms.ComboBox
+    Friend WithEvents RM_WriteTo As System.Windows.Forms.Label
 	Friend WithEvents Panel132 As System.Windows.Forms.Panel
 	Friend WithEvents lblPermissiblePhaseDifference As AdvancedHMIControls.BasicLabel
 	Friend WithEvents Label327 As System.Windows.Forms.Label

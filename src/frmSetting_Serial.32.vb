@@ -484,4 +484,71 @@ Partial Public Class frmSetting_Serial
         End Select
     End Sub
 
+    Private Sub ShowMappingPanels(selection As String)
+        panlMapping.Visible = True
+        Dim address As Integer
+        ' All four arrays must stay in the same order, because index i of each one is the same row
+        ' on screen.
+        Dim basicLabels() As AdvancedHMIControls.BasicLabel = New AdvancedHMIControls.BasicLabel(59) {BasicLabel2000, BasicLabel2001, BasicLabel2002, BasicLabel2003, BasicLabel2004, BasicLabel2005, BasicLabel2006, BasicLabel2007, BasicLabel2008, BasicLabel2009, BasicLabel2010, BasicLabel2011, BasicLabel2012, BasicLabel2013, BasicLabel2014, BasicLabel2015, BasicLabel2016, BasicLabel2017, BasicLabel2018, BasicLabel2019, BasicLabel2020, BasicLabel2021, BasicLabel2022, BasicLabel2023, BasicLabel2024, BasicLabel2025, BasicLabel2026, BasicLabel2027, BasicLabel2028, BasicLabel2029, BasicLabel2030, BasicLabel2031, BasicLabel2032, BasicLabel2033, BasicLabel2034, BasicLabel2035, BasicLabel2036, BasicLabel2037, BasicLabel2038, BasicLabel2039, BasicLabel2040, BasicLabel2041, BasicLabel2042, BasicLabel2043, BasicLabel2044, BasicLabel2045, BasicLabel2046, BasicLabel2047, BasicLabel2048, BasicLabel2049, BasicLabel2050, BasicLabel2051, BasicLabel2052, BasicLabel2053, BasicLabel2054, BasicLabel2055, BasicLabel2056, BasicLabel2057, BasicLabel2058, BasicLabel2059}
+        Dim keyboardInputs() As AdvancedHMIControls.KeyboardInput = New AdvancedHMIControls.KeyboardInput(59) {KeyboardInput2000, KeyboardInput2001, KeyboardInput2002, KeyboardInput2003, KeyboardInput2004, KeyboardInput2005, KeyboardInput2006, KeyboardInput2007, KeyboardInput2008, KeyboardInput2009, KeyboardInput2010, KeyboardInput2011, KeyboardInput2012, KeyboardInput2013, KeyboardInput2014, KeyboardInput2015, KeyboardInput2016, KeyboardInput2017, KeyboardInput2018, KeyboardInput2019, KeyboardInput2020, KeyboardInput2021, KeyboardInput2022, KeyboardInput2023, KeyboardInput2024, KeyboardInput2025, KeyboardInput2026, KeyboardInput2027, KeyboardInput2028, KeyboardInput2029, KeyboardInput2030, KeyboardInput2031, KeyboardInput2032, KeyboardInput2033, KeyboardInput2034, KeyboardInput2035, KeyboardInput2036, KeyboardInput2037, KeyboardInput2038, KeyboardInput2039, KeyboardInput2040, KeyboardInput2041, KeyboardInput2042, KeyboardInput2043, KeyboardInput2044, KeyboardInput2045, KeyboardInput2046, KeyboardInput2047, KeyboardInput2048, KeyboardInput2049, KeyboardInput2050, KeyboardInput2051, KeyboardInput2052, KeyboardInput2053, KeyboardInput2054, KeyboardInput2055, KeyboardInput2056, KeyboardInput2057, KeyboardInput2058, KeyboardInput2059}
+        Dim labels() As Label = New Label(59) {Label2000, Label2001, Label2002, Label2003, Label2004, Label2005, Label2006, Label2007, Label2008, Label2009, Label2010, Label2011, Label2012, Label2013, Label2014, Label2015, Label2016, Label2017, Label2018, Label2019, Label2020, Label2021, Label2022, Label2023, Label2024, Label2025, Label2026, Label2027, Label2028, Label2029, Label2030, Label2031, Label2032, Label2033, Label2034, Label2035, Label2036, Label2037, Label2038, Label2039, Label2040, Label2041, Label2042, Label2043, Label2044, Label2045, Label2046, Label2047, Label2048, Label2049, Label2050, Label2051, Label2052, Label2053, Label2054, Label2055, Label2056, Label2057, Label2058, Label2059}
+        Dim panels() As Panel = New Panel(59) {Panel2000, Panel2001, Panel2002, Panel2003, Panel2004, Panel2005, Panel2006, Panel2007, Panel2008, Panel2009, Panel2010, Panel2011, Panel2012, Panel2013, Panel2014, Panel2015, Panel2016, Panel2017, Panel2018, Panel2019, Panel2020, Panel2021, Panel2022, Panel2023, Panel2024, Panel2025, Panel2026, Panel2027, Panel2028, Panel2029, Panel2030, Panel2031, Panel2032, Panel2033, Panel2034, Panel2035, Panel2036, Panel2037, Panel2038, Panel2039, Panel2040, Panel2041, Panel2042, Panel2043, Panel2044, Panel2045, Panel2046, Panel2047, Panel2048, Panel2049, Panel2050, Panel2051, Panel2052, Panel2053, Panel2054, Panel2055, Panel2056, Panel2057, Panel2058, Panel2059}
+
+        ' The mapping blocks sit back to back. The first case uses 42884 to 42943 (60 rows), the
+        ' second 42944 to 42955 (12 rows) and the third 42956 to 43015 (60 rows).
+        Select Case selection
+            Case StringTable.GetString(169304)
+                For i As Integer = 0 To panels.Length - 1
+                    address = 42884 + i
+                    panels(i).Visible = True
+                    basicLabels(i).PLCAddressValue = "0"
+                    ' Row captions are numbered from 0, following the loop index.
+                    labels(i).Text = StringTable.GetString(194672) & i.ToString() & StringTable.GetString(175432)
+                    basicLabels(i).PLCAddressValue = address.ToString()
+                    keyboardInputs(i).PLCAddressWriteValue.PLCAddress = address.ToString()
+                Next
+            Case StringTable.GetString(169276)
+                ' This case hides every row and resets its address before showing only the first
+                ' 12. Rows 12 to 59 stay hidden with address "0" until a 60-row case shows them
+                ' again.
+                For i As Integer = 0 To panels.Length - 1
+                    basicLabels(i).PLCAddressValue = "0"
+                    basicLabels(i).Value = ""
+                    panels(i).Visible = False
+                Next
+                For i As Integer = 0 To panels.Length - 1
+                    If i < 12 Then
+                        address = 42944 + i
+                        panels(i).Visible = True
+                        labels(i).Text = StringTable.GetString(194684) & i.ToString() & StringTable.GetString(175432)
+                        basicLabels(i).PLCAddressValue = address.ToString()
+                        keyboardInputs(i).PLCAddressWriteValue.PLCAddress = address.ToString()
+                    End If
+                Next
+            Case StringTable.GetString(169332)
+                For i As Integer = 0 To panels.Length - 1
+                    address = 42956 + i
+                    basicLabels(i).PLCAddressValue = "0"
+                    panels(i).Visible = True
+                    labels(i).Text = StringTable.GetString(194696) & i.ToString() & StringTable.GetString(175432)
+                    basicLabels(i).PLCAddressValue = address.ToString()
+                    keyboardInputs(i).PLCAddressWriteValue.PLCAddress = address.ToString()
+                Next
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Called by OnMappingButtonClick before the rows are shown. Neither this form nor its twin
+    ''' says what it starts, so it does nothing.
+    ''' </summary>
+    Private Sub AutoMapBK_Rotation_Start()
+    End Sub
+
+    ''' <summary>
+    ''' Called by OnMappingButtonClick with the pressed button's Name. Neither this form nor its
+    ''' twin says what ChBoxLocal should then show, so it does nothing.
+    ''' </summary>
+    Private Sub UpdateLocalCheckBoxText(ByVal topic As String)
+    End Sub
+
 End Class

@@ -6,6 +6,9 @@ Imports System.Drawing.Drawing2D
 Partial Public Class frmSetting_Serial
     Inherits Form
 
+    Private NotInheritable Class Simulation
+        Public Const Slave As String = "$Lang[Slave]"
+    End Class
 
 #Region "Help"
 

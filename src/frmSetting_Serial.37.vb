@@ -1,6 +1,10 @@
 Partial Public Class frmSetting_Serial
     Inherits Form
 
+    Private Function GetResourceString(id As String) As String
+        Return StringTable.GetString(CInt(id))
+    End Function
+
     ''' <summary>
     ''' Maps a control name to its help resource and writes it to txtHelp. Names must match a
     ''' control's Name exactly; an unmatched name leaves the current text unchanged. The three reset

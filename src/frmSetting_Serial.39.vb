@@ -3,6 +3,14 @@ Imports AdvancedHMIControls
 Partial Public Class frmSetting_Serial
     Inherits System.Windows.Forms.Form
 
+    Private NotInheritable Class Resources_English
+        Public Const cst_ReadBackup As String = "$Lang[cst_ReadBackup]"
+        Public Const cst_ReadBackup_ As String = "$Lang[cst_ReadBackup_]"
+        Public Const cst_Add_LoadDefault As String = "$Lang[cst_Add_LoadDefault]"
+        Public Const cst_DownLoad_Confirm As String = "$Lang[cst_DownLoad_Confirm]"
+        Public Const cst_DownLoad_Confirm2 As String = "$Lang[cst_DownLoad_Confirm2]"
+    End Class
+
 #Region "---------------------------Ethernet-------------------------------"
 
 #Region "############################Write############################"

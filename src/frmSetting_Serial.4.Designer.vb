@@ -25,6 +25,18 @@ Partial Class frmSetting_Serial
     Friend WithEvents Panel49 As System.Windows.Forms.Panel
     Friend WithEvents Panel85 As System.Windows.Forms.Panel
     Friend WithEvents cmbSlave As System.Windows.Forms.ComboBox
+    Friend WithEvents txtSerialPort As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents cmbBaudRate As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbDataBit As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbStopBit As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbParity As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbProtocol As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbCommunicationMode As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbCoilStartAddress As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbDiscreteStartAddress As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbInputStartAddress As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbHoldingStartAddress As System.Windows.Forms.ComboBox
+    Friend WithEvents txtConfiguration As AdvancedHMIControls.KeyboardInput
     Friend WithEvents Label126 As System.Windows.Forms.Label
     Friend WithEvents Panel76 As System.Windows.Forms.Panel
     Friend WithEvents lblRegisterTypeForReadingAI As AdvancedHMIControls.BasicLabel

@@ -21,6 +21,24 @@ Partial Public Class frmSetting_Serial
     Dim _pendingAddress As String
     Dim InversValue As Integer
     Dim _outputValue As Integer
+
+    Private Const RM_RTUMaster_SerialPort As String = "$Lang[RM_RTUMaster_SerialPort]"
+    Private Const RM_RTUMaster_Parity As String = "$Lang[RM_RTUMaster_Parity]"
+    Private Const RM_RTUMaster_StopBits As String = "$Lang[RM_RTUMaster_StopBits]"
+    Private Const RM_RTUMaster_ComProtoocl As String = "$Lang[RM_RTUMaster_ComProtoocl]"
+    Private Const RM_RTUMaster_SerialPort2 As String = "$Lang[RM_RTUMaster_SerialPort2]"
+    Private Const RM_RTUMaster_Parity2 As String = "$Lang[RM_RTUMaster_Parity2]"
+    Private Const RM_RTUMaster_StopBits2 As String = "$Lang[RM_RTUMaster_StopBits2]"
+    Private Const RM_RTUMaster_ComProtoocl2 As String = "$Lang[RM_RTUMaster_ComProtoocl2]"
+    Private Const RM_RTUMaster_SerialPort3 As String = "$Lang[RM_RTUMaster_SerialPort3]"
+    Private Const RM_RTUMaster_Parity3 As String = "$Lang[RM_RTUMaster_Parity3]"
+    Private Const RM_RTUMaster_StopBits3 As String = "$Lang[RM_RTUMaster_StopBits3]"
+    Private Const RM_RTUMaster_ComProtoocl3 As String = "$Lang[RM_RTUMaster_ComProtoocl3]"
+    Private Const RM_AddressBaudrateFor As String = "$Lang[RM_AddressBaudrateFor]"
+    Private Const RM_Invers As String = "$Lang[RM_Invers]"
+    Private Const RM_Disable As String = "$Lang[RM_Disable]"
+    Private Const RM_Normal As String = "$Lang[RM_Normal]"
+    Private Const RM_01 As String = "$Lang[RM_01]"
 #End Region
 
 #Region "Write to RTU"

@@ -3,6 +3,17 @@ Partial Class frmSetting_Serial
 
 #Region "Windows Form Designer generated code "
 
+    Private Const Ansi_50P As String = "$Lang[Ansi_50P]"
+    Private Const Ansi_50G As String = "$Lang[Ansi_50G]"
+    Private Const Ansi_50NG As String = "$Lang[Ansi_50NG]"
+    Private Const Ansi_51P As String = "$Lang[Ansi_51P]"
+    Private Const Ansi_51G As String = "$Lang[Ansi_51G]"
+    Private Const Low_gas_alarm As String = "$Lang[Low_gas_alarm]"
+    Private Const REMORE As String = "$Lang[REMORE]"
+    Private Const HOME_OPEN As String = "$Lang[HOME_OPEN]"
+    Private Const HOME_CLOSE As String = "$Lang[HOME_CLOSE]"
+    Private Const Battery_Alarm As String = "$Lang[Battery_Alarm]"
+
     Private Sub LedPictureClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CB1_Closed.Click, Cync_Chk.Click, Handle_Locked.Click, Low_Gas.Click, Section_Trip.Click, EF.Click, C.Click, B.Click, A.Click, LED_Close.Click, Hot_Line.Click, LED_Local.Click, LED_Remote.Click, LED_Open.Click, Battery__Alarm.Click, DC__Alarm.Click, CB1_Opened.Click, AC__Alarm.Click
         Dim name As String
         ' Clear all three labels first, so nothing from the previously clicked indicator stays on
@@ -23,43 +34,43 @@ Partial Class frmSetting_Serial
         ' and reads nothing, though lblLedText still shows the name.
         Select Case name
             Case "A"
-                _pendingAddress = LED0
+                _pendingAddress = "$Lang[LED0]"
                 ReadFromRTU(_pendingAddress)
             Case "B"
-                _pendingAddress = LED1
+                _pendingAddress = "$Lang[LED1]"
                 ReadFromRTU(_pendingAddress)
             Case "C"
-                _pendingAddress = LED2
+                _pendingAddress = "$Lang[LED2]"
                 ReadFromRTU(_pendingAddress)
             Case "EF"
-                _pendingAddress = LED3
+                _pendingAddress = "$Lang[LED3]"
                 ReadFromRTU(_pendingAddress)
             Case "Section_Trip"
-                _pendingAddress = Section_Trip
+                _pendingAddress = "$Lang[Section_Trip]"
                 ReadFromRTU(_pendingAddress)
             Case "CB1_Opened"
-                _pendingAddress = CB1_Opened
+                _pendingAddress = "$Lang[CB1_Opened]"
                 ReadFromRTU(_pendingAddress)
             Case "CB1_Closed"
-                _pendingAddress = CB1_Closed
+                _pendingAddress = "$Lang[CB1_Closed]"
                 ReadFromRTU(_pendingAddress)
             Case "Low_Gas"
                 _pendingAddress = Low_gas_alarm
                 ReadFromRTU(_pendingAddress)
             Case "Handle_Locked"
-                _pendingAddress = Handle_locked
+                _pendingAddress = "$Lang[Handle_locked]"
                 ReadFromRTU(_pendingAddress)
             Case "LED_Local"
-                _pendingAddress = LOCAL
+                _pendingAddress = "$Lang[LOCAL]"
                 ReadFromRTU(_pendingAddress)
             Case "LED_Remote"
                 _pendingAddress = REMORE
                 ReadFromRTU(_pendingAddress)
             Case "AC__Alarm"
-                _pendingAddress = AC_Alarm
+                _pendingAddress = "$Lang[AC_Alarm]"
                 ReadFromRTU(_pendingAddress)
             Case "DC__Alarm"
-                _pendingAddress = DC_Alarm
+                _pendingAddress = "$Lang[DC_Alarm]"
                 ReadFromRTU(_pendingAddress)
             Case "Battery__Alarm"
                 _pendingAddress = Battery_Alarm

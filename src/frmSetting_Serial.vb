@@ -90,4 +90,8 @@ Partial Public Class frmSetting_Serial
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
+    Friend Function GetModbusRtu() As AdvancedHMIDrivers.ModbusRTUCom
+        Return ModbusRTU
+    End Function
+
 End Class

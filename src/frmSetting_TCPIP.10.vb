@@ -244,7 +244,7 @@ Partial Public Class frmSetting_TCPIP
         upDateEachPage(btnClick.Text)
 
 
-        MATCHS(btnClick.Text, _statusText)
+        ShowPage(btnClick.Text, _statusText)
 
 
         ' The button's Text is the lookup key here. Only text equal to LStrings.INV1 through INV11
@@ -306,7 +306,7 @@ Partial Public Class frmSetting_TCPIP
 
             Dim btnClick2 As String
             btnClick2 = LStrings.INV1
-            MATCHS(btnClick2, _statusText)
+            ShowPage(btnClick2, _statusText)
 
             setPLCAddressForEachPage(LStrings.INV1, _statusText)
 
@@ -328,7 +328,7 @@ Partial Public Class frmSetting_TCPIP
 
             Dim btnClick2 As String
             btnClick2 = LStrings.INV1
-            MATCHS(btnClick2, _statusText)
+            ShowPage(btnClick2, _statusText)
 
             setPLCAddressForEachPage(LStrings.INV1, _statusText)
 

@@ -45,13 +45,13 @@ Partial Public Class frmSetting_TCPIP
             End If
             Timer_Crash.Stop()
 
-            MainForm.Timer_Crash.Start()
+            MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _lastLogMessage = "System Software Close"
             WriteLogText(IPAdressRTU, _lastLogMessage)
         Else
             Timer_Crash.Stop()
-            MainForm.Timer_Crash.Start()
+            MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _lastLogMessage = "System Software Close"
             WriteLogText(IPAdressRTU, _lastLogMessage)

@@ -87,7 +87,7 @@ Partial Public Class frmSetting_TCPIP
     ''' </summary>
     Sub CheckValue(ByVal bit As Integer)
         _bitStatus = "false"
-        Dim b() As BasicLabel = {BasicLabel600, BasicLabel602, BasicLabel604, BasicLabel606, BasicLabel607, BasicLabel608, BasicLabel610, BasicLabel612, BasicLabel614, BasicLabel616, BasicLabel618, BasicLabel620, BasicLabel622, BasicLabel624, BasicLabel626, BasicLabel628, BasicLabel630, BasicLabel632, BasicLabel634, BasicLabel636, BasicLabel638, BasicLabel640, BasicLabel642, BasicLabel644, BasicLabel646}
+        Dim b() As AdvancedHMIControls.BasicLabel = {BasicLabel600, BasicLabel602, BasicLabel604, BasicLabel606, BasicLabel607, BasicLabel608, BasicLabel610, BasicLabel612, BasicLabel614, BasicLabel616, BasicLabel618, BasicLabel620, BasicLabel622, BasicLabel624, BasicLabel626, BasicLabel628, BasicLabel630, BasicLabel632, BasicLabel634, BasicLabel636, BasicLabel638, BasicLabel640, BasicLabel642, BasicLabel644, BasicLabel646}
         For i As Integer = 0 To b.Length - 1
             If bit = Convert.ToInt32(b(i).Value) Then
                 _bitStatus = "true"

@@ -211,7 +211,7 @@ Partial Public Class frmSetting_TCPIP
         ModbusTCP_IPInti(502, str_OldIPAddress, 247)
         ' The main form's driver and its txtIP box are set to the same address, so what the main
         ' form shows matches where it connects.
-        My.Forms.MainForm.GetModbusTcp().IPAddress = str_OldIPAddress
+        My.Forms.MainForm.GetModbusTcpCom().IPAddress = str_OldIPAddress
         My.Forms.MainForm.txtIP.Text = str_OldIPAddress
 
     End Sub

@@ -41,4 +41,6 @@ Partial Class frmSetting_TCPIP
     Friend WithEvents Label273 As System.Windows.Forms.Label
     Friend WithEvents Label274 As System.Windows.Forms.Label
     Friend WithEvents txtDeadBand25 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand25 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand25 As System.Windows.Forms.ComboBox
 End Class

@@ -2,6 +2,53 @@ Partial Class frmSetting_TCPIP
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents cmbDeadBand3 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand3 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand3 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents txtDeadBand4 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand4 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand4 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand5 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand5 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand5 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand6 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand6 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand6 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand7 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand7 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand7 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand8 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand8 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand8 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand9 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand9 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand9 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand10 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand10 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand10 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand11 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand11 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand11 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand12 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand12 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand12 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand13 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand13 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand13 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand14 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand14 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand14 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand15 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand15 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand15 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand16 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand16 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand16 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand17 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand17 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand17 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDeadBand18 As AdvancedHMIControls.KeyboardInput
+    Friend WithEvents lblDeadBand18 As AdvancedHMIControls.BasicLabel
+    Friend WithEvents cmbDeadBand18 As System.Windows.Forms.ComboBox
     Friend WithEvents Panel134 As System.Windows.Forms.Panel
     Friend WithEvents Label203 As System.Windows.Forms.Label
     Friend WithEvents txtDeadBand2 As AdvancedHMIControls.KeyboardInput

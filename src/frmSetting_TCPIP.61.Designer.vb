@@ -20,6 +20,10 @@ Partial Class frmSetting_TCPIP
     Public WithEvents IndicatorC As System.Windows.Forms.PictureBox
     Public WithEvents IndicatorB As System.Windows.Forms.PictureBox
     Public WithEvents IndicatorA As System.Windows.Forms.PictureBox
+    Public WithEvents EF As System.Windows.Forms.PictureBox
+    Public WithEvents C As System.Windows.Forms.PictureBox
+    Public WithEvents B As System.Windows.Forms.PictureBox
+    Public WithEvents A As System.Windows.Forms.PictureBox
     Public WithEvents PictureBox17 As System.Windows.Forms.PictureBox
     Public WithEvents PictureBox16 As System.Windows.Forms.PictureBox
     Public WithEvents PictureBox15 As System.Windows.Forms.PictureBox
