@@ -13,7 +13,7 @@ Partial Public Class frmCalibration
     ''' to an empty port or IP with address 247, then passes the components to
     ''' Utilities.StopComsOnHidden.
     ''' </summary>
-    Private Sub HandleVisibilityChanged(sender As Object, e As EventArgs)
+    Private Sub HandleVisibilityChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If _formShown Then
             If _connectionType = StringTable.GetString(3136) Then
                 ' Convert.ToInt32 throws FormatException if the baud rate or data bits box does
@@ -30,7 +30,7 @@ Partial Public Class frmCalibration
         End If
     End Sub
 
-    Private Sub ConnectDevice(sender As Object, e As EventArgs)
+    Private Sub ConnectDevice(sender As Object, e As EventArgs) Handles MyBase.Load
         'Set the compinent names
         If _connectionType = StringTable.GetString(3136) Then
             lblId.ComComponent = GetModbusRTU()
@@ -49,7 +49,7 @@ Partial Public Class frmCalibration
         MainForm.Hide()
         setRadioButton()
         _logMessage = "This is Calibration"
-        WriteLogText(logFileName, _logMessage)
+        WriteLogText(log, _logMessage)
         TimerForGainAndOffset.Start()
         Splash.timer = 0
     End Sub

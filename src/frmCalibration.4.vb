@@ -147,7 +147,7 @@ Partial Public Class frmCalibration
 #End Region
 #Region "Cannection State"
     ''' <summary>
-    ''' "Modbus" binds every listed control to GetModbusRTU(). Any other value, including an empty
+    ''' The serial type (the string ConnectDevice tests) binds every listed control to GetModbusRTU(). Any other value, including an empty
     ''' one, binds them to GetModbusDriver(). A control left out of these arrays keeps its previous
     ''' ComComponent.
     ''' </summary>
@@ -160,7 +160,7 @@ Partial Public Class frmCalibration
             txtSendToRTU12, txtSendToRTU13, txtSendToRTU14,
                                txtOffset0, txtOffset1, txtOffset2, txtOffset3, txtOffset4, txtOffset5, txtOffset6, txtOffset7, txtOffset8, txtOffset9, txtOffset10, txtOffset11, txtOffset12, txtOffset13, txtOffset14,
                                txtDCOffset0, txtDCOffset1, txtDCOffset2, txtDCOffset3, txtDCOffset4, txtDCOffset5, txtDCOffset6, txtDCOffset7, txtDCOffset8, txtDCOffset9, txtDCOffset10, txtDCOffset11, txtDCOffset12, txtDCOffset13, txtDCOffset14, txtDCOffset15, txtCTRatio, txtVTRatio}
-        If type = "Modbus" Then
+        If type = StringTable.GetString(3136) Then
             For i As Integer = 0 To aTempLable.Length - 1
                 aTempLable(i).ComComponent = GetModbusRTU()
             Next
@@ -181,13 +181,13 @@ Partial Public Class frmCalibration
 #End Region
 
 #Region "Form Close"
-    Private Sub OnFormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub OnFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' "Need Back" is set only by the hard reset. Only then is the technician offered the write
         ' of 1 to 38575. MainForm's timer is restarted and the close is logged either way.
         If _statusText = "Need Back" Then
             If MessageBox.Show("Will you want to back to normal model ?", "Attention",
                     MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                If _connectionType = "Modbus" Then
+                If _connectionType = StringTable.GetString(3136) Then
                     GetModbusRTU().Write("38575", 1)
                 Else
                     GetModbusDriver().Write("38575", 1)
@@ -267,7 +267,7 @@ Partial Public Class frmCalibration
     End Sub
 
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles TimerAI.Tick
         ' This must be set before the thread starts, because ShowAIValues writes label values from
         ' a background thread.
         Control.CheckForIllegalCrossThreadCalls = False
@@ -285,7 +285,7 @@ Partial Public Class frmCalibration
 
         CapturedValues.Clear()
         Try
-            If _connectionType = "Modbus" Then
+            If _connectionType = StringTable.GetString(3136) Then
                 ' The values are collected first and written to the labels only after all 15 reads
                 ' succeed. If a read throws, the empty catch swallows it and every label keeps its
                 ' old value.
@@ -331,7 +331,7 @@ Partial Public Class frmCalibration
 #End Region
 
     Private Sub OnHardResetClick(sender As Object, e As EventArgs) Handles BtnReset13.Click
-        If _connectionType = "Modbus" Then
+        If _connectionType = StringTable.GetString(3136) Then
             ' After this write, closing the form offers the return to operating mode.
             GetModbusRTU().Write("48417", 1)
         Else
@@ -341,7 +341,7 @@ Partial Public Class frmCalibration
         LogPlcWrite(40016, "Back To Init Calibration Value")
     End Sub
 #Region "Reset Holding MAX"
-    Private Sub OnHoldMaxResetClick(sender As Object, e As EventArgs)
+    Private Sub OnHoldMaxResetClick(sender As Object, e As EventArgs) Handles lblHoldMax.Click
         Splash.timer = 0
         ResetHoldMax()
     End Sub
@@ -378,7 +378,7 @@ Partial Public Class frmCalibration
             Splash.timer = 0
             ' Splash.Timer3 is stopped while capturing and restarted when capture stops.
             Splash.timerForClose.Stop()
-            StartScan("Start")
+            StartScan("start scan")
         Else
             Splash.timer = 0
             Splash.timerForClose.Start()

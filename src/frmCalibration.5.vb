@@ -146,7 +146,7 @@ Partial Public Class frmCalibration
     ''' The read runs on tick 1 and the panel comes back on tick 3, so the worker gets two timer
     ''' intervals to finish. Tick 2 does nothing.
     ''' </summary>
-    Private Sub OnScanTimerTick(sender As Object, e As EventArgs)
+    Private Sub OnScanTimerTick(sender As Object, e As EventArgs) Handles TimerForGainAndOffset.Tick
         RetryCount = RetryCount + 1
         If RetryCount = 1 Then
             ' This is a process-wide setting. It is turned off so the worker thread started below
@@ -185,7 +185,7 @@ Partial Public Class frmCalibration
         ' index past the 30 labels.
         ErrorList.Clear()
         Try
-            If Me._connectionType = "ModbusRtu" Then
+            If Me._connectionType = StringTable.GetString(3136) Then
                 For a As Integer = 0 To arryGainlblonly.Length - 1
                     ' Gain registers run from 40685 to 40699. For example, channel 0 is 40684 + 0
                     ' + 1 = 40685, and channel 14 is 40699.
@@ -251,6 +251,27 @@ Partial Public Class frmCalibration
             arryOffsetlbl(b).Value = ""
         Next
     End Sub
+    ' Label17-20 head the min / max meter columns and the gain / offset inputs; a click clears its column.
+    Private Sub OnClearMinClick(sender As Object, e As EventArgs) Handles Label17.Click
+        For Each c As Control In New Control() {txtVoltageMin0, txtVoltageMin1, txtVoltageMin2, txtVoltageMin3, txtVoltageMin4, txtVoltageMin5, txtVoltageMin6, txtVoltageMin7, txtVoltageMin8, txtVoltageMin9, txtVoltageMin10, txtVoltageMin11, txtVoltageMin12, txtVoltageMin13, txtVoltageMin14, lblMinDig0, lblMinDig1, lblMinDig2, lblMinDig3, lblMinDig4, lblMinDig5, lblMinDig6, lblMinDig7, lblMinDig8, lblMinDig9, lblMinDig10, lblMinDig11, lblMinDig12, lblMinDig13, lblMinDig14}
+            c.Text = ""
+        Next
+    End Sub
+    Private Sub OnClearMaxClick(sender As Object, e As EventArgs) Handles Label18.Click
+        For Each c As Control In New Control() {txtVoltageMax0, txtVoltageMax1, txtVoltageMax2, txtVoltageMax3, txtVoltageMax4, txtVoltageMax5, txtVoltageMax6, txtVoltageMax7, txtVoltageMax8, txtVoltageMax9, txtVoltageMax10, txtVoltageMax11, txtVoltageMax12, txtVoltageMax13, txtVoltageMax14, lblMaxDig0, lblMaxDig1, lblMaxDig2, lblMaxDig3, lblMaxDig4, lblMaxDig5, lblMaxDig6, lblMaxDig7, lblMaxDig8, lblMaxDig9, lblMaxDig10, lblMaxDig11, lblMaxDig12, lblMaxDig13, lblMaxDig14}
+            c.Text = ""
+        Next
+    End Sub
+    Private Sub OnClearGainInputsClick(sender As Object, e As EventArgs) Handles Label19.Click
+        For Each c As Control In New Control() {txtSendToRTU0, txtSendToRTU1, txtSendToRTU2, txtSendToRTU3, txtSendToRTU4, txtSendToRTU5, txtSendToRTU6, txtSendToRTU7, txtSendToRTU8, txtSendToRTU9, txtSendToRTU10, txtSendToRTU11, txtSendToRTU12, txtSendToRTU13, txtSendToRTU14}
+            c.Text = ""
+        Next
+    End Sub
+    Private Sub OnClearOffsetInputsClick(sender As Object, e As EventArgs) Handles Label20.Click
+        For Each c As Control In New Control() {txtOffset0, txtOffset1, txtOffset2, txtOffset3, txtOffset4, txtOffset5, txtOffset6, txtOffset7, txtOffset8, txtOffset9, txtOffset10, txtOffset11, txtOffset12, txtOffset13, txtOffset14}
+            c.Text = ""
+        Next
+    End Sub
 #End Region
 
 #Region "ResetTheValueOfGainAndOffset"
@@ -259,7 +280,7 @@ Partial Public Class frmCalibration
         If MessageBox.Show("Do you want to reset the gain value?", "Gain", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Dim arryGainlbl() As BasicLabel = {Me.lblGain0, Me.lblGain1, Me.lblGain2, Me.lblGain3, Me.lblGain4, Me.lblGain5, Me.lblGain6, Me.lblGain7, Me.lblGain8, Me.lblGain9, Me.lblGain10, Me.lblGain11, Me.lblGain12, Me.lblGain13, Me.lblGain14}
             For a As Integer = 0 To arryGainlbl.Length - 1
-                If Me._connectionType = "ModbusRtu" Then
+                If Me._connectionType = StringTable.GetString(3136) Then
                     ' Gain is reset to 1000 and offset to 0. ReadGianAndOffset treats these values
                     ' as default.
                     GetModbusRTU().Write((40684 + a + 1).ToString, 1000)
@@ -285,7 +306,7 @@ Partial Public Class frmCalibration
         If MessageBox.Show("Do you want to reset the offset value?", "Offset", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Dim arryOffsetlbl() As BasicLabel = {Me.lblOffset0, Me.lblOffset1, Me.lblOffset2, Me.lblOffset3, Me.lblOffset4, Me.lblOffset5, Me.lblOffset6, Me.lblOffset7, Me.lblOffset8, Me.lblOffset9, Me.lblOffset10, Me.lblOffset11, Me.lblOffset12, Me.lblOffset13, Me.lblOffset14}
             For a As Integer = 0 To arryOffsetlbl.Length - 1
-                If Me._connectionType = "ModbusRtu" Then
+                If Me._connectionType = StringTable.GetString(3136) Then
                     GetModbusRTU().Write((40716 + a + 1).ToString, 0)
                 Else
                     GetModbusDriver().Write((40716 + a + 1).ToString, 0)
@@ -321,7 +342,7 @@ Partial Public Class frmCalibration
         ' Each pass reads one gain and one offset register, then waits 20 ms. That is 15 passes,
         ' or at least 300 ms blocking the calling thread.
         For i As Integer = 0 To 14
-            If Me._connectionType = "ModbusRtu" Then
+            If Me._connectionType = StringTable.GetString(3136) Then
                 arryGain.Add(Convert.ToInt32(GetModbusRTU().Read((40685 + i).ToString)))
                 arryOffset.Add(Convert.ToInt32(GetModbusRTU().Read((40717 + i).ToString)))
             Else

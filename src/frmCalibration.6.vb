@@ -20,7 +20,7 @@ Partial Public Class frmCalibration
             ' makes Convert.ToInt32 throw, after the earlier channels have already been written.
             Dim value As Integer = Convert.ToInt32(arrXm(XI))
 
-            If _connectionType = "Modbus" Then
+            If _connectionType = StringTable.GetString(3136) Then
                 GetModbusRTU().Write(dcofsetAdrr, value)
                 LogPlcWrite(dcofsetAdrr, value.ToString)
             Else
@@ -44,7 +44,7 @@ Partial Public Class frmCalibration
         Next
     End Sub
     Private Sub SetCalibrationMode()
-        If _connectionType = "Modbus" Then
+        If _connectionType = StringTable.GetString(3136) Then
             GetModbusRTU().Write("193742", 1)
         Else
             GetModbusDriver().Write("193742", 1)
@@ -119,7 +119,7 @@ Partial Public Class frmCalibration
         ClearDCOffsetInputs()
         TimerDCOffset.Start()
     End Sub
-    Private Sub OnTogglePollClick(sender As Object, e As EventArgs)
+    Private Sub OnTogglePollClick(sender As Object, e As EventArgs) Handles TimerDCOffset.Tick
         ' Odd clicks start the read thread, and even clicks stop the scan timer, re-enable the
         ' panel and end the thread.
         FailCount = FailCount + 1
@@ -146,7 +146,7 @@ Partial Public Class frmCalibration
             ' Clearing keeps list index i matched to channel i. Without it, the reads of earlier
             ' runs would fill the labels.
             WarningList.Clear()
-            If _connectionType = "Modbus" Then
+            If _connectionType = StringTable.GetString(3136) Then
                 For I = 0 To X1M.Length - 1 - SampleIndex
                     ' Reads use the same 40701 + n mapping that the writes use.
                     Dim dcofset1Addr As Integer = 40700 + I + 1
@@ -215,7 +215,7 @@ Partial Public Class frmCalibration
                 If (value > 32767) Then
                     value = value - 65536
                 End If
-                If _connectionType = "Modbus" Then
+                If _connectionType = StringTable.GetString(3136) Then
                     GetModbusRTU().Write(dcofsetAdrr, value)
                 Else
                     GetModbusDriver().Write(dcofsetAdrr, value)

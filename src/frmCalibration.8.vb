@@ -242,7 +242,7 @@ Partial Public Class frmCalibration
             ' size. Using disposes the bitmap even if Save throws.
             Using bmp As New Bitmap(Me.Width, Me.Height)
                 Me.DrawToBitmap(bmp, New Rectangle(0, 0, Me.Width, Me.Height))
-                bmp.Save(_saveFolder + "" + txtSerialNumber.Text + "", ImageFormat.Png)
+                bmp.Save(_saveFolder + Path.DirectorySeparatorChar + txtSerialNumber.Text + "", ImageFormat.Png)
                 MessageBox.Show("")
             End Using
         Catch ex As Exception
@@ -273,7 +273,7 @@ Partial Public Class frmCalibration
 
     End Sub
 
-    Private Sub OnPlcConnected(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs)
+    Private Sub OnPlcConnected(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished, ModbusTCP_IP.ConnectionEstablished
         ' The flag is only raised when it is 0, so further events during a blink cycle do not
         ' restart it.
         If RetryLimit = 0 Then
@@ -282,7 +282,7 @@ Partial Public Class frmCalibration
         End If
     End Sub
 
-    Private Sub OnPlcDataReceived(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs)
+    Private Sub OnPlcDataReceived(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs) Handles ModbusRTU.DataReceived, ModbusTCP_IP.DataReceived
         If RetryLimit = 0 Then
             ModelName = ""
             RetryLimit = 1
@@ -294,7 +294,7 @@ Partial Public Class frmCalibration
     ''' shows the Connect image. The second tick shows the other image and resets the flag until the
     ''' next event.
     ''' </summary>
-    Private Sub OnConnectIndicatorTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnConnectIndicatorTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectionTimer.Tick
         If ModelName = "" Then
             If RetryLimit = 1 Then
                 ChannelIndex += 1
@@ -361,7 +361,7 @@ Partial Public Class frmCalibration
         If CheckBoxForSR300H.CheckState = CheckState.Checked Then
             Units = "FromCalibraiton"
             panlLBSSettings.Visible = True
-            If _connectionType = "RTU" Then
+            If _connectionType = StringTable.GetString(3136) Then
                 GetModbusRTU().Write((40735).ToString, 6417)
             Else
                 GetModbusDriver().Write((40735).ToString, 6417)
@@ -379,7 +379,7 @@ Partial Public Class frmCalibration
         If txtSendToRTU0.Text <> "" And txtSendToRTU1.Text <> "" And txtSendToRTU2.Text <> "" And txtSendToRTU3.Text <> "" And txtSendToRTU4.Text <> "" And txtSendToRTU5.Text <> "" Then
             Dim arrKeyboardInput() As AdvancedHMIControls.KeyboardInput = {txtSendToRTU0, txtSendToRTU1, txtSendToRTU2, txtSendToRTU3, txtSendToRTU4, txtSendToRTU5}
             For counter As Integer = 0 To arrKeyboardInput.Length - 1
-                If _connectionType = "RTU" Then
+                If _connectionType = StringTable.GetString(3136) Then
                     ' The six channel gains go to consecutive registers. Counter 0 writes 40685
                     ' and counter 5 writes 40690.
                     GetModbusRTU().Write((40684 + counter + 1).ToString, arrKeyboardInput(counter).Text)
@@ -415,7 +415,7 @@ Partial Public Class frmCalibration
             ' The label array only sets the loop count to six, which covers the same registers
             ' 40685 to 40690 as the write-all button.
             For counter As Integer = 0 To (New AdvancedHMIControls.BasicLabel() {lblGain0, lblGain1, lblGain2, lblGain3, lblGain4, lblGain5}).Length - 1
-                If _connectionType = "RTU" Then
+                If _connectionType = StringTable.GetString(3136) Then
                     GetModbusRTU().Write((40684 + counter + 1).ToString, 1000)
                 Else
                     GetModbusDriver().Write((40684 + counter + 1).ToString, 1000)
@@ -429,5 +429,25 @@ Partial Public Class frmCalibration
             ClearGainValues()
         End If
 
+    End Sub
+
+    ' The offset twin of OnResetGainsClicked: the six LBS offsets back to 0.
+    Private Sub OnResetOffsetsClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnResetOffsetForLBS.Click
+        Splash.timer = 0
+        If MessageBox.Show("Do you want to set the Offset to the default value (0) ?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+            For counter As Integer = 0 To (New AdvancedHMIControls.BasicLabel() {lblOffset0, lblOffset1, lblOffset2, lblOffset3, lblOffset4, lblOffset5}).Length - 1
+                If _connectionType = StringTable.GetString(3136) Then
+                    GetModbusRTU().Write((40716 + counter + 1).ToString, 0)
+                Else
+                    GetModbusDriver().Write((40716 + counter + 1).ToString, 0)
+                End If
+                Dim value As String = (40716 + counter + 1)
+                LogPlcWrite(value, "WriteRegistry 0")
+                _statusText = "FromCalibraiton"
+                Thread.Sleep(200)
+            Next
+            SetCalibrationMode()
+            ClearOffsetValues()
+        End If
     End Sub
 End Class

@@ -1,6 +1,6 @@
 ' InitializeComponent of frmCalibration, written for the first build (the first commit has none): the
 ' drivers, timers and the controls the code uses or handles, named and in the containers the code expects,
-' with the presets it relies on. The code gives no positions (those it sets on a few channel-14 controls
+' with the presets it relies on and captions for the buttons and column heads. The code gives no positions (those it sets on a few channel-14 controls
 ' and BtnReset13 at run time are all), so the containers flow their children, a row per flow break.
 Partial Class frmCalibration
     Inherits System.Windows.Forms.Form
@@ -31,6 +31,7 @@ Partial Class frmCalibration
         Me.panlLBSSettings = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnWriteGainForLBS = New System.Windows.Forms.Button()
         Me.btnResetGainForLBS = New System.Windows.Forms.Button()
+        Me.btnResetOffsetForLBS = New System.Windows.Forms.Button()
         Me.panlRatio = New System.Windows.Forms.FlowLayoutPanel()
         Me.lblCTRatio = New AdvancedHMIControls.BasicLabel()
         Me.txtCTRatio = New AdvancedHMIControls.KeyboardInput()
@@ -54,6 +55,11 @@ Partial Class frmCalibration
         Me.lblGain = New System.Windows.Forms.Label()
         Me.lblOffset = New System.Windows.Forms.Label()
         Me.lblDCOffset = New System.Windows.Forms.Label()
+        Me.lblHoldMax = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
         Me.lblAI0 = New AdvancedHMIControls.BasicLabel()
         Me.lblholdMaxValue1 = New System.Windows.Forms.Label()
         Me.txtVoltageMin0 = New System.Windows.Forms.TextBox()
@@ -289,6 +295,11 @@ Partial Class frmCalibration
         Me.MainPanl.Controls.Add(Me.panlGain_Offset)
         Me.MainPanl.Controls.Add(Me.btnScanDCOffset)
         Me.MainPanl.Controls.Add(Me.PanllblDCOffset)
+        Me.MainPanl.Controls.Add(Me.lblHoldMax)
+        Me.MainPanl.Controls.Add(Me.Label17)
+        Me.MainPanl.Controls.Add(Me.Label18)
+        Me.MainPanl.Controls.Add(Me.Label19)
+        Me.MainPanl.Controls.Add(Me.Label20)
         Me.MainPanl.Controls.Add(Me.lblGain)
         Me.MainPanl.Controls.Add(Me.lblOffset)
         Me.MainPanl.Controls.Add(Me.lblDCOffset)
@@ -501,10 +512,14 @@ Partial Class frmCalibration
         'btnHome
         '
         Me.btnHome.Name = "btnHome"
+        Me.btnHome.AutoSize = True
+        Me.btnHome.Text = "Home"
         '
         'btnTakePic
         '
         Me.btnTakePic.Name = "btnTakePic"
+        Me.btnTakePic.AutoSize = True
+        Me.btnTakePic.Text = "Take Picture"
         '
         'txtSerialNumber
         '
@@ -521,14 +536,20 @@ Partial Class frmCalibration
         'rbSR400
         '
         Me.rbSR400.Name = "rbSR400"
+        Me.rbSR400.AutoSize = True
+        Me.rbSR400.Text = "SR400"
         '
         'rbSR300
         '
         Me.rbSR300.Name = "rbSR300"
+        Me.rbSR300.AutoSize = True
+        Me.rbSR300.Text = "SR300"
         '
         'rbSR300p
         '
         Me.rbSR300p.Name = "rbSR300p"
+        Me.rbSR300p.AutoSize = True
+        Me.rbSR300p.Text = "SR300P"
         '
         'panlCheckBox
         '
@@ -539,22 +560,35 @@ Partial Class frmCalibration
         'CheckBoxForSR300H
         '
         Me.CheckBoxForSR300H.Name = "CheckBoxForSR300H"
+        Me.CheckBoxForSR300H.AutoSize = True
+        Me.CheckBoxForSR300H.Text = "SR300H (LBS)"
         '
         'panlLBSSettings
         '
         Me.panlLBSSettings.AutoSize = True
         Me.panlLBSSettings.Controls.Add(Me.btnWriteGainForLBS)
         Me.panlLBSSettings.Controls.Add(Me.btnResetGainForLBS)
+        Me.panlLBSSettings.Controls.Add(Me.btnResetOffsetForLBS)
         Me.panlLBSSettings.Name = "panlLBSSettings"
         Me.panlLBSSettings.Visible = False
         '
         'btnWriteGainForLBS
         '
         Me.btnWriteGainForLBS.Name = "btnWriteGainForLBS"
+        Me.btnWriteGainForLBS.AutoSize = True
+        Me.btnWriteGainForLBS.Text = "Write Gain LBS"
         '
         'btnResetGainForLBS
         '
         Me.btnResetGainForLBS.Name = "btnResetGainForLBS"
+        Me.btnResetGainForLBS.AutoSize = True
+        Me.btnResetGainForLBS.Text = "Reset Gain LBS"
+        '
+        'btnResetOffsetForLBS
+        '
+        Me.btnResetOffsetForLBS.Name = "btnResetOffsetForLBS"
+        Me.btnResetOffsetForLBS.AutoSize = True
+        Me.btnResetOffsetForLBS.Text = "Reset Offset LBS"
         '
         'panlRatio
         '
@@ -586,25 +620,32 @@ Partial Class frmCalibration
         'btnSave
         '
         Me.btnSave.Name = "btnSave"
+        Me.btnSave.AutoSize = True
+        Me.btnSave.Text = "Save in Device"
         '
         'BtnReset13
         '
         Me.BtnReset13.Name = "BtnReset13"
+        Me.BtnReset13.Text = "Hard Reset"
         '
         'BtnStartScan1
         '
         Me.BtnStartScan1.Name = "BtnStartScan1"
+        Me.BtnStartScan1.AutoSize = True
         Me.BtnStartScan1.Text = "Scan Analog Inputs"
         '
         'btnStart1
         '
         Me.btnStart1.Name = "btnStart1"
+        Me.btnStart1.AutoSize = True
         Me.btnStart1.Enabled = False
         Me.btnStart1.Text = "Start"
         '
         'btnClear
         '
         Me.btnClear.Name = "btnClear"
+        Me.btnClear.AutoSize = True
+        Me.btnClear.Text = "Clear Hold Max"
         Me.btnClear.Enabled = False
         '
         'panlSource
@@ -624,18 +665,26 @@ Partial Class frmCalibration
         'btnScanOffsetAndGain
         '
         Me.btnScanOffsetAndGain.Name = "btnScanOffsetAndGain"
+        Me.btnScanOffsetAndGain.AutoSize = True
+        Me.btnScanOffsetAndGain.Text = "Read Gain/Offset"
         '
         'btnResetGain
         '
         Me.btnResetGain.Name = "btnResetGain"
+        Me.btnResetGain.AutoSize = True
+        Me.btnResetGain.Text = "Reset Gain"
         '
         'btnResetOffset
         '
         Me.btnResetOffset.Name = "btnResetOffset"
+        Me.btnResetOffset.AutoSize = True
+        Me.btnResetOffset.Text = "Reset Offset"
         '
         'btnScanDCOffset
         '
         Me.btnScanDCOffset.Name = "btnScanDCOffset"
+        Me.btnScanDCOffset.AutoSize = True
+        Me.btnScanDCOffset.Text = "Read DC Offset"
         '
         'PanllblDCOffset
         '
@@ -648,26 +697,68 @@ Partial Class frmCalibration
         'btnCalculate
         '
         Me.btnCalculate.Name = "btnCalculate"
+        Me.btnCalculate.AutoSize = True
+        Me.btnCalculate.Text = "Calculate DC Offset"
         '
         'btnApply
         '
         Me.btnApply.Name = "btnApply"
+        Me.btnApply.AutoSize = True
+        Me.btnApply.Text = "Apply DC Offset"
         '
         'btnResetDCOffset1
         '
         Me.btnResetDCOffset1.Name = "btnResetDCOffset1"
+        Me.btnResetDCOffset1.AutoSize = True
+        Me.btnResetDCOffset1.Text = "Reset DC Offset"
+        '
+        'lblGain
+        '
+        Me.lblHoldMax.Name = "lblHoldMax"
+        Me.lblHoldMax.AutoSize = True
+        Me.lblHoldMax.Text = "Hold Max"
+        '
+        'Label17
+        '
+        Me.Label17.Name = "Label17"
+        Me.Label17.AutoSize = True
+        Me.Label17.Text = "Min V"
+        '
+        'Label18
+        '
+        Me.Label18.Name = "Label18"
+        Me.Label18.AutoSize = True
+        Me.Label18.Text = "Max V"
+        '
+        'Label19
+        '
+        Me.Label19.Name = "Label19"
+        Me.Label19.AutoSize = True
+        Me.Label19.Text = "Gain In"
+        '
+        'Label20
+        '
+        Me.Label20.Name = "Label20"
+        Me.Label20.AutoSize = True
+        Me.Label20.Text = "Offset In"
         '
         'lblGain
         '
         Me.lblGain.Name = "lblGain"
+        Me.lblGain.AutoSize = True
+        Me.lblGain.Text = "Gain"
         '
         'lblOffset
         '
         Me.lblOffset.Name = "lblOffset"
+        Me.lblOffset.AutoSize = True
+        Me.lblOffset.Text = "Offset"
         '
         'lblDCOffset
         '
         Me.lblDCOffset.Name = "lblDCOffset"
+        Me.lblDCOffset.AutoSize = True
+        Me.lblDCOffset.Text = "DC Offset"
         '
         'lblAI0
         '

@@ -93,8 +93,17 @@ Namespace AdvancedHMIControls
             End Set
         End Property
 
-        ''' <summary>"" or an address the driver can't take: no readout.</summary>
-        Public Property PLCAddressValue As String = ""
+        ''' <summary>"" or an address the driver can't take: no readout. A new address drops the old readout.</summary>
+        Public Property PLCAddressValue As String
+            Get
+                Return _plcAddressValue
+            End Get
+            Set(value As String)
+                If value <> _plcAddressValue AndAlso _value <> "" Then Me.Value = ""
+                _plcAddressValue = value
+            End Set
+        End Property
+        Private _plcAddressValue As String = ""
 
         ''' <summary>The plain value; setting it sets Text (with prefix, scale, format, suffix).</summary>
         Public Property Value As String

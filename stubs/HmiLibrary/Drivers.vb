@@ -53,6 +53,13 @@ Namespace MfgControl.AdvancedHMI.Drivers
         Friend Paused As Boolean
 
         Public Event ComError As EventHandler(Of Common.PlcComEventArgs)
+        ''' <summary>Raised when the link to the device opens / when an answer comes from the device.</summary>
+        Public Event ConnectionEstablished As EventHandler(Of Common.PlcComEventArgs)
+        Public Event DataReceived As EventHandler(Of Common.PlcComEventArgs)
+
+        Friend Sub RaiseLinkEvent(opened As Boolean)
+            If opened Then RaiseEvent ConnectionEstablished(Me, New Common.PlcComEventArgs("")) Else RaiseEvent DataReceived(Me, New Common.PlcComEventArgs(""))
+        End Sub
 
         ''' <summary>Milliseconds between polls of the bound controls; 0 means 500.</summary>
         Public Property PollRateOverride As Integer
@@ -254,6 +261,7 @@ Namespace MfgControl.AdvancedHMI.Drivers
                 _stream.ReadTimeout = WaitTime
                 _stream.WriteTimeout = WaitTime
                 _client = client
+                RaiseLinkEvent(True)
             Catch
                 client.Close()
                 Throw
@@ -324,6 +332,7 @@ Namespace MfgControl.AdvancedHMI.Drivers.Modbus
             If answer.Length < 2 OrElse answer(0) <> pdu(0) Then
                 Throw New DriverException("Modbus: unexpected answer to function " & pdu(0) & ".")
             End If
+            RaiseLinkEvent(False)
             Return answer
         End Function
 
@@ -494,6 +503,7 @@ Namespace MfgControl.AdvancedHMI.Drivers.Modbus.RTU
                     port.WriteTimeout = WaitTime
                     port.Open()
                     _port = port
+                    RaiseLinkEvent(True)
                 End If
                 Dim frame(pdu.Length + 2) As Byte
                 frame(0) = StationAddress
