@@ -14,7 +14,7 @@ Partial Public Class frmAVRModules
 
     Dim NumDecForFLoat As UInt32
 
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Version is appended with no separator.
         Me.Text = "Modules" & Version
 
@@ -190,12 +190,12 @@ Partial Public Class frmAVRModules
     End Sub
 
     'for scan
-    Private Sub OnScanTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerForScan.Tick
+    Private Sub OnScanTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerForScan.Tick, RefreshTimer.Tick
         If _currentModel = "R3100" Then
             ReadHoldingRegisters()
-        ElseIf _currentModel = "4912" Then
+        ElseIf _currentModel = "4912" Or _currentModel = "AD-04X" Then
             ReadDigitalInputs()
-        ElseIf _currentModel = "4918" Then
+        ElseIf _currentModel = "4918" Or _currentModel = "ST-18X" Then
             ' The 4918 branch depends on this exact panel caption.
             If _currentPanelState = "( 30001 ) Actual Value" Then
                 ReadAnalogPmuData()
@@ -317,7 +317,7 @@ Partial Public Class frmAVRModules
 
     End Sub
 
-    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Forms.Splash.Show()
     End Sub
 
@@ -398,7 +398,7 @@ Partial Public Class frmAVRModules
             Dim Temp As TextBox = CType(sender, TextBox)
 
             Try
-                NumDecForFLoat = Convert.ToUInt32(Temp.Text)
+                values = Convert.ToUInt32(Temp.Text)
                 ' TabIndex picks the register row, so the tab order of these boxes must match the
                 ' register layout. Text that is not a whole number from 0 to 4294967295 throws,
                 ' and nothing is sent.

@@ -191,7 +191,7 @@ Partial Public Class frmAVRModules
                     ' Later writes go to the slave address just read, because WriteRegisterToLabel
                     ' takes the address from this box.
                     txtSlaveAddressSerial.Text = lblMB_address.Text
-                    txtSB_Mode.Text = ""
+                    txtMB_address.Text = ""
                 End If
 
             Case 23

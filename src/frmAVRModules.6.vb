@@ -1,7 +1,7 @@
 Partial Public Class frmAVRModules
     Inherits Form
 
-    Private _pmuDataRegisters As List(Of String)
+    Private _pmuDataRegisters As New List(Of String)
 
 #Region "Setting"
 
@@ -253,9 +253,10 @@ Partial Public Class frmAVRModules
     End Sub
     Private Sub SendCoilCommand2(ByVal ON_OFF As String)
         Dim anArray(0) As Integer
-        ' Off sends {0, 255}; on sends the two zero bytes of a new two-element array.
-        Dim address_Off_Value() As Byte = {0, 255}
-        Dim address_On_Value(1) As Byte
+        ' On sends {0, 255}, the coil word FF00 low byte first (coil on); off sends the two zero
+        ' bytes of a new two-element array (0000, coil off).
+        Dim address_On_Value() As Byte = {0, 255}
+        Dim address_Off_Value(1) As Byte
         Try
             If ON_OFF = BTN_ON_STR Then
                 _modbusClient.SendFc5(Convert.ToByte(Me.txtSlaveAddressSerial.Text), _coilAddress, address_On_Value, anArray)
@@ -476,6 +477,131 @@ Partial Public Class frmAVRModules
                 textBoxConfigure(i).Text = ""
                 textBoxConfigure(i).Text = _analogValues(i)
             Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The 340 panel's two buttons, as HighlightPanelButton does for 330: TabIndex 0 shows the
+    ''' outputs, 1 the settings.
+    ''' </summary>
+    Private Sub HighlightPanelButton340(sender As Object, e As EventArgs) Handles btnDigitalOutput340.Click, btnSettinds340.Click
+        For Each item As Control In panlButtons340.Controls
+            item.BackColor = Color.Silver
+        Next
+        CType(sender, Control).BackColor = Color.Green
+        Me.panlDO340.Visible = (CType(sender, Button).TabIndex = 0)
+        Me.panlSettings340.Visible = (CType(sender, Button).TabIndex = 1)
+        RefreshTimer().Stop()
+    End Sub
+
+    ''' <summary>
+    ''' Close and Trip of points 0 to 2 (TabIndex 0 to 5, a Close then a Trip per point), in the form
+    ''' of btnOn/btnOff: Close switches the point's coil on, Trip switches it off. The coil is the
+    ''' point number; the code names no coils for this module.
+    ''' </summary>
+    Private Sub OnCloseTripClick(sender As Object, e As EventArgs) Handles btnClose0.Click, btnTrip0.Click, btnClose1.Click, btnTrip1.Click, btnClose2.Click, btnTrip2.Click
+        _button2 = CType(sender, Button)
+        _coilAddress = CUInt(_button2.TabIndex \ 2)
+        If _button2.TabIndex Mod 2 = 0 Then
+            SendCoilCommand2(BTN_ON_STR)
+        Else
+            SendCoilCommand2(BTN_OFF_STR)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The 340 settings in register order from _baseRegister, like the 4912's (ShowIoValues): link
+    ''' settings, the six output on-times, three starting addresses. A box's TabIndex is its row.
+    ''' </summary>
+    Private Function DoSettingLabels() As Label()
+        Return {lblBaudRateDO, lblParityDO, lblSB_ModeDO, lblMB_AddressDO,
+                lblDO_Ontime_pulse0, lblDO_Ontime_pulse1, lblDO_Ontime_pulse2, lblDO_Ontime_pulse3, lblDO_Ontime_pulse4, lblDO_Ontime_pulse5,
+                lblDO_MB_Starting_add_DO, lblAI_MB_Starting_add_DO, lblAO_MB_Starting_add_DO}
+    End Function
+
+    Private Sub OnReadDoClick(sender As Object, e As EventArgs) Handles btnHoldingRegistersDO340.Click
+        If txtSlaveAddressSerial.Text <> vbNullString Then
+            _doValues.Clear()
+            Dim value(12) As Integer
+            Try
+                _modbusClient.SendFc3(Convert.ToByte(txtSlaveAddressSerial.Text), CUInt(_baseRegister), 13, value)
+            Catch ex As Exception
+            End Try
+            ' Decoded and shown by the same tests as ReadIoValues/ShowIoValues.
+            Select Case _fc3Result
+                Case "Success"
+                    For i As Integer = 0 To value.Length - 1
+                        _doValues.Add(value(i).ToString)
+                    Next
+            End Select
+            If _modbusClient.modbusStatus = "Read6" Then
+                Dim Lbls() As Label = DoSettingLabels()
+                For i As Integer = 0 To Lbls.Length - 1
+                    Lbls(i).Text = _doValues(i)
+                Next
+            End If
+        Else
+            MessageBox.Show("Must enter serial number before searching for slave")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Enter in a 340 setting box writes it (function 6) at _baseRegister + its row, as
+    ''' OnSlaveAddressKeyPress and RefreshDiSetting do for the 4912.
+    ''' </summary>
+    Private Sub OnDoSettingKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtBaudRateDO.KeyPress, txtParityDO.KeyPress, txtSB_ModeDO.KeyPress, txtMB_AddressDO.KeyPress,
+                                                                                 txtDO_Ontime_pulse0.KeyPress, txtDO_Ontime_pulse1.KeyPress, txtDO_Ontime_pulse2.KeyPress, txtDO_Ontime_pulse3.KeyPress, txtDO_Ontime_pulse4.KeyPress, txtDO_Ontime_pulse5.KeyPress,
+                                                                                 txtDO_MB_Starting_add_DO.KeyPress, txtAI_MB_Starting_add_DO.KeyPress, txtAO_MB_Starting_add_DO.KeyPress
+        If e.KeyChar = Chr(13) Then
+            Dim txt As TextBox = CType(sender, TextBox)
+            _enteredValue = Convert.ToUInt32(txt.Text)
+            _registerAddress2 = CUInt(txt.TabIndex + _baseRegister)
+            ReadRegisterIntoLabel(DoSettingLabels()(txt.TabIndex))
+            If _modbusClient.modbusStatus = ModbusStatu.com_ok_str Then
+                If txt.TabIndex = 3 Then txtSlaveAddressSerial.Text = lblMB_AddressDO.Text
+                txt.Text = ""
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Enter in a 4918 setting box writes it (function 6) at 1925 + its row, the rows of
+    ''' ReadPmuValues2/ShowPmuValues; a box's TabIndex is its row.
+    ''' </summary>
+    Private Sub OnPmuSettingKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtBaudRatePMU.KeyPress, txtparityPMU.KeyPress, txtSB_ModePMU.KeyPress, txtMB_AddressPMU.KeyPress,
+                                                                                  txtResetBatteryHealth.KeyPress, txtOffsetPMU.KeyPress
+        If e.KeyChar = Chr(13) Then
+            Dim txt As TextBox = CType(sender, TextBox)
+            _enteredValue = Convert.ToUInt32(txt.Text)
+            _registerAddress2 = CUInt(1925 + txt.TabIndex)
+            Dim Lbls() As Label = {lblBaudRatePMU, lblParityPMU, lblSB_ModePMU, lblMB_AddressPMU, lblResetBatteryHealth, lblOffsetPMU}
+            ReadRegisterIntoLabel(Lbls(txt.TabIndex))
+            If _modbusClient.modbusStatus = ModbusStatu.com_ok_str Then
+                If txt.TabIndex = 3 Then txtSlaveAddressSerial.Text = lblMB_AddressPMU.Text
+                txt.Text = ""
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The battery calibration panel shows the battery voltage as it is read (register 400).
+    ''' </summary>
+    Private Sub OnBatteryVoltageChanged(sender As Object, e As EventArgs) Handles lblBatteryvoltage.TextChanged
+        lbBatteryvoltage.Text = lblBatteryvoltage.Text
+    End Sub
+
+    ''' <summary>
+    ''' Enter pairs the multimeter's battery voltage with the module's reading, as VoltageMin0KeyPress
+    ''' does for AI0, and puts multimeter minus reading into txtOffsetPMU, whose Enter writes register
+    ''' 1930. The code gives no formula; this difference is inferred.
+    ''' </summary>
+    Private Sub OnMultimeterKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMoltiMetrValue.KeyPress
+        If e.KeyChar = ChrW(Keys.Return) AndAlso txtMoltiMetrValue.Text <> "" Then
+            _doubleValue25 = Convert.ToDouble(txtMoltiMetrValue.Text, CI)
+            _batteryVoltageValue = Convert.ToDouble(lbBatteryvoltage.Text, CI)
+            _doubleValue27 = _doubleValue25 - _batteryVoltageValue
+            txtOffsetPMU.Text = _doubleValue27.ToString(CI)
+            txtOffsetPMU.Select()
         End If
     End Sub
 #End Region

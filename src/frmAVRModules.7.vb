@@ -25,7 +25,7 @@ Partial Public Class frmAVRModules
                     windowsMenu.Enabled = True
                     toolStripBtnSettingPort.Enabled = False
                     settingPortToolStripMenuItem.Enabled = False
-                    ConnectToolStripMenuItem.Text = "Connect"
+                    ConnectToolStripMenuItem.Text = "Connected"
                 End If
             End If
         Else
@@ -41,7 +41,7 @@ Partial Public Class frmAVRModules
             windowsMenu.Enabled = False
             toolStripBtnSettingPort.Enabled = True
             settingPortToolStripMenuItem.Enabled = True
-            ConnectToolStripMenuItem.Text = ("Connected")
+            ConnectToolStripMenuItem.Text = ("Connect")
             panlPic.Visible = True
             panl310.Visible = False
             panl320.Visible = False
@@ -59,9 +59,9 @@ Partial Public Class frmAVRModules
     End Sub
 
     Private Sub UpdateConnectButtonState(sender As Object, e As EventArgs) Handles lblConection.TextChanged
-        ' Only the exact text "Open" enables the connect controls. Other text leaves their Enabled
-        ' state unchanged and only sets portStatus.
-        If lblConection.Text = ("Open") Then
+        ' Only the exact text "Connected", which frmSettingPort's OK sets, enables the connect
+        ' controls. Other text leaves their Enabled state unchanged and only sets portStatus.
+        If lblConection.Text = ("Connected") Then
             toolStripBtnConnect.Enabled = True
             ConnectToolStripMenuItem.Enabled = True
         Else
@@ -69,7 +69,7 @@ Partial Public Class frmAVRModules
         End If
     End Sub
 
-    Private Sub OpenSettingPort(sender As Object, e As EventArgs) Handles settingPortToolStripMenuItem.Click
+    Private Sub OpenSettingPort(sender As Object, e As EventArgs) Handles settingPortToolStripMenuItem.Click, toolStripBtnSettingPort.Click
 
         Dim frmsetport As New frmSettingPort()
         ' ShowDialog blocks this form until the settings dialog closes.
@@ -95,7 +95,7 @@ Partial Public Class frmAVRModules
                     windowsMenu.Enabled = True
                     toolStripBtnSettingPort.Enabled = False
                     settingPortToolStripMenuItem.Enabled = False
-                    ConnectToolStripMenuItem.Text = "Connect"
+                    ConnectToolStripMenuItem.Text = "Connected"
 
                 End If
             End If
@@ -109,7 +109,7 @@ Partial Public Class frmAVRModules
             windowsMenu.Enabled = False
             toolStripBtnSettingPort.Enabled = True
             settingPortToolStripMenuItem.Enabled = True
-            ConnectToolStripMenuItem.Text = ("Connected")
+            ConnectToolStripMenuItem.Text = ("Connect")
             statusStrip.BackColor = Color.Red
             panlPic.Visible = True
             panl310.Visible = False

@@ -208,6 +208,53 @@ Partial Class frmAVRModules
         Me.btnDiditalInput = New System.Windows.Forms.Button()
         Me.btnSetting_AIInput = New System.Windows.Forms.Button()
         Me.panl340 = New System.Windows.Forms.Panel()
+        Me.txtBaudRatePMU = New System.Windows.Forms.TextBox()
+        Me.txtparityPMU = New System.Windows.Forms.TextBox()
+        Me.txtSB_ModePMU = New System.Windows.Forms.TextBox()
+        Me.txtMB_AddressPMU = New System.Windows.Forms.TextBox()
+        Me.txtResetBatteryHealth = New System.Windows.Forms.TextBox()
+        Me.txtOffsetPMU = New System.Windows.Forms.TextBox()
+        Me.lblColibration = New System.Windows.Forms.FlowLayoutPanel()
+        Me.lbBatteryvoltage = New System.Windows.Forms.Label()
+        Me.txtMoltiMetrValue = New System.Windows.Forms.TextBox()
+        Me.panlButtons340 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.btnDigitalOutput340 = New System.Windows.Forms.Button()
+        Me.btnSettinds340 = New System.Windows.Forms.Button()
+        Me.panlDO340 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.btnClose0 = New System.Windows.Forms.Button()
+        Me.btnTrip0 = New System.Windows.Forms.Button()
+        Me.btnClose1 = New System.Windows.Forms.Button()
+        Me.btnTrip1 = New System.Windows.Forms.Button()
+        Me.btnClose2 = New System.Windows.Forms.Button()
+        Me.btnTrip2 = New System.Windows.Forms.Button()
+        Me.panlSettings340 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.btnHoldingRegistersDO340 = New System.Windows.Forms.Button()
+        Me.lblBaudRateDO = New System.Windows.Forms.Label()
+        Me.txtBaudRateDO = New System.Windows.Forms.TextBox()
+        Me.lblParityDO = New System.Windows.Forms.Label()
+        Me.txtParityDO = New System.Windows.Forms.TextBox()
+        Me.lblSB_ModeDO = New System.Windows.Forms.Label()
+        Me.txtSB_ModeDO = New System.Windows.Forms.TextBox()
+        Me.lblMB_AddressDO = New System.Windows.Forms.Label()
+        Me.txtMB_AddressDO = New System.Windows.Forms.TextBox()
+        Me.lblDO_Ontime_pulse0 = New System.Windows.Forms.Label()
+        Me.txtDO_Ontime_pulse0 = New System.Windows.Forms.TextBox()
+        Me.lblDO_Ontime_pulse1 = New System.Windows.Forms.Label()
+        Me.txtDO_Ontime_pulse1 = New System.Windows.Forms.TextBox()
+        Me.lblDO_Ontime_pulse2 = New System.Windows.Forms.Label()
+        Me.txtDO_Ontime_pulse2 = New System.Windows.Forms.TextBox()
+        Me.lblDO_Ontime_pulse3 = New System.Windows.Forms.Label()
+        Me.txtDO_Ontime_pulse3 = New System.Windows.Forms.TextBox()
+        Me.lblDO_Ontime_pulse4 = New System.Windows.Forms.Label()
+        Me.txtDO_Ontime_pulse4 = New System.Windows.Forms.TextBox()
+        Me.lblDO_Ontime_pulse5 = New System.Windows.Forms.Label()
+        Me.txtDO_Ontime_pulse5 = New System.Windows.Forms.TextBox()
+        Me.lblDO_MB_Starting_add_DO = New System.Windows.Forms.Label()
+        Me.txtDO_MB_Starting_add_DO = New System.Windows.Forms.TextBox()
+        Me.lblAI_MB_Starting_add_DO = New System.Windows.Forms.Label()
+        Me.txtAI_MB_Starting_add_DO = New System.Windows.Forms.TextBox()
+        Me.lblAO_MB_Starting_add_DO = New System.Windows.Forms.Label()
+        Me.txtAO_MB_Starting_add_DO = New System.Windows.Forms.TextBox()
         Me.MainPanelAVR = New System.Windows.Forms.FlowLayoutPanel()
         Me.lblConection = New System.Windows.Forms.Label()
         Me.lblSlaveAddress = New System.Windows.Forms.Label()
@@ -382,12 +429,12 @@ Partial Class frmAVRModules
         'lbValue
         '
         Me.lbValue.Name = "lbValue"
-        Me.lbValue.Text = "AI"
+        Me.lbValue.Text = "Setting320"
         '
         'lbGain
         '
         Me.lbGain.Name = "lbGain"
-        Me.lbGain.Text = "GainOffset"
+        Me.lbGain.Text = "AI"
         '
         'lbOffset
         '
@@ -1186,14 +1233,21 @@ Partial Class frmAVRModules
         Me.panlSettingAndAI330.Controls.Add(Me.btnScanAIPMU)
         Me.panlSettingAndAI330.Controls.Add(Me.btnGetDataFromPMU)
         Me.panlSettingAndAI330.Controls.Add(Me.lblBatteryvoltage)
+        Me.panlSettingAndAI330.Controls.Add(Me.lblColibration)
         Me.panlSettingAndAI330.Controls.Add(Me.lbltemperature)
         Me.panlSettingAndAI330.Controls.Add(Me.lblNTC_Resistance)
         Me.panlSettingAndAI330.Controls.Add(Me.lblBaudRatePMU)
+        Me.panlSettingAndAI330.Controls.Add(Me.txtBaudRatePMU)
         Me.panlSettingAndAI330.Controls.Add(Me.lblParityPMU)
+        Me.panlSettingAndAI330.Controls.Add(Me.txtparityPMU)
         Me.panlSettingAndAI330.Controls.Add(Me.lblSB_ModePMU)
+        Me.panlSettingAndAI330.Controls.Add(Me.txtSB_ModePMU)
         Me.panlSettingAndAI330.Controls.Add(Me.lblMB_AddressPMU)
+        Me.panlSettingAndAI330.Controls.Add(Me.txtMB_AddressPMU)
         Me.panlSettingAndAI330.Controls.Add(Me.lblResetBatteryHealth)
+        Me.panlSettingAndAI330.Controls.Add(Me.txtResetBatteryHealth)
         Me.panlSettingAndAI330.Controls.Add(Me.lblOffsetPMU)
+        Me.panlSettingAndAI330.Controls.Add(Me.txtOffsetPMU)
         Me.panlSettingAndAI330.AutoSize = True
         Me.panlSettingAndAI330.Dock = System.Windows.Forms.DockStyle.Top
         Me.panlSettingAndAI330.Name = "panlSettingAndAI330"
@@ -1242,6 +1296,27 @@ Partial Class frmAVRModules
         'lblOffsetPMU
         '
         Me.lblOffsetPMU.Name = "lblOffsetPMU"
+        Me.txtBaudRatePMU.Name = "txtBaudRatePMU"
+        Me.txtBaudRatePMU.TabIndex = 0
+        Me.txtparityPMU.Name = "txtparityPMU"
+        Me.txtparityPMU.TabIndex = 1
+        Me.txtSB_ModePMU.Name = "txtSB_ModePMU"
+        Me.txtSB_ModePMU.TabIndex = 2
+        Me.txtMB_AddressPMU.Name = "txtMB_AddressPMU"
+        Me.txtMB_AddressPMU.TabIndex = 3
+        Me.txtResetBatteryHealth.Name = "txtResetBatteryHealth"
+        Me.txtResetBatteryHealth.TabIndex = 4
+        Me.txtOffsetPMU.Name = "txtOffsetPMU"
+        Me.txtOffsetPMU.TabIndex = 5
+        '
+        'lblColibration
+        '
+        Me.lblColibration.Controls.Add(Me.lbBatteryvoltage)
+        Me.lblColibration.Controls.Add(Me.txtMoltiMetrValue)
+        Me.lblColibration.AutoSize = True
+        Me.lblColibration.Name = "lblColibration"
+        Me.lbBatteryvoltage.Name = "lbBatteryvoltage"
+        Me.txtMoltiMetrValue.Name = "txtMoltiMetrValue"
         '
         'panlDI330
         '
@@ -1339,9 +1414,122 @@ Partial Class frmAVRModules
         '
         'panl340
         '
+        Me.panl340.Controls.Add(Me.panlSettings340)
+        Me.panl340.Controls.Add(Me.panlDO340)
+        Me.panl340.Controls.Add(Me.panlButtons340)
+        Me.panl340.AutoScroll = True
         Me.panl340.Dock = System.Windows.Forms.DockStyle.Fill
         Me.panl340.Name = "panl340"
         Me.panl340.Visible = False
+        '
+        'panlButtons340
+        '
+        Me.panlButtons340.Controls.Add(Me.btnDigitalOutput340)
+        Me.panlButtons340.Controls.Add(Me.btnSettinds340)
+        Me.panlButtons340.AutoSize = True
+        Me.panlButtons340.Dock = System.Windows.Forms.DockStyle.Top
+        Me.panlButtons340.Name = "panlButtons340"
+        Me.btnDigitalOutput340.Name = "btnDigitalOutput340"
+        Me.btnDigitalOutput340.TabIndex = 0
+        Me.btnSettinds340.Name = "btnSettinds340"
+        Me.btnSettinds340.TabIndex = 1
+        '
+        'panlDO340
+        '
+        Me.panlDO340.Controls.Add(Me.btnClose0)
+        Me.panlDO340.Controls.Add(Me.btnTrip0)
+        Me.panlDO340.Controls.Add(Me.btnClose1)
+        Me.panlDO340.Controls.Add(Me.btnTrip1)
+        Me.panlDO340.Controls.Add(Me.btnClose2)
+        Me.panlDO340.Controls.Add(Me.btnTrip2)
+        Me.panlDO340.AutoSize = True
+        Me.panlDO340.Dock = System.Windows.Forms.DockStyle.Top
+        Me.panlDO340.Name = "panlDO340"
+        Me.btnClose0.Name = "btnClose0"
+        Me.btnClose0.TabIndex = 0
+        Me.btnTrip0.Name = "btnTrip0"
+        Me.btnTrip0.TabIndex = 1
+        Me.btnClose1.Name = "btnClose1"
+        Me.btnClose1.TabIndex = 2
+        Me.btnTrip1.Name = "btnTrip1"
+        Me.btnTrip1.TabIndex = 3
+        Me.btnClose2.Name = "btnClose2"
+        Me.btnClose2.TabIndex = 4
+        Me.btnTrip2.Name = "btnTrip2"
+        Me.btnTrip2.TabIndex = 5
+        '
+        'panlSettings340
+        '
+        Me.panlSettings340.Controls.Add(Me.btnHoldingRegistersDO340)
+        Me.panlSettings340.Controls.Add(Me.lblBaudRateDO)
+        Me.panlSettings340.Controls.Add(Me.txtBaudRateDO)
+        Me.panlSettings340.Controls.Add(Me.lblParityDO)
+        Me.panlSettings340.Controls.Add(Me.txtParityDO)
+        Me.panlSettings340.Controls.Add(Me.lblSB_ModeDO)
+        Me.panlSettings340.Controls.Add(Me.txtSB_ModeDO)
+        Me.panlSettings340.Controls.Add(Me.lblMB_AddressDO)
+        Me.panlSettings340.Controls.Add(Me.txtMB_AddressDO)
+        Me.panlSettings340.Controls.Add(Me.lblDO_Ontime_pulse0)
+        Me.panlSettings340.Controls.Add(Me.txtDO_Ontime_pulse0)
+        Me.panlSettings340.Controls.Add(Me.lblDO_Ontime_pulse1)
+        Me.panlSettings340.Controls.Add(Me.txtDO_Ontime_pulse1)
+        Me.panlSettings340.Controls.Add(Me.lblDO_Ontime_pulse2)
+        Me.panlSettings340.Controls.Add(Me.txtDO_Ontime_pulse2)
+        Me.panlSettings340.Controls.Add(Me.lblDO_Ontime_pulse3)
+        Me.panlSettings340.Controls.Add(Me.txtDO_Ontime_pulse3)
+        Me.panlSettings340.Controls.Add(Me.lblDO_Ontime_pulse4)
+        Me.panlSettings340.Controls.Add(Me.txtDO_Ontime_pulse4)
+        Me.panlSettings340.Controls.Add(Me.lblDO_Ontime_pulse5)
+        Me.panlSettings340.Controls.Add(Me.txtDO_Ontime_pulse5)
+        Me.panlSettings340.Controls.Add(Me.lblDO_MB_Starting_add_DO)
+        Me.panlSettings340.Controls.Add(Me.txtDO_MB_Starting_add_DO)
+        Me.panlSettings340.Controls.Add(Me.lblAI_MB_Starting_add_DO)
+        Me.panlSettings340.Controls.Add(Me.txtAI_MB_Starting_add_DO)
+        Me.panlSettings340.Controls.Add(Me.lblAO_MB_Starting_add_DO)
+        Me.panlSettings340.Controls.Add(Me.txtAO_MB_Starting_add_DO)
+        Me.panlSettings340.AutoSize = True
+        Me.panlSettings340.Dock = System.Windows.Forms.DockStyle.Top
+        Me.panlSettings340.Name = "panlSettings340"
+        Me.btnHoldingRegistersDO340.Name = "btnHoldingRegistersDO340"
+        Me.lblBaudRateDO.Name = "lblBaudRateDO"
+        Me.txtBaudRateDO.Name = "txtBaudRateDO"
+        Me.txtBaudRateDO.TabIndex = 0
+        Me.lblParityDO.Name = "lblParityDO"
+        Me.txtParityDO.Name = "txtParityDO"
+        Me.txtParityDO.TabIndex = 1
+        Me.lblSB_ModeDO.Name = "lblSB_ModeDO"
+        Me.txtSB_ModeDO.Name = "txtSB_ModeDO"
+        Me.txtSB_ModeDO.TabIndex = 2
+        Me.lblMB_AddressDO.Name = "lblMB_AddressDO"
+        Me.txtMB_AddressDO.Name = "txtMB_AddressDO"
+        Me.txtMB_AddressDO.TabIndex = 3
+        Me.lblDO_Ontime_pulse0.Name = "lblDO_Ontime_pulse0"
+        Me.txtDO_Ontime_pulse0.Name = "txtDO_Ontime_pulse0"
+        Me.txtDO_Ontime_pulse0.TabIndex = 4
+        Me.lblDO_Ontime_pulse1.Name = "lblDO_Ontime_pulse1"
+        Me.txtDO_Ontime_pulse1.Name = "txtDO_Ontime_pulse1"
+        Me.txtDO_Ontime_pulse1.TabIndex = 5
+        Me.lblDO_Ontime_pulse2.Name = "lblDO_Ontime_pulse2"
+        Me.txtDO_Ontime_pulse2.Name = "txtDO_Ontime_pulse2"
+        Me.txtDO_Ontime_pulse2.TabIndex = 6
+        Me.lblDO_Ontime_pulse3.Name = "lblDO_Ontime_pulse3"
+        Me.txtDO_Ontime_pulse3.Name = "txtDO_Ontime_pulse3"
+        Me.txtDO_Ontime_pulse3.TabIndex = 7
+        Me.lblDO_Ontime_pulse4.Name = "lblDO_Ontime_pulse4"
+        Me.txtDO_Ontime_pulse4.Name = "txtDO_Ontime_pulse4"
+        Me.txtDO_Ontime_pulse4.TabIndex = 8
+        Me.lblDO_Ontime_pulse5.Name = "lblDO_Ontime_pulse5"
+        Me.txtDO_Ontime_pulse5.Name = "txtDO_Ontime_pulse5"
+        Me.txtDO_Ontime_pulse5.TabIndex = 9
+        Me.lblDO_MB_Starting_add_DO.Name = "lblDO_MB_Starting_add_DO"
+        Me.txtDO_MB_Starting_add_DO.Name = "txtDO_MB_Starting_add_DO"
+        Me.txtDO_MB_Starting_add_DO.TabIndex = 10
+        Me.lblAI_MB_Starting_add_DO.Name = "lblAI_MB_Starting_add_DO"
+        Me.txtAI_MB_Starting_add_DO.Name = "txtAI_MB_Starting_add_DO"
+        Me.txtAI_MB_Starting_add_DO.TabIndex = 11
+        Me.lblAO_MB_Starting_add_DO.Name = "lblAO_MB_Starting_add_DO"
+        Me.txtAO_MB_Starting_add_DO.Name = "txtAO_MB_Starting_add_DO"
+        Me.txtAO_MB_Starting_add_DO.TabIndex = 12
         '
         'MainPanelAVR
         '
