@@ -3,7 +3,7 @@ Partial Public Class frmAnalogInput
 
     Private _shownBefore As Boolean
 
-    Private Sub HandleFormShown(sender As Object, e As EventArgs)
+    Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' The first Shown event only sets the flag. Every later showing reopens the link using the
         ' main form's current port settings.
         If _shownBefore Then
@@ -26,7 +26,7 @@ Partial Public Class frmAnalogInput
     ''' Both branches stop this form's timers and call ThreadAbort. Only the first also hands
     ''' control back to the main form.
     ''' </summary>
-    Private Sub HandleFormClosing(ByVal sender As Object, e As FormClosingEventArgs)
+    Private Sub HandleFormClosing(ByVal sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If SetingOrMainForm = StringResources.StringTable.GetString(12464) Then
             ConnectionTimer.Stop()
             TimerForScan.Stop()

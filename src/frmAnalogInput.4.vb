@@ -25,11 +25,11 @@ Partial Public Class frmAnalogInput
         Splash.timer = 0
     End Sub
 
-    Private Sub OnConnectClick(sender As Object, e As EventArgs)
+    Private Sub OnConnectClick(sender As Object, e As EventArgs) Handles MyBase.Load
         DB()
-        ' Any connection type other than "Modbus RTU" falls through to Modbus TCP. cannectionState
+        ' Any connection type other than "Serial" falls through to Modbus TCP. cannectionState
         ' makes the same test, so the meters bind to the driver set up here.
-        If _connectionType = "Modbus RTU" Then
+        If _connectionType = "Serial" Then
             ModbusRtuComInti(MainForm.cmbPorts.Text, Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
         Else
             ModbusTCP_IPInti(CUShort(Convert.ToInt32(MainForm.txtPort.Text)), MainForm.txtIP.Text, CStr(247))
@@ -101,7 +101,7 @@ Partial Public Class frmAnalogInput
         ' meter at once.
         Dim PanDisp = {DigitalPanelMeter1, DigitalPanelMeter2, DigitalPanelMeter3, DigitalPanelMeter4, DigitalPanelMeter5, DigitalPanelMeter6, DigitalPanelMeter7, DigitalPanelMeter8, DigitalPanelMeter9, DigitalPanelMeter10, DigitalPanelMeter11, DigitalPanelMeter12, DigitalPanelMeter13, DigitalPanelMeter14, DigitalPanelMeter15, DigitalPanelMeter16, DigitalPanelMeter17, DigitalPanelMeter18, DigitalPanelMeter19, DigitalPanelMeter20, DigitalPanelMeter21, DigitalPanelMeter22, DigitalPanelMeter23, DigitalPanelMeter24, DigitalPanelMeter25, DigitalPanelMeter26, DigitalPanelMeter27}
         Select Case type
-            Case "Modbus RTU"
+            Case "Serial"
                 For i = 0 To PanDisp.Length - 1
                     PanDisp(i).ComComponent = GetModbusRtuDriver()
                 Next

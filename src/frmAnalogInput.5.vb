@@ -244,7 +244,7 @@ Partial Public Class frmAnalogInput
 
 #End Region
 
-    Private Sub OnFormLoad(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFormLoad(sender As System.Object, e As System.EventArgs) Handles MyBase.Load, TimerForScan.Tick
         ' CheckForIllegalCrossThreadCalls is a shared property of Control, so this turns off the
         ' cross-thread check for every control in the application from here on, not just this
         ' form. It is set before the thread starts so that the thread's first access to a control

@@ -30,9 +30,9 @@ Partial Public Class frmAnalogInput
         skip = (_currentPage * 27) - 27
         _messageLog.Clear()
         Try
-            ' "Eco" uses the serial RTU driver. Any other mode, including Nothing, uses Modbus
+            ' "Serial" uses the serial RTU driver. Any other mode, including Nothing, uses Modbus
             ' TCP.
-            If _connectionMode = "Eco" Then
+            If _connectionMode = "Serial" Then
                 For count = 0 To 26
                     Nexttaq = startTag + skip + count
                     ' Only tags up to _addressCount + 30000 are read. With _addressCount = 40,
@@ -126,7 +126,7 @@ Partial Public Class frmAnalogInput
             count = count + 1
         Next
     End Sub
-    Private Sub AsorStorageModeServerGlobal_ContentTransferred(sender As Object, e As PlcComEventArgs)
+    Private Sub AsorStorageModeServerGlobal_ContentTransferred(sender As Object, e As PlcComEventArgs) Handles ModbusRTU.DataReceived, ModbusTCP_IP.DataReceived
         ' Only step 0 reacts. A repeat event during step 1 does not restart the tick sequence.
         If _connectStep = 0 Then
 
@@ -135,7 +135,7 @@ Partial Public Class frmAnalogInput
             Return
         End If
     End Sub
-    Private Sub AsorStorageModeServerGlobal_ConfirmationReceived(sender As Object, e As PlcComEventArgs)
+    Private Sub AsorStorageModeServerGlobal_ConfirmationReceived(sender As Object, e As PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished, ModbusTCP_IP.ConnectionEstablished
         If _connectStep = 0 Then
 
             _connectionStatus = "CONFIRMINFORMATION"
@@ -148,7 +148,7 @@ Partial Public Class frmAnalogInput
     ''' shows the other image and returns to step 0. Events that arrive while step is 1 are ignored,
     ''' so each event keeps the Connect image up for only about one tick.
     ''' </summary>
-    Private Sub tmrConnectTime_Tick(sender As Object, e As EventArgs)
+    Private Sub tmrConnectTime_Tick(sender As Object, e As EventArgs) Handles ConnectionTimer.Tick
 
         If _connectionStatus = "CONFIRMINFORMATION" Then
             If _connectStep = 1 Then

@@ -384,7 +384,7 @@ Partial Class frmAnalogInput
         Me.cmbTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTime.Font = New System.Drawing.Font(My.Resources.FontResources.robotoRegular, 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbTime.FormattingEnabled = True
-        Me.cmbTime.Items.AddRange(New Object() {"1 S", "3 S", "5 S", "7 S"})
+        Me.cmbTime.Items.AddRange(New Object() {"2 S", "3 S", "4 S", "5 S"})
         Me.cmbTime.Location = New System.Drawing.Point(96, 30)
         Me.cmbTime.Name = "cmbTime"
         Me.cmbTime.Size = New System.Drawing.Size(110, 29)

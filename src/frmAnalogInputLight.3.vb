@@ -9,7 +9,7 @@ Partial Public Class frmAnalogInputLight
     ''' The first Shown event only sets the flag. Every later show rebinds the driver with an empty
     ''' port name or IP and station 247, then calls StopComsOnHidden.
     ''' </summary>
-    Private Sub OnFormShown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormShown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         If _initialized Then
             If ConnectionType = StringTable.GetString(3136) Then
                 ModbusRtuComInti("", Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
@@ -22,7 +22,7 @@ Partial Public Class frmAnalogInputLight
         End If
 
     End Sub
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         DB()
         If ConnectionType = StringTable.GetString(3136) Then
@@ -41,14 +41,14 @@ Partial Public Class frmAnalogInputLight
 
         ShowLabelRange(1)
         HidenHomeButton(SetingOrMainForm)
-        DispatchCommand("Refresh")
+        DispatchCommand("Command01")
         _deviceAddress = "Opened"
         WriteLogText(ConfigPath, _deviceAddress)
         Splash.timer = 0
 
     End Sub
 
-    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ' When opened from the main form, that form was hidden at load. Its BackA1N5e6j is
         ' restarted and the form shown again.
@@ -176,9 +176,9 @@ Partial Public Class frmAnalogInputLight
         ' Meters are zeroed before the new page is dispatched, so readings from the previous page
         ' never show under the new one.
         ResetDigitalMeters()
-        ' The button caption is what gets dispatched, so each page button's Text must match a
-        ' command the dispatcher accepts.
-        DispatchCommand(number.Text)
+        ' The captions (Relay1, Relay2, Relay3, Relay5, ...) don't carry the page: it is the
+        ' button's place in the rows, Button400 = page 1, as ShowPageButtons reveals them.
+        DispatchCommand("Command" & (CInt(number.Name.Substring(6)) - 399).ToString("00"))
         ClearTextBox()
         UpdateTextBox()
         Splash.timer = 0

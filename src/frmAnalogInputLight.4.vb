@@ -12,28 +12,27 @@ Partial Public Class frmAnalogInputLight
         Dim sAITser As String
         Dim sAIIndex As String
 
-        ' Commands must be at least five characters long; the fifth character is read in either
-        ' branch, so anything shorter throws. Only position 4 (and 5) are parsed, and later
-        ' characters are ignored.
+        ' Commands must be at least five characters long (nine past the If), or the read throws.
+        ' Only position 4 (or 7 and 8) is parsed, and other characters are ignored.
         If e.Length = 5 Then
             ' A command of exactly five characters carries a single-digit channel, so "7" at
             ' position 4 gives 7.
             sAITser = e.Chars(4)
             Multiplier = Convert.ToInt32(sAITser)
         Else
-            ' Any length other than five reads a two-digit channel from positions 4 and 5, so "12"
-            ' there gives 12. Convert.ToInt32 throws FormatException if either character is not a
-            ' digit.
-            sAIIndex = e.Chars(4) + e.Chars(5)
+            ' Any length other than five reads the two-digit page from positions 7 and 8, so
+            ' "Command12" gives 12. Convert.ToInt32 throws FormatException if either character is
+            ' not a digit.
+            sAIIndex = e.Chars(7) + e.Chars(8)
             Multiplier = Convert.ToInt32(sAIIndex)
         End If
         ' The display refreshes before the name is matched, so it updates even for commands that
         ' fall through to Case Else.
         ShowAnalogInputState()
         Select Case e
-            Case "Force_HX"
+            Case "Command01"
                 UpdateMeterPage(Multiplier)
-            Case "Test_AI_XS"
+            Case "Command02"
                 UpdateMeterPage(Multiplier)
             Case "Command03"
                 UpdateMeterPage(Multiplier)

@@ -190,7 +190,7 @@ Partial Public Class frmAnalogInputLight
         Next
     End Sub
 
-    Private Sub OnPlcConnected(ByVal sender As Object, ByVal e As PlcComEventArgs)
+    Private Sub OnPlcConnected(ByVal sender As Object, ByVal e As PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished, ModbusTCP_IP.ConnectionEstablished
 
         ' The SampleIndex guard stops repeated events from restarting a blink that is already
         ' running.
@@ -201,7 +201,7 @@ Partial Public Class frmAnalogInputLight
 
     End Sub
 
-    Private Sub OnPlcStatusChanged(ByVal sender As Object, ByVal e As PlcComEventArgs)
+    Private Sub OnPlcStatusChanged(ByVal sender As Object, ByVal e As PlcComEventArgs) Handles ModbusRTU.DataReceived, ModbusTCP_IP.DataReceived
 
         If SampleIndex = 0 Then
             StatusText = Multilang.ResMngr.GetString("lng1194")
@@ -210,7 +210,7 @@ Partial Public Class frmAnalogInputLight
 
     End Sub
 
-    Private Sub OnConnectBlinkTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnConnectBlinkTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectionTimer.Tick
 
         ' Each event arms a two-tick blink. The first tick shows the Connect image, and the second
         ' restores the other image and re-arms for the next event.
@@ -267,7 +267,8 @@ Partial Public Class frmAnalogInputLight
 
     Public Sub DB()
         If (Not System.IO.Directory.Exists(DataPath)) Then
-            CreatFolder(IO.Directory.GetCurrentDirectory & "\GUI_Setups", "DataBase")
+            CreatFolder(IO.Directory.GetCurrentDirectory & "\", "OperationsScreens")
+            CreatFolder(IO.Directory.GetCurrentDirectory & "\", "InstrumentInfo")
         End If
         If (System.IO.File.Exists(DataPath & BackupPath)) Then
             ' FillArrayList returns the ChannelDescriptions array itself, so ChannelNames and
@@ -366,7 +367,7 @@ Partial Public Class frmAnalogInputLight
                 TextBox3.KeyPress, TextBox4.KeyPress,
                 TextBox5.KeyPress, TextBox6.KeyPress,
                 TextBox7.KeyPress, TextBox8.KeyPress,
-                TextBox9.KeyPress,
+                TextBox9.KeyPress, TextBox10.KeyPress,
                 TextBox11.KeyPress, TextBox12.KeyPress,
                 TextBox13.KeyPress, TextBox14.KeyPress,
                 TextBox15.KeyPress, TextBox16.KeyPress

@@ -2252,7 +2252,7 @@ Partial Class frmAnalogInputLight
         Me.cmbTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTime.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbTime.FormattingEnabled = True
-        Me.cmbTime.Items.AddRange(New Object() {"Continuous", "15 Minutes", "30 Minutes", "1 Hour"})
+        Me.cmbTime.Items.AddRange(New Object() {"2 S", "3 S", "4 S", "5 S"})
         Me.cmbTime.Location = New System.Drawing.Point(4, 85)
         Me.cmbTime.Name = "cmbTime"
         Me.cmbTime.Size = New System.Drawing.Size(132, 29)
