@@ -507,4 +507,28 @@ Partial Public Class frmSetting_Serial
         ArAIDI(0).BackColor = Color.Green
     End Sub
 
+    ''' <summary>
+    ''' The serial pages: each button opens its page, which reaches the RTU through its own driver.
+    ''' </summary>
+    Private Sub OnPanel2ButtonClick(sender As Object, e As EventArgs) Handles btnDigitalInput.Click, btnDigitalOutput.Click, btnAnalogInput.Click
+        For Each ctrl As Control In Panel2.Controls
+            ctrl.BackColor = Color.Silver
+        Next
+        CType(sender, Control).BackColor = Color.Green
+        Select Case CType(sender, Button).Name
+            Case "btnDigitalInput"
+                Dim frm As New frmDigitalInput
+                frm.SetingOrMainForm = "MainFrom"
+                frm.Show()
+            Case "btnDigitalOutput"
+                Dim frm As New frmDigitalOutput
+                frm.SetingOrMainForm = "settingForm"
+                frm.Show()
+            Case "btnAnalogInput"
+                Dim frm As New frmAnalogInput
+                frm.SetingOrMainForm = StringTable.GetString(12548)
+                frm.Show()
+        End Select
+    End Sub
+
 End Class

@@ -6,7 +6,7 @@ Partial Public Class frmSetting_Serial
     ''' Sets how many consecutive registers GetDI_Date and GetAI_Date read per call. Zero reads
     ''' nothing.
     ''' </summary>
-    Dim nb As Integer
+    Dim nb As Integer = 7
 
     Public Sub AnalizePer16BitsForAI(ByVal ValueForEN_And_DIS As Integer, ByVal NumberOfLine As Integer)
 
@@ -59,7 +59,7 @@ Partial Public Class frmSetting_Serial
 
         Dim l4(15) As Label
         l4 = {label479, label478, label477, label476, label475, label474, label473, label472, label471, label470, label469, label468, label467, label466,
-              Label65, label464}
+              label465, label464}
 
         Dim l5(15) As Label
         l5 = {label495, label494, label493, label492, label491, label490, label489, label488, label487, label486, label485, label484, label483, label482,
@@ -237,7 +237,7 @@ Partial Public Class frmSetting_Serial
 
     ''' <summary>
     ''' Unchecks every button in the literal. The array length comes from the literal, not from the
-    ''' declared bound. Unchecking is idempotent, so a button listed twice stays unchecked.
+    ''' declared bound.
     ''' </summary>
     Public Sub radioButom()
         Dim Rc(222) As RadioButton
@@ -245,12 +245,12 @@ Partial Public Class frmSetting_Serial
             RadioButton40, RadioButton41, RadioButton42, RadioButton43, RadioButton44, RadioButton45, RadioButton46, RadioButton47, RadioButton48, RadioButton49, RadioButton50, RadioButton51, RadioButton52, RadioButton53, RadioButton54, RadioButton55, RadioButton56, RadioButton57, RadioButton58, RadioButton59,
             RadioButton60, RadioButton61, RadioButton62, RadioButton63, RadioButton64, RadioButton65, RadioButton66, RadioButton67, RadioButton68, RadioButton69, RadioButton70, RadioButton71, RadioButton72, RadioButton73, RadioButton74, RadioButton75, RadioButton76, RadioButton77, RadioButton78, RadioButton79,
             RadioButton80, RadioButton81, RadioButton82, RadioButton83, RadioButton84, RadioButton85, RadioButton86, RadioButton87, RadioButton88, RadioButton89, RadioButton90, RadioButton91, RadioButton92, RadioButton93, RadioButton94, RadioButton95, RadioButton96, RadioButton97, RadioButton98, RadioButton99, RadioButton100, RadioButton101, RadioButton102, RadioButton103, RadioButton104, RadioButton105, RadioButton106, RadioButton107, RadioButton108, RadioButton109, RadioButton110, RadioButton111, RadioButton112, RadioButton113, RadioButton114, RadioButton115, RadioButton116, RadioButton117, RadioButton118, RadioButton119,
-            RadioButton120, RadioButton121, RadioButton122, RadioButton123, RadioButton124, RadioButton125, RadioButton126, RadioButton127, RadioButton128, RadioButton129, RadioButton130, RadioButton131, RadioButton132, RadioButton133, RadioButton134, RadioButton135, RadioButton136, RadioButton137, RadioButton138, RadioButton139, RadioButton140, RadioButton141, RadioButton142, RadioButton143, RadioButton144, RadioButton145, RadioButton146, RadioButton147, RadioButton148, RadioButton149, RadioButton150, RadioButton151, RadioButton153, RadioButton154, RadioButton155, RadioButton156, RadioButton157, RadioButton158, RadioButton159, RadioButton160, RadioButton161, RadioButton162, RadioButton163, RadioButton164, RadioButton165,
+            RadioButton120, RadioButton121, RadioButton122, RadioButton123, RadioButton124, RadioButton125, RadioButton126, RadioButton127, RadioButton128, RadioButton129, RadioButton130, RadioButton131, RadioButton132, RadioButton133, RadioButton134, RadioButton135, RadioButton136, RadioButton137, RadioButton138, RadioButton139, RadioButton140, RadioButton141, RadioButton142, RadioButton143, RadioButton144, RadioButton145, RadioButton146, RadioButton147, RadioButton148, RadioButton149, RadioButton150, RadioButton151, RadioButton152, RadioButton153, RadioButton154, RadioButton155, RadioButton156, RadioButton157, RadioButton158, RadioButton159, RadioButton160, RadioButton161, RadioButton162, RadioButton163, RadioButton164, RadioButton165,
             RadioButton166, RadioButton167, RadioButton168, RadioButton169, RadioButton170, RadioButton171, RadioButton172, RadioButton173, RadioButton174, RadioButton175, RadioButton176, RadioButton177, RadioButton178, RadioButton179,
             RadioButton180, RadioButton181, RadioButton182, RadioButton183, RadioButton184, RadioButton185, RadioButton186, RadioButton187, RadioButton188, RadioButton189, RadioButton190, RadioButton191, RadioButton192, RadioButton193,
             RadioButton194, RadioButton195, RadioButton196, RadioButton197, RadioButton198, RadioButton199, RadioButton200, RadioButton201, RadioButton202, RadioButton203, RadioButton204, RadioButton205, RadioButton206, RadioButton207,
             RadioButton208, RadioButton209, RadioButton210, RadioButton211, RadioButton212, RadioButton213, RadioButton214, RadioButton215, RadioButton216, RadioButton217,
-            RadioButton218, RadioButton219, RadioButton120, RadioButton221, RadioButton122, RadioButton223, RadioButton194}
+            RadioButton218, RadioButton219, RadioButton220, RadioButton221, RadioButton222, RadioButton223, RadioButton224}
 
         For i As Integer = 0 To Rc.Length - 1
             Rc(i).Checked = False

@@ -37,7 +37,7 @@ Partial Class frmSetting_Serial
         Dim Lb_16Bit_17_32_Output_before As Label() = {label463, label462, label461, label460, label459, label458, label457, label456, label455,
             label454, label453, label452, label451, label450, label449, label448}
         Dim Lb_16Bit_01_16_Flag_before As Label() = {label479, label478, label477, label476, label475, label474, label473, label472, label471,
-            label470, label469, label468, label467, label466, Label65, label464}
+            label470, label469, label468, label467, label466, label465, label464}
         Dim Lb_16Bit_17_32_Flag_before As Label() = {label495, label494, label493, label492, label491, label490, label489, label488, label487,
             label486, label485, label484, label483, label482, label481, label480}
         Dim Lb_16Bit_01_16_Intermediate_before As Label() = {label511, label510, label509, label508, label507, label506, label505, label504, label503,

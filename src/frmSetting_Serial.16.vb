@@ -7,6 +7,510 @@ Partial Public Class frmSetting_Serial
 
 
 ''' <summary>
+''' Row 0 (labels 0 to 14) in the form of slot 15 below: RadioButton(2n+2) flashes with LowValues(n),
+''' RadioButton(2n+1) is steady with HighValues(n), btnInv(n+1) inverts bit n of the row's code.
+''' </summary>
+Private Sub ApplySlot0Low(e As Object, o As EventArgs) Handles RadioButton2.CheckedChanged
+    If RadioButton2.Checked = True Then
+        _statusText = GetLabelText(0)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(0))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot0High(e As Object, o As EventArgs) Handles RadioButton1.CheckedChanged
+    If RadioButton1.Checked = True Then
+        _statusText = GetLabelText(0)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(0))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot0(e As Object, o As EventArgs) Handles btnInv1.Click
+    _statusText = GetLabelText(0)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 0) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(0))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(0))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot1Low(e As Object, o As EventArgs) Handles RadioButton4.CheckedChanged
+    If RadioButton4.Checked = True Then
+        _statusText = GetLabelText(1)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(1))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot1High(e As Object, o As EventArgs) Handles RadioButton3.CheckedChanged
+    If RadioButton3.Checked = True Then
+        _statusText = GetLabelText(1)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(1))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot1(e As Object, o As EventArgs) Handles btnInv2.Click
+    _statusText = GetLabelText(1)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 1) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(1))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(1))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot2Low(e As Object, o As EventArgs) Handles RadioButton6.CheckedChanged
+    If RadioButton6.Checked = True Then
+        _statusText = GetLabelText(2)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(2))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot2High(e As Object, o As EventArgs) Handles RadioButton5.CheckedChanged
+    If RadioButton5.Checked = True Then
+        _statusText = GetLabelText(2)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(2))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot2(e As Object, o As EventArgs) Handles btnInv3.Click
+    _statusText = GetLabelText(2)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 2) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(2))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(2))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot3Low(e As Object, o As EventArgs) Handles RadioButton8.CheckedChanged
+    If RadioButton8.Checked = True Then
+        _statusText = GetLabelText(3)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(3))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot3High(e As Object, o As EventArgs) Handles RadioButton7.CheckedChanged
+    If RadioButton7.Checked = True Then
+        _statusText = GetLabelText(3)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(3))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot3(e As Object, o As EventArgs) Handles btnInv4.Click
+    _statusText = GetLabelText(3)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 3) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(3))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(3))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot4Low(e As Object, o As EventArgs) Handles RadioButton10.CheckedChanged
+    If RadioButton10.Checked = True Then
+        _statusText = GetLabelText(4)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(4))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot4High(e As Object, o As EventArgs) Handles RadioButton9.CheckedChanged
+    If RadioButton9.Checked = True Then
+        _statusText = GetLabelText(4)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(4))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot4(e As Object, o As EventArgs) Handles btnInv5.Click
+    _statusText = GetLabelText(4)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 4) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(4))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(4))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot5Low(e As Object, o As EventArgs) Handles RadioButton12.CheckedChanged
+    If RadioButton12.Checked = True Then
+        _statusText = GetLabelText(5)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(5))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot5High(e As Object, o As EventArgs) Handles RadioButton11.CheckedChanged
+    If RadioButton11.Checked = True Then
+        _statusText = GetLabelText(5)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(5))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot5(e As Object, o As EventArgs) Handles btnInv6.Click
+    _statusText = GetLabelText(5)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 5) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(5))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(5))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot6Low(e As Object, o As EventArgs) Handles RadioButton14.CheckedChanged
+    If RadioButton14.Checked = True Then
+        _statusText = GetLabelText(6)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(6))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot6High(e As Object, o As EventArgs) Handles RadioButton13.CheckedChanged
+    If RadioButton13.Checked = True Then
+        _statusText = GetLabelText(6)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(6))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot6(e As Object, o As EventArgs) Handles btnInv7.Click
+    _statusText = GetLabelText(6)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 6) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(6))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(6))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot7Low(e As Object, o As EventArgs) Handles RadioButton16.CheckedChanged
+    If RadioButton16.Checked = True Then
+        _statusText = GetLabelText(7)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(7))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot7High(e As Object, o As EventArgs) Handles RadioButton15.CheckedChanged
+    If RadioButton15.Checked = True Then
+        _statusText = GetLabelText(7)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(7))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot7(e As Object, o As EventArgs) Handles btnInv8.Click
+    _statusText = GetLabelText(7)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 7) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(7))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(7))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot8Low(e As Object, o As EventArgs) Handles RadioButton18.CheckedChanged
+    If RadioButton18.Checked = True Then
+        _statusText = GetLabelText(8)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(8))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot8High(e As Object, o As EventArgs) Handles RadioButton17.CheckedChanged
+    If RadioButton17.Checked = True Then
+        _statusText = GetLabelText(8)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(8))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot8(e As Object, o As EventArgs) Handles btnInv9.Click
+    _statusText = GetLabelText(8)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 8) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(8))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(8))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot9Low(e As Object, o As EventArgs) Handles RadioButton20.CheckedChanged
+    If RadioButton20.Checked = True Then
+        _statusText = GetLabelText(9)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(9))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot9High(e As Object, o As EventArgs) Handles RadioButton19.CheckedChanged
+    If RadioButton19.Checked = True Then
+        _statusText = GetLabelText(9)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(9))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot9(e As Object, o As EventArgs) Handles btnInv10.Click
+    _statusText = GetLabelText(9)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 9) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(9))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(9))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot10Low(e As Object, o As EventArgs) Handles RadioButton22.CheckedChanged
+    If RadioButton22.Checked = True Then
+        _statusText = GetLabelText(10)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(10))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot10High(e As Object, o As EventArgs) Handles RadioButton21.CheckedChanged
+    If RadioButton21.Checked = True Then
+        _statusText = GetLabelText(10)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(10))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot10(e As Object, o As EventArgs) Handles btnInv11.Click
+    _statusText = GetLabelText(10)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 10) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(10))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(10))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot11Low(e As Object, o As EventArgs) Handles RadioButton24.CheckedChanged
+    If RadioButton24.Checked = True Then
+        _statusText = GetLabelText(11)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(11))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot11High(e As Object, o As EventArgs) Handles RadioButton23.CheckedChanged
+    If RadioButton23.Checked = True Then
+        _statusText = GetLabelText(11)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(11))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot11(e As Object, o As EventArgs) Handles btnInv12.Click
+    _statusText = GetLabelText(11)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 11) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(11))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(11))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot12Low(e As Object, o As EventArgs) Handles RadioButton26.CheckedChanged
+    If RadioButton26.Checked = True Then
+        _statusText = GetLabelText(12)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(12))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot12High(e As Object, o As EventArgs) Handles RadioButton25.CheckedChanged
+    If RadioButton25.Checked = True Then
+        _statusText = GetLabelText(12)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(12))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot12(e As Object, o As EventArgs) Handles btnInv13.Click
+    _statusText = GetLabelText(12)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 12) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(12))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(12))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot13Low(e As Object, o As EventArgs) Handles RadioButton28.CheckedChanged
+    If RadioButton28.Checked = True Then
+        _statusText = GetLabelText(13)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(13))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot13High(e As Object, o As EventArgs) Handles RadioButton27.CheckedChanged
+    If RadioButton27.Checked = True Then
+        _statusText = GetLabelText(13)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(13))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub RefreshSlot13(e As Object, o As EventArgs) Handles btnInv14.Click
+    _statusText = GetLabelText(13)
+    If (ideantifyInverce(_channelCodes(_currentIndex2), 13) = "0") Then
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "0", HighValues(13))
+    Else
+        ReadAndWritevalueForDI_AI(_channelCodes(_currentIndex2), "1", LowValues(13))
+    End If
+    ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+End Sub
+
+Private Sub ApplySlot14Low(e As Object, o As EventArgs) Handles RadioButton30.CheckedChanged
+    If RadioButton30.Checked = True Then
+        _statusText = GetLabelText(14)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), Flash, LowValues(14))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+Private Sub ApplySlot14High(e As Object, o As EventArgs) Handles RadioButton29.CheckedChanged
+    If RadioButton29.Checked = True Then
+        _statusText = GetLabelText(14)
+        ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex2), noFlash, HighValues(14))
+        If _statusText2 = "10" Then
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), _channelCodes(_currentIndex2), _currentIndex2)
+        Else
+            ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex2), 0, _currentIndex2)
+        End If
+    End If
+End Sub
+
+''' <summary>
 ''' Slots 14 and 15 index the channel lists by _currentIndex2. Slots 16 to 22 use _currentPageIndex
 ''' instead, so the two must both point at the intended channel.
 ''' </summary>

@@ -377,4 +377,267 @@ Partial Public Class frmSetting_Serial
         End If
     End Sub
 
+    ''' <summary>
+    ''' Options 8 to 15 (labels 56 to 63) complete row 3 in the form of the options above.
+    ''' </summary>
+    Private Sub OnSecondaryOption8Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton113.CheckedChanged
+        If RadioButton113.Checked Then
+            _statusText = GetLabelText(56)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(8))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption8(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv57.Click
+        _statusText = GetLabelText(56)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 8) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(8))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(8))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    Private Sub OnPrimaryOption9Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton116.CheckedChanged
+        If RadioButton116.Checked Then
+            _statusText = GetLabelText(57)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(9))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnSecondaryOption9Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton115.CheckedChanged
+        If RadioButton115.Checked Then
+            _statusText = GetLabelText(57)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(9))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption9(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv58.Click
+        _statusText = GetLabelText(57)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 9) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(9))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(9))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    Private Sub OnPrimaryOption10Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton118.CheckedChanged
+        If RadioButton118.Checked Then
+            _statusText = GetLabelText(58)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(10))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnSecondaryOption10Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton117.CheckedChanged
+        If RadioButton117.Checked Then
+            _statusText = GetLabelText(58)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(10))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption10(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv59.Click
+        _statusText = GetLabelText(58)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 10) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(10))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(10))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    Private Sub OnPrimaryOption11Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton120.CheckedChanged
+        If RadioButton120.Checked Then
+            _statusText = GetLabelText(59)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(11))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnSecondaryOption11Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton119.CheckedChanged
+        If RadioButton119.Checked Then
+            _statusText = GetLabelText(59)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(11))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption11(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv60.Click
+        _statusText = GetLabelText(59)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 11) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(11))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(11))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    Private Sub OnPrimaryOption12Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton122.CheckedChanged
+        If RadioButton122.Checked Then
+            _statusText = GetLabelText(60)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(12))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnSecondaryOption12Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton121.CheckedChanged
+        If RadioButton121.Checked Then
+            _statusText = GetLabelText(60)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(12))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption12(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv61.Click
+        _statusText = GetLabelText(60)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 12) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(12))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(12))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    Private Sub OnPrimaryOption13Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton124.CheckedChanged
+        If RadioButton124.Checked Then
+            _statusText = GetLabelText(61)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(13))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnSecondaryOption13Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton123.CheckedChanged
+        If RadioButton123.Checked Then
+            _statusText = GetLabelText(61)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(13))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption13(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv62.Click
+        _statusText = GetLabelText(61)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 13) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(13))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(13))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    Private Sub OnPrimaryOption14Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton126.CheckedChanged
+        If RadioButton126.Checked Then
+            _statusText = GetLabelText(62)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(14))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnSecondaryOption14Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton125.CheckedChanged
+        If RadioButton125.Checked Then
+            _statusText = GetLabelText(62)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(14))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption14(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv63.Click
+        _statusText = GetLabelText(62)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 14) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(14))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(14))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
+    Private Sub OnPrimaryOption15Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton128.CheckedChanged
+        If RadioButton128.Checked Then
+            _statusText = GetLabelText(63)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL_0", LowValues(15))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnSecondaryOption15Checked(ByVal e As Object, ByVal o As System.EventArgs) Handles RadioButton127.CheckedChanged
+        If RadioButton127.Checked Then
+            _statusText = GetLabelText(63)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_selectedChannel), "STP5_CNTRL", HighValues(15))
+            If _statusText2 = "Write" Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), 0, _selectedChannel)
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyInverseOption15(ByVal e As Object, ByVal o As System.EventArgs) Handles btnInv64.Click
+        _statusText = GetLabelText(63)
+        If Me.ideantifyInverce(_channelCodes(_selectedChannel), 15) = "invers" Then
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "invers", HighValues(15))
+        Else
+            ReadAndWritevalueForDI_AI(_channelCodes(_selectedChannel), "STP5_CNTRL_0", LowValues(15))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_selectedChannel), _channelCodes(_selectedChannel), _selectedChannel)
+    End Sub
+
 End Class

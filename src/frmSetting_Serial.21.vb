@@ -28,6 +28,34 @@ Partial Public Class frmSetting_Serial
     End Sub
 
     ''' <summary>
+    ''' Channel 0 (label 64) in the form of channel 1 below: RadioButton130 fixed point, RadioButton129
+    ''' error start.
+    ''' </summary>
+    Private Sub RadioButton130_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton130.CheckedChanged
+        If RadioButton130.Checked = True Then
+            _statusText = GetLabelText(64)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex), FIXPOINT_STATUS_, LowValues(0))
+            If _statusText2 = MON_EN_INV_ Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex), _channelCodes(_currentIndex), _currentIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex), 0, _currentIndex)
+            End If
+        End If
+    End Sub
+
+    Private Sub RadioButton129_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton129.CheckedChanged
+        If RadioButton129.Checked = True Then
+            _statusText = GetLabelText(64)
+            ReadAndWritevalueForDI_AI(_channelAddresses(_currentIndex), ERRORSTART_STATUS_, HighValues(0))
+            If _statusText2 = MON_EN_INV_ Then
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex), _channelCodes(_currentIndex), _currentIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(_channelAddresses(_currentIndex), 0, _currentIndex)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' CheckedChanged fires for the button losing its check as well as the one gaining it. The
     ''' Checked test lets only the newly selected option write, once per selection.
     ''' </summary>

@@ -38,7 +38,7 @@ Partial Public Class frmSetting_Serial
     Private Const MainFormTitle As String = "$Lang[MainFormTitle]"
     Private Const SysConfig As String = "$Lang[SysConfig]"
 
-    Private Sub HandleFormShown(sender As Object, e As EventArgs)
+    Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         ' The first call only records that the window has been shown. Each later call reapplies
         ' the main window's serial settings with an empty port name and then stops communications.
         If _initialized = True Then
@@ -51,7 +51,7 @@ Partial Public Class frmSetting_Serial
         End If
     End Sub
 
-    Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Only a successful save sets "Yes"; otherwise the window closes without touching the
         ' device.
@@ -82,7 +82,7 @@ Partial Public Class frmSetting_Serial
     End Sub
 
 
-    Private Sub HandleResetMappingConfirm(sender As Object, e As EventArgs) Handles btnDefault.Click
+    Private Sub HandleResetMappingConfirm(sender As Object, e As EventArgs) Handles btnDefault.Click, btnResetLocal_IO_Mapping.Click
 
         Splash.timer = 0
 
@@ -118,7 +118,7 @@ Partial Public Class frmSetting_Serial
         Me.Close()
     End Sub
 
-    Private Sub StartSettingsSession(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartSettingsSession(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The port name is taken from the main window; 247 is the station address.
         ModbusRtuComInti(MainForm.PortName, Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)

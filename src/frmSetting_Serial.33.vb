@@ -58,6 +58,20 @@ Partial Public Class frmSetting_Serial
   End Sub
 
   ''' <summary>
+  ''' Help for the system setting boxes, looked up by the box's name like the text boxes below.
+  ''' </summary>
+  Private Sub OnConfigTextBoxEnter(sender As Object, e As EventArgs) Handles _
+                                       txtCompactIEDModem.MouseEnter, txtConfigurationReserved3.MouseEnter,
+                                       txtConfigurationReserved4.MouseEnter, txtConfigurationReserved5.MouseEnter,
+                                       txtDefault.MouseEnter, txtFrimwareVersion.MouseEnter, txtLCDType.MouseEnter,
+                                       txtMaxAnalogOutOutsChannals.MouseEnter, txtMaxAnalogOutOutsSettings.MouseEnter,
+                                       txtMaximumAnalogInput.MouseEnter, txtMaximumDigitalInputs.MouseEnter,
+                                       txtMaximumDigitalOutputs.MouseEnter, txtPasswordLevel1.MouseEnter,
+                                       txtPasswordLevel2.MouseEnter, txtSettingsGroup.MouseEnter, txtSystemFrequency.MouseEnter
+    SystemConfiguration(CType(sender, TextBox).Name)
+  End Sub
+
+  ''' <summary>
   ''' Every control in this Handles list must be a TextBox, or the cast below throws an
   ''' InvalidCastException when the mouse enters it.
   ''' </summary>
@@ -120,7 +134,14 @@ Partial Public Class frmSetting_Serial
                                        txtLanMac1.MouseLeave,
                                        txtLanMac2.MouseLeave,
                                        txtLanMac3.MouseLeave,
-                                       cmbStopBits3.Leave
+                                       cmbStopBits3.Leave,
+                                       txtCompactIEDModem.MouseLeave, txtConfigurationReserved3.MouseLeave,
+                                       txtConfigurationReserved4.MouseLeave, txtConfigurationReserved5.MouseLeave,
+                                       txtDefault.MouseLeave, txtFrimwareVersion.MouseLeave, txtLCDType.MouseLeave,
+                                       txtMaxAnalogOutOutsChannals.MouseLeave, txtMaxAnalogOutOutsSettings.MouseLeave,
+                                       txtMaximumAnalogInput.MouseLeave, txtMaximumDigitalInputs.MouseLeave,
+                                       txtMaximumDigitalOutputs.MouseLeave, txtPasswordLevel1.MouseLeave,
+                                       txtPasswordLevel2.MouseLeave, txtSettingsGroup.MouseLeave, txtSystemFrequency.MouseLeave
     ' The three leave handlers all use the same default string. Change them together so the
     ' default help stays the same everywhere.
     txtHelp.Text = StringTable.AZASnYCh9yq(4374)

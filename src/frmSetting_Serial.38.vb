@@ -132,7 +132,7 @@ Partial Public Class frmSetting_Serial
         End If
     End Sub
 
-    Private Sub HandlePlcCommEvent(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs)
+    Private Sub HandlePlcCommEvent(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished
         ' A blink is started only from the idle state 0, so comm events that arrive during a blink
         ' do not restart it or reset its tick count.
         If _connectState = 0 Then
@@ -141,7 +141,7 @@ Partial Public Class frmSetting_Serial
         End If
     End Sub
 
-    Private Sub UpdateConnectionImage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateConnectionImage(ByVal sender As Object, ByVal e As EventArgs) Handles ConnectionTimer.Tick
 
         ' Each tick moves the connection image along one step. After a comm event, the first tick
         ' shows Connect. The second tick shows BitmapResource10, clears the counters and moves to

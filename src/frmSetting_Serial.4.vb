@@ -84,7 +84,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "ModBus Setting"
                 _lookupTextD = "ModBus Setting"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
 
                 ModBusConfiguration(RequiredCondition)
                 ' This throws ArgumentOutOfRangeException if cmbSlave has no items when the tab
@@ -97,7 +97,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "LED Configuration"
                 _lookupTextD = "LED Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
 
                 LEDConfiguration(RequiredCondition)
                 panlHelp.Visible = True
@@ -107,7 +107,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "Local & GSHI Device I/O"
                 _lookupTextD = "Local & GSHI Device I/O"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
 
                 LocalI_OConfiguration(RequiredCondition)
 
@@ -125,7 +125,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "Local & GSHI Device I/O Tabel/Description"
                 _lookupTextD = "Local & GSHI Device I/O Tabel/Description"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
                 DI_AITabel(RequiredCondition)
                 ' This tab shows the description panel in place of the help panel. Every other tab
                 ' switches them back.
@@ -136,7 +136,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "Remote I/O Configuration"
                 _lookupTextD = "Remote I/O Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
                 RemotI_OConfiguration(RequiredCondition)
                 visibelPanel(1)
                 Dim Intgers As Integer = 0
@@ -150,7 +150,7 @@ Partial Public Class frmSetting_Serial
                 _currentTabKey = "Double Bit Status configuration"
                 _lookupTextD = "Double Bit Status configuration"
                 Call ApplyTabConfiguration(_lookupTextD)
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
                 DoubleBitsConfiguration(RequiredCondition)
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
@@ -162,7 +162,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "Dead Band Configuration"
                 _lookupTextD = "Dead Band Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
                 DeadBandConfiguration(RequiredCondition)
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
@@ -171,7 +171,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "Fault Detection Configuration"
                 _lookupTextD = "Fault Detection Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
                 FaultDetectionConfiguration(RequiredCondition)
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
@@ -183,7 +183,7 @@ Partial Public Class frmSetting_Serial
                 Call ApplyTabConfiguration(_lookupTextD)
                 _currentTabKey = "AI Scaling Factor Configuration"
                 _lookupTextD = "AI Scaling Factor Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
                 AIScalingFactorConfiguration(RequiredCondition)
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
@@ -203,7 +203,7 @@ Partial Public Class frmSetting_Serial
                 _currentTabKey = "AI to Q Mapping Configuration"
                 _lookupTextD = "AI to Q Mapping Configuration"
 
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("Connect")
                 LocalI_OMappingConfiguration(RequiredCondition)
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False

@@ -48,53 +48,53 @@ Partial Public Class frmSetting_Serial
     ''' </summary>
     Public Sub WriteToRTU(ByVal Name As String)
         Select Case Name
-            Case "lblBaudRate1"
+            Case "cmbBaudRate1"
                 _pendingAddress = RM_RTUMaster_SerialPort
                 Write(_pendingAddress, cmbBaudRate1.Text)
                 ' The log shows the register offset rather than the holding-register number, so
                 ' "40262" is logged as 261.
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbBaudRate1.Text)
-            Case "lblParity1"
+            Case "cmbParity1"
                 _pendingAddress = RM_RTUMaster_Parity
                 Write(_pendingAddress, cmbParity1.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbParity1.Text)
-            Case "lblStopBits1"
+            Case "cmbStopBits1"
                 _pendingAddress = RM_RTUMaster_StopBits
                 Write(_pendingAddress, cmbStopBits1.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbStopBits1.Text)
-            Case "lblProtocol1"
+            Case "cmbProtocol1"
                 _pendingAddress = RM_RTUMaster_ComProtoocl
                 Write(_pendingAddress, cmbProtocol1.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbProtocol1.Text)
-            Case "lblBaudRate2"
+            Case "cmbBaudRate2"
                 _pendingAddress = RM_RTUMaster_SerialPort2
                 Write(_pendingAddress, cmbBaudRate2.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbBaudRate2.Text)
-            Case "lblParity2"
+            Case "cmbParity2"
                 _pendingAddress = RM_RTUMaster_Parity2
                 Write(_pendingAddress, cmbParity2.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbParity2.Text)
-            Case "lblStopBits2"
+            Case "cmbStopBits2"
                 _pendingAddress = RM_RTUMaster_StopBits2
                 Write(_pendingAddress, cmbStopBits2.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbStopBits2.Text)
-            Case "lblProtocol2"
+            Case "cmbProtocol2"
                 _pendingAddress = RM_RTUMaster_ComProtoocl2
                 Write(_pendingAddress, cmbProtocol2.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbProtocol2.Text)
-            Case "lblBaudRate3"
+            Case "cmbBaudRate3"
                 _pendingAddress = RM_RTUMaster_SerialPort3
                 Write(_pendingAddress, cmbBaudRate3.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbBaudRate3.Text)
-            Case "lblParity3"
+            Case "cmbParity3"
                 _pendingAddress = RM_RTUMaster_Parity3
                 Write(_pendingAddress, cmbParity3.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbParity3.Text)
-            Case "lblStopBits3"
+            Case "cmbStopBits3"
                 _pendingAddress = RM_RTUMaster_StopBits3
                 Write(_pendingAddress, cmbStopBits3.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbStopBits3.Text)
-            Case "lblProtocol3"
+            Case "cmbProtocol3"
                 _pendingAddress = RM_RTUMaster_ComProtoocl3
                 Write(_pendingAddress, cmbProtocol3.Text)
                 WriteLogText(Name, RM_WriteTo.Text & Convert.ToInt32(_pendingAddress) - 40001 & RM_AddressBaudrateFor & cmbProtocol3.Text)

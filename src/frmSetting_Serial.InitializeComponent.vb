@@ -1597,6 +1597,7 @@ Partial Class frmSetting_Serial
         Me.btnDIMapping = New System.Windows.Forms.Button()
         Me.btnAIMapping = New System.Windows.Forms.Button()
         Me.panlReset = New System.Windows.Forms.FlowLayoutPanel()
+        Me.btnResetLocal_IO_Mapping = New System.Windows.Forms.Button()
         Me.panlMapping = New System.Windows.Forms.FlowLayoutPanel()
         Me.Panel2000 = New System.Windows.Forms.FlowLayoutPanel()
         Me.Label2000 = New System.Windows.Forms.Label()
@@ -1842,6 +1843,10 @@ Partial Class frmSetting_Serial
         Me.txtHelp = New System.Windows.Forms.TextBox()
         Me.panlDes_Bin = New System.Windows.Forms.Panel()
         Me.PanlSetting = New System.Windows.Forms.FlowLayoutPanel()
+        Me.Panel2 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.btnDigitalInput = New System.Windows.Forms.Button()
+        Me.btnDigitalOutput = New System.Windows.Forms.Button()
+        Me.btnAnalogInput = New System.Windows.Forms.Button()
         Me.btnHome = New System.Windows.Forms.Button()
         Me.btnSaveSitting = New System.Windows.Forms.Button()
         Me.btnLoad = New System.Windows.Forms.Button()
@@ -2095,6 +2100,11 @@ Partial Class frmSetting_Serial
         Me.panlDes_Bin.SuspendLayout()
         Me.PanlSetting.SuspendLayout()
         Me.SuspendLayout()
+        ' The double-bit combos offer the DI channel numbers 0 to 623, as the DI table numbers them.
+        Dim diChannels(623) As Object
+        For i As Integer = 0 To 623
+            diChannels(i) = CStr(i)
+        Next
         '
         'TabControl1
         '
@@ -2259,81 +2269,97 @@ Partial Class frmSetting_Serial
         'txtMaximumDigitalInputs
         '
         Me.txtMaximumDigitalInputs.ComComponent = Me.ModbusRTU
+        Me.txtMaximumDigitalInputs.PLCAddressWriteValue.PLCAddress = "40006"
         Me.txtMaximumDigitalInputs.Name = "txtMaximumDigitalInputs"
         '
         'txtFrimwareVersion
         '
         Me.txtFrimwareVersion.ComComponent = Me.ModbusRTU
+        Me.txtFrimwareVersion.PLCAddressWriteValue.PLCAddress = "40005"
         Me.txtFrimwareVersion.Name = "txtFrimwareVersion"
         '
         'txtCompactIEDModem
         '
         Me.txtCompactIEDModem.ComComponent = Me.ModbusRTU
+        Me.txtCompactIEDModem.PLCAddressWriteValue.PLCAddress = "40004"
         Me.txtCompactIEDModem.Name = "txtCompactIEDModem"
         '
         'txtSettingsGroup
         '
         Me.txtSettingsGroup.ComComponent = Me.ModbusRTU
+        Me.txtSettingsGroup.PLCAddressWriteValue.PLCAddress = "40012"
         Me.txtSettingsGroup.Name = "txtSettingsGroup"
         '
         'txtPasswordLevel2
         '
         Me.txtPasswordLevel2.ComComponent = Me.ModbusRTU
+        Me.txtPasswordLevel2.PLCAddressWriteValue.PLCAddress = "40003"
         Me.txtPasswordLevel2.Name = "txtPasswordLevel2"
         '
         'txtPasswordLevel1
         '
         Me.txtPasswordLevel1.ComComponent = Me.ModbusRTU
+        Me.txtPasswordLevel1.PLCAddressWriteValue.PLCAddress = "40002"
         Me.txtPasswordLevel1.Name = "txtPasswordLevel1"
         '
         'txtMaximumDigitalOutputs
         '
         Me.txtMaximumDigitalOutputs.ComComponent = Me.ModbusRTU
+        Me.txtMaximumDigitalOutputs.PLCAddressWriteValue.PLCAddress = "40007"
         Me.txtMaximumDigitalOutputs.Name = "txtMaximumDigitalOutputs"
         '
         'txtMaximumAnalogInput
         '
         Me.txtMaximumAnalogInput.ComComponent = Me.ModbusRTU
+        Me.txtMaximumAnalogInput.PLCAddressWriteValue.PLCAddress = "40008"
         Me.txtMaximumAnalogInput.Name = "txtMaximumAnalogInput"
         '
         'txtMaxAnalogOutOutsSettings
         '
         Me.txtMaxAnalogOutOutsSettings.ComComponent = Me.ModbusRTU
+        Me.txtMaxAnalogOutOutsSettings.PLCAddressWriteValue.PLCAddress = "40009"
         Me.txtMaxAnalogOutOutsSettings.Name = "txtMaxAnalogOutOutsSettings"
         '
         'txtMaxAnalogOutOutsChannals
         '
         Me.txtMaxAnalogOutOutsChannals.ComComponent = Me.ModbusRTU
+        Me.txtMaxAnalogOutOutsChannals.PLCAddressWriteValue.PLCAddress = "40010"
         Me.txtMaxAnalogOutOutsChannals.Name = "txtMaxAnalogOutOutsChannals"
         '
         'txtLCDType
         '
         Me.txtLCDType.ComComponent = Me.ModbusRTU
+        Me.txtLCDType.PLCAddressWriteValue.PLCAddress = "40013"
         Me.txtLCDType.Name = "txtLCDType"
         '
         'txtSystemFrequency
         '
         Me.txtSystemFrequency.ComComponent = Me.ModbusRTU
+        Me.txtSystemFrequency.PLCAddressWriteValue.PLCAddress = "40011"
         Me.txtSystemFrequency.Name = "txtSystemFrequency"
         '
         'txtDefault
         '
         Me.txtDefault.ComComponent = Me.ModbusRTU
+        Me.txtDefault.PLCAddressWriteValue.PLCAddress = "40001"
         Me.txtDefault.Name = "txtDefault"
         '
         'txtConfigurationReserved5
         '
         Me.txtConfigurationReserved5.ComComponent = Me.ModbusRTU
+        Me.txtConfigurationReserved5.PLCAddressWriteValue.PLCAddress = "40016"
         Me.txtConfigurationReserved5.Name = "txtConfigurationReserved5"
         '
         'txtConfigurationReserved4
         '
         Me.txtConfigurationReserved4.ComComponent = Me.ModbusRTU
+        Me.txtConfigurationReserved4.PLCAddressWriteValue.PLCAddress = "40015"
         Me.txtConfigurationReserved4.Name = "txtConfigurationReserved4"
         '
         'txtConfigurationReserved3
         '
         Me.txtConfigurationReserved3.ComComponent = Me.ModbusRTU
+        Me.txtConfigurationReserved3.PLCAddressWriteValue.PLCAddress = "40014"
         Me.txtConfigurationReserved3.Name = "txtConfigurationReserved3"
         '
         'lblMaxAnalogOutOutChannal
@@ -2717,165 +2743,198 @@ Partial Class frmSetting_Serial
         'txtLanIP0
         '
         Me.txtLanIP0.ComComponent = Me.ModbusRTU
+        Me.txtLanIP0.PLCAddressWriteValue.PLCAddress = "40036"
         Me.txtLanIP0.Name = "txtLanIP0"
         '
         'txtLanIP1
         '
         Me.txtLanIP1.ComComponent = Me.ModbusRTU
+        Me.txtLanIP1.PLCAddressWriteValue.PLCAddress = "40037"
         Me.txtLanIP1.Name = "txtLanIP1"
         '
         'txtLanIP2
         '
         Me.txtLanIP2.ComComponent = Me.ModbusRTU
+        Me.txtLanIP2.PLCAddressWriteValue.PLCAddress = "40038"
         Me.txtLanIP2.Name = "txtLanIP2"
         '
         'txtLanIP3
         '
         Me.txtLanIP3.ComComponent = Me.ModbusRTU
+        Me.txtLanIP3.PLCAddressWriteValue.PLCAddress = "40039"
         Me.txtLanIP3.Name = "txtLanIP3"
         '
         'txtLanGW0
         '
         Me.txtLanGW0.ComComponent = Me.ModbusRTU
+        Me.txtLanGW0.PLCAddressWriteValue.PLCAddress = "40044"
         Me.txtLanGW0.Name = "txtLanGW0"
         '
         'txtLanGW1
         '
         Me.txtLanGW1.ComComponent = Me.ModbusRTU
+        Me.txtLanGW1.PLCAddressWriteValue.PLCAddress = "40045"
         Me.txtLanGW1.Name = "txtLanGW1"
         '
         'txtLanGW2
         '
         Me.txtLanGW2.ComComponent = Me.ModbusRTU
+        Me.txtLanGW2.PLCAddressWriteValue.PLCAddress = "40046"
         Me.txtLanGW2.Name = "txtLanGW2"
         '
         'txtLanGW3
         '
         Me.txtLanGW3.ComComponent = Me.ModbusRTU
+        Me.txtLanGW3.PLCAddressWriteValue.PLCAddress = "40047"
         Me.txtLanGW3.Name = "txtLanGW3"
         '
         'txtLanSN0
         '
         Me.txtLanSN0.ComComponent = Me.ModbusRTU
+        Me.txtLanSN0.PLCAddressWriteValue.PLCAddress = "40040"
         Me.txtLanSN0.Name = "txtLanSN0"
         '
         'txtLanSN1
         '
         Me.txtLanSN1.ComComponent = Me.ModbusRTU
+        Me.txtLanSN1.PLCAddressWriteValue.PLCAddress = "40041"
         Me.txtLanSN1.Name = "txtLanSN1"
         '
         'txtLanSN2
         '
         Me.txtLanSN2.ComComponent = Me.ModbusRTU
+        Me.txtLanSN2.PLCAddressWriteValue.PLCAddress = "40042"
         Me.txtLanSN2.Name = "txtLanSN2"
         '
         'txtLanSN3
         '
         Me.txtLanSN3.ComComponent = Me.ModbusRTU
+        Me.txtLanSN3.PLCAddressWriteValue.PLCAddress = "40043"
         Me.txtLanSN3.Name = "txtLanSN3"
         '
         'txtLanMac0
         '
         Me.txtLanMac0.ComComponent = Me.ModbusRTU
+        Me.txtLanMac0.PLCAddressWriteValue.PLCAddress = "40030"
         Me.txtLanMac0.Name = "txtLanMac0"
         '
         'txtLanMac1
         '
         Me.txtLanMac1.ComComponent = Me.ModbusRTU
+        Me.txtLanMac1.PLCAddressWriteValue.PLCAddress = "40031"
         Me.txtLanMac1.Name = "txtLanMac1"
         '
         'txtLanMac2
         '
         Me.txtLanMac2.ComComponent = Me.ModbusRTU
+        Me.txtLanMac2.PLCAddressWriteValue.PLCAddress = "40032"
         Me.txtLanMac2.Name = "txtLanMac2"
         '
         'txtLanMac3
         '
         Me.txtLanMac3.ComComponent = Me.ModbusRTU
+        Me.txtLanMac3.PLCAddressWriteValue.PLCAddress = "40033"
         Me.txtLanMac3.Name = "txtLanMac3"
         '
         'txtLanMac4
         '
         Me.txtLanMac4.ComComponent = Me.ModbusRTU
+        Me.txtLanMac4.PLCAddressWriteValue.PLCAddress = "40034"
         Me.txtLanMac4.Name = "txtLanMac4"
         '
         'txtLanMac5
         '
         Me.txtLanMac5.ComComponent = Me.ModbusRTU
+        Me.txtLanMac5.PLCAddressWriteValue.PLCAddress = "40035"
         Me.txtLanMac5.Name = "txtLanMac5"
         '
         'txtLANTCPListenPortNumber
         '
         Me.txtLANTCPListenPortNumber.ComComponent = Me.ModbusRTU
+        Me.txtLANTCPListenPortNumber.PLCAddressWriteValue.PLCAddress = "40048"
         Me.txtLANTCPListenPortNumber.Name = "txtLANTCPListenPortNumber"
         '
         'txtLANKeepAliveTime
         '
         Me.txtLANKeepAliveTime.ComComponent = Me.ModbusRTU
+        Me.txtLANKeepAliveTime.PLCAddressWriteValue.PLCAddress = "40049"
         Me.txtLANKeepAliveTime.Name = "txtLANKeepAliveTime"
         '
         'txtCANADDRESS
         '
         Me.txtCANADDRESS.ComComponent = Me.ModbusRTU
+        Me.txtCANADDRESS.PLCAddressWriteValue.PLCAddress = "40051"
         Me.txtCANADDRESS.Name = "txtCANADDRESS"
         '
         'txtCAN_BR
         '
         Me.txtCAN_BR.ComComponent = Me.ModbusRTU
+        Me.txtCAN_BR.PLCAddressWriteValue.PLCAddress = "40050"
         Me.txtCAN_BR.Name = "txtCAN_BR"
         '
         'txtCommunicationReserved1
         '
         Me.txtCommunicationReserved1.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved1.PLCAddressWriteValue.PLCAddress = "40052"
         Me.txtCommunicationReserved1.Name = "txtCommunicationReserved1"
         '
         'txtCommunicationReserved2
         '
         Me.txtCommunicationReserved2.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved2.PLCAddressWriteValue.PLCAddress = "40053"
         Me.txtCommunicationReserved2.Name = "txtCommunicationReserved2"
         '
         'txtCommunicationReserved3
         '
         Me.txtCommunicationReserved3.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved3.PLCAddressWriteValue.PLCAddress = "40054"
         Me.txtCommunicationReserved3.Name = "txtCommunicationReserved3"
         '
         'txtCommunicationReserved4
         '
         Me.txtCommunicationReserved4.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved4.PLCAddressWriteValue.PLCAddress = "40055"
         Me.txtCommunicationReserved4.Name = "txtCommunicationReserved4"
         '
         'txtCommunicationReserved5
         '
         Me.txtCommunicationReserved5.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved5.PLCAddressWriteValue.PLCAddress = "40056"
         Me.txtCommunicationReserved5.Name = "txtCommunicationReserved5"
         '
         'txtCommunicationReserved6
         '
         Me.txtCommunicationReserved6.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved6.PLCAddressWriteValue.PLCAddress = "40057"
         Me.txtCommunicationReserved6.Name = "txtCommunicationReserved6"
         '
         'txtCommunicationReserved7
         '
         Me.txtCommunicationReserved7.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved7.PLCAddressWriteValue.PLCAddress = "40058"
         Me.txtCommunicationReserved7.Name = "txtCommunicationReserved7"
         '
         'txtCommunicationReserved8
         '
         Me.txtCommunicationReserved8.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved8.PLCAddressWriteValue.PLCAddress = "40059"
         Me.txtCommunicationReserved8.Name = "txtCommunicationReserved8"
         '
         'txtCommunicationReserved9
         '
         Me.txtCommunicationReserved9.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved9.PLCAddressWriteValue.PLCAddress = "40060"
         Me.txtCommunicationReserved9.Name = "txtCommunicationReserved9"
         '
         'txtCommunicationReserved10
         '
         Me.txtCommunicationReserved10.ComComponent = Me.ModbusRTU
+        Me.txtCommunicationReserved10.PLCAddressWriteValue.PLCAddress = "40061"
         Me.txtCommunicationReserved10.Name = "txtCommunicationReserved10"
         '
         'cmbBaudRate1
         '
+        Me.cmbBaudRate1.Items.AddRange(New Object() {"1200", "9600", "19200", "38400"})
         Me.cmbBaudRate1.Name = "cmbBaudRate1"
         '
         'cmbParity1
@@ -2892,6 +2951,7 @@ Partial Class frmSetting_Serial
         '
         'cmbBaudRate2
         '
+        Me.cmbBaudRate2.Items.AddRange(New Object() {"1200", "9600", "19200", "38400"})
         Me.cmbBaudRate2.Name = "cmbBaudRate2"
         '
         'cmbParity2
@@ -2908,6 +2968,7 @@ Partial Class frmSetting_Serial
         '
         'cmbBaudRate3
         '
+        Me.cmbBaudRate3.Items.AddRange(New Object() {"1200", "9600", "19200", "38400"})
         Me.cmbBaudRate3.Name = "cmbBaudRate3"
         '
         'cmbParity3
@@ -3128,121 +3189,145 @@ Partial Class frmSetting_Serial
         'txtDNPALTimeout
         '
         Me.txtDNPALTimeout.ComComponent = Me.ModbusRTU
+        Me.txtDNPALTimeout.PLCAddressWriteValue.PLCAddress = "40069"
         Me.txtDNPALTimeout.Name = "txtDNPALTimeout"
         '
         'txtDNPAnalogInputDefaultVariation
         '
         Me.txtDNPAnalogInputDefaultVariation.ComComponent = Me.ModbusRTU
+        Me.txtDNPAnalogInputDefaultVariation.PLCAddressWriteValue.PLCAddress = "40076"
         Me.txtDNPAnalogInputDefaultVariation.Name = "txtDNPAnalogInputDefaultVariation"
         '
         'txtDNPDLLConfirm
         '
         Me.txtDNPDLLConfirm.ComComponent = Me.ModbusRTU
+        Me.txtDNPDLLConfirm.PLCAddressWriteValue.PLCAddress = "40066"
         Me.txtDNPDLLConfirm.Name = "txtDNPDLLConfirm"
         '
         'txtDNPDLLRetry
         '
         Me.txtDNPDLLRetry.ComComponent = Me.ModbusRTU
+        Me.txtDNPDLLRetry.PLCAddressWriteValue.PLCAddress = "40065"
         Me.txtDNPDLLRetry.Name = "txtDNPDLLRetry"
         '
         'txtDNPDllTimeout
         '
         Me.txtDNPDllTimeout.ComComponent = Me.ModbusRTU
+        Me.txtDNPDllTimeout.PLCAddressWriteValue.PLCAddress = "40067"
         Me.txtDNPDllTimeout.Name = "txtDNPDllTimeout"
         '
         'txtDNPFragmentSize
         '
         Me.txtDNPFragmentSize.ComComponent = Me.ModbusRTU
+        Me.txtDNPFragmentSize.PLCAddressWriteValue.PLCAddress = "40074"
         Me.txtDNPFragmentSize.Name = "txtDNPFragmentSize"
         '
         'txtDNPInitialUnsolicitedMessage
         '
         Me.txtDNPInitialUnsolicitedMessage.ComComponent = Me.ModbusRTU
+        Me.txtDNPInitialUnsolicitedMessage.PLCAddressWriteValue.PLCAddress = "40070"
         Me.txtDNPInitialUnsolicitedMessage.Name = "txtDNPInitialUnsolicitedMessage"
         '
         'txtDNPLinkStatusPeriod
         '
         Me.txtDNPLinkStatusPeriod.ComComponent = Me.ModbusRTU
+        Me.txtDNPLinkStatusPeriod.PLCAddressWriteValue.PLCAddress = "40075"
         Me.txtDNPLinkStatusPeriod.Name = "txtDNPLinkStatusPeriod"
         '
         'txtDNPMasterAddress
         '
         Me.txtDNPMasterAddress.ComComponent = Me.ModbusRTU
+        Me.txtDNPMasterAddress.PLCAddressWriteValue.PLCAddress = "40062"
         Me.txtDNPMasterAddress.Name = "txtDNPMasterAddress"
         '
         'txtDNPReserved2
         '
         Me.txtDNPReserved2.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved2.PLCAddressWriteValue.PLCAddress = "40077"
         Me.txtDNPReserved2.Name = "txtDNPReserved2"
         '
         'txtDNPReserved3
         '
         Me.txtDNPReserved3.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved3.PLCAddressWriteValue.PLCAddress = "40078"
         Me.txtDNPReserved3.Name = "txtDNPReserved3"
         '
         'txtDNPReserved4
         '
         Me.txtDNPReserved4.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved4.PLCAddressWriteValue.PLCAddress = "40079"
         Me.txtDNPReserved4.Name = "txtDNPReserved4"
         '
         'txtDNPReserved5
         '
         Me.txtDNPReserved5.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved5.PLCAddressWriteValue.PLCAddress = "40080"
         Me.txtDNPReserved5.Name = "txtDNPReserved5"
         '
         'txtDNPReserved6
         '
         Me.txtDNPReserved6.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved6.PLCAddressWriteValue.PLCAddress = "40081"
         Me.txtDNPReserved6.Name = "txtDNPReserved6"
         '
         'txtDNPReserved7
         '
         Me.txtDNPReserved7.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved7.PLCAddressWriteValue.PLCAddress = "40082"
         Me.txtDNPReserved7.Name = "txtDNPReserved7"
         '
         'txtDNPReserved8
         '
         Me.txtDNPReserved8.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved8.PLCAddressWriteValue.PLCAddress = "40083"
         Me.txtDNPReserved8.Name = "txtDNPReserved8"
         '
         'txtDNPReserved9
         '
         Me.txtDNPReserved9.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved9.PLCAddressWriteValue.PLCAddress = "40084"
         Me.txtDNPReserved9.Name = "txtDNPReserved9"
         '
         'txtDNPReserved10
         '
         Me.txtDNPReserved10.ComComponent = Me.ModbusRTU
+        Me.txtDNPReserved10.PLCAddressWriteValue.PLCAddress = "40085"
         Me.txtDNPReserved10.Name = "txtDNPReserved10"
         '
         'txtDNPSelectTimeout
         '
         Me.txtDNPSelectTimeout.ComComponent = Me.ModbusRTU
+        Me.txtDNPSelectTimeout.PLCAddressWriteValue.PLCAddress = "40073"
         Me.txtDNPSelectTimeout.Name = "txtDNPSelectTimeout"
         '
         'txtDNPSlaveAddress
         '
         Me.txtDNPSlaveAddress.ComComponent = Me.ModbusRTU
+        Me.txtDNPSlaveAddress.PLCAddressWriteValue.PLCAddress = "40063"
         Me.txtDNPSlaveAddress.Name = "txtDNPSlaveAddress"
         '
         'txtDNPUnsolicitedEventsDelay
         '
         Me.txtDNPUnsolicitedEventsDelay.ComComponent = Me.ModbusRTU
+        Me.txtDNPUnsolicitedEventsDelay.PLCAddressWriteValue.PLCAddress = "40072"
         Me.txtDNPUnsolicitedEventsDelay.Name = "txtDNPUnsolicitedEventsDelay"
         '
         'txtDNPUnsolicitedMAXEvents
         '
         Me.txtDNPUnsolicitedMAXEvents.ComComponent = Me.ModbusRTU
+        Me.txtDNPUnsolicitedMAXEvents.PLCAddressWriteValue.PLCAddress = "40071"
         Me.txtDNPUnsolicitedMAXEvents.Name = "txtDNPUnsolicitedMAXEvents"
         '
         'txtDNPUnsolicitedRetry
         '
         Me.txtDNPUnsolicitedRetry.ComComponent = Me.ModbusRTU
+        Me.txtDNPUnsolicitedRetry.PLCAddressWriteValue.PLCAddress = "40068"
         Me.txtDNPUnsolicitedRetry.Name = "txtDNPUnsolicitedRetry"
         '
         'txtDNPUsePort
         '
         Me.txtDNPUsePort.ComComponent = Me.ModbusRTU
+        Me.txtDNPUsePort.PLCAddressWriteValue.PLCAddress = "40064"
         Me.txtDNPUsePort.Name = "txtDNPUsePort"
         '
         'BasicLabel47
@@ -3316,6 +3401,7 @@ Partial Class frmSetting_Serial
         'txtModbusMode
         '
         Me.txtModbusMode.ComComponent = Me.ModbusRTU
+        Me.txtModbusMode.PLCAddressWriteValue.PLCAddress = "40001"
         Me.txtModbusMode.Name = "txtModbusMode"
         '
         'lblModbusMode
@@ -3415,6 +3501,7 @@ Partial Class frmSetting_Serial
         'txtMBAddressforCOM1
         '
         Me.txtMBAddressforCOM1.ComComponent = Me.ModbusRTU
+        Me.txtMBAddressforCOM1.PLCAddressWriteValue.PLCAddress = "40015"
         Me.txtMBAddressforCOM1.Name = "txtMBAddressforCOM1"
         '
         'lblMBAddressforCOM1
@@ -3426,6 +3513,7 @@ Partial Class frmSetting_Serial
         'txtMBAddressforCOM3
         '
         Me.txtMBAddressforCOM3.ComComponent = Me.ModbusRTU
+        Me.txtMBAddressforCOM3.PLCAddressWriteValue.PLCAddress = "40023"
         Me.txtMBAddressforCOM3.Name = "txtMBAddressforCOM3"
         '
         'lblMBAddressforCOM3
@@ -3437,6 +3525,7 @@ Partial Class frmSetting_Serial
         'txtMBSelectTimeout
         '
         Me.txtMBSelectTimeout.ComComponent = Me.ModbusRTU
+        Me.txtMBSelectTimeout.PLCAddressWriteValue.PLCAddress = "40027"
         Me.txtMBSelectTimeout.Name = "txtMBSelectTimeout"
         '
         'lblMBSelectTimeout
@@ -4090,6 +4179,7 @@ Partial Class frmSetting_Serial
         'txtCTRatio
         '
         Me.txtCTRatio.ComComponent = Me.ModbusRTU
+        Me.txtCTRatio.PLCAddressWriteValue.PLCAddress = "81379"
         Me.txtCTRatio.Name = "txtCTRatio"
         '
         'lblCTRatio
@@ -4101,6 +4191,7 @@ Partial Class frmSetting_Serial
         'txtNCTRatio
         '
         Me.txtNCTRatio.ComComponent = Me.ModbusRTU
+        Me.txtNCTRatio.PLCAddressWriteValue.PLCAddress = "81003"
         Me.txtNCTRatio.Name = "txtNCTRatio"
         '
         'lblNCTRatio
@@ -4112,6 +4203,7 @@ Partial Class frmSetting_Serial
         'txtVTRatio
         '
         Me.txtVTRatio.ComComponent = Me.ModbusRTU
+        Me.txtVTRatio.PLCAddressWriteValue.PLCAddress = "81381"
         Me.txtVTRatio.Name = "txtVTRatio"
         '
         'lblVTRatio
@@ -9467,11 +9559,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox0
         '
+        Me.ComboBox0.Items.AddRange(diChannels)
         Me.ComboBox0.Name = "ComboBox0"
         '
         'KeyboardInput100
         '
         Me.KeyboardInput100.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput100.PLCAddressWriteValue.PLCAddress = "41878"
         Me.KeyboardInput100.Name = "KeyboardInput100"
         '
         'BasicLabel600
@@ -9483,6 +9577,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput101
         '
         Me.KeyboardInput101.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput101.PLCAddressWriteValue.PLCAddress = "41879"
         Me.KeyboardInput101.Name = "KeyboardInput101"
         '
         'BasicLabel601
@@ -9510,11 +9605,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox1
         '
+        Me.ComboBox1.Items.AddRange(diChannels)
         Me.ComboBox1.Name = "ComboBox1"
         '
         'KeyboardInput102
         '
         Me.KeyboardInput102.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput102.PLCAddressWriteValue.PLCAddress = "41880"
         Me.KeyboardInput102.Name = "KeyboardInput102"
         '
         'BasicLabel602
@@ -9526,6 +9623,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput103
         '
         Me.KeyboardInput103.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput103.PLCAddressWriteValue.PLCAddress = "41881"
         Me.KeyboardInput103.Name = "KeyboardInput103"
         '
         'BasicLabel603
@@ -9553,11 +9651,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox2
         '
+        Me.ComboBox2.Items.AddRange(diChannels)
         Me.ComboBox2.Name = "ComboBox2"
         '
         'KeyboardInput104
         '
         Me.KeyboardInput104.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput104.PLCAddressWriteValue.PLCAddress = "41882"
         Me.KeyboardInput104.Name = "KeyboardInput104"
         '
         'BasicLabel604
@@ -9569,6 +9669,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput105
         '
         Me.KeyboardInput105.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput105.PLCAddressWriteValue.PLCAddress = "41883"
         Me.KeyboardInput105.Name = "KeyboardInput105"
         '
         'BasicLabel605
@@ -9596,11 +9697,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox3
         '
+        Me.ComboBox3.Items.AddRange(diChannels)
         Me.ComboBox3.Name = "ComboBox3"
         '
         'KeyboardInput106
         '
         Me.KeyboardInput106.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput106.PLCAddressWriteValue.PLCAddress = "41884"
         Me.KeyboardInput106.Name = "KeyboardInput106"
         '
         'BasicLabel606
@@ -9612,6 +9715,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput107
         '
         Me.KeyboardInput107.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput107.PLCAddressWriteValue.PLCAddress = "41885"
         Me.KeyboardInput107.Name = "KeyboardInput107"
         '
         'BasicLabel607
@@ -9639,11 +9743,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox4
         '
+        Me.ComboBox4.Items.AddRange(diChannels)
         Me.ComboBox4.Name = "ComboBox4"
         '
         'KeyboardInput108
         '
         Me.KeyboardInput108.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput108.PLCAddressWriteValue.PLCAddress = "41886"
         Me.KeyboardInput108.Name = "KeyboardInput108"
         '
         'BasicLabel608
@@ -9655,6 +9761,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput109
         '
         Me.KeyboardInput109.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput109.PLCAddressWriteValue.PLCAddress = "41887"
         Me.KeyboardInput109.Name = "KeyboardInput109"
         '
         'BasicLabel609
@@ -9682,11 +9789,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox5
         '
+        Me.ComboBox5.Items.AddRange(diChannels)
         Me.ComboBox5.Name = "ComboBox5"
         '
         'KeyboardInput110
         '
         Me.KeyboardInput110.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput110.PLCAddressWriteValue.PLCAddress = "41888"
         Me.KeyboardInput110.Name = "KeyboardInput110"
         '
         'BasicLabel610
@@ -9698,6 +9807,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput111
         '
         Me.KeyboardInput111.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput111.PLCAddressWriteValue.PLCAddress = "41889"
         Me.KeyboardInput111.Name = "KeyboardInput111"
         '
         'BasicLabel611
@@ -9725,11 +9835,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox6
         '
+        Me.ComboBox6.Items.AddRange(diChannels)
         Me.ComboBox6.Name = "ComboBox6"
         '
         'KeyboardInput112
         '
         Me.KeyboardInput112.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput112.PLCAddressWriteValue.PLCAddress = "41890"
         Me.KeyboardInput112.Name = "KeyboardInput112"
         '
         'BasicLabel612
@@ -9741,6 +9853,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput113
         '
         Me.KeyboardInput113.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput113.PLCAddressWriteValue.PLCAddress = "41891"
         Me.KeyboardInput113.Name = "KeyboardInput113"
         '
         'BasicLabel613
@@ -9768,11 +9881,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox7
         '
+        Me.ComboBox7.Items.AddRange(diChannels)
         Me.ComboBox7.Name = "ComboBox7"
         '
         'KeyboardInput114
         '
         Me.KeyboardInput114.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput114.PLCAddressWriteValue.PLCAddress = "41892"
         Me.KeyboardInput114.Name = "KeyboardInput114"
         '
         'BasicLabel614
@@ -9784,6 +9899,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput115
         '
         Me.KeyboardInput115.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput115.PLCAddressWriteValue.PLCAddress = "41893"
         Me.KeyboardInput115.Name = "KeyboardInput115"
         '
         'BasicLabel615
@@ -9811,11 +9927,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox8
         '
+        Me.ComboBox8.Items.AddRange(diChannels)
         Me.ComboBox8.Name = "ComboBox8"
         '
         'KeyboardInput116
         '
         Me.KeyboardInput116.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput116.PLCAddressWriteValue.PLCAddress = "41894"
         Me.KeyboardInput116.Name = "KeyboardInput116"
         '
         'BasicLabel616
@@ -9827,6 +9945,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput117
         '
         Me.KeyboardInput117.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput117.PLCAddressWriteValue.PLCAddress = "41895"
         Me.KeyboardInput117.Name = "KeyboardInput117"
         '
         'BasicLabel617
@@ -9854,11 +9973,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox9
         '
+        Me.ComboBox9.Items.AddRange(diChannels)
         Me.ComboBox9.Name = "ComboBox9"
         '
         'KeyboardInput118
         '
         Me.KeyboardInput118.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput118.PLCAddressWriteValue.PLCAddress = "41896"
         Me.KeyboardInput118.Name = "KeyboardInput118"
         '
         'BasicLabel618
@@ -9870,6 +9991,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput119
         '
         Me.KeyboardInput119.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput119.PLCAddressWriteValue.PLCAddress = "41897"
         Me.KeyboardInput119.Name = "KeyboardInput119"
         '
         'BasicLabel619
@@ -9897,11 +10019,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox10
         '
+        Me.ComboBox10.Items.AddRange(diChannels)
         Me.ComboBox10.Name = "ComboBox10"
         '
         'KeyboardInput120
         '
         Me.KeyboardInput120.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput120.PLCAddressWriteValue.PLCAddress = "41898"
         Me.KeyboardInput120.Name = "KeyboardInput120"
         '
         'BasicLabel620
@@ -9913,6 +10037,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput121
         '
         Me.KeyboardInput121.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput121.PLCAddressWriteValue.PLCAddress = "41899"
         Me.KeyboardInput121.Name = "KeyboardInput121"
         '
         'BasicLabel621
@@ -9940,11 +10065,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox11
         '
+        Me.ComboBox11.Items.AddRange(diChannels)
         Me.ComboBox11.Name = "ComboBox11"
         '
         'KeyboardInput122
         '
         Me.KeyboardInput122.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput122.PLCAddressWriteValue.PLCAddress = "41900"
         Me.KeyboardInput122.Name = "KeyboardInput122"
         '
         'BasicLabel622
@@ -9956,6 +10083,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput123
         '
         Me.KeyboardInput123.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput123.PLCAddressWriteValue.PLCAddress = "41901"
         Me.KeyboardInput123.Name = "KeyboardInput123"
         '
         'BasicLabel623
@@ -9983,11 +10111,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox12
         '
+        Me.ComboBox12.Items.AddRange(diChannels)
         Me.ComboBox12.Name = "ComboBox12"
         '
         'KeyboardInput124
         '
         Me.KeyboardInput124.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput124.PLCAddressWriteValue.PLCAddress = "41902"
         Me.KeyboardInput124.Name = "KeyboardInput124"
         '
         'BasicLabel624
@@ -9999,6 +10129,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput125
         '
         Me.KeyboardInput125.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput125.PLCAddressWriteValue.PLCAddress = "41903"
         Me.KeyboardInput125.Name = "KeyboardInput125"
         '
         'BasicLabel625
@@ -10026,11 +10157,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox13
         '
+        Me.ComboBox13.Items.AddRange(diChannels)
         Me.ComboBox13.Name = "ComboBox13"
         '
         'KeyboardInput126
         '
         Me.KeyboardInput126.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput126.PLCAddressWriteValue.PLCAddress = "41904"
         Me.KeyboardInput126.Name = "KeyboardInput126"
         '
         'BasicLabel626
@@ -10042,6 +10175,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput127
         '
         Me.KeyboardInput127.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput127.PLCAddressWriteValue.PLCAddress = "41905"
         Me.KeyboardInput127.Name = "KeyboardInput127"
         '
         'BasicLabel627
@@ -10069,11 +10203,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox14
         '
+        Me.ComboBox14.Items.AddRange(diChannels)
         Me.ComboBox14.Name = "ComboBox14"
         '
         'KeyboardInput128
         '
         Me.KeyboardInput128.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput128.PLCAddressWriteValue.PLCAddress = "41906"
         Me.KeyboardInput128.Name = "KeyboardInput128"
         '
         'BasicLabel628
@@ -10085,6 +10221,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput129
         '
         Me.KeyboardInput129.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput129.PLCAddressWriteValue.PLCAddress = "41907"
         Me.KeyboardInput129.Name = "KeyboardInput129"
         '
         'BasicLabel629
@@ -10112,11 +10249,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox15
         '
+        Me.ComboBox15.Items.AddRange(diChannels)
         Me.ComboBox15.Name = "ComboBox15"
         '
         'KeyboardInput130
         '
         Me.KeyboardInput130.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput130.PLCAddressWriteValue.PLCAddress = "41908"
         Me.KeyboardInput130.Name = "KeyboardInput130"
         '
         'BasicLabel630
@@ -10128,6 +10267,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput131
         '
         Me.KeyboardInput131.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput131.PLCAddressWriteValue.PLCAddress = "41909"
         Me.KeyboardInput131.Name = "KeyboardInput131"
         '
         'BasicLabel631
@@ -10155,11 +10295,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox16
         '
+        Me.ComboBox16.Items.AddRange(diChannels)
         Me.ComboBox16.Name = "ComboBox16"
         '
         'KeyboardInput132
         '
         Me.KeyboardInput132.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput132.PLCAddressWriteValue.PLCAddress = "41910"
         Me.KeyboardInput132.Name = "KeyboardInput132"
         '
         'BasicLabel632
@@ -10171,6 +10313,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput133
         '
         Me.KeyboardInput133.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput133.PLCAddressWriteValue.PLCAddress = "41911"
         Me.KeyboardInput133.Name = "KeyboardInput133"
         '
         'BasicLabel633
@@ -10198,11 +10341,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox17
         '
+        Me.ComboBox17.Items.AddRange(diChannels)
         Me.ComboBox17.Name = "ComboBox17"
         '
         'KeyboardInput134
         '
         Me.KeyboardInput134.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput134.PLCAddressWriteValue.PLCAddress = "41912"
         Me.KeyboardInput134.Name = "KeyboardInput134"
         '
         'BasicLabel634
@@ -10214,6 +10359,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput135
         '
         Me.KeyboardInput135.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput135.PLCAddressWriteValue.PLCAddress = "41913"
         Me.KeyboardInput135.Name = "KeyboardInput135"
         '
         'BasicLabel635
@@ -10241,11 +10387,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox18
         '
+        Me.ComboBox18.Items.AddRange(diChannels)
         Me.ComboBox18.Name = "ComboBox18"
         '
         'KeyboardInput136
         '
         Me.KeyboardInput136.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput136.PLCAddressWriteValue.PLCAddress = "41914"
         Me.KeyboardInput136.Name = "KeyboardInput136"
         '
         'BasicLabel636
@@ -10257,6 +10405,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput137
         '
         Me.KeyboardInput137.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput137.PLCAddressWriteValue.PLCAddress = "41915"
         Me.KeyboardInput137.Name = "KeyboardInput137"
         '
         'BasicLabel637
@@ -10284,11 +10433,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox19
         '
+        Me.ComboBox19.Items.AddRange(diChannels)
         Me.ComboBox19.Name = "ComboBox19"
         '
         'KeyboardInput138
         '
         Me.KeyboardInput138.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput138.PLCAddressWriteValue.PLCAddress = "41916"
         Me.KeyboardInput138.Name = "KeyboardInput138"
         '
         'BasicLabel638
@@ -10300,6 +10451,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput139
         '
         Me.KeyboardInput139.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput139.PLCAddressWriteValue.PLCAddress = "41917"
         Me.KeyboardInput139.Name = "KeyboardInput139"
         '
         'BasicLabel639
@@ -10327,11 +10479,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox20
         '
+        Me.ComboBox20.Items.AddRange(diChannels)
         Me.ComboBox20.Name = "ComboBox20"
         '
         'KeyboardInput140
         '
         Me.KeyboardInput140.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput140.PLCAddressWriteValue.PLCAddress = "41918"
         Me.KeyboardInput140.Name = "KeyboardInput140"
         '
         'BasicLabel640
@@ -10343,6 +10497,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput141
         '
         Me.KeyboardInput141.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput141.PLCAddressWriteValue.PLCAddress = "41919"
         Me.KeyboardInput141.Name = "KeyboardInput141"
         '
         'BasicLabel641
@@ -10370,11 +10525,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox21
         '
+        Me.ComboBox21.Items.AddRange(diChannels)
         Me.ComboBox21.Name = "ComboBox21"
         '
         'KeyboardInput142
         '
         Me.KeyboardInput142.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput142.PLCAddressWriteValue.PLCAddress = "41920"
         Me.KeyboardInput142.Name = "KeyboardInput142"
         '
         'BasicLabel642
@@ -10386,6 +10543,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput143
         '
         Me.KeyboardInput143.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput143.PLCAddressWriteValue.PLCAddress = "41921"
         Me.KeyboardInput143.Name = "KeyboardInput143"
         '
         'BasicLabel643
@@ -10413,11 +10571,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox22
         '
+        Me.ComboBox22.Items.AddRange(diChannels)
         Me.ComboBox22.Name = "ComboBox22"
         '
         'KeyboardInput144
         '
         Me.KeyboardInput144.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput144.PLCAddressWriteValue.PLCAddress = "41922"
         Me.KeyboardInput144.Name = "KeyboardInput144"
         '
         'BasicLabel644
@@ -10429,6 +10589,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput145
         '
         Me.KeyboardInput145.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput145.PLCAddressWriteValue.PLCAddress = "41923"
         Me.KeyboardInput145.Name = "KeyboardInput145"
         '
         'BasicLabel645
@@ -10456,11 +10617,13 @@ Partial Class frmSetting_Serial
         '
         'ComboBox23
         '
+        Me.ComboBox23.Items.AddRange(diChannels)
         Me.ComboBox23.Name = "ComboBox23"
         '
         'KeyboardInput146
         '
         Me.KeyboardInput146.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput146.PLCAddressWriteValue.PLCAddress = "41924"
         Me.KeyboardInput146.Name = "KeyboardInput146"
         '
         'BasicLabel646
@@ -10472,6 +10635,7 @@ Partial Class frmSetting_Serial
         'KeyboardInput147
         '
         Me.KeyboardInput147.ComComponent = Me.ModbusRTU
+        Me.KeyboardInput147.PLCAddressWriteValue.PLCAddress = "41925"
         Me.KeyboardInput147.Name = "KeyboardInput147"
         '
         'BasicLabel647
@@ -11171,106 +11335,127 @@ Partial Class frmSetting_Serial
         'txtIEC101UsePort
         '
         Me.txtIEC101UsePort.ComComponent = Me.ModbusRTU
+        Me.txtIEC101UsePort.PLCAddressWriteValue.PLCAddress = "40257"
         Me.txtIEC101UsePort.Name = "txtIEC101UsePort"
         '
         'txtIEC_COA
         '
         Me.txtIEC_COA.ComComponent = Me.ModbusRTU
+        Me.txtIEC_COA.PLCAddressWriteValue.PLCAddress = "40241"
         Me.txtIEC_COA.Name = "txtIEC_COA"
         '
         'txtIECBalanced
         '
         Me.txtIECBalanced.ComComponent = Me.ModbusRTU
+        Me.txtIECBalanced.PLCAddressWriteValue.PLCAddress = "40248"
         Me.txtIECBalanced.Name = "txtIECBalanced"
         '
         'txtIECClockValidPeriod
         '
         Me.txtIECClockValidPeriod.ComComponent = Me.ModbusRTU
+        Me.txtIECClockValidPeriod.PLCAddressWriteValue.PLCAddress = "40251"
         Me.txtIECClockValidPeriod.Name = "txtIECClockValidPeriod"
         '
         'txtIECCOASize
         '
         Me.txtIECCOASize.ComComponent = Me.ModbusRTU
+        Me.txtIECCOASize.PLCAddressWriteValue.PLCAddress = "40242"
         Me.txtIECCOASize.Name = "txtIECCOASize"
         '
         'txtIECConfirmTimeout
         '
         Me.txtIECConfirmTimeout.ComComponent = Me.ModbusRTU
+        Me.txtIECConfirmTimeout.PLCAddressWriteValue.PLCAddress = "40252"
         Me.txtIECConfirmTimeout.Name = "txtIECConfirmTimeout"
         '
         'txtIECCOTSize
         '
         Me.txtIECCOTSize.ComComponent = Me.ModbusRTU
+        Me.txtIECCOTSize.PLCAddressWriteValue.PLCAddress = "40244"
         Me.txtIECCOTSize.Name = "txtIECCOTSize"
         '
         'txtIECCyclicTransmissionPeriod
         '
         Me.txtIECCyclicTransmissionPeriod.ComComponent = Me.ModbusRTU
+        Me.txtIECCyclicTransmissionPeriod.PLCAddressWriteValue.PLCAddress = "40250"
         Me.txtIECCyclicTransmissionPeriod.Name = "txtIECCyclicTransmissionPeriod"
         '
         'txtIECIOASize
         '
         Me.txtIECIOASize.ComComponent = Me.ModbusRTU
+        Me.txtIECIOASize.PLCAddressWriteValue.PLCAddress = "40243"
         Me.txtIECIOASize.Name = "txtIECIOASize"
         '
         'txtIECLinkAddressSize
         '
         Me.txtIECLinkAddressSize.ComComponent = Me.ModbusRTU
+        Me.txtIECLinkAddressSize.PLCAddressWriteValue.PLCAddress = "40239"
         Me.txtIECLinkAddressSize.Name = "txtIECLinkAddressSize"
         '
         'txtIECMAXASDUSize
         '
         Me.txtIECMAXASDUSize.ComComponent = Me.ModbusRTU
+        Me.txtIECMAXASDUSize.PLCAddressWriteValue.PLCAddress = "40256"
         Me.txtIECMAXASDUSize.Name = "txtIECMAXASDUSize"
         '
         'txtIECMaximumAllowableDelayinCommand
         '
         Me.txtIECMaximumAllowableDelayinCommand.ComComponent = Me.ModbusRTU
+        Me.txtIECMaximumAllowableDelayinCommand.PLCAddressWriteValue.PLCAddress = "40249"
         Me.txtIECMaximumAllowableDelayinCommand.Name = "txtIECMaximumAllowableDelayinCommand"
         '
         'txtIECMaxRetries
         '
         Me.txtIECMaxRetries.ComComponent = Me.ModbusRTU
+        Me.txtIECMaxRetries.PLCAddressWriteValue.PLCAddress = "40253"
         Me.txtIECMaxRetries.Name = "txtIECMaxRetries"
         '
         'txtIECRxFrameTimeout
         '
         Me.txtIECRxFrameTimeout.ComComponent = Me.ModbusRTU
+        Me.txtIECRxFrameTimeout.PLCAddressWriteValue.PLCAddress = "40254"
         Me.txtIECRxFrameTimeout.Name = "txtIECRxFrameTimeout"
         '
         'txtIECSelectRequired
         '
         Me.txtIECSelectRequired.ComComponent = Me.ModbusRTU
+        Me.txtIECSelectRequired.PLCAddressWriteValue.PLCAddress = "40255"
         Me.txtIECSelectRequired.Name = "txtIECSelectRequired"
         '
         'txtIECSelectTimeout
         '
         Me.txtIECSelectTimeout.ComComponent = Me.ModbusRTU
+        Me.txtIECSelectTimeout.PLCAddressWriteValue.PLCAddress = "40247"
         Me.txtIECSelectTimeout.Name = "txtIECSelectTimeout"
         '
         'txtIECSlaveAddress
         '
         Me.txtIECSlaveAddress.ComComponent = Me.ModbusRTU
+        Me.txtIECSlaveAddress.PLCAddressWriteValue.PLCAddress = "40240"
         Me.txtIECSlaveAddress.Name = "txtIECSlaveAddress"
         '
         'IEC_Reserved_2
         '
         Me.IEC_Reserved_2.ComComponent = Me.ModbusRTU
+        Me.IEC_Reserved_2.PLCAddressWriteValue.PLCAddress = "40258"
         Me.IEC_Reserved_2.Name = "IEC_Reserved_2"
         '
         'IEC_Reserved_3
         '
         Me.IEC_Reserved_3.ComComponent = Me.ModbusRTU
+        Me.IEC_Reserved_3.PLCAddressWriteValue.PLCAddress = "40259"
         Me.IEC_Reserved_3.Name = "IEC_Reserved_3"
         '
         'IEC_Reserved_4
         '
         Me.IEC_Reserved_4.ComComponent = Me.ModbusRTU
+        Me.IEC_Reserved_4.PLCAddressWriteValue.PLCAddress = "40260"
         Me.IEC_Reserved_4.Name = "IEC_Reserved_4"
         '
         'txtUnstructured
         '
         Me.txtUnstructured.ComComponent = Me.ModbusRTU
+        Me.txtUnstructured.PLCAddressWriteValue.PLCAddress = "40245"
         Me.txtUnstructured.Name = "txtUnstructured"
         '
         'lblUnstructured
@@ -11282,6 +11467,7 @@ Partial Class frmSetting_Serial
         'txtConfirmationMode
         '
         Me.txtConfirmationMode.ComComponent = Me.ModbusRTU
+        Me.txtConfirmationMode.PLCAddressWriteValue.PLCAddress = "40246"
         Me.txtConfirmationMode.Name = "txtConfirmationMode"
         '
         'lblConfirmationMode
@@ -11357,6 +11543,7 @@ Partial Class frmSetting_Serial
         'txtResetType
         '
         Me.txtResetType.ComComponent = Me.ModbusRTU
+        Me.txtResetType.PLCAddressWriteValue.PLCAddress = "40538"
         Me.txtResetType.Name = "txtResetType"
         '
         'lblResetType
@@ -11368,6 +11555,7 @@ Partial Class frmSetting_Serial
         'txtResetTime
         '
         Me.txtResetTime.ComComponent = Me.ModbusRTU
+        Me.txtResetTime.PLCAddressWriteValue.PLCAddress = "40539"
         Me.txtResetTime.Name = "txtResetTime"
         '
         'lblResetTime
@@ -11379,6 +11567,7 @@ Partial Class frmSetting_Serial
         'txtInrushBlockingEnable
         '
         Me.txtInrushBlockingEnable.ComComponent = Me.ModbusRTU
+        Me.txtInrushBlockingEnable.PLCAddressWriteValue.PLCAddress = "40545"
         Me.txtInrushBlockingEnable.Name = "txtInrushBlockingEnable"
         '
         'lblInrushBlockingEnable
@@ -11390,6 +11579,7 @@ Partial Class frmSetting_Serial
         'txtInrushBlockingTime
         '
         Me.txtInrushBlockingTime.ComComponent = Me.ModbusRTU
+        Me.txtInrushBlockingTime.PLCAddressWriteValue.PLCAddress = "40537"
         Me.txtInrushBlockingTime.Name = "txtInrushBlockingTime"
         '
         'lblInrushBlockingTime
@@ -11401,6 +11591,7 @@ Partial Class frmSetting_Serial
         'txtFaultTime
         '
         Me.txtFaultTime.ComComponent = Me.ModbusRTU
+        Me.txtFaultTime.PLCAddressWriteValue.PLCAddress = "40536"
         Me.txtFaultTime.Name = "txtFaultTime"
         '
         'lblFaultTime
@@ -11412,6 +11603,7 @@ Partial Class frmSetting_Serial
         'txtEarthFaultLevel
         '
         Me.txtEarthFaultLevel.ComComponent = Me.ModbusRTU
+        Me.txtEarthFaultLevel.PLCAddressWriteValue.PLCAddress = "40535"
         Me.txtEarthFaultLevel.Name = "txtEarthFaultLevel"
         '
         'lblEarthFaultLevel
@@ -11423,6 +11615,7 @@ Partial Class frmSetting_Serial
         'txtOverCurrentLevelPhaseA
         '
         Me.txtOverCurrentLevelPhaseA.ComComponent = Me.ModbusRTU
+        Me.txtOverCurrentLevelPhaseA.PLCAddressWriteValue.PLCAddress = "40532"
         Me.txtOverCurrentLevelPhaseA.Name = "txtOverCurrentLevelPhaseA"
         '
         'lblOverCurrentLevelPhaseA
@@ -11434,6 +11627,7 @@ Partial Class frmSetting_Serial
         'txtOverCurrentLevelPhaseB
         '
         Me.txtOverCurrentLevelPhaseB.ComComponent = Me.ModbusRTU
+        Me.txtOverCurrentLevelPhaseB.PLCAddressWriteValue.PLCAddress = "40533"
         Me.txtOverCurrentLevelPhaseB.Name = "txtOverCurrentLevelPhaseB"
         '
         'lblOverCurrentLevelPhaseB
@@ -11445,6 +11639,7 @@ Partial Class frmSetting_Serial
         'txtOverCurrentLevelPhaseC
         '
         Me.txtOverCurrentLevelPhaseC.ComComponent = Me.ModbusRTU
+        Me.txtOverCurrentLevelPhaseC.PLCAddressWriteValue.PLCAddress = "40534"
         Me.txtOverCurrentLevelPhaseC.Name = "txtOverCurrentLevelPhaseC"
         '
         'lblOverCurrentLevelPhaseC
@@ -11456,6 +11651,7 @@ Partial Class frmSetting_Serial
         'txtPermissiblePhaseDifference
         '
         Me.txtPermissiblePhaseDifference.ComComponent = Me.ModbusRTU
+        Me.txtPermissiblePhaseDifference.PLCAddressWriteValue.PLCAddress = "40541"
         Me.txtPermissiblePhaseDifference.Name = "txtPermissiblePhaseDifference"
         '
         'lblPermissiblePhaseDifference
@@ -11467,6 +11663,7 @@ Partial Class frmSetting_Serial
         'txtpermissibleVoltageDifference
         '
         Me.txtpermissibleVoltageDifference.ComComponent = Me.ModbusRTU
+        Me.txtpermissibleVoltageDifference.PLCAddressWriteValue.PLCAddress = "40546"
         Me.txtpermissibleVoltageDifference.Name = "txtpermissibleVoltageDifference"
         '
         'lblpermissibleVoltageDifference
@@ -11478,6 +11675,7 @@ Partial Class frmSetting_Serial
         'txtSectionCounter
         '
         Me.txtSectionCounter.ComComponent = Me.ModbusRTU
+        Me.txtSectionCounter.PLCAddressWriteValue.PLCAddress = "40547"
         Me.txtSectionCounter.Name = "txtSectionCounter"
         '
         'lblSectionCounter
@@ -11489,6 +11687,7 @@ Partial Class frmSetting_Serial
         'txtSectionResetTime
         '
         Me.txtSectionResetTime.ComComponent = Me.ModbusRTU
+        Me.txtSectionResetTime.PLCAddressWriteValue.PLCAddress = "40548"
         Me.txtSectionResetTime.Name = "txtSectionResetTime"
         '
         'lblSectionResetTime
@@ -11843,10 +12042,15 @@ Partial Class frmSetting_Serial
         '
         'panlReset
         '
+        Me.panlReset.Controls.Add(Me.btnResetLocal_IO_Mapping)
         Me.panlReset.AutoSize = True
         Me.panlReset.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.panlReset.Name = "panlReset"
         Me.panlReset.Visible = False
+        '
+        'btnResetLocal_IO_Mapping
+        '
+        Me.btnResetLocal_IO_Mapping.Name = "btnResetLocal_IO_Mapping"
         '
         'panlMapping
         '
@@ -13442,6 +13646,7 @@ Partial Class frmSetting_Serial
         Me.PanlSetting.Controls.Add(Me.btnHelpPDF)
         Me.PanlSetting.Controls.Add(Me.imgConnect)
         Me.PanlSetting.Controls.Add(Me.lblScan)
+        Me.PanlSetting.Controls.Add(Me.Panel2)
         Me.PanlSetting.AutoSize = True
         Me.PanlSetting.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.PanlSetting.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -13476,6 +13681,26 @@ Partial Class frmSetting_Serial
         Me.lblScan.AutoSize = True
         Me.lblScan.ComComponent = Me.ModbusRTU
         Me.lblScan.Name = "lblScan"
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.btnDigitalInput)
+        Me.Panel2.Controls.Add(Me.btnDigitalOutput)
+        Me.Panel2.Controls.Add(Me.btnAnalogInput)
+        Me.Panel2.AutoSize = True
+        Me.Panel2.Name = "Panel2"
+        '
+        'btnDigitalInput
+        '
+        Me.btnDigitalInput.Name = "btnDigitalInput"
+        '
+        'btnDigitalOutput
+        '
+        Me.btnDigitalOutput.Name = "btnDigitalOutput"
+        '
+        'btnAnalogInput
+        '
+        Me.btnAnalogInput.Name = "btnAnalogInput"
         '
         'frmSetting_Serial
         '
