@@ -162,7 +162,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnPlcStatusChanged(sender As Object, e As Drivers.Common.PlcComEventArgs)
+    Private Sub OnPlcStatusChanged(sender As Object, e As Drivers.Common.PlcComEventArgs) Handles ModbusRtu.ConnectionEstablished, ModbusTcpCom.ConnectionEstablished
         ' Acts only while the status text and the access level both match the 216 string. It arms
         ' the blink by moving the access level to the 195098 string and setting the user name that
         ' OnConnectBlinkTick checks. Repeated events before a tick only set the user name again.
@@ -177,7 +177,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Same body as OnPlcStatusChanged. Keep both in step, since either event can arm the blink.
     ''' </summary>
-    Private Sub OnPlcStatusUpdated(sender As Object, e As Drivers.Common.PlcComEventArgs)
+    Private Sub OnPlcStatusUpdated(sender As Object, e As Drivers.Common.PlcComEventArgs) Handles ModbusRtu.DataReceived, ModbusTcpCom.DataReceived
         If _connectionStatusText = StringTable.GetString(216) Then
             If _activeAccessLevel = StringTable.GetString(216) Then
                 _activeAccessLevel = StringTable.GetString(195098)
@@ -187,7 +187,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnConnectBlinkTick(sender As Object, e As EventArgs)
+    Private Sub OnConnectBlinkTick(sender As Object, e As EventArgs) Handles ConnectionTimer.Tick
         If _activeUserName = StringTable.GetString(30596) Then
             If _activeAccessLevel = StringTable.GetString(195098) Then
                 ' _blinkLimit is shared with the other branch, which can leave it at 1. In that

@@ -194,7 +194,7 @@ Partial Public Class MainForm
     ''' Each tick toggles the label's visibility. The timer stops only when _errorBlinkCount equals
     ''' 12 on a hide tick.
     ''' </summary>
-    Private Sub OnBlinkTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnBlinkTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerForLabel.Tick
         If Me._commandCounter = 0 Then
             Me._activeErrorLabel.Visible = True
             Me._commandCounter = (Me._commandCounter + 1)
@@ -263,12 +263,12 @@ Partial Public Class MainForm
             ' Index 0 goes to cmbPorts, 1 to baud rate, 2 to data bits, 3 to parity, 4 to stop
             ' bits, 5 to the IP address and 6 to the toolbar flag.
             Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter((_configFolderPath & _comPortSelected), True)
-            objWriter.WriteLine(" ")
             objWriter.WriteLine("COM1")
             objWriter.WriteLine("9600")
             objWriter.WriteLine("8")
             objWriter.WriteLine("One")
             objWriter.WriteLine("None")
+            objWriter.WriteLine(" ")
             objWriter.WriteLine("Yes")
             objWriter.Close()
             Me.LoadConfigLines((_configFolderPath & _comPortSelected))

@@ -76,7 +76,7 @@ Partial Public Class MainForm
         Dim path As String = Environment.CurrentDirectory
         ' If _logCategory is a relative path, the file is looked up from the current
         ' directory.
-        Dim filename = _logCategory + "\Logs\" + LogFileName
+        Dim filename = _logCategory + LogFileName
         If File.Exists(filename) Then
             ' Process.Start opens the file with the program registered for its extension.
             System.Diagnostics.Process.Start(filename)
@@ -115,7 +115,7 @@ Partial Public Class MainForm
     Private Sub OpenLogFileFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenLogFileToolStripMenuItem.Click
 #Region "  View Event Log"
         Dim path As String = Environment.CurrentDirectory
-        Dim filename = _logCategory + "\Logs\" + LogFileName
+        Dim filename = _logCategory + LogFileName
         If File.Exists(filename) Then
             System.Diagnostics.Process.Start(filename)
         Else

@@ -951,7 +951,7 @@ Partial Class MainForm
         Me.cmbSettingLogin.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSettingLogin.Font = New System.Drawing.Font("Times New Roman", 12.75!)
         Me.cmbSettingLogin.FormattingEnabled = True
-        Me.cmbSettingLogin.Items.AddRange(New Object() {"Normal", "Super", "Admin"})
+        Me.cmbSettingLogin.Items.AddRange(New Object() {"Quavito", "MFG", "SLC5001WIZ1412-BJ"})
         Me.cmbSettingLogin.Location = New System.Drawing.Point(133, 65)
         Me.cmbSettingLogin.Name = "cmbSettingLogin"
         Me.cmbSettingLogin.Size = New System.Drawing.Size(121, 27)
@@ -1053,7 +1053,7 @@ Partial Class MainForm
         Me.cmbUserForExport.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbUserForExport.Font = New System.Drawing.Font("Times New Roman", 12.75!)
         Me.cmbUserForExport.FormattingEnabled = True
-        Me.cmbUserForExport.Items.AddRange(New Object() {"Normal", "Super", "Admin"})
+        Me.cmbUserForExport.Items.AddRange(New Object() {"Quavito", "MFG", "SLC5001WIZ1412-BJ"})
         Me.cmbUserForExport.Location = New System.Drawing.Point(183, 42)
         Me.cmbUserForExport.Name = "cmbUserForExport"
         Me.cmbUserForExport.Size = New System.Drawing.Size(121, 27)
@@ -1155,7 +1155,7 @@ Partial Class MainForm
         Me.cmbUser.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbUser.Font = New System.Drawing.Font("Times New Roman", 12.75!)
         Me.cmbUser.FormattingEnabled = True
-        Me.cmbUser.Items.AddRange(New Object() {"Normal", "Super", "Admin"})
+        Me.cmbUser.Items.AddRange(New Object() {"Quavito", "MFG", "SLC5001WIZ1412-BJ"})
         Me.cmbUser.Location = New System.Drawing.Point(133, 65)
         Me.cmbUser.Name = "cmbUser"
         Me.cmbUser.Size = New System.Drawing.Size(121, 27)
@@ -1352,7 +1352,7 @@ Partial Class MainForm
         Me.cmbLogincalibration.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbLogincalibration.Font = New System.Drawing.Font("Times New Roman", 12.75!)
         Me.cmbLogincalibration.FormattingEnabled = True
-        Me.cmbLogincalibration.Items.AddRange(New Object() {"Normal", "Super", "Admin"})
+        Me.cmbLogincalibration.Items.AddRange(New Object() {"Quavito", "MFG", "SLC5001WIZ1412-BJ"})
         Me.cmbLogincalibration.Location = New System.Drawing.Point(183, 42)
         Me.cmbLogincalibration.Name = "cmbLogincalibration"
         Me.cmbLogincalibration.Size = New System.Drawing.Size(121, 27)
