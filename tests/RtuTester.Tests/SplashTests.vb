@@ -13,4 +13,15 @@ Public Class SplashTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ActivationTakesNoFileThatSplashsCheckRefuses()
+        Dim given = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(given, {"key", "location", "product", Date.Today.AddDays(10).ToString(), "20", "30"})
+        Dim target = IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Activate", "RTU_Tester.txt")
+        Using form As New frmActivation()
+            Assert.False(form.TakeActivationFile(given))
+        End Using
+        Assert.False(IO.File.Exists(target) AndAlso IO.File.ReadAllText(target).Contains("location"))
+    End Sub
+
 End Class
