@@ -11,7 +11,7 @@ Partial Public Class frmSetting_TCPIP
     ''' </summary>
     Private _statusText As String
     ''' <summary>
-    ''' Number of consecutive registers Address appends per page. Zero or less appends nothing.
+    ''' Never set; Address appends _pageStride2 (7) consecutive registers per page.
     ''' </summary>
     Private CountOfRealAdd As Integer
 
@@ -361,7 +361,7 @@ Partial Public Class frmSetting_TCPIP
         ' The three bases are 39 registers apart (40086, 40125, 40164). For page index 2 and i =
         ' 5, Inv mode adds 40086 + 2*_pageStride + 5 to AddressList and 40125 + 2*_pageStride + 5
         ' to ChannelIds.
-        For i As Integer = 0 To CountOfRealAdd - 1
+        For i As Integer = 0 To _pageStride2 - 1
             ' Any Where other than LStrings.Inv, including PresError, takes the Pressing base and
             ' adds nothing to ChannelIds.
             If Where = LStrings.Inv Then

@@ -93,7 +93,7 @@ Partial Public Class frmSetting_TCPIP
                                            Label648, Label649, Label650, Label651, Label652, Label653, Label654, Label655,
                                            Label656, Label657, Label658, Label659, Label660, Label661, Label662, Label663,
                                            Label664, Label665, Label666, Label667, Label668, Label669, Label670, Label671,
-                                           Label672, Label673, Label674, Label675, Label676, Label677, Label78, Label679, Label680, Label681, Label682, Label683, Label684, Label685, Label686, Label687, Label688, Label689, Label690, Label691, Label692, Label693,
+                                           Label672, Label673, Label674, Label675, Label676, Label677, Label678, Label679, Label680, Label681, Label682, Label683, Label684, Label685, Label686, Label687, Label688, Label689, Label690, Label691, Label692, Label693,
                                            Label694, Label695, Label696, Label697, Label698, Label699, Label700, Label701,
                                            Label702, Label703, Label704, Label705, Label706, Label707, Label708, Label709,
                                            Label710, Label711}

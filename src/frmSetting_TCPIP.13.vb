@@ -32,7 +32,7 @@ Partial Public Class frmSetting_TCPIP
       Dim MyLable4 As Label() = {Me.label463, Me.label462, Me.label461, Me.label460, Me.label459, Me.label458, Me.label457, Me.label456, _
                                  Me.label455, Me.label454, Me.label453, Me.label452, Me.label451, Me.label450, Me.label449, Me.label448}
       Dim MyLable5 As Label() = {Me.label479, Me.label478, Me.label477, Me.label476, Me.label475, Me.label474, Me.label473, Me.label472, _
-                                 Me.label471, Me.label470, Me.label469, Me.label468, Me.label467, Me.label466, Me.Label65, Me.label464}
+                                 Me.label471, Me.label470, Me.label469, Me.label468, Me.label467, Me.label466, Me.label465, Me.label464}
       Dim MyLable6 As Label() = {Me.label495, Me.label494, Me.label493, Me.label492, Me.label491, Me.label490, Me.label489, Me.label488, _
                                  Me.label487, Me.label486, Me.label485, Me.label484, Me.label483, Me.label482, Me.label481, Me.label480}
       Dim MyLable7 As Label() = {Me.label511, Me.label510, Me.label509, Me.label508, Me.label507, Me.label506, Me.label505, Me.label504, _
@@ -188,7 +188,7 @@ Partial Public Class frmSetting_TCPIP
                                        Me.RadioButton121, Me.RadioButton122, Me.RadioButton123, Me.RadioButton124, Me.RadioButton125, Me.RadioButton126, Me.RadioButton127, Me.RadioButton128, _
                                        Me.RadioButton129, Me.RadioButton130, Me.RadioButton131, Me.RadioButton132, Me.RadioButton133, Me.RadioButton134, Me.RadioButton135, Me.RadioButton136, _
                                        Me.RadioButton137, Me.RadioButton138, Me.RadioButton139, Me.RadioButton140, Me.RadioButton141, Me.RadioButton142, Me.RadioButton143, Me.RadioButton144, _
-                                       Me.RadioButton145, Me.RadioButton146, Me.RadioButton147, Me.RadioButton148, Me.RadioButton149, Me.RadioButton150, Me.RadioButton151, Me.RadioButton153, _
+                                       Me.RadioButton145, Me.RadioButton146, Me.RadioButton147, Me.RadioButton148, Me.RadioButton149, Me.RadioButton150, Me.RadioButton151, Me.RadioButton152, Me.RadioButton153, _
                                        Me.RadioButton154, Me.RadioButton155, Me.RadioButton156, Me.RadioButton157, Me.RadioButton158, Me.RadioButton159, Me.RadioButton160, Me.RadioButton161, _
                                        Me.RadioButton162, Me.RadioButton163, Me.RadioButton164, Me.RadioButton165, Me.RadioButton166, Me.RadioButton167, Me.RadioButton168, Me.RadioButton169, _
                                        Me.RadioButton170, Me.RadioButton171, Me.RadioButton172, Me.RadioButton173, Me.RadioButton174, Me.RadioButton175, Me.RadioButton176, Me.RadioButton177, _
@@ -197,7 +197,7 @@ Partial Public Class frmSetting_TCPIP
                                        Me.RadioButton194, Me.RadioButton195, Me.RadioButton196, Me.RadioButton197, Me.RadioButton198, Me.RadioButton199, Me.RadioButton200, Me.RadioButton201, _
                                        Me.RadioButton202, Me.RadioButton203, Me.RadioButton204, Me.RadioButton205, Me.RadioButton206, Me.RadioButton207, Me.RadioButton208, Me.RadioButton209, _
                                        Me.RadioButton210, Me.RadioButton211, Me.RadioButton212, Me.RadioButton213, Me.RadioButton214, Me.RadioButton215, Me.RadioButton216, Me.RadioButton217, _
-                                       Me.RadioButton218, Me.RadioButton219, Me.RadioButton120, Me.RadioButton221, Me.RadioButton122, Me.RadioButton223, Me.RadioButton194}
+                                       Me.RadioButton218, Me.RadioButton219, Me.RadioButton220, Me.RadioButton221, Me.RadioButton222, Me.RadioButton223, Me.RadioButton224}
       For _i As Integer = 0 To Myradio.Length - 1
          Myradio(_i).Checked = False
       Next

@@ -7,13 +7,13 @@ Partial Public Class frmSetting_TCPIP
 
 
     ''' <summary>
-    ''' Paints one row of the test screen from two strings of 'x' and '0', one character per slot.
+    ''' Paints one row of the test screen from two strings of '1' and '0', one character per slot.
     ''' NumberOfLine picks the row, 0 to 6.
     ''' </summary>
     Public Sub setColorAndLabel(ByVal ValueFor_EN_Bin As String, ByVal ValueFor_INV_Bin As String, ByVal NumberOfLine As Integer)
 
         ' Each row lists its panels from the highest number down, so string index 0 drives
-        ' Panel815 and index 15 drives Panel800 for row 0. For example, "x000000000000000" as
+        ' Panel815 and index 15 drives Panel800 for row 0. For example, "1000000000000000" as
         ' ValueFor_EN_Bin touches only Panel815 as a filled slot; the other fifteen show Empty.
         Dim pnlLine0() As Panel = {Panel815, Panel814, Panel813, Panel812, Panel811, Panel810, Panel809, Panel808, Panel807, Panel806, Panel805, Panel804, Panel803, Panel802, Panel801, Panel800}
         Dim pnlLine1() As Panel = {Panel831, Panel830, Panel829, Panel828, Panel827, Panel826, Panel825, Panel824, Panel823, Panel822, Panel821, Panel820, Panel819, Panel818, Panel817, Panel816}
@@ -29,8 +29,7 @@ Partial Public Class frmSetting_TCPIP
         Dim lblLine1() As Label = {label431, label430, label429, label428, label427, label426, label425, label424, label423, label422, label421, label420, label419, label418, label417, label416}
         Dim lblLine2() As Label = {label447, label446, label445, label444, label443, label442, label441, label440, label439, label438, label437, label436, label435, label434, label433, label432}
         Dim lblLine3() As Label = {label463, label462, label461, label460, label459, label458, label457, label456, label455, label454, label453, label452, label451, label450, label449, label448}
-        ' Index 14 of this row is captioned through Label65.
-        Dim lblLine4() As Label = {label479, label478, label477, label476, label475, label474, label473, label472, label471, label470, label469, label468, label467, label466, Label65, label464}
+        Dim lblLine4() As Label = {label479, label478, label477, label476, label475, label474, label473, label472, label471, label470, label469, label468, label467, label466, label465, label464}
         Dim lblLine5() As Label = {label495, label494, label493, label492, label491, label490, label489, label488, label487, label486, label485, label484, label483, label482, label481, label480}
         Dim lblLine6() As Label = {label511, label510, label509, label508, label507, label506, label505, label504, label503, label502, label501, label500, label499, label498, label497, label496}
 
@@ -45,21 +44,21 @@ Partial Public Class frmSetting_TCPIP
                 ' depends only on its own index.
                 For i As Integer = ValueFor_EN_Bin.Length - 1 To 0 Step -1
 
-                    ' Only 'x' and '0' are recognised. Any other character in either string
-                    ' matches no branch, so that slot keeps its previous color and caption. An 'x'
+                    ' Only '1' and '0' are recognised. Any other character in either string
+                    ' matches no branch, so that slot keeps its previous color and caption. A '1'
                     ' in both strings marks a fault.
-                    If ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    If ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine0(i).BackColor = System.Drawing.Color.Red
                         lblLine0(i).Text = "Fault"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "0" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "0" Then
                         ' With '0' in ValueFor_EN_Bin the slot shows Empty whatever
                         ' ValueFor_INV_Bin holds.
                         pnlLine0(i).BackColor = System.Drawing.Color.Silver
                         lblLine0(i).Text = "Empty"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "x" Then
-                        ' 'x' in ValueFor_EN_Bin with '0' in ValueFor_INV_Bin is a pass.
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "1" Then
+                        ' '1' in ValueFor_EN_Bin with '0' in ValueFor_INV_Bin is a pass.
                         pnlLine0(i).BackColor = System.Drawing.Color.Green
                         lblLine0(i).Text = "Passed"
 
@@ -75,15 +74,15 @@ Partial Public Class frmSetting_TCPIP
                 ' Rows 1 to 6 repeat the row 0 mapping against their own panel and label arrays.
                 For i As Integer = ValueFor_EN_Bin.Length - 1 To 0 Step -1
 
-                    If ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    If ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine1(i).BackColor = System.Drawing.Color.Red
                         lblLine1(i).Text = "Fault"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "0" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "0" Then
                         pnlLine1(i).BackColor = System.Drawing.Color.Silver
                         lblLine1(i).Text = "Empty"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine1(i).BackColor = System.Drawing.Color.Green
                         lblLine1(i).Text = "Passed"
 
@@ -98,15 +97,15 @@ Partial Public Class frmSetting_TCPIP
 
                 For i As Integer = ValueFor_EN_Bin.Length - 1 To 0 Step -1
 
-                    If ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    If ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine2(i).BackColor = System.Drawing.Color.Red
                         lblLine2(i).Text = "Fault"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "0" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "0" Then
                         pnlLine2(i).BackColor = System.Drawing.Color.Silver
                         lblLine2(i).Text = "Empty"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine2(i).BackColor = System.Drawing.Color.Green
                         lblLine2(i).Text = "Passed"
 
@@ -121,15 +120,15 @@ Partial Public Class frmSetting_TCPIP
 
                 For i As Integer = ValueFor_EN_Bin.Length - 1 To 0 Step -1
 
-                    If ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    If ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine3(i).BackColor = System.Drawing.Color.Red
                         lblLine3(i).Text = "Fault"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "0" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "0" Then
                         pnlLine3(i).BackColor = System.Drawing.Color.Silver
                         lblLine3(i).Text = "Empty"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine3(i).BackColor = System.Drawing.Color.Green
                         lblLine3(i).Text = "Passed"
 
@@ -144,15 +143,15 @@ Partial Public Class frmSetting_TCPIP
 
                 For i As Integer = ValueFor_EN_Bin.Length - 1 To 0 Step -1
 
-                    If ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    If ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine4(i).BackColor = System.Drawing.Color.Red
                         lblLine4(i).Text = "Fault"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "0" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "0" Then
                         pnlLine4(i).BackColor = System.Drawing.Color.Silver
                         lblLine4(i).Text = "Empty"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine4(i).BackColor = System.Drawing.Color.Green
                         lblLine4(i).Text = "Passed"
 
@@ -167,15 +166,15 @@ Partial Public Class frmSetting_TCPIP
 
                 For i As Integer = ValueFor_EN_Bin.Length - 1 To 0 Step -1
 
-                    If ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    If ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine5(i).BackColor = System.Drawing.Color.Red
                         lblLine5(i).Text = "Fault"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "0" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "0" Then
                         pnlLine5(i).BackColor = System.Drawing.Color.Silver
                         lblLine5(i).Text = "Empty"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine5(i).BackColor = System.Drawing.Color.Green
                         lblLine5(i).Text = "Passed"
 
@@ -190,15 +189,15 @@ Partial Public Class frmSetting_TCPIP
 
                 For i As Integer = ValueFor_EN_Bin.Length - 1 To 0 Step -1
 
-                    If ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    If ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine6(i).BackColor = System.Drawing.Color.Red
                         lblLine6(i).Text = "Fault"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "x" And ValueFor_EN_Bin.Chars(i) = "0" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "1" And ValueFor_EN_Bin.Chars(i) = "0" Then
                         pnlLine6(i).BackColor = System.Drawing.Color.Silver
                         lblLine6(i).Text = "Empty"
 
-                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "x" Then
+                    ElseIf ValueFor_INV_Bin.Chars(i) = "0" And ValueFor_EN_Bin.Chars(i) = "1" Then
                         pnlLine6(i).BackColor = System.Drawing.Color.Green
                         lblLine6(i).Text = "Passed"
 

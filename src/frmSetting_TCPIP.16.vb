@@ -386,4 +386,257 @@ Partial Public Class frmSetting_TCPIP
         End If
     End Sub
 
+    ''' <summary>
+    ''' Items 14 to 22 (row 0 bits 14 and 15 on ActiveIndex, row 1 bits 0 to 6 on GroupIndex), in
+    ''' the form of the handlers above; the label index is the item number.
+    ''' </summary>
+    Private Sub RefreshLabelsForValue14(sender As Object, e As EventArgs) Handles btnInv15.Click
+        LastReadText = GetLabelText(14)
+        If ideantifyInverce(ChannelIds(ActiveIndex), 14) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(ActiveIndex), StringTable.GetString(1258), _onValues(14))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(ActiveIndex), StringTable.GetString(68), _defaultValues(14))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(ActiveIndex), ChannelIds(ActiveIndex), ActiveIndex)
+    End Sub
+    Private Sub RefreshLabelsForValue15(sender As Object, e As EventArgs) Handles btnInv16.Click
+        LastReadText = GetLabelText(15)
+        If ideantifyInverce(ChannelIds(ActiveIndex), 15) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(ActiveIndex), StringTable.GetString(1258), _onValues(15))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(ActiveIndex), StringTable.GetString(68), _defaultValues(15))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(ActiveIndex), ChannelIds(ActiveIndex), ActiveIndex)
+    End Sub
+    Private Sub ApplyAlternateValue15Selected(sender As Object, e As EventArgs) Handles RadioButton32.CheckedChanged
+        If RadioButton32.Checked Then
+            LastReadText = GetLabelText(15)
+            ReadAndWritevalueForDI_AI(AddressList(ActiveIndex), StringTable.GetString(12874), _defaultValues(15))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(ActiveIndex), ChannelIds(ActiveIndex), ActiveIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(ActiveIndex), 0, ActiveIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue15Selected(sender As Object, e As EventArgs) Handles RadioButton31.CheckedChanged
+        If RadioButton31.Checked Then
+            LastReadText = GetLabelText(15)
+            ReadAndWritevalueForDI_AI(AddressList(ActiveIndex), StringTable.GetString(12882), _onValues(15))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(ActiveIndex), ChannelIds(ActiveIndex), ActiveIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(ActiveIndex), 0, ActiveIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshLabelsForValue16(sender As Object, e As EventArgs) Handles btnInv17.Click
+        LastReadText = GetLabelText(16)
+        If ideantifyInverce(ChannelIds(GroupIndex), 0) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(1258), _onValues(0))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(68), _defaultValues(0))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+    End Sub
+    Private Sub ApplyAlternateValue16Selected(sender As Object, e As EventArgs) Handles RadioButton34.CheckedChanged
+        If RadioButton34.Checked Then
+            LastReadText = GetLabelText(16)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12874), _defaultValues(0))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue16Selected(sender As Object, e As EventArgs) Handles RadioButton33.CheckedChanged
+        If RadioButton33.Checked Then
+            LastReadText = GetLabelText(16)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12882), _onValues(0))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshLabelsForValue17(sender As Object, e As EventArgs) Handles btnInv18.Click
+        LastReadText = GetLabelText(17)
+        If ideantifyInverce(ChannelIds(GroupIndex), 1) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(1258), _onValues(1))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(68), _defaultValues(1))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+    End Sub
+    Private Sub ApplyAlternateValue17Selected(sender As Object, e As EventArgs) Handles RadioButton36.CheckedChanged
+        If RadioButton36.Checked Then
+            LastReadText = GetLabelText(17)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12874), _defaultValues(1))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue17Selected(sender As Object, e As EventArgs) Handles RadioButton35.CheckedChanged
+        If RadioButton35.Checked Then
+            LastReadText = GetLabelText(17)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12882), _onValues(1))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshLabelsForValue18(sender As Object, e As EventArgs) Handles btnInv19.Click
+        LastReadText = GetLabelText(18)
+        If ideantifyInverce(ChannelIds(GroupIndex), 2) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(1258), _onValues(2))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(68), _defaultValues(2))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+    End Sub
+    Private Sub ApplyAlternateValue18Selected(sender As Object, e As EventArgs) Handles RadioButton38.CheckedChanged
+        If RadioButton38.Checked Then
+            LastReadText = GetLabelText(18)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12874), _defaultValues(2))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue18Selected(sender As Object, e As EventArgs) Handles RadioButton37.CheckedChanged
+        If RadioButton37.Checked Then
+            LastReadText = GetLabelText(18)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12882), _onValues(2))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshLabelsForValue19(sender As Object, e As EventArgs) Handles btnInv20.Click
+        LastReadText = GetLabelText(19)
+        If ideantifyInverce(ChannelIds(GroupIndex), 3) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(1258), _onValues(3))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(68), _defaultValues(3))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+    End Sub
+    Private Sub ApplyAlternateValue19Selected(sender As Object, e As EventArgs) Handles RadioButton40.CheckedChanged
+        If RadioButton40.Checked Then
+            LastReadText = GetLabelText(19)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12874), _defaultValues(3))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue19Selected(sender As Object, e As EventArgs) Handles RadioButton39.CheckedChanged
+        If RadioButton39.Checked Then
+            LastReadText = GetLabelText(19)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12882), _onValues(3))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshLabelsForValue20(sender As Object, e As EventArgs) Handles btnInv21.Click
+        LastReadText = GetLabelText(20)
+        If ideantifyInverce(ChannelIds(GroupIndex), 4) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(1258), _onValues(4))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(68), _defaultValues(4))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+    End Sub
+    Private Sub ApplyAlternateValue20Selected(sender As Object, e As EventArgs) Handles RadioButton42.CheckedChanged
+        If RadioButton42.Checked Then
+            LastReadText = GetLabelText(20)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12874), _defaultValues(4))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue20Selected(sender As Object, e As EventArgs) Handles RadioButton41.CheckedChanged
+        If RadioButton41.Checked Then
+            LastReadText = GetLabelText(20)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12882), _onValues(4))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshLabelsForValue21(sender As Object, e As EventArgs) Handles btnInv22.Click
+        LastReadText = GetLabelText(21)
+        If ideantifyInverce(ChannelIds(GroupIndex), 5) = StringTable.GetString(1258) Then
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(1258), _onValues(5))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(GroupIndex), StringTable.GetString(68), _defaultValues(5))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+    End Sub
+    Private Sub ApplyAlternateValue21Selected(sender As Object, e As EventArgs) Handles RadioButton44.CheckedChanged
+        If RadioButton44.Checked Then
+            LastReadText = GetLabelText(21)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12874), _defaultValues(5))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue21Selected(sender As Object, e As EventArgs) Handles RadioButton43.CheckedChanged
+        If RadioButton43.Checked Then
+            LastReadText = GetLabelText(21)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12882), _onValues(5))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyAlternateValue22Selected(sender As Object, e As EventArgs) Handles RadioButton46.CheckedChanged
+        If RadioButton46.Checked Then
+            LastReadText = GetLabelText(22)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12874), _defaultValues(6))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyPrimaryValue22Selected(sender As Object, e As EventArgs) Handles RadioButton45.CheckedChanged
+        If RadioButton45.Checked Then
+            LastReadText = GetLabelText(22)
+            ReadAndWritevalueForDI_AI(AddressList(GroupIndex), StringTable.GetString(12882), _onValues(6))
+            If _statusText = StringTable.GetString(30698) Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), ChannelIds(GroupIndex), GroupIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(GroupIndex), 0, GroupIndex)
+            End If
+        End If
+    End Sub
+
 End Class

@@ -19,10 +19,11 @@ Partial Public Class frmSetting_TCPIP
 
 
     ''' <summary>
-    ''' The first tick only sets _hasBeenShown, so the driver is cleared and communication stopped
-    ''' from the second tick on. The reset uses port 502, an empty IP address and unit 247.
+    ''' The first call (the form shown) only sets _hasBeenShown, so the driver is cleared and
+    ''' communication stopped from the second call on (the form hidden when it closes). The reset uses
+    ''' port 502, an empty IP address and unit 247.
     ''' </summary>
-    Private Sub CheckCrash(sender As Object, e As EventArgs)
+    Private Sub CheckCrash(sender As Object, e As EventArgs) Handles Me.VisibleChanged
 
         If _hasBeenShown = True Then
             ModbusTCP_IPInti(502, "", "247")
@@ -33,7 +34,7 @@ Partial Public Class frmSetting_TCPIP
 
     End Sub
 
-    Private Overloads Sub OnFormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Overloads Sub OnFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' The restart prompt appears only after a save has set _statusMessage to "Yes". The "Reset
         ' Device" tag is written as 1 only when the user answers Yes.
@@ -43,14 +44,14 @@ Partial Public Class frmSetting_TCPIP
                 _lastLogMessage = "System is Restart Succesfully"
                 WriteLogText(IPAdressRTU, _lastLogMessage)
             End If
-            Timer_Crash.Stop()
+            ConnectionTimer.Stop()
 
             MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _lastLogMessage = "System Software Close"
             WriteLogText(IPAdressRTU, _lastLogMessage)
         Else
-            Timer_Crash.Stop()
+            ConnectionTimer.Stop()
             MainForm.ConnectionTimer.Start()
             MainForm.Show()
             _lastLogMessage = "System Software Close"
@@ -90,7 +91,7 @@ Partial Public Class frmSetting_TCPIP
         Splash.timer = 0
     End Sub
 
-    Private Overloads Sub OnLoad(sender As Object, e As EventArgs)
+    Private Overloads Sub OnLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The port text must parse as an Int32 in the range 0 to 65535. Otherwise Convert or
         ' CUShort throws, and the rest of the load is skipped.
         ModbusTCP_IPInti(CUShort(Convert.ToInt32(MainForm.txtPort.Text)), MainForm.txtIP.Text, "247")
@@ -102,7 +103,7 @@ Partial Public Class frmSetting_TCPIP
         ' MainForm is hidden while this screen is open. Closing stops this form's timer, restarts
         ' MainForm's timer and shows MainForm again.
         MainForm.Hide()
-        Timer_Crash.Start()
+        ConnectionTimer.Start()
         _lastLogMessage = "System Software Start"
         WriteLogText(IPAdressRTU, _lastLogMessage)
         MainForm.OpenWichePage = ""
@@ -121,7 +122,7 @@ Partial Public Class frmSetting_TCPIP
     End Sub
     Public Sub DefaultValue()
 
-        ScanSystemConfiguration("Yes")
+        ScanSystemConfiguration("Scan")
 
         panlHelp.Visible = True
         lblMaxAnalogOutOutChannal.Text = MainForm.lblMaxAnalogOutOutChannal_Text
@@ -164,7 +165,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "System Setting"
                 _currentPage = "System Setting"
-                ScanSystemConfiguration("Yes")
+                ScanSystemConfiguration("Scan")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -172,7 +173,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Communication Protocol"
                 _currentPage = "Communication Protocol"
-                CommunicationConfiguration("Yes")
+                CommunicationConfiguration("Scan")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -180,7 +181,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "DNP3"
                 _currentPage = "DNP3"
-                DNPConfiguration("Yes")
+                DNPConfiguration("Scan")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -190,7 +191,7 @@ Partial Public Class frmSetting_TCPIP
                 ' ApplyConfigurationByName later receives "IEC60870-5-104".
                 ConnectionName = "IEC60870-5-104"
                 _currentPage = "IEC60870-5-104"
-                IECConfiguration("Yes")
+                IECConfiguration("Scan")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -198,7 +199,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Modbus"
                 _currentPage = "Modbus"
-                ModBusConfiguration("Yes")
+                ModBusConfiguration("Scan")
                 ' Index 0 requires the combo box to contain at least one item, or setting it
                 ' throws ArgumentOutOfRangeException.
                 cmbSlave.SelectedIndex = 0
@@ -209,7 +210,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "LED Mapping"
                 _currentPage = "LED Mapping"
-                LEDConfiguration("Yes")
+                LEDConfiguration("Scan")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -217,7 +218,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Local I/O"
                 _currentPage = "Local I/O"
-                LocalI_OConfiguration("Yes")
+                LocalI_OConfiguration("Scan")
                 cmbAI_DeadBand.SelectedIndex = 0
                 cmbDI.SelectedIndex = 0
                 cmbDI_DebounceTime.SelectedIndex = 0
@@ -232,7 +233,7 @@ Partial Public Class frmSetting_TCPIP
                 ' The stored name uses an underscore, while the caption uses a slash.
                 ConnectionName = "DI_AI Table"
                 _currentPage = "DI_AI Table"
-                DI_AITabel("Yes")
+                DI_AITabel("Scan")
                 panlDes_Bin.Visible = True
                 panlHelp.Visible = False
 
@@ -240,7 +241,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Remote I/O"
                 _currentPage = "Remote I/O"
-                RemotI_OConfiguration("Yes")
+                RemotI_OConfiguration("Scan")
                 visibelPanel(1)
                 SetPanelAddresses(0)
                 deffultButtonColor()
@@ -252,7 +253,7 @@ Partial Public Class frmSetting_TCPIP
                 ConnectionName = "Double Bits Mapping"
                 _currentPage = "Double Bits Mapping"
                 ApplyConfigurationByName(_currentPage)
-                DoubleBitsConfiguration("Yes")
+                DoubleBitsConfiguration("Scan")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -262,7 +263,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Dead band"
                 _currentPage = "Dead band"
-                DeadBandConfiguration("Yes")
+                DeadBandConfiguration("Scan")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -270,7 +271,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Diagnostic"
                 _currentPage = "Diagnostic"
-                FaultDetectionConfiguration("Yes")
+                FaultDetectionConfiguration("Unlock")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -279,7 +280,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Remote I/O Scaling"
                 _currentPage = "Remote I/O Scaling"
-                AIScalingFactorConfiguration("Yes")
+                AIScalingFactorConfiguration("Unlock")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
 
@@ -295,7 +296,7 @@ Partial Public Class frmSetting_TCPIP
                 ApplyConfigurationByName(_currentPage)
                 ConnectionName = "Mapping"
                 _currentPage = "Mapping"
-                LocalI_OMappingConfiguration("Yes")
+                LocalI_OMappingConfiguration("Unlock")
                 panlHelp.Visible = True
                 panlDes_Bin.Visible = False
         End Select

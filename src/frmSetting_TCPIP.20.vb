@@ -5,7 +5,7 @@ Partial Public Class frmSetting_TCPIP
     ''' Inputs 14 and 15 act on _currentSlot, and inputs 0 to 6 act on _focusedSlot. Each handler
     ''' uses whichever slot value is set when its event fires.
     ''' </summary>
-    Private _focusedSlot As Integer
+    Private _focusedSlot As Integer = 3
     ''' <summary>
     ''' The button toggles the input. If ideantifyInverce reports "U" for this channel, it writes
     ''' "U" with _onValues(14). Any other reply writes "I" with _defaultValues(14).
@@ -306,6 +306,258 @@ Partial Public Class frmSetting_TCPIP
                 ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
             Else
                 ColorAnalizLableForEnOrDisOrInv(AddressList.Item(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    ''' <summary>
+    ''' Items 54 to 62 (row 3, bits 6 to 14) on _focusedSlot, in the form of the handlers above; the
+    ''' label index is the item number.
+    ''' </summary>
+    Private Sub ApplyFocusedPointState6(sender As Object, e As EventArgs) Handles btnInv55.Click
+        LastReadText = GetLabelText(54)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 6) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(6))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(6))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedPointState7(sender As Object, e As EventArgs) Handles btnInv56.Click
+        LastReadText = GetLabelText(55)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 7) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(7))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(7))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedOffValue7(sender As Object, e As EventArgs) Handles RadioButton112.CheckedChanged
+        If RadioButton112.Checked Then
+            LastReadText = GetLabelText(55)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(7))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue7(sender As Object, e As EventArgs) Handles RadioButton111.CheckedChanged
+        If RadioButton111.Checked Then
+            LastReadText = GetLabelText(55)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(7))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedPointState8(sender As Object, e As EventArgs) Handles btnInv57.Click
+        LastReadText = GetLabelText(56)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 8) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(8))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(8))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedOffValue8(sender As Object, e As EventArgs) Handles RadioButton114.CheckedChanged
+        If RadioButton114.Checked Then
+            LastReadText = GetLabelText(56)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(8))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue8(sender As Object, e As EventArgs) Handles RadioButton113.CheckedChanged
+        If RadioButton113.Checked Then
+            LastReadText = GetLabelText(56)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(8))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedPointState9(sender As Object, e As EventArgs) Handles btnInv58.Click
+        LastReadText = GetLabelText(57)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 9) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(9))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(9))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedOffValue9(sender As Object, e As EventArgs) Handles RadioButton116.CheckedChanged
+        If RadioButton116.Checked Then
+            LastReadText = GetLabelText(57)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(9))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue9(sender As Object, e As EventArgs) Handles RadioButton115.CheckedChanged
+        If RadioButton115.Checked Then
+            LastReadText = GetLabelText(57)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(9))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedPointState10(sender As Object, e As EventArgs) Handles btnInv59.Click
+        LastReadText = GetLabelText(58)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 10) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(10))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(10))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedOffValue10(sender As Object, e As EventArgs) Handles RadioButton118.CheckedChanged
+        If RadioButton118.Checked Then
+            LastReadText = GetLabelText(58)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(10))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue10(sender As Object, e As EventArgs) Handles RadioButton117.CheckedChanged
+        If RadioButton117.Checked Then
+            LastReadText = GetLabelText(58)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(10))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedPointState11(sender As Object, e As EventArgs) Handles btnInv60.Click
+        LastReadText = GetLabelText(59)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 11) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(11))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(11))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedOffValue11(sender As Object, e As EventArgs) Handles RadioButton120.CheckedChanged
+        If RadioButton120.Checked Then
+            LastReadText = GetLabelText(59)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(11))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue11(sender As Object, e As EventArgs) Handles RadioButton119.CheckedChanged
+        If RadioButton119.Checked Then
+            LastReadText = GetLabelText(59)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(11))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedPointState12(sender As Object, e As EventArgs) Handles btnInv61.Click
+        LastReadText = GetLabelText(60)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 12) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(12))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(12))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedOffValue12(sender As Object, e As EventArgs) Handles RadioButton122.CheckedChanged
+        If RadioButton122.Checked Then
+            LastReadText = GetLabelText(60)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(12))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue12(sender As Object, e As EventArgs) Handles RadioButton121.CheckedChanged
+        If RadioButton121.Checked Then
+            LastReadText = GetLabelText(60)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(12))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedPointState13(sender As Object, e As EventArgs) Handles btnInv62.Click
+        LastReadText = GetLabelText(61)
+        If ideantifyInverce(ChannelIds(_focusedSlot), 13) = "U" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "U", _onValues(13))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_focusedSlot), "I", _defaultValues(13))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+    End Sub
+    Private Sub ApplyFocusedOffValue13(sender As Object, e As EventArgs) Handles RadioButton124.CheckedChanged
+        If RadioButton124.Checked Then
+            LastReadText = GetLabelText(61)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(13))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue13(sender As Object, e As EventArgs) Handles RadioButton123.CheckedChanged
+        If RadioButton123.Checked Then
+            LastReadText = GetLabelText(61)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(13))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOffValue14(sender As Object, e As EventArgs) Handles RadioButton126.CheckedChanged
+        If RadioButton126.Checked Then
+            LastReadText = GetLabelText(62)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "E", _defaultValues(14))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
+            End If
+        End If
+    End Sub
+    Private Sub ApplyFocusedOnValue14(sender As Object, e As EventArgs) Handles RadioButton125.CheckedChanged
+        If RadioButton125.Checked Then
+            LastReadText = GetLabelText(62)
+            ReadAndWritevalueForDI_AI(AddressList(_focusedSlot), "D", _onValues(14))
+            If _statusText = "/" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), ChannelIds(_focusedSlot), _focusedSlot)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_focusedSlot), 0, _focusedSlot)
             End If
         End If
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class frmSetting_TCPIP
     ''' Row used by the slot 14 and 15 controls, while _rowIndex serves slots 0 to 6. An index
     ''' outside either list throws ArgumentOutOfRangeException before anything is written.
     ''' </summary>
-    Dim _primaryRowIndex As Integer
+    Dim _primaryRowIndex As Integer = 3
 
 #End Region
 
@@ -325,6 +325,258 @@ Partial Public Class frmSetting_TCPIP
         End If
     End Sub
 
+    ''' <summary>
+    ''' Items 70 to 78 (row 4, bits 6 to 14) on _rowIndex, in the form of the handlers above; the
+    ''' label index is the item number.
+    ''' </summary>
+    Private Sub RefreshSecondaryChannelSlot6(sender As Object, e As EventArgs) Handles btnInv71.Click
+        LastReadText = GetLabelText(70)
+        If ideantifyInverce(ChannelIds(_rowIndex), 6) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(6))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(6))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub RefreshSecondaryChannelSlot7(sender As Object, e As EventArgs) Handles btnInv72.Click
+        LastReadText = GetLabelText(71)
+        If ideantifyInverce(ChannelIds(_rowIndex), 7) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(7))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(7))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub ApplySecondaryChannelRadio144(sender As Object, e As EventArgs) Handles RadioButton144.CheckedChanged
+        If RadioButton144.Checked Then
+            LastReadText = GetLabelText(71)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(7))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio143(sender As Object, e As EventArgs) Handles RadioButton143.CheckedChanged
+        If RadioButton143.Checked Then
+            LastReadText = GetLabelText(71)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(7))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshSecondaryChannelSlot8(sender As Object, e As EventArgs) Handles btnInv73.Click
+        LastReadText = GetLabelText(72)
+        If ideantifyInverce(ChannelIds(_rowIndex), 8) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(8))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(8))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub ApplySecondaryChannelRadio146(sender As Object, e As EventArgs) Handles RadioButton146.CheckedChanged
+        If RadioButton146.Checked Then
+            LastReadText = GetLabelText(72)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(8))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio145(sender As Object, e As EventArgs) Handles RadioButton145.CheckedChanged
+        If RadioButton145.Checked Then
+            LastReadText = GetLabelText(72)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(8))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshSecondaryChannelSlot9(sender As Object, e As EventArgs) Handles btnInv74.Click
+        LastReadText = GetLabelText(73)
+        If ideantifyInverce(ChannelIds(_rowIndex), 9) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(9))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(9))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub ApplySecondaryChannelRadio148(sender As Object, e As EventArgs) Handles RadioButton148.CheckedChanged
+        If RadioButton148.Checked Then
+            LastReadText = GetLabelText(73)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(9))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio147(sender As Object, e As EventArgs) Handles RadioButton147.CheckedChanged
+        If RadioButton147.Checked Then
+            LastReadText = GetLabelText(73)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(9))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshSecondaryChannelSlot10(sender As Object, e As EventArgs) Handles btnInv75.Click
+        LastReadText = GetLabelText(74)
+        If ideantifyInverce(ChannelIds(_rowIndex), 10) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(10))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(10))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub ApplySecondaryChannelRadio150(sender As Object, e As EventArgs) Handles RadioButton150.CheckedChanged
+        If RadioButton150.Checked Then
+            LastReadText = GetLabelText(74)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(10))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio149(sender As Object, e As EventArgs) Handles RadioButton149.CheckedChanged
+        If RadioButton149.Checked Then
+            LastReadText = GetLabelText(74)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(10))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshSecondaryChannelSlot11(sender As Object, e As EventArgs) Handles btnInv76.Click
+        LastReadText = GetLabelText(75)
+        If ideantifyInverce(ChannelIds(_rowIndex), 11) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(11))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(11))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub ApplySecondaryChannelRadio152(sender As Object, e As EventArgs) Handles RadioButton152.CheckedChanged
+        If RadioButton152.Checked Then
+            LastReadText = GetLabelText(75)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(11))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio151(sender As Object, e As EventArgs) Handles RadioButton151.CheckedChanged
+        If RadioButton151.Checked Then
+            LastReadText = GetLabelText(75)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(11))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshSecondaryChannelSlot12(sender As Object, e As EventArgs) Handles btnInv77.Click
+        LastReadText = GetLabelText(76)
+        If ideantifyInverce(ChannelIds(_rowIndex), 12) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(12))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(12))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub ApplySecondaryChannelRadio154(sender As Object, e As EventArgs) Handles RadioButton154.CheckedChanged
+        If RadioButton154.Checked Then
+            LastReadText = GetLabelText(76)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(12))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio153(sender As Object, e As EventArgs) Handles RadioButton153.CheckedChanged
+        If RadioButton153.Checked Then
+            LastReadText = GetLabelText(76)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(12))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub RefreshSecondaryChannelSlot13(sender As Object, e As EventArgs) Handles btnInv78.Click
+        LastReadText = GetLabelText(77)
+        If ideantifyInverce(ChannelIds(_rowIndex), 13) = "Free" Then
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Free", _onValues(13))
+        Else
+            ReadAndWritevalueForDI_AI(ChannelIds(_rowIndex), "Inverce", _defaultValues(13))
+        End If
+        ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+    End Sub
+    Private Sub ApplySecondaryChannelRadio156(sender As Object, e As EventArgs) Handles RadioButton156.CheckedChanged
+        If RadioButton156.Checked Then
+            LastReadText = GetLabelText(77)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(13))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio155(sender As Object, e As EventArgs) Handles RadioButton155.CheckedChanged
+        If RadioButton155.Checked Then
+            LastReadText = GetLabelText(77)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(13))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio158(sender As Object, e As EventArgs) Handles RadioButton158.CheckedChanged
+        If RadioButton158.Checked Then
+            LastReadText = GetLabelText(78)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _defaultValues(14))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
+    Private Sub ApplySecondaryChannelRadio157(sender As Object, e As EventArgs) Handles RadioButton157.CheckedChanged
+        If RadioButton157.Checked Then
+            LastReadText = GetLabelText(78)
+            ReadAndWritevalueForDI_AI(AddressList(_rowIndex), "MainDiDo", _onValues(14))
+            If _statusText = "TCP-IP" Then
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), ChannelIds(_rowIndex), _rowIndex)
+            Else
+                ColorAnalizLableForEnOrDisOrInv(AddressList(_rowIndex), 0, _rowIndex)
+            End If
+        End If
+    End Sub
 
 #End Region
 

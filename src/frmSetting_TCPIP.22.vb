@@ -5,7 +5,7 @@ Partial Public Class frmSetting_TCPIP
     ''' <summary>
     ''' Row index used by the channel 0 to 6 handlers.
     ''' </summary>
-    Dim SendBtn_intSelect As Integer
+    Dim SendBtn_intSelect As Integer = 5
 
     Private Sub RefreshRow14(ByVal e As Object, ByVal o As EventArgs) Handles btnInv79.Click
         ' Label numbers follow the channel too: 78 for row 14, 79 for row 15, and 80 plus the

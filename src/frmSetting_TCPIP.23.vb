@@ -9,7 +9,7 @@ Partial Public Class frmSetting_TCPIP
     ''' Every handler here reads this, so each one acts on whichever unit is selected when its event
     ''' fires.
     ''' </summary>
-    Private _selectedIndex As Integer
+    Private _selectedIndex As Integer = 5
 
 
     ''' <summary>

@@ -5,7 +5,7 @@ Partial Public Class frmSetting_TCPIP
     ''' GroupIndex1 picks the list entry used for channels 14 and 15. GroupIndex2 picks the entry
     ''' used for channels 0 to 6.
     ''' </summary>
-    Dim GroupIndex1 As Integer
+    Dim GroupIndex1 As Integer = 5
 
     ''' <summary>
     ''' Invert button for channel 14 of the GroupIndex1 entry. The value written depends on what

@@ -338,4 +338,289 @@ Partial Public Class frmSetting_TCPIP
         End If
     End Sub
 
+    ''' <summary>
+    ''' Segments 10 to 14 (ComboBox10 to 14, KeyboardInput120 to 129, Panel610 to 614,
+    ''' chDoubleBit10 to 14) and the first half of segment 15 (ComboBox15, KeyboardInput130, which
+    ''' prefills KeyboardInput131), in the form of segments 5 to 9 above.
+    ''' </summary>
+    Private Sub OnComboBox10SelectionChanged(sender As Object, e As EventArgs) Handles ComboBox10.SelectedIndexChanged
+        If ComboBox10.SelectedIndex > -1 Then
+            Dim selectedItem As Object = ComboBox10.SelectedItem
+            _selectedValue = Convert.ToInt32(selectedItem)
+            CheckValue(_selectedValue)
+
+            If _bitStatus = "" Then
+                LblText.ForeColor = Color.Red
+                LblText.Text = "Get Error !"
+            Else
+                KeyboardInput120.Text = _selectedValue
+                KeyboardInput120.Select()
+                LblText.ForeColor = Color.Green
+                LblText.Text = "Please enter value !"
+            End If
+        End If
+    End Sub
+
+    Private Sub ValidateAndAdvanceFromInput120(sender As Object, e As EventArgs) Handles KeyboardInput120.EnterKeyPressed
+        If KeyboardInput120.Text = _expectedText Then
+            KeyboardInput121.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput120.PLCAddressWriteValue.PLCAddress, KeyboardInput120.Text)
+        Else
+            KeyboardInput121.Text = _selectedValue + 1
+            KeyboardInput121.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput120.PLCAddressWriteValue.PLCAddress, KeyboardInput120.Text)
+        End If
+    End Sub
+
+    Private Sub ConfirmInput121(sender As Object, e As EventArgs) Handles KeyboardInput121.EnterKeyPressed
+        LblText.Text = ""
+        Panel610.BackColor = Color.Green
+        _statusMessage = "Yes"
+        LogModbusAddress(KeyboardInput121.PLCAddressWriteValue.PLCAddress, KeyboardInput121.Text)
+    End Sub
+
+    Private Sub WriteDoubleBitOffsets10(sender As Object, e As EventArgs) Handles chDoubleBit10.CheckedChanged
+        If chDoubleBit10.Checked Then
+            GetModbusTcp().Write(BasicLabel620.PLCAddressValue, -1)
+            GetModbusTcp().Write(BasicLabel621.PLCAddressValue, -1)
+        End If
+    End Sub
+
+    Private Sub OnComboBox11SelectionChanged(sender As Object, e As EventArgs) Handles ComboBox11.SelectedIndexChanged
+        If ComboBox11.SelectedIndex > -1 Then
+            Dim selectedItem As Object = ComboBox11.SelectedItem
+            _selectedValue = Convert.ToInt32(selectedItem)
+            CheckValue(_selectedValue)
+
+            If _bitStatus = "" Then
+                LblText.ForeColor = Color.Red
+                LblText.Text = "Get Error !"
+            Else
+                KeyboardInput122.Text = _selectedValue
+                KeyboardInput122.Select()
+                LblText.ForeColor = Color.Green
+                LblText.Text = "Please enter value !"
+            End If
+        End If
+    End Sub
+
+    Private Sub ValidateAndAdvanceFromInput122(sender As Object, e As EventArgs) Handles KeyboardInput122.EnterKeyPressed
+        If KeyboardInput122.Text = _expectedText Then
+            KeyboardInput123.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput122.PLCAddressWriteValue.PLCAddress, KeyboardInput122.Text)
+        Else
+            KeyboardInput123.Text = _selectedValue + 1
+            KeyboardInput123.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput122.PLCAddressWriteValue.PLCAddress, KeyboardInput122.Text)
+        End If
+    End Sub
+
+    Private Sub ConfirmInput123(sender As Object, e As EventArgs) Handles KeyboardInput123.EnterKeyPressed
+        LblText.Text = ""
+        Panel611.BackColor = Color.Green
+        _statusMessage = "Yes"
+        LogModbusAddress(KeyboardInput123.PLCAddressWriteValue.PLCAddress, KeyboardInput123.Text)
+    End Sub
+
+    Private Sub WriteDoubleBitOffsets11(sender As Object, e As EventArgs) Handles chDoubleBit11.CheckedChanged
+        If chDoubleBit11.Checked Then
+            GetModbusTcp().Write(BasicLabel622.PLCAddressValue, -1)
+            GetModbusTcp().Write(BasicLabel623.PLCAddressValue, -1)
+        End If
+    End Sub
+
+    Private Sub OnComboBox12SelectionChanged(sender As Object, e As EventArgs) Handles ComboBox12.SelectedIndexChanged
+        If ComboBox12.SelectedIndex > -1 Then
+            Dim selectedItem As Object = ComboBox12.SelectedItem
+            _selectedValue = Convert.ToInt32(selectedItem)
+            CheckValue(_selectedValue)
+
+            If _bitStatus = "" Then
+                LblText.ForeColor = Color.Red
+                LblText.Text = "Get Error !"
+            Else
+                KeyboardInput124.Text = _selectedValue
+                KeyboardInput124.Select()
+                LblText.ForeColor = Color.Green
+                LblText.Text = "Please enter value !"
+            End If
+        End If
+    End Sub
+
+    Private Sub ValidateAndAdvanceFromInput124(sender As Object, e As EventArgs) Handles KeyboardInput124.EnterKeyPressed
+        If KeyboardInput124.Text = _expectedText Then
+            KeyboardInput125.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput124.PLCAddressWriteValue.PLCAddress, KeyboardInput124.Text)
+        Else
+            KeyboardInput125.Text = _selectedValue + 1
+            KeyboardInput125.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput124.PLCAddressWriteValue.PLCAddress, KeyboardInput124.Text)
+        End If
+    End Sub
+
+    Private Sub ConfirmInput125(sender As Object, e As EventArgs) Handles KeyboardInput125.EnterKeyPressed
+        LblText.Text = ""
+        Panel612.BackColor = Color.Green
+        _statusMessage = "Yes"
+        LogModbusAddress(KeyboardInput125.PLCAddressWriteValue.PLCAddress, KeyboardInput125.Text)
+    End Sub
+
+    Private Sub WriteDoubleBitOffsets12(sender As Object, e As EventArgs) Handles chDoubleBit12.CheckedChanged
+        If chDoubleBit12.Checked Then
+            GetModbusTcp().Write(BasicLabel624.PLCAddressValue, -1)
+            GetModbusTcp().Write(BasicLabel625.PLCAddressValue, -1)
+        End If
+    End Sub
+
+    Private Sub OnComboBox13SelectionChanged(sender As Object, e As EventArgs) Handles ComboBox13.SelectedIndexChanged
+        If ComboBox13.SelectedIndex > -1 Then
+            Dim selectedItem As Object = ComboBox13.SelectedItem
+            _selectedValue = Convert.ToInt32(selectedItem)
+            CheckValue(_selectedValue)
+
+            If _bitStatus = "" Then
+                LblText.ForeColor = Color.Red
+                LblText.Text = "Get Error !"
+            Else
+                KeyboardInput126.Text = _selectedValue
+                KeyboardInput126.Select()
+                LblText.ForeColor = Color.Green
+                LblText.Text = "Please enter value !"
+            End If
+        End If
+    End Sub
+
+    Private Sub ValidateAndAdvanceFromInput126(sender As Object, e As EventArgs) Handles KeyboardInput126.EnterKeyPressed
+        If KeyboardInput126.Text = _expectedText Then
+            KeyboardInput127.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput126.PLCAddressWriteValue.PLCAddress, KeyboardInput126.Text)
+        Else
+            KeyboardInput127.Text = _selectedValue + 1
+            KeyboardInput127.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput126.PLCAddressWriteValue.PLCAddress, KeyboardInput126.Text)
+        End If
+    End Sub
+
+    Private Sub ConfirmInput127(sender As Object, e As EventArgs) Handles KeyboardInput127.EnterKeyPressed
+        LblText.Text = ""
+        Panel613.BackColor = Color.Green
+        _statusMessage = "Yes"
+        LogModbusAddress(KeyboardInput127.PLCAddressWriteValue.PLCAddress, KeyboardInput127.Text)
+    End Sub
+
+    Private Sub WriteDoubleBitOffsets13(sender As Object, e As EventArgs) Handles chDoubleBit13.CheckedChanged
+        If chDoubleBit13.Checked Then
+            GetModbusTcp().Write(BasicLabel626.PLCAddressValue, -1)
+            GetModbusTcp().Write(BasicLabel627.PLCAddressValue, -1)
+        End If
+    End Sub
+
+    Private Sub OnComboBox14SelectionChanged(sender As Object, e As EventArgs) Handles ComboBox14.SelectedIndexChanged
+        If ComboBox14.SelectedIndex > -1 Then
+            Dim selectedItem As Object = ComboBox14.SelectedItem
+            _selectedValue = Convert.ToInt32(selectedItem)
+            CheckValue(_selectedValue)
+
+            If _bitStatus = "" Then
+                LblText.ForeColor = Color.Red
+                LblText.Text = "Get Error !"
+            Else
+                KeyboardInput128.Text = _selectedValue
+                KeyboardInput128.Select()
+                LblText.ForeColor = Color.Green
+                LblText.Text = "Please enter value !"
+            End If
+        End If
+    End Sub
+
+    Private Sub ValidateAndAdvanceFromInput128(sender As Object, e As EventArgs) Handles KeyboardInput128.EnterKeyPressed
+        If KeyboardInput128.Text = _expectedText Then
+            KeyboardInput129.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput128.PLCAddressWriteValue.PLCAddress, KeyboardInput128.Text)
+        Else
+            KeyboardInput129.Text = _selectedValue + 1
+            KeyboardInput129.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput128.PLCAddressWriteValue.PLCAddress, KeyboardInput128.Text)
+        End If
+    End Sub
+
+    Private Sub ConfirmInput129(sender As Object, e As EventArgs) Handles KeyboardInput129.EnterKeyPressed
+        LblText.Text = ""
+        Panel614.BackColor = Color.Green
+        _statusMessage = "Yes"
+        LogModbusAddress(KeyboardInput129.PLCAddressWriteValue.PLCAddress, KeyboardInput129.Text)
+    End Sub
+
+    Private Sub WriteDoubleBitOffsets14(sender As Object, e As EventArgs) Handles chDoubleBit14.CheckedChanged
+        If chDoubleBit14.Checked Then
+            GetModbusTcp().Write(BasicLabel628.PLCAddressValue, -1)
+            GetModbusTcp().Write(BasicLabel629.PLCAddressValue, -1)
+        End If
+    End Sub
+
+    Private Sub OnComboBox15SelectionChanged(sender As Object, e As EventArgs) Handles ComboBox15.SelectedIndexChanged
+        If ComboBox15.SelectedIndex > -1 Then
+            Dim selectedItem As Object = ComboBox15.SelectedItem
+            _selectedValue = Convert.ToInt32(selectedItem)
+            CheckValue(_selectedValue)
+
+            If _bitStatus = "" Then
+                LblText.ForeColor = Color.Red
+                LblText.Text = "Get Error !"
+            Else
+                KeyboardInput130.Text = _selectedValue
+                KeyboardInput130.Select()
+                LblText.ForeColor = Color.Green
+                LblText.Text = "Please enter value !"
+            End If
+        End If
+    End Sub
+
+    Private Sub ValidateAndAdvanceFromInput130(sender As Object, e As EventArgs) Handles KeyboardInput130.EnterKeyPressed
+        If KeyboardInput130.Text = _expectedText Then
+            KeyboardInput131.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput130.PLCAddressWriteValue.PLCAddress, KeyboardInput130.Text)
+        Else
+            KeyboardInput131.Text = _selectedValue + 1
+            KeyboardInput131.Select()
+            LblText.ForeColor = Color.Green
+            LblText.Text = "Please enter value !"
+            _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput130.PLCAddressWriteValue.PLCAddress, KeyboardInput130.Text)
+        End If
+    End Sub
+
 End Class

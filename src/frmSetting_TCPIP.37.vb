@@ -40,7 +40,7 @@ Partial Public Class frmSetting_TCPIP
         End If
     End Sub
 
-    Private Sub OnPlcConnected(sender As Object, e As PlcComEventArgs)
+    Private Sub OnPlcConnected(sender As Object, e As PlcComEventArgs) Handles ModbusTCP_IP.ConnectionEstablished
         ' This only acts while no blink is running, so repeated connect events during a blink
         ' don't restart it.
         If ConnectState = 0 Then
@@ -53,7 +53,7 @@ Partial Public Class frmSetting_TCPIP
     ''' Each connected event gives one blink over two ticks: the first shows the Connect image, the
     ''' second swaps the image back and resets the counters so the next event can blink again.
     ''' </summary>
-    Private Sub OnConnectTimerTick(sender As Object, e As EventArgs)
+    Private Sub OnConnectTimerTick(sender As Object, e As EventArgs) Handles ConnectionTimer.Tick
 
         If ConnectStatus = FIX_xkLMCvI6h42VCsk Then
             If ConnectState = 1 Then

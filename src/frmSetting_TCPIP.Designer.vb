@@ -3,7 +3,6 @@ Partial Class frmSetting_TCPIP
 
     Friend WithEvents ModbusTCP_IP As AdvancedHMIDrivers.ModbusTCPCom
     Friend WithEvents ConnectionTimer As System.Windows.Forms.Timer
-    Friend WithEvents Timer_Crash As System.Windows.Forms.Timer
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents PanlSetting As System.Windows.Forms.Panel
     Friend WithEvents lblScan As AdvancedHMIControls.BasicLabel

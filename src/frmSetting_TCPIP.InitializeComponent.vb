@@ -7,7 +7,12 @@ Partial Class frmSetting_TCPIP
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container
         Me.ModbusTCP_IP = New AdvancedHMIDrivers.ModbusTCPCom(Me._components)
-        Me.Timer_Crash = New System.Windows.Forms.Timer(Me._components)
+        Me.ConnectionTimer = New System.Windows.Forms.Timer(Me._components)
+        ' The double-bit combos offer the DI channel numbers 0 to 623, as the DI table numbers them.
+        Dim diChannels(623) As Object
+        For i As Integer = 0 To 623
+            diChannels(i) = CStr(i)
+        Next
         Me.Panel1 = New System.Windows.Forms.FlowLayoutPanel
         Me.lblScan = New AdvancedHMIControls.BasicLabel
         Me.Panel2 = New System.Windows.Forms.FlowLayoutPanel
@@ -445,6 +450,7 @@ Partial Class frmSetting_TCPIP
         Me.Label675 = New System.Windows.Forms.Label
         Me.label475 = New System.Windows.Forms.Label
         Me.RadioButton151 = New System.Windows.Forms.RadioButton
+        Me.RadioButton152 = New System.Windows.Forms.RadioButton
         Me.Panel874 = New System.Windows.Forms.FlowLayoutPanel
         Me.btnInv75 = New System.Windows.Forms.Button
         Me.Label674 = New System.Windows.Forms.Label
@@ -1275,6 +1281,33 @@ Partial Class frmSetting_TCPIP
         Me.BasicLabel621 = New AdvancedHMIControls.BasicLabel
         Me.BasicLabel620 = New AdvancedHMIControls.BasicLabel
         Me.Panel609 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Panel610 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Panel611 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Panel612 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Panel613 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Panel614 = New System.Windows.Forms.FlowLayoutPanel
+        Me.chDoubleBit10 = New System.Windows.Forms.CheckBox
+        Me.chDoubleBit11 = New System.Windows.Forms.CheckBox
+        Me.chDoubleBit12 = New System.Windows.Forms.CheckBox
+        Me.chDoubleBit13 = New System.Windows.Forms.CheckBox
+        Me.chDoubleBit14 = New System.Windows.Forms.CheckBox
+        Me.ComboBox10 = New System.Windows.Forms.ComboBox
+        Me.ComboBox11 = New System.Windows.Forms.ComboBox
+        Me.ComboBox12 = New System.Windows.Forms.ComboBox
+        Me.ComboBox13 = New System.Windows.Forms.ComboBox
+        Me.ComboBox14 = New System.Windows.Forms.ComboBox
+        Me.ComboBox15 = New System.Windows.Forms.ComboBox
+        Me.KeyboardInput120 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput121 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput122 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput123 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput124 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput125 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput126 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput127 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput128 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput129 = New AdvancedHMIControls.KeyboardInput
+        Me.KeyboardInput130 = New AdvancedHMIControls.KeyboardInput
         Me.chDoubleBit9 = New System.Windows.Forms.CheckBox
         Me.ComboBox9 = New System.Windows.Forms.ComboBox
         Me.BasicLabel619 = New AdvancedHMIControls.BasicLabel
@@ -2880,6 +2913,7 @@ Partial Class frmSetting_TCPIP
         'cmbBaudRate1
         '
         Me.cmbBaudRate1.Name = "cmbBaudRate1"
+        Me.cmbBaudRate1.Items.AddRange(New Object() {"1200", "9600", "19200", "38400"})
         '
         'Label78
         '
@@ -2898,6 +2932,7 @@ Partial Class frmSetting_TCPIP
         'cmbBaudRate3
         '
         Me.cmbBaudRate3.Name = "cmbBaudRate3"
+        Me.cmbBaudRate3.Items.AddRange(New Object() {"1200", "9600", "19200", "38400"})
         '
         'BasicLabel12
         '
@@ -2934,6 +2969,7 @@ Partial Class frmSetting_TCPIP
         'cmbBaudRate2
         '
         Me.cmbBaudRate2.Name = "cmbBaudRate2"
+        Me.cmbBaudRate2.Items.AddRange(New Object() {"1200", "9600", "19200", "38400"})
         '
         'BasicLabel8
         '
@@ -4647,6 +4683,7 @@ Partial Class frmSetting_TCPIP
         Me.Panel875.Controls.Add(Me.Label675)
         Me.Panel875.Controls.Add(Me.label475)
         Me.Panel875.Controls.Add(Me.RadioButton151)
+        Me.Panel875.Controls.Add(Me.RadioButton152)
         Me.Panel875.Controls.Add(Me.btnInv76)
         Me.Panel875.AutoSize = True
         Me.Panel875.Name = "Panel875"
@@ -4667,6 +4704,10 @@ Partial Class frmSetting_TCPIP
         'RadioButton151
         '
         Me.RadioButton151.Name = "RadioButton151"
+        '
+        'RadioButton152
+        '
+        Me.RadioButton152.Name = "RadioButton152"
         '
         'Panel874
         '
@@ -8892,16 +8933,11 @@ Partial Class frmSetting_TCPIP
         Me.PanlDoubelBits.Controls.Add(Me.Panel607)
         Me.PanlDoubelBits.Controls.Add(Me.Panel608)
         Me.PanlDoubelBits.Controls.Add(Me.Panel609)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel620)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel621)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel622)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel623)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel624)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel625)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel626)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel627)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel628)
-        Me.PanlDoubelBits.Controls.Add(Me.BasicLabel629)
+        Me.PanlDoubelBits.Controls.Add(Me.Panel610)
+        Me.PanlDoubelBits.Controls.Add(Me.Panel611)
+        Me.PanlDoubelBits.Controls.Add(Me.Panel612)
+        Me.PanlDoubelBits.Controls.Add(Me.Panel613)
+        Me.PanlDoubelBits.Controls.Add(Me.Panel614)
         Me.PanlDoubelBits.Controls.Add(Me.Panel615)
         Me.PanlDoubelBits.Controls.Add(Me.Panel616)
         Me.PanlDoubelBits.Controls.Add(Me.Panel617)
@@ -8934,6 +8970,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox23
         '
         Me.ComboBox23.Name = "ComboBox23"
+        Me.ComboBox23.Items.AddRange(diChannels)
         '
         'BasicLabel647
         '
@@ -8976,6 +9013,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox22
         '
         Me.ComboBox22.Name = "ComboBox22"
+        Me.ComboBox22.Items.AddRange(diChannels)
         '
         'BasicLabel645
         '
@@ -9018,6 +9056,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox21
         '
         Me.ComboBox21.Name = "ComboBox21"
+        Me.ComboBox21.Items.AddRange(diChannels)
         '
         'BasicLabel643
         '
@@ -9060,6 +9099,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox20
         '
         Me.ComboBox20.Name = "ComboBox20"
+        Me.ComboBox20.Items.AddRange(diChannels)
         '
         'BasicLabel641
         '
@@ -9102,6 +9142,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox19
         '
         Me.ComboBox19.Name = "ComboBox19"
+        Me.ComboBox19.Items.AddRange(diChannels)
         '
         'BasicLabel639
         '
@@ -9144,6 +9185,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox18
         '
         Me.ComboBox18.Name = "ComboBox18"
+        Me.ComboBox18.Items.AddRange(diChannels)
         '
         'BasicLabel637
         '
@@ -9186,6 +9228,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox17
         '
         Me.ComboBox17.Name = "ComboBox17"
+        Me.ComboBox17.Items.AddRange(diChannels)
         '
         'BasicLabel635
         '
@@ -9228,6 +9271,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox16
         '
         Me.ComboBox16.Name = "ComboBox16"
+        Me.ComboBox16.Items.AddRange(diChannels)
         '
         'BasicLabel633
         '
@@ -9251,9 +9295,176 @@ Partial Class frmSetting_TCPIP
         Me.BasicLabel632.ComComponent = Me.ModbusTCP_IP
         Me.BasicLabel632.Name = "BasicLabel632"
         '
+        'Panel610
+        '
+        Me.Panel610.Controls.Add(Me.chDoubleBit10)
+        Me.Panel610.Controls.Add(Me.ComboBox10)
+        Me.Panel610.Controls.Add(Me.KeyboardInput120)
+        Me.Panel610.Controls.Add(Me.KeyboardInput121)
+        Me.Panel610.Controls.Add(Me.BasicLabel620)
+        Me.Panel610.Controls.Add(Me.BasicLabel621)
+        Me.Panel610.AutoSize = True
+        Me.Panel610.Name = "Panel610"
+        CType(Me.Panel610, System.Windows.Forms.FlowLayoutPanel).WrapContents = False
+        '
+        'chDoubleBit10
+        '
+        Me.chDoubleBit10.Name = "chDoubleBit10"
+        '
+        'ComboBox10
+        '
+        Me.ComboBox10.Name = "ComboBox10"
+        Me.ComboBox10.Items.AddRange(diChannels)
+        '
+        'KeyboardInput120
+        '
+        Me.KeyboardInput120.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput120.Name = "KeyboardInput120"
+        Me.KeyboardInput120.PLCAddressWriteValue.PLCAddress = "41898"
+        '
+        'KeyboardInput121
+        '
+        Me.KeyboardInput121.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput121.Name = "KeyboardInput121"
+        Me.KeyboardInput121.PLCAddressWriteValue.PLCAddress = "41899"
+        '
+        'Panel611
+        '
+        Me.Panel611.Controls.Add(Me.chDoubleBit11)
+        Me.Panel611.Controls.Add(Me.ComboBox11)
+        Me.Panel611.Controls.Add(Me.KeyboardInput122)
+        Me.Panel611.Controls.Add(Me.KeyboardInput123)
+        Me.Panel611.Controls.Add(Me.BasicLabel622)
+        Me.Panel611.Controls.Add(Me.BasicLabel623)
+        Me.Panel611.AutoSize = True
+        Me.Panel611.Name = "Panel611"
+        CType(Me.Panel611, System.Windows.Forms.FlowLayoutPanel).WrapContents = False
+        '
+        'chDoubleBit11
+        '
+        Me.chDoubleBit11.Name = "chDoubleBit11"
+        '
+        'ComboBox11
+        '
+        Me.ComboBox11.Name = "ComboBox11"
+        Me.ComboBox11.Items.AddRange(diChannels)
+        '
+        'KeyboardInput122
+        '
+        Me.KeyboardInput122.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput122.Name = "KeyboardInput122"
+        Me.KeyboardInput122.PLCAddressWriteValue.PLCAddress = "41900"
+        '
+        'KeyboardInput123
+        '
+        Me.KeyboardInput123.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput123.Name = "KeyboardInput123"
+        Me.KeyboardInput123.PLCAddressWriteValue.PLCAddress = "41901"
+        '
+        'Panel612
+        '
+        Me.Panel612.Controls.Add(Me.chDoubleBit12)
+        Me.Panel612.Controls.Add(Me.ComboBox12)
+        Me.Panel612.Controls.Add(Me.KeyboardInput124)
+        Me.Panel612.Controls.Add(Me.KeyboardInput125)
+        Me.Panel612.Controls.Add(Me.BasicLabel624)
+        Me.Panel612.Controls.Add(Me.BasicLabel625)
+        Me.Panel612.AutoSize = True
+        Me.Panel612.Name = "Panel612"
+        CType(Me.Panel612, System.Windows.Forms.FlowLayoutPanel).WrapContents = False
+        '
+        'chDoubleBit12
+        '
+        Me.chDoubleBit12.Name = "chDoubleBit12"
+        '
+        'ComboBox12
+        '
+        Me.ComboBox12.Name = "ComboBox12"
+        Me.ComboBox12.Items.AddRange(diChannels)
+        '
+        'KeyboardInput124
+        '
+        Me.KeyboardInput124.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput124.Name = "KeyboardInput124"
+        Me.KeyboardInput124.PLCAddressWriteValue.PLCAddress = "41902"
+        '
+        'KeyboardInput125
+        '
+        Me.KeyboardInput125.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput125.Name = "KeyboardInput125"
+        Me.KeyboardInput125.PLCAddressWriteValue.PLCAddress = "41903"
+        '
+        'Panel613
+        '
+        Me.Panel613.Controls.Add(Me.chDoubleBit13)
+        Me.Panel613.Controls.Add(Me.ComboBox13)
+        Me.Panel613.Controls.Add(Me.KeyboardInput126)
+        Me.Panel613.Controls.Add(Me.KeyboardInput127)
+        Me.Panel613.Controls.Add(Me.BasicLabel626)
+        Me.Panel613.Controls.Add(Me.BasicLabel627)
+        Me.Panel613.AutoSize = True
+        Me.Panel613.Name = "Panel613"
+        CType(Me.Panel613, System.Windows.Forms.FlowLayoutPanel).WrapContents = False
+        '
+        'chDoubleBit13
+        '
+        Me.chDoubleBit13.Name = "chDoubleBit13"
+        '
+        'ComboBox13
+        '
+        Me.ComboBox13.Name = "ComboBox13"
+        Me.ComboBox13.Items.AddRange(diChannels)
+        '
+        'KeyboardInput126
+        '
+        Me.KeyboardInput126.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput126.Name = "KeyboardInput126"
+        Me.KeyboardInput126.PLCAddressWriteValue.PLCAddress = "41904"
+        '
+        'KeyboardInput127
+        '
+        Me.KeyboardInput127.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput127.Name = "KeyboardInput127"
+        Me.KeyboardInput127.PLCAddressWriteValue.PLCAddress = "41905"
+        '
+        'Panel614
+        '
+        Me.Panel614.Controls.Add(Me.chDoubleBit14)
+        Me.Panel614.Controls.Add(Me.ComboBox14)
+        Me.Panel614.Controls.Add(Me.KeyboardInput128)
+        Me.Panel614.Controls.Add(Me.KeyboardInput129)
+        Me.Panel614.Controls.Add(Me.BasicLabel628)
+        Me.Panel614.Controls.Add(Me.BasicLabel629)
+        Me.Panel614.AutoSize = True
+        Me.Panel614.Name = "Panel614"
+        CType(Me.Panel614, System.Windows.Forms.FlowLayoutPanel).WrapContents = False
+        '
+        'chDoubleBit14
+        '
+        Me.chDoubleBit14.Name = "chDoubleBit14"
+        '
+        'ComboBox14
+        '
+        Me.ComboBox14.Name = "ComboBox14"
+        Me.ComboBox14.Items.AddRange(diChannels)
+        '
+        'KeyboardInput128
+        '
+        Me.KeyboardInput128.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput128.Name = "KeyboardInput128"
+        Me.KeyboardInput128.PLCAddressWriteValue.PLCAddress = "41906"
+        '
+        'KeyboardInput129
+        '
+        Me.KeyboardInput129.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput129.Name = "KeyboardInput129"
+        Me.KeyboardInput129.PLCAddressWriteValue.PLCAddress = "41907"
+        '
         'Panel615
         '
         Me.Panel615.Controls.Add(Me.chDoubleBit15)
+        Me.Panel615.Controls.Add(Me.ComboBox15)
+        Me.Panel615.Controls.Add(Me.KeyboardInput130)
         Me.Panel615.Controls.Add(Me.KeyboardInput131)
         Me.Panel615.Controls.Add(Me.BasicLabel630)
         Me.Panel615.Controls.Add(Me.BasicLabel631)
@@ -9264,6 +9475,17 @@ Partial Class frmSetting_TCPIP
         'chDoubleBit15
         '
         Me.chDoubleBit15.Name = "chDoubleBit15"
+        '
+        'ComboBox15
+        '
+        Me.ComboBox15.Name = "ComboBox15"
+        Me.ComboBox15.Items.AddRange(diChannels)
+        '
+        'KeyboardInput130
+        '
+        Me.KeyboardInput130.ComComponent = Me.ModbusTCP_IP
+        Me.KeyboardInput130.Name = "KeyboardInput130"
+        Me.KeyboardInput130.PLCAddressWriteValue.PLCAddress = "41908"
         '
         'BasicLabel631
         '
@@ -9350,6 +9572,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox9
         '
         Me.ComboBox9.Name = "ComboBox9"
+        Me.ComboBox9.Items.AddRange(diChannels)
         '
         'BasicLabel619
         '
@@ -9392,6 +9615,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox8
         '
         Me.ComboBox8.Name = "ComboBox8"
+        Me.ComboBox8.Items.AddRange(diChannels)
         '
         'BasicLabel617
         '
@@ -9434,6 +9658,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox7
         '
         Me.ComboBox7.Name = "ComboBox7"
+        Me.ComboBox7.Items.AddRange(diChannels)
         '
         'BasicLabel615
         '
@@ -9476,6 +9701,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox6
         '
         Me.ComboBox6.Name = "ComboBox6"
+        Me.ComboBox6.Items.AddRange(diChannels)
         '
         'BasicLabel613
         '
@@ -9518,6 +9744,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox5
         '
         Me.ComboBox5.Name = "ComboBox5"
+        Me.ComboBox5.Items.AddRange(diChannels)
         '
         'BasicLabel611
         '
@@ -9560,6 +9787,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox4
         '
         Me.ComboBox4.Name = "ComboBox4"
+        Me.ComboBox4.Items.AddRange(diChannels)
         '
         'BasicLabel609
         '
@@ -9602,6 +9830,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox3
         '
         Me.ComboBox3.Name = "ComboBox3"
+        Me.ComboBox3.Items.AddRange(diChannels)
         '
         'BasicLabel607
         '
@@ -9644,6 +9873,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox2
         '
         Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Items.AddRange(diChannels)
         '
         'BasicLabel605
         '
@@ -9686,6 +9916,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox1
         '
         Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Items.AddRange(diChannels)
         '
         'BasicLabel603
         '
@@ -9728,6 +9959,7 @@ Partial Class frmSetting_TCPIP
         'ComboBox0
         '
         Me.ComboBox0.Name = "ComboBox0"
+        Me.ComboBox0.Items.AddRange(diChannels)
         '
         'BasicLabel601
         '
