@@ -301,6 +301,7 @@ Public Class frmEventLogTCPIP
                     timerForScan.Start()
                 Else
                     ControlPanel.Enabled = True
+                    panlOpenDialog.Enabled = True
                     timerForScan.Stop()
                     MessageBox.Show("Total Bytes Empty ", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
@@ -319,6 +320,7 @@ Public Class frmEventLogTCPIP
                     timerForScan.Start()
                 Else
                     ControlPanel.Enabled = True
+                    panlOpenDialog.Enabled = True
                     timerForScan.Stop()
                     MessageBox.Show("Total Bytes Empty ", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
@@ -369,7 +371,7 @@ Public Class frmEventLogTCPIP
             Exit Sub
         End If
         mb.Open(rtuURLPort, Convert.ToInt32(mainForm.cmbBaudRate.Text), Convert.ToInt32(mainForm.cmbDatabits.Text), mainForm.setParity(mainForm.cmbParity.Text), mainForm.setStopBits(mainForm.cmbStopBits.Text))
-        If mb.modbusStatus = "Connected" Then
+        If mb.modbusStatus = "open" Then
             lblStatus.Text = "Ok"
         Else
             lblStatus.Text = "Can Not Start"
@@ -771,11 +773,9 @@ Public Class frmEventLogTCPIP
             Dim mi As Byte = Convert.ToByte(s(10))
             Dim iForDoubles As String = CType(DataTypeConversion(mi), String)
 
-            ' These three fields pass through two-digit hex text and are then read back as
-            ' decimal, so byte 0x04 gives 4 and byte 0x10 gives 10. A byte with a hex digit from a
-            ' to f makes the conversion throw, and the Catch drops the whole record.
-            eAlarm.iValidOInvalid = CType(DataTypeConversion(Convert.ToByte(s(12))), UInt16)
-            eAlarm.iType = CType(DataTypeConversion(Convert.ToByte(s(13))), UInt16)
+            ' These three fields pass through two-digit hex text, read back base 16 like the year.
+            eAlarm.iValidOInvalid = Convert.ToUInt16(DataTypeConversion(Convert.ToByte(s(12))), 16)
+            eAlarm.iType = Convert.ToUInt16(DataTypeConversion(Convert.ToByte(s(13))), 16)
 
             If eAlarm.iType = 4 Then
 
@@ -794,7 +794,7 @@ Public Class frmEventLogTCPIP
                 End Select
             End If
 
-            eAlarm.iDescription = CType(DataTypeConversion(Convert.ToByte(s(14))), UInt16)
+            eAlarm.iDescription = Convert.ToUInt16(DataTypeConversion(Convert.ToByte(s(14))), 16)
 
             FillData(eAlarm)
 
@@ -866,9 +866,9 @@ Public Class frmEventLogTCPIP
         If sValues.iSecond.ToString().Length = 6 Then
             _Secound = sValues.iSecond.ToString()
         Else
-            ' Single-digit whole seconds are padded, so 5.25 becomes 05.25. A six-character value
-            ' such as 12.345 is kept as is.
-            Dim arrSec As String() = sValues.iSecond.ToString("###.##", CultureInfo.InvariantCulture).Split(New Char() {"."c})
+            ' Single-digit whole seconds are padded, so 5.25 becomes 05.25 and 30 becomes 30.0. A
+            ' six-character value such as 12.345 is kept as is.
+            Dim arrSec As String() = sValues.iSecond.ToString("0.0#", CultureInfo.InvariantCulture).Split(New Char() {"."c})
             Dim _Second As String = ""
             Dim decimalSec As String = arrSec(1)
             If arrSec(0).Length = 2 Then
@@ -939,6 +939,7 @@ Public Class frmEventLogTCPIP
 
 
         pAIs.Clear()
+        dgvAILog.Rows.Clear()
 
 
         Dim sReader As StreamReader = New StreamReader(fName)
@@ -975,7 +976,7 @@ Public Class frmEventLogTCPIP
             alAI.iValue = Convert.ToUInt16(iSe & iSe1, 16)
 
             iMi = CType(DataTypeConversion(Convert.ToByte(s(4))), String)
-            ii = CType(DataTypeConversion(Convert.ToByte(s(4))), String)
+            ii = CType(DataTypeConversion(Convert.ToByte(s(5))), String)
 
             alAI.iSecond = Convert.ToUInt16(iMi & ii, 16) / 10 / 100
             alAI.iMinute = Convert.ToUInt16(s(6))
@@ -988,7 +989,6 @@ Public Class frmEventLogTCPIP
 
             alAI.iYear = Convert.ToUInt16(iMi & iSe1, 16)
 
-            pAIs.Add(alAI)
             AIFileLog(alAI)
 
         Catch
@@ -1509,7 +1509,7 @@ Public Class frmEventLogTCPIP
 
             'For cmbAll
             Dim FilterValue As String = String.Format(
-                    "[Point No] = '{0}' AND [Type] = '{1}' AND [Time] LIKE '%{2}%' AND [Date] LIKE '%{3}%' AND [State] = '{4}' AND [Status] = '{5}' AND [Description] = '{6}'",
+                    "('{0}' = '' OR [Point No] = '{0}') AND ('{1}' = '' OR [Type] = '{1}') AND [Time] LIKE '%{2}%' AND [Date] LIKE '%{3}%' AND ('{4}' = '' OR [State] = '{4}') AND ('{5}' = '' OR [Status] = '{5}') AND ('{6}' = '' OR [Description] = '{6}')",
                     FilterText(cmbPointNo.Text, False), FilterText(cmbType.Text, False), FilterText(txtTime.Text, True), FilterText(txtDate.Text, True),
                     FilterText(cmbState.Text, False), FilterText(cmbStatus.Text, False), FilterText(cmbDescription.Text, False))
 
@@ -1569,10 +1569,10 @@ Public Class frmEventLogTCPIP
 
     Private Sub CmbFilter(ByVal s As String)
         Dim dataView As DataView = TryCast(dtDILogFiles.DefaultView, DataView)
-        ' Every field is part of the filter. The equality fields compare the whole cell text,
-        ' while time and date match anywhere in the cell.
+        ' Every field is part of the filter; an empty field matches every row. The equality fields
+        ' compare the whole cell text, while time and date match anywhere in the cell.
         Dim FilterValue As String = String.Format(
-                "[Point No] = '{0}' AND [Type] = '{1}' AND [Time] LIKE '%{2}%' AND [Date] LIKE '%{3}%' AND [State] = '{4}' AND [Status] = '{5}' AND [Description] = '{6}'",
+                "('{0}' = '' OR [Point No] = '{0}') AND ('{1}' = '' OR [Type] = '{1}') AND [Time] LIKE '%{2}%' AND [Date] LIKE '%{3}%' AND ('{4}' = '' OR [State] = '{4}') AND ('{5}' = '' OR [Status] = '{5}') AND ('{6}' = '' OR [Description] = '{6}')",
                 FilterText(cmbPointNo.Text, False), FilterText(cmbType.Text, False), FilterText(txtTime.Text, True), FilterText(txtDate.Text, True),
                 FilterText(cmbState.Text, False), FilterText(cmbStatus.Text, False), FilterText(cmbDescription.Text, False))
 

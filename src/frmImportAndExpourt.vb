@@ -49,7 +49,7 @@ Public Class frmImportAndExpourt
 #Region "open form"
     Private Sub frmImportAndExpourt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         My.Forms.Splash.timer = 0
-        If _typeOfConnection = "COM" Then
+        If _typeOfConnection = "Serial" Then
             Try
                 ' While this form is open, the main form's link is set up with an empty port name;
                 ' for TCP it uses port 502 and an empty address. FormClosing sets it up again with
@@ -84,7 +84,7 @@ Public Class frmImportAndExpourt
     Private Sub frmImportAndExpourt_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         My.Forms.MainForm.ConnectionTimer.Start()
         My.Forms.Splash.timer = 0
-        If _typeOfConnection = "COM" Then
+        If _typeOfConnection = "Serial" Then
             Try
                 sp.Close()
 
@@ -114,7 +114,7 @@ Public Class frmImportAndExpourt
             sp.Open(_sPortName, Convert.ToInt32(My.Forms.MainForm.cmbBaudRate.Text), Convert.ToInt32(My.Forms.MainForm.cmbDatabits.Text), My.Forms.MainForm.setParity(My.Forms.MainForm.cmbParity.Text), My.Forms.MainForm.setStopBits(My.Forms.MainForm.cmbStopBits.Text))
             ' Success is decided by matching this exact text; any other text counts as a failed
             ' open.
-            If sp.modbusStatus = "Serial port opened successfully" Then
+            If sp.modbusStatus = "open" Then
                 lbStatus.ForeColor = Color.Green
                 ' getStartEndAddressInData checks for this entry before any register access.
                 lbStatus.Text = StringTable.GetString(3632)
@@ -201,7 +201,7 @@ Public Class frmImportAndExpourt
         lblStartAddress.Text = ""
         lblEndAddress.Text = ""
 
-        If _typeOfConnection = "COM" Then
+        If _typeOfConnection = "Serial" Then
             getStartEndAddressInData()
             If lblStartAddress.Text <> "" And lblEndAddress.Text <> "" Then
                 dataFromModbusToFile = StringTable.GetString(29850)
@@ -235,7 +235,7 @@ Public Class frmImportAndExpourt
         ' Register access starts only when lbStatus shows the connected entry set by comOpen or
         ' ConnectWithStatus.
         If lbStatus.Text = StringTable.GetString(3632) Then
-            If _typeOfConnection = "COM" Then
+            If _typeOfConnection = "Serial" Then
                 Try
                     sp.SendFc3(247, 3, 2, connectRegisters)
                 Catch ex As Exception
@@ -308,7 +308,7 @@ Public Class frmImportAndExpourt
             Else
                 numreg = maxAccessArreg
             End If
-            If _typeOfConnection = "COM" Then
+            If _typeOfConnection = "Serial" Then
                 sp.SendFc3(247, startReg, numreg, connectRegisters)
                 For i = 0 To numreg - 1
                     ss = connectRegisters(i).ToString()
@@ -464,7 +464,7 @@ Public Class frmImportAndExpourt
             Else
                 numreg = maxAccessArreg
             End If
-            If _typeOfConnection = "COM" Then
+            If _typeOfConnection = "Serial" Then
                 sp.SendFc3(247, startReg, numreg, connectRegisters)
                 For i = 0 To numreg - 1
                     Dim ss = connectRegisters(i).ToString()
@@ -570,7 +570,7 @@ Public Class frmImportAndExpourt
                 ' began. ModbusConnectorSend is the cursor into both lists.
                 If ModbusConnectorSend <= listAddressForWriteValues.Count - 1 Then
                     Try
-                        If _typeOfConnection = "COM" Then
+                        If _typeOfConnection = "Serial" Then
                             Dim connectRegisters(0) As Integer
                             Dim values() As Byte = BitConverter.GetBytes(listDifferenceWriteValues(ModbusConnectorSend))
                             sp.SendFc6(247, 0, listAddressForWriteValues(ModbusConnectorSend), values, connectRegisters)
@@ -600,7 +600,7 @@ Public Class frmImportAndExpourt
                     Dim tempValue(1) As Byte
 
                     Try
-                        If _typeOfConnection = "COM" Then
+                        If _typeOfConnection = "Serial" Then
                             Dim connectRegisters(0) As Integer
                             sp.SendFc5(247, 31, buffer, connectRegisters)
                         Else
