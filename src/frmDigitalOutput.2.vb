@@ -45,7 +45,7 @@ Partial Public Class frmDigitalOutput
     ''' window's serial settings with no port name, or TCP port 502 with no IP address, before
     ''' StopComsOnHidden runs.
     ''' </summary>
-    Private Sub OnFormVisibleChanged(sender As Object, e As EventArgs)
+    Private Sub OnFormVisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If _formInitialized = True Then
             If _connectionType = "RTU/COM" Then
                 ' Convert.ToInt32 throws FormatException if the baud rate or data bits text is not
@@ -62,7 +62,7 @@ Partial Public Class frmDigitalOutput
     ''' Both branches stop this form's timer and log the close. Only the "mainForm" path restarts
     ''' the main window's timer and shows it again.
     ''' </summary>
-    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         If SetingOrMainForm = "mainForm" Then
             ConnectionTimer.Stop() : My.Forms.MainForm.ConnectionTimer.Start() : My.Forms.MainForm.Show()
             _logMessage = "Digital Cutput form be closed"
@@ -78,7 +78,7 @@ Partial Public Class frmDigitalOutput
     ''' The buttons are bound to a driver before its settings are applied. Values are loaded before
     ''' the page buttons and display are set up.
     ''' </summary>
-    Private Sub OnConnectionStarted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnConnectionStarted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         LoadOrCreateValues()
         cannectionState(_connectionType)
         If _connectionType = "RTU/COM" Then
@@ -127,11 +127,11 @@ Partial Public Class frmDigitalOutput
         End Select
     End Sub
     ''' <summary>
-    ''' All twelve momentary buttons share one driver, so they always follow the same connection
+    ''' All 24 momentary buttons share one driver, so they always follow the same connection
     ''' type. Any type other than "RTU/COM" selects TCP.
     ''' </summary>
     Public Sub cannectionState(ByVal type As String)
-        Dim buttons() As AdvancedHMIControls.MomentaryButton = {MomentaryButton1, MomentaryButton2, MomentaryButton3, MomentaryButton4, MomentaryButton5, MomentaryButton6, MomentaryButton7, MomentaryButton8, MomentaryButton9, MomentaryButton10, MomentaryButton11, MomentaryButton12}
+        Dim buttons() As AdvancedHMIControls.MomentaryButton = {MomentaryButton1, MomentaryButton2, MomentaryButton3, MomentaryButton4, MomentaryButton5, MomentaryButton6, MomentaryButton7, MomentaryButton8, MomentaryButton9, MomentaryButton10, MomentaryButton11, MomentaryButton12, MomentaryButton13, MomentaryButton14, MomentaryButton15, MomentaryButton16, MomentaryButton17, MomentaryButton18, MomentaryButton19, MomentaryButton20, MomentaryButton21, MomentaryButton22, MomentaryButton23, MomentaryButton24}
         If type = "RTU/COM" Then
             For i As Integer = 0 To buttons.Length - 1
                 buttons(i).ComComponent = GetModbusRtuCom()

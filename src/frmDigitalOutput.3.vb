@@ -11,14 +11,14 @@ Partial Public Class frmDigitalOutput
     Public Sub SetPasswordLabel(ByVal type As String)
         If type = CStr(Language_option(3136)) Then
             lbPasswordLevel1.ComComponent = GetModbusRtuCom()
-            lbPasswordLevel1.ComComponent = GetModbusRtuCom()
+            lbPasswordLevel2.ComComponent = GetModbusRtuCom()
             lbPasswordLevel1.PLCAddressValue = 400002
-            lbPasswordLevel1.PLCAddressValue = 400003
+            lbPasswordLevel2.PLCAddressValue = 400003
         Else
             lbPasswordLevel1.ComComponent = GetModbusTcp()
-            lbPasswordLevel1.ComComponent = GetModbusTcp()
+            lbPasswordLevel2.ComComponent = GetModbusTcp()
             lbPasswordLevel1.PLCAddressValue = 400002
-            lbPasswordLevel1.PLCAddressValue = 400003
+            lbPasswordLevel2.PLCAddressValue = 400003
         End If
     End Sub
 #End Region
@@ -126,10 +126,10 @@ Partial Public Class frmDigitalOutput
         Dim Button() As Button = {Button41, Button42, Button43, Button44, Button45, Button46, Button47, Button48, Button49, Button50, Button51, Button52, Button53, Button54}
         Dim s As Double
         Dim i As Double
-        ' s is a Double. With NumberPage 30 and ItemsPerPage 12, s is 2.5 and the loop runs for i
-        ' = 0 and 1, so two buttons are shown. ItemsPerPage must be above zero and s must not
+        ' s counts the pages after Button40's: NumberPage 30 at 12 a page gives 2, the loop runs
+        ' for i = 0 and 1, so two buttons are shown. ItemsPerPage must be above zero and s must not
         ' exceed 14, or the index leaves the array.
-        s = NumberPage / ItemsPerPage
+        s = (NumberPage - 1) \ ItemsPerPage
 
         For i = 0 To Button.Length - 1
             Button(CInt(i)).Visible = False
@@ -196,7 +196,7 @@ Partial Public Class frmDigitalOutput
 
 #Region "Timer Connection"
 
-    Private Sub HandlePlcStatusUpdate(sender As Object, e As Common.PlcComEventArgs)
+    Private Sub HandlePlcStatusUpdate(sender As Object, e As Common.PlcComEventArgs) Handles ModbusRTU.DataReceived, ModbusTCP_IP.DataReceived
 
         ' The guard stops repeated events from restarting a cycle that is already running.
         If ConnectState = 0 Then
@@ -208,7 +208,7 @@ Partial Public Class frmDigitalOutput
     ''' <summary>
     ''' Same handling as HandlePlcStatusUpdate, so either event starts the indicator cycle.
     ''' </summary>
-    Private Sub HandlePlcConnectStart(sender As Object, e As Common.PlcComEventArgs)
+    Private Sub HandlePlcConnectStart(sender As Object, e As Common.PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished, ModbusTCP_IP.ConnectionEstablished
 
         If ConnectState = 0 Then
             ConnectionStatus = "Erase_Button_Online"
@@ -221,7 +221,7 @@ Partial Public Class frmDigitalOutput
     ''' the other image, so the indicator flashes while events keep arriving. With no events it
     ''' stays on the second image.
     ''' </summary>
-    Private Sub MonitorConnection(sender As Object, e As EventArgs)
+    Private Sub MonitorConnection(sender As Object, e As EventArgs) Handles ConnectionTimer.Tick
 
         If ConnectionStatus = "Erase_Button_Online" Then
             If ConnectState = 1 Then

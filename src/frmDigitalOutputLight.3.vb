@@ -8,7 +8,7 @@ Partial Public Class frmDigitalOutputLight
 
     'Required by the Windows Form Designer
 
-    Private Sub OnFormShown(sender As Object, e As EventArgs)
+    Private Sub OnFormShown(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If _isAuthenticated Then
 
             If _connectionType = StringTable.Value(3136) Then
@@ -22,12 +22,12 @@ Partial Public Class frmDigitalOutputLight
             AdvancedHMIDrivers.Utilities.StopComsOnHidden(_components, Me)
         Else
             ' The first showing only sets the flag. Drivers are reconfigured and comms adjusted
-            ' only on later showings.
+            ' only on later visibility changes, the hiding on close among them.
             _isAuthenticated = True
         End If
     End Sub
 
-    Private Sub OnFormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub OnFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Only this caller had MainForm hidden on load, so only this path restarts its timer and
         ' shows it again.
         If SetingOrMainForm = StringTable.Value(12464) Then
@@ -48,7 +48,7 @@ Partial Public Class frmDigitalOutputLight
         Splash.timer = 0
     End Sub
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles Me.Load
         LoadDataFile()
         ' Controls are bound to the driver matching the connection type before that driver's
         ' settings are filled in below.

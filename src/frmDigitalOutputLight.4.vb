@@ -27,63 +27,63 @@ Partial Public Class frmDigitalOutputLight
     ''' </summary>
     Private Sub SelectPage(ByRef pageText As String)
         Select Case pageText
-            Case "Output 1-14"
+            Case "1-12"
                 _currentPage = 1
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 15-28"
+            Case "13-24"
                 _currentPage = 2
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 29-42"
+            Case "25-36"
                 _currentPage = 3
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 43-56"
+            Case "37-48"
                 _currentPage = 4
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 57-70"
+            Case "49-60"
                 _currentPage = 5
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 71-84"
+            Case "61-72"
                 _currentPage = 6
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 85-98"
+            Case "73-84"
                 _currentPage = 7
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 99-112"
+            Case "85-96"
                 _currentPage = 8
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 113-126"
+            Case "97-108"
                 _currentPage = 9
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 127-140"
+            Case "109-120"
                 _currentPage = 10
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 141-154"
+            Case "121-132"
                 _currentPage = 11
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 155-168"
+            Case "133-144"
                 _currentPage = 12
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 169-182"
+            Case "145-156"
                 _currentPage = 13
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 183-196"
+            Case "157-168"
                 _currentPage = 14
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
-            Case "Output 197-210"
+            Case "169-180"
                 _currentPage = 15
                 RefreshPoints(_currentPage)
                 lblNumperOfDigitalOutputPage.Text = _currentPage
@@ -93,9 +93,9 @@ Partial Public Class frmDigitalOutputLight
     Private Sub ShowButtonRange(ByRef dCount As Integer)
         Dim btn As Button() = New Button() {Button41, Button42, Button43, Button44, Button45, Button46, Button47, Button48, Button49, Button50, Button51, Button52, Button53, Button54}
         Dim match As Double
-        ' Division is floating point, e.g. 36 outputs at 12 per page gives 3 and shows the first
-        ' three page buttons; all are hidden first so a smaller count leaves none stale.
-        match = dCount / _pageSize
+        ' Pages after the first (Button40, always shown), e.g. 36 outputs at 12 per page gives 2
+        ' and shows Button41-42; all are hidden first so a smaller count leaves none stale.
+        match = (dCount - 1) \ _pageSize
         For i = 0 To btn.Length - 1
             btn(i).Visible = False
         Next
@@ -156,7 +156,7 @@ Partial Public Class frmDigitalOutputLight
     End Sub
 
 
-    Private Sub OnPlcCommStarted(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs)
+    Private Sub OnPlcCommStarted(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished, ModbusTCP_IP.ConnectionEstablished
         ' lCounter gates this so only the first comm event after a reset marks success; later
         ' events do nothing until UpdateConnectImage clears it.
         If lCounter = 0 Then
@@ -165,7 +165,7 @@ Partial Public Class frmDigitalOutputLight
         End If
     End Sub
 
-    Private Sub OnPlcCommChanged(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs)
+    Private Sub OnPlcCommChanged(ByVal sender As Object, ByVal e As MfgControl.AdvancedHMI.Drivers.Common.PlcComEventArgs) Handles ModbusRTU.DataReceived, ModbusTCP_IP.DataReceived
         If lCounter = 0 Then
             _connectionStatus = "Communication Success"
             lCounter = 1
@@ -177,7 +177,7 @@ Partial Public Class frmDigitalOutputLight
     ''' switches to the other image and drops to "Communication Fail". The Connect image stays only
     ''' if a comm event reports success again in between.
     ''' </summary>
-    Private Sub UpdateConnectImage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateConnectImage(ByVal sender As Object, ByVal e As EventArgs) Handles ConnectionTimer.Tick
         If _connectionStatus = "Communication Success" Then
             If lCounter = 1 Then
                 _retryCount = _retryCount + 1

@@ -5,7 +5,7 @@ Imports System.IO
 Partial Public Class frmDigitalOutputLight
     Inherits Form
 
-    Private _readBuffer() As String
+    Private _readBuffer(180) As String
 
 
 #Region "FontForm"
@@ -17,80 +17,80 @@ Partial Public Class frmDigitalOutputLight
             MomentaryButton11, MomentaryButton12, MomentaryButton13, MomentaryButton14, MomentaryButton15, MomentaryButton16, MomentaryButton17, MomentaryButton18, MomentaryButton19, MomentaryButton20, MomentaryButton21, MomentaryButton22, MomentaryButton23, MomentaryButton24}
         Select Case BoxName
             Case "MomentaryButton1"
-                ' PLCAddressClick must be numeric or Convert.ToInt32 throws. The logged number is
-                ' one less than the address, so an address of "5" logs 4.
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(0).PLCAddressClick) - 1).ToString + "")
+                ' The number after the address's "Y" less one is logged, so "Y5" logs 4, the row's
+                ' label; any other address form makes Convert.ToInt32 throw.
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(0).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton2"
                 ' Even-numbered buttons log the Digtal label and odd-numbered buttons log the
                 ' Relay label.
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(1).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(1).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton3"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(2).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(2).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton4"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(3).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(3).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton5"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(4).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(4).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton6"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(5).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(5).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton7"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(6).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(6).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton8"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(7).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(7).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton9"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(8).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(8).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton10"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(9).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(9).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton11"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(10).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(10).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton12"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(11).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(11).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton13"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(12).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(12).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton14"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(13).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(13).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton15"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(14).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(14).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton16"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(15).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(15).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton17"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(16).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(16).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton18"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(17).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(17).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton19"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(18).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(18).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton20"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(19).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(19).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton21"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(20).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(20).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton22"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(21).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(21).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton23"
-                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(22).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut + " " + (Convert.ToInt32(AllButton(22).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
             Case "MomentaryButton24"
-                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(23).PLCAddressClick) - 1).ToString + "")
+                WriteLogText(_comPortName, OutPut4 + " " + (Convert.ToInt32(AllButton(23).PLCAddressClick.Substring(1)) - 1).ToString + "")
 
         End Select
 

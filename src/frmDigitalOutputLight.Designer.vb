@@ -1813,7 +1813,7 @@ Partial Class frmDigitalOutputLight
         Me.Button40.Name = "Button40"
         Me.Button40.Size = New System.Drawing.Size(72, 34)
         Me.Button40.TabIndex = 168
-        Me.Button40.Text = "33 - 40"
+        Me.Button40.Text = "1-12"
         Me.Button40.UseVisualStyleBackColor = False
         '
         'Button52
@@ -1825,7 +1825,7 @@ Partial Class frmDigitalOutputLight
         Me.Button52.Name = "Button52"
         Me.Button52.Size = New System.Drawing.Size(72, 34)
         Me.Button52.TabIndex = 182
-        Me.Button52.Text = "249-256"
+        Me.Button52.Text = "145-156"
         Me.Button52.UseVisualStyleBackColor = False
         Me.Button52.Visible = False
         '
@@ -1838,7 +1838,7 @@ Partial Class frmDigitalOutputLight
         Me.Button43.Name = "Button43"
         Me.Button43.Size = New System.Drawing.Size(72, 34)
         Me.Button43.TabIndex = 171
-        Me.Button43.Text = "73-80"
+        Me.Button43.Text = "37-48"
         Me.Button43.UseVisualStyleBackColor = False
         Me.Button43.Visible = False
         '
@@ -1851,7 +1851,7 @@ Partial Class frmDigitalOutputLight
         Me.Button48.Name = "Button48"
         Me.Button48.Size = New System.Drawing.Size(72, 34)
         Me.Button48.TabIndex = 178
-        Me.Button48.Text = "201-224"
+        Me.Button48.Text = "97-108"
         Me.Button48.UseVisualStyleBackColor = False
         Me.Button48.Visible = False
         '
@@ -1864,7 +1864,7 @@ Partial Class frmDigitalOutputLight
         Me.Button45.Name = "Button45"
         Me.Button45.Size = New System.Drawing.Size(72, 34)
         Me.Button45.TabIndex = 173
-        Me.Button45.Text = "116-120"
+        Me.Button45.Text = "61-72"
         Me.Button45.UseVisualStyleBackColor = False
         Me.Button45.Visible = False
         '
@@ -1877,7 +1877,7 @@ Partial Class frmDigitalOutputLight
         Me.Button51.Name = "Button51"
         Me.Button51.Size = New System.Drawing.Size(72, 34)
         Me.Button51.TabIndex = 181
-        Me.Button51.Text = "233-240"
+        Me.Button51.Text = "133-144"
         Me.Button51.UseVisualStyleBackColor = False
         Me.Button51.Visible = False
         '
@@ -1890,7 +1890,7 @@ Partial Class frmDigitalOutputLight
         Me.Button46.Name = "Button46"
         Me.Button46.Size = New System.Drawing.Size(72, 34)
         Me.Button46.TabIndex = 174
-        Me.Button46.Text = "136-144"
+        Me.Button46.Text = "73-84"
         Me.Button46.UseVisualStyleBackColor = False
         Me.Button46.Visible = False
         '
@@ -1903,7 +1903,7 @@ Partial Class frmDigitalOutputLight
         Me.Button41.Name = "Button41"
         Me.Button41.Size = New System.Drawing.Size(72, 34)
         Me.Button41.TabIndex = 169
-        Me.Button41.Text = "41-48"
+        Me.Button41.Text = "13-24"
         Me.Button41.UseVisualStyleBackColor = False
         Me.Button41.Visible = False
         '
@@ -1916,7 +1916,7 @@ Partial Class frmDigitalOutputLight
         Me.Button44.Name = "Button44"
         Me.Button44.Size = New System.Drawing.Size(72, 34)
         Me.Button44.TabIndex = 172
-        Me.Button44.Text = "100-108"
+        Me.Button44.Text = "49-60"
         Me.Button44.UseVisualStyleBackColor = False
         Me.Button44.Visible = False
         '
@@ -1929,7 +1929,7 @@ Partial Class frmDigitalOutputLight
         Me.Button54.Name = "Button54"
         Me.Button54.Size = New System.Drawing.Size(72, 34)
         Me.Button54.TabIndex = 177
-        Me.Button54.Text = "273-280"
+        Me.Button54.Text = "169-180"
         Me.Button54.UseVisualStyleBackColor = False
         Me.Button54.Visible = False
         '
@@ -1942,7 +1942,7 @@ Partial Class frmDigitalOutputLight
         Me.Button47.Name = "Button47"
         Me.Button47.Size = New System.Drawing.Size(72, 34)
         Me.Button47.TabIndex = 175
-        Me.Button47.Text = "152-160"
+        Me.Button47.Text = "85-96"
         Me.Button47.UseVisualStyleBackColor = False
         Me.Button47.Visible = False
         '
@@ -1955,7 +1955,7 @@ Partial Class frmDigitalOutputLight
         Me.Button53.Name = "Button53"
         Me.Button53.Size = New System.Drawing.Size(72, 34)
         Me.Button53.TabIndex = 176
-        Me.Button53.Text = "265-272"
+        Me.Button53.Text = "157-168"
         Me.Button53.UseVisualStyleBackColor = False
         Me.Button53.Visible = False
         '
@@ -1968,7 +1968,7 @@ Partial Class frmDigitalOutputLight
         Me.Button49.Name = "Button49"
         Me.Button49.Size = New System.Drawing.Size(72, 34)
         Me.Button49.TabIndex = 179
-        Me.Button49.Text = "217-224"
+        Me.Button49.Text = "109-120"
         Me.Button49.UseVisualStyleBackColor = False
         Me.Button49.Visible = False
         '
@@ -1981,7 +1981,7 @@ Partial Class frmDigitalOutputLight
         Me.Button50.Name = "Button50"
         Me.Button50.Size = New System.Drawing.Size(72, 34)
         Me.Button50.TabIndex = 180
-        Me.Button50.Text = "225-232"
+        Me.Button50.Text = "121-132"
         Me.Button50.UseVisualStyleBackColor = False
         Me.Button50.Visible = False
         '
@@ -1994,7 +1994,7 @@ Partial Class frmDigitalOutputLight
         Me.Button42.Name = "Button42"
         Me.Button42.Size = New System.Drawing.Size(72, 34)
         Me.Button42.TabIndex = 170
-        Me.Button42.Text = "49-56"
+        Me.Button42.Text = "25-36"
         Me.Button42.UseVisualStyleBackColor = False
         Me.Button42.Visible = False
         '
