@@ -18,7 +18,7 @@ Partial Public Class frmDigitalInput
     ''' then stops communications while the form is hidden. The first activation only sets the flag,
     ''' because the load handler has already configured the link.
     ''' </summary>
-    Private Sub HandleActivated(sender As Object, e As EventArgs)
+    Private Sub HandleActivated(sender As Object, e As EventArgs) Handles Me.Activated
 
         If (_hasActivated) Then
 
@@ -45,7 +45,7 @@ Partial Public Class frmDigitalInput
 
     End Sub
 
-    Private Sub HandleFormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub HandleFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' Only a form opened from the settings screen restarts the main form's worker and shows it
         ' again. Otherwise polling just stops.
@@ -90,7 +90,7 @@ Partial Public Class frmDigitalInput
 
         End Try
     End Sub
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.Load
 
         DB()
         If _connectionType = "RTU" Then

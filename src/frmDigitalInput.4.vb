@@ -6,7 +6,7 @@ Partial Public Class frmDigitalInput
     Inherits System.Windows.Forms.Form
 
 #Region "Declaration"
-    Dim pageNumber As Integer
+    Dim pageNumber As Integer = 1
 #End Region
 
     Private Sub UpdatePageButtons(ByRef Num As Double)
@@ -184,7 +184,7 @@ Partial Public Class frmDigitalInput
         End Select
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles ScanTimer.Tick
         ' This turns off the cross-thread check so the polling thread can set PictureBox images
         ' directly.
         Control.CheckForIllegalCrossThreadCalls = False

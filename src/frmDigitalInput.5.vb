@@ -129,7 +129,7 @@ Partial Public Class frmDigitalInput
         Next
     End Sub
 
-    Private Sub OnPlcCommunicationReady(sender As Object, e As PlcComEventArgs)
+    Private Sub OnPlcCommunicationReady(sender As Object, e As PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished, ModbusTcp.ConnectionEstablished
         ' _errorCount works as a 0/1 flag. Only the first event after a reset sets the status, and
         ' later events are ignored until the timer clears the flag.
         If _errorCount = 0 Then
@@ -138,7 +138,7 @@ Partial Public Class frmDigitalInput
         End If
     End Sub
 
-    Private Sub OnPlcCommunicationRestored(sender As Object, e As PlcComEventArgs)
+    Private Sub OnPlcCommunicationRestored(sender As Object, e As PlcComEventArgs) Handles ModbusRTU.DataReceived, ModbusTcp.DataReceived
         If _errorCount = 0 Then
             ConnectionStatus = ""
             _errorCount = 1
@@ -149,7 +149,7 @@ Partial Public Class frmDigitalInput
     ''' With the flag set, the first tick shows the Connect image. The second tick swaps the image,
     ''' clears the counters and the flag, and sets ReconnectPending.
     ''' </summary>
-    Private Sub OnConnectionTimerTick(sender As Object, e As EventArgs)
+    Private Sub OnConnectionTimerTick(sender As Object, e As EventArgs) Handles ConnectionTimer.Tick
         If ConnectionStatus = "" Then
             If _errorCount = 1 Then
                 ConnectRetryCount += 1
@@ -254,7 +254,7 @@ Partial Public Class frmDigitalInput
 
     Public Sub UpdateTextBox()
         ' Same page offset as ShowPage, so box i holds entry i + Offset of the current tab.
-        Dim Offset As Integer = CurrentTabVisible * PageSize - PageSize
+        Dim Offset As Integer = pageNumber * PageSize - PageSize
         Dim Boxes() As TextBox = {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15, TextBox16, TextBox17, TextBox18, TextBox19, TextBox20, TextBox21, TextBox22, TextBox23, TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30, TextBox31, TextBox32, TextBox33, TextBox34, TextBox35, TextBox36, TextBox37, TextBox38, TextBox39, TextBox40, TextBox41, TextBox42, TextBox43, TextBox44, TextBox45, TextBox46, TextBox47, TextBox48}
         For i As Integer = 0 To Boxes.Length - 1
             ' Only indexes below LoadedLines.Length - 1 are written; boxes past that keep their

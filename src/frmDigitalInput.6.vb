@@ -9,9 +9,9 @@ Partial Public Class frmDigitalInput
     ''' 다이어로그 Data 업데이트
     ''' </summary>
     Public Sub UpdatList(ByVal name As String, ByVal Text As String)
-        ' The first slot on this page is (numcount - 1) * PageSize. For example, numcount 3 with
-        ' PageSize 16 gives 32, so the first case below writes LoadedLines(32).
-        Dim num As Integer = numcount * PageSize - PageSize
+        ' The first slot on this page is (pageNumber - 1) * PageSize. For example, pageNumber 3
+        ' with PageSize 48 gives 96, so the first case below writes LoadedLines(96).
+        Dim num As Integer = pageNumber * PageSize - PageSize
         Dim count As Integer = FileLines.Length
         ' The name is matched against strings looked up from StringTable, so it must equal the
         ' looked-up text exactly. Select Case stops at the first match, so if two lookups return

@@ -14,7 +14,7 @@ Partial Public Class frmDigitalInputLight
     ''' change reapplies the driver settings with a blank port name or IP address, then passes the
     ''' form's components to StopComsOnHidden.
     ''' </summary>
-    Private Sub HandleVisibleChanged(sender As Object, e As EventArgs)
+    Private Sub HandleVisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If _hasLoaded Then
             If _connectionType = StringTable.GetString(3136) Then
                 ModbusRtuComInti("", Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text), MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
@@ -32,7 +32,7 @@ Partial Public Class frmDigitalInputLight
     ''' Both branches stop this form's timers. Only the 12464 mode restarts MainForm's
     ''' ConnectionTimer and shows MainForm, because HidenHomeButton hid it in that mode.
     ''' </summary>
-    Private Sub HandleFormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub HandleFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If SetingOrMainForm = StringTable.GetString(12464) Then
             TimerForScan.Stop()
             ConnectionTimer.Stop()
@@ -54,7 +54,7 @@ Partial Public Class frmDigitalInputLight
         Splash.timer = 0
     End Sub
 
-    Private Sub HandleLoad(sender As Object, e As EventArgs)
+    Private Sub HandleLoad(sender As Object, e As EventArgs) Handles Me.Load
 
         LoadOrCreateDataFile()
         If _connectionType = StringTable.GetString(3136) Then
@@ -63,7 +63,7 @@ Partial Public Class frmDigitalInputLight
             ModbusTCP_IPInti(502, MainForm.txtIP.Text, 247)
         End If
         cannectionState(_connectionType)
-        ShowPageButtons(NumberOfLabel)
+        ShowPageButtons(DigitalInputCount)
         Button100.BackColor = Color.Green
         Me.Text = StringTable.GetString(24338) & _appVersion
 
@@ -188,12 +188,12 @@ Partial Public Class frmDigitalInputLight
         Dim P() As Panel = {Panel1000, Panel1001, Panel1002, Panel1003, Panel1004, Panel1005, Panel1006, Panel1007, Panel1008, Panel1009, Panel1010, Panel1011, Panel1012, Panel1013, Panel1014, Panel1015}
 
         ' Page N starts at (N - 1) * PageSize. With PageSize 16, page 2 numbers its slots 16 to
-        ' 31. Any slot whose index reaches NumberOfLabel is hidden, so the last page can be partly
+        ' 31. Any slot whose index reaches DigitalInputCount is hidden, so the last page can be partly
         ' empty. There are always 16 slots, so pages line up with each other only when PageSize is
         ' 16.
         Dim Index As Integer = (PageNumber * PageSize - PageSize)
         For i As Integer = 0 To L.Length - 1
-            If Index < NumberOfLabel Then
+            If Index < DigitalInputCount Then
                 P(i).Visible = True
                 L(i).Text = Index.ToString
             Else

@@ -13,7 +13,7 @@ Partial Public Class frmDigitalInputLight
 	Public Sub SetBasicLabel(Which As String, _Text As String)
 		' A point name that matches no case changes nothing.
 		Select Case Which
-			Case "Base1"
+			Case "BasicLabel1"
 				' Only the exact text "1" shows BitmapResource07. "0", an empty string or any
 				' other value shows BitmapResource06.
 				If _Text = "1" Then
@@ -21,91 +21,91 @@ Partial Public Class frmDigitalInputLight
 				Else
 					Me.PictureBox1.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Base2"
+			Case "BasicLabel2"
 				If _Text = "1" Then
 					Me.PictureBox2.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox2.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Base3"
+			Case "BasicLabel3"
 				If _Text = "1" Then
 					Me.PictureBox3.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox3.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Base4"
+			Case "BasicLabel4"
 				If _Text = "1" Then
 					Me.PictureBox4.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox4.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Carriage1"
+			Case "BasicLabel5"
 				If _Text = "1" Then
 					Me.PictureBox5.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox5.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Carriage2"
+			Case "BasicLabel6"
 				If _Text = "1" Then
 					Me.PictureBox6.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox6.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Post_Control1"
+			Case "BasicLabel7"
 				If _Text = "1" Then
 					Me.PictureBox7.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox7.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Post_Control2"
+			Case "BasicLabel8"
 				If _Text = "1" Then
 					Me.PictureBox8.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox8.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Post_Control3"
+			Case "BasicLabel9"
 				If _Text = "1" Then
 					Me.PictureBox9.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox9.Image = ImageResources.BitmapResource06()
 				End If
-			Case "manual_down_pb1"
+			Case "BasicLabel10"
 				If _Text = "1" Then
 					Me.PictureBox10.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox10.Image = ImageResources.BitmapResource06()
 				End If
-			Case "manual_down_pb2"
+			Case "BasicLabel11"
 				If _Text = "1" Then
 					Me.PictureBox11.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox11.Image = ImageResources.BitmapResource06()
 				End If
-			Case "hydraulic_jack_guard_closed"
+			Case "BasicLabel12"
 				If _Text = "1" Then
 					Me.PictureBox12.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox12.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Deflector_Up_Limit"
+			Case "BasicLabel13"
 				If _Text = "1" Then
 					Me.PictureBox13.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox13.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Deflector_Down_Limit1"
+			Case "BasicLabel14"
 				If _Text = "1" Then
 					Me.PictureBox14.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox14.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Deflector_Down_Limit2"
+			Case "BasicLabel15"
 				If _Text = "1" Then
 					Me.PictureBox15.Image = ImageResources.BitmapResource07()
 				Else
 					Me.PictureBox15.Image = ImageResources.BitmapResource06()
 				End If
-			Case "Deflector_Down_Limit3"
+			Case "BasicLabel16"
 				If _Text = "1" Then
 					Me.PictureBox16.Image = ImageResources.BitmapResource07()
 				Else

@@ -4,21 +4,21 @@ Partial Public Class frmDigitalInputLight
     Dim TotalAddressCount As Integer
 
     ''' <summary>
-    ''' Takes the page number from fixed positions: a 5-character string uses the single character
-    ''' at index 4, any other length uses the characters at index 4 and 5. A non-digit there makes
+    ''' Takes the page number from fixed positions: a 9-character string ("DI 1 Page") uses the
+    ''' single character at index 3, any other length uses the characters at index 3 and 4. A non-digit there makes
     ''' Convert.ToInt32 throw, and nothing in this method catches it.
     ''' </summary>
     Private Sub SelectPage(ByRef _PageNumber As String)
 
         Dim NumberString As String
 
-        If _PageNumber.Length = 5 Then
-            NumberString = _PageNumber.Chars(4)
+        If _PageNumber.Length = 9 Then
+            NumberString = _PageNumber.Chars(3)
             _currentPage = Convert.ToInt32(NumberString)
 
         Else
             Dim NumberStringTwoDigit As String
-            NumberStringTwoDigit = _PageNumber.Chars(4) & _PageNumber.Chars(5)
+            NumberStringTwoDigit = _PageNumber.Chars(3) & _PageNumber.Chars(4)
             _currentPage = Convert.ToInt32(NumberStringTwoDigit)
 
         End If
@@ -156,9 +156,9 @@ Partial Public Class frmDigitalInputLight
             'that value is incremented in loop
             ArrayIndex = _GetNumberStartFrom + RealAddressStartFrom + 1 + LoopCount  'Adding 1 because address could start at zero
 
-            ' Slots at or beyond TotalAddressCount are hidden. With 40 addresses and PageSize 16,
+            ' Slots at or beyond DigitalInputCount are hidden. With 40 addresses and PageSize 16,
             ' page 3 shows 32 to 39 and hides slots 8 to 15.
-            If RealStringAddress < TotalAddressCount Then 'If current address is less than of total number address then add address
+            If RealStringAddress < DigitalInputCount Then 'If current address is less than of total number address then add address
 
                 PanelArray(LoopCount).Visible = True 'show panel of the label should be visible
                 LabelArray(LoopCount).Text = RealStringAddress.ToString 'show the address of label
@@ -280,14 +280,14 @@ Partial Public Class frmDigitalInputLight
 
     End Sub
 
-    Private Sub OnLabelsLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnLabelsLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
         Dim LabelArray() As Label = {Label100, Label101, Label102, Label103, Label104, Label105, Label106, Label107, Label108, Label109, Label110, Label111, Label112, Label113, Label114, Label115}
 
 
     End Sub
 
-    Private Sub OnLabelsShown(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnLabelsShown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
 
         Dim LabelArray() As Label = {Label100, Label101, Label102, Label103, Label104, Label105, Label106, Label107, Label108, Label109, Label110, Label111, Label112, Label113, Label114, Label115}
 

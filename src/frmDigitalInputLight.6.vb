@@ -10,8 +10,7 @@ Partial Public Class frmDigitalInputLight
     ''' <summary>
     ''' Character i of both strings drives Labels_Array(i), and the array runs from Label115 down,
     ''' so character 0 sets Label115 and character 15 sets Label100. Each input's label comes from
-    ''' an Inv/EN pair: D/D gives "No Connect", E/D gives "ON", and D/E or E/E gives "OFF". Any
-    ''' other character, including lower case, leaves the label unchanged.
+    ''' an Inv/EN bit pair: 0/0 gives "No Connect", 1/0 gives "ON", and 0/1 or 1/1 gives "OFF".
     ''' </summary>
     Public Sub AnalizePer16BitsForDI(ByVal ValueForEN_And_DIS As String, ByVal ValueForInv As String)
         Dim Labels_Array() As Label = {Label115, Label114, Label113, Label112, Label111, Label110, Label109, Label108, Label107, Label106, Label105, Label104, Label103, Label102, Label101, Label100} 'get the labels array
@@ -21,13 +20,13 @@ Partial Public Class frmDigitalInputLight
             ' sixteen characters, or ValueForInv is shorter, the index error is swallowed below
             ' and the labels not yet reached keep their old text.
             For i As Integer = (ValueForEN_And_DIS.Length - 1) To 0 Step -1 'go through every input
-                If ValueForInv(i) = "D" And ValueForEN_And_DIS(i) = "D" Then
+                If ValueForInv(i) = "0" And ValueForEN_And_DIS(i) = "0" Then
                     Labels_Array(i).Text = "No Connect"
-                ElseIf ValueForInv(i) = "D" And ValueForEN_And_DIS(i) = "E" Then
+                ElseIf ValueForInv(i) = "0" And ValueForEN_And_DIS(i) = "1" Then
                     Labels_Array(i).Text = "OFF"
-                ElseIf ValueForInv(i) = "E" And ValueForEN_And_DIS(i) = "D" Then
+                ElseIf ValueForInv(i) = "1" And ValueForEN_And_DIS(i) = "0" Then
                     Labels_Array(i).Text = "ON"
-                ElseIf ValueForInv(i) = "E" And ValueForEN_And_DIS(i) = "E" Then
+                ElseIf ValueForInv(i) = "1" And ValueForEN_And_DIS(i) = "1" Then
                     Labels_Array(i).Text = "OFF"
                 End If
             Next
@@ -36,7 +35,7 @@ Partial Public Class frmDigitalInputLight
         End Try
     End Sub
 
-    Private Sub OnPlcCommStarted(ByVal sender As Object, ByVal e As PlcComEventArgs)
+    Private Sub OnPlcCommStarted(ByVal sender As Object, ByVal e As PlcComEventArgs) Handles ModbusRTU.ConnectionEstablished, ModbusTCP_IP.ConnectionEstablished
 
         ' A start event only arms the blink when the previous one has been consumed by the timer,
         ' so repeated events before the next tick are ignored.
@@ -46,7 +45,7 @@ Partial Public Class frmDigitalInputLight
         End If
 
     End Sub
-    Private Sub OnPlcCommRestarted(ByVal sender As Object, ByVal e As PlcComEventArgs)
+    Private Sub OnPlcCommRestarted(ByVal sender As Object, ByVal e As PlcComEventArgs) Handles ModbusRTU.DataReceived, ModbusTCP_IP.DataReceived
 
         If ConnectionStage = 0 Then
             ConnectionState = "Desconectado"
@@ -61,7 +60,7 @@ Partial Public Class frmDigitalInputLight
     ''' re-arms the event handlers by setting ConnectionStage to 0, and sets ReconnectPending. The
     ''' following tick in "Conectando" shows BitmapResource10 once more and clears the flag.
     ''' </summary>
-    Private Sub OnConnectTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnConnectTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectionTimer.Tick
 
         If ConnectionState = "Desconectado" Then
             If ConnectionStage = 1 Then

@@ -1076,7 +1076,7 @@ Partial Class frmDigitalInputLight
         Me.Button130.Name = "Button130"
         Me.Button130.Size = New System.Drawing.Size(65, 28)
         Me.Button130.TabIndex = 177
-        Me.Button130.Text = "01736"
+        Me.Button130.Text = "DI 31 Page"
         Me.Button130.UseVisualStyleBackColor = False
         '
         'Button135
@@ -1088,7 +1088,7 @@ Partial Class frmDigitalInputLight
         Me.Button135.Name = "Button135"
         Me.Button135.Size = New System.Drawing.Size(65, 28)
         Me.Button135.TabIndex = 182
-        Me.Button135.Text = "02074"
+        Me.Button135.Text = "DI 36 Page"
         Me.Button135.UseVisualStyleBackColor = False
         '
         'Button134
@@ -1100,7 +1100,7 @@ Partial Class frmDigitalInputLight
         Me.Button134.Name = "Button134"
         Me.Button134.Size = New System.Drawing.Size(65, 28)
         Me.Button134.TabIndex = 181
-        Me.Button134.Text = "02064"
+        Me.Button134.Text = "DI 35 Page"
         Me.Button134.UseVisualStyleBackColor = False
         '
         'Button133
@@ -1112,7 +1112,7 @@ Partial Class frmDigitalInputLight
         Me.Button133.Name = "Button133"
         Me.Button133.Size = New System.Drawing.Size(65, 28)
         Me.Button133.TabIndex = 180
-        Me.Button133.Text = "02028"
+        Me.Button133.Text = "DI 34 Page"
         Me.Button133.UseVisualStyleBackColor = False
         '
         'Button132
@@ -1124,7 +1124,7 @@ Partial Class frmDigitalInputLight
         Me.Button132.Name = "Button132"
         Me.Button132.Size = New System.Drawing.Size(65, 28)
         Me.Button132.TabIndex = 179
-        Me.Button132.Text = "01990"
+        Me.Button132.Text = "DI 33 Page"
         Me.Button132.UseVisualStyleBackColor = False
         '
         'Button131
@@ -1136,7 +1136,7 @@ Partial Class frmDigitalInputLight
         Me.Button131.Name = "Button131"
         Me.Button131.Size = New System.Drawing.Size(65, 28)
         Me.Button131.TabIndex = 178
-        Me.Button131.Text = "01954"
+        Me.Button131.Text = "DI 32 Page"
         Me.Button131.UseVisualStyleBackColor = False
         '
         'Button138
@@ -1148,7 +1148,7 @@ Partial Class frmDigitalInputLight
         Me.Button138.Name = "Button138"
         Me.Button138.Size = New System.Drawing.Size(65, 28)
         Me.Button138.TabIndex = 185
-        Me.Button138.Text = "02160"
+        Me.Button138.Text = "DI 39 Page"
         Me.Button138.UseVisualStyleBackColor = False
         '
         'Button137
@@ -1160,7 +1160,7 @@ Partial Class frmDigitalInputLight
         Me.Button137.Name = "Button137"
         Me.Button137.Size = New System.Drawing.Size(65, 28)
         Me.Button137.TabIndex = 184
-        Me.Button137.Text = "02102"
+        Me.Button137.Text = "DI 38 Page"
         Me.Button137.UseVisualStyleBackColor = False
         '
         'Panel30
@@ -1246,7 +1246,7 @@ Partial Class frmDigitalInputLight
         Me.Button107.Name = "Button107"
         Me.Button107.Size = New System.Drawing.Size(65, 28)
         Me.Button107.TabIndex = 154
-        Me.Button107.Text = "01416"
+        Me.Button107.Text = "DI 8 Page"
         Me.Button107.UseVisualStyleBackColor = False
         '
         'Button104
@@ -1258,7 +1258,7 @@ Partial Class frmDigitalInputLight
         Me.Button104.Name = "Button104"
         Me.Button104.Size = New System.Drawing.Size(65, 28)
         Me.Button104.TabIndex = 151
-        Me.Button104.Text = "01292"
+        Me.Button104.Text = "DI 5 Page"
         Me.Button104.UseVisualStyleBackColor = False
         '
         'Button106
@@ -1270,7 +1270,7 @@ Partial Class frmDigitalInputLight
         Me.Button106.Name = "Button106"
         Me.Button106.Size = New System.Drawing.Size(65, 28)
         Me.Button106.TabIndex = 153
-        Me.Button106.Text = "01368"
+        Me.Button106.Text = "DI 7 Page"
         Me.Button106.UseVisualStyleBackColor = False
         '
         'Panel19
@@ -1323,7 +1323,7 @@ Partial Class frmDigitalInputLight
         Me.Button105.Name = "Button105"
         Me.Button105.Size = New System.Drawing.Size(65, 28)
         Me.Button105.TabIndex = 152
-        Me.Button105.Text = "01306"
+        Me.Button105.Text = "DI 6 Page"
         Me.Button105.UseVisualStyleBackColor = False
         '
         'Label207
@@ -1346,7 +1346,7 @@ Partial Class frmDigitalInputLight
         Me.Button103.Name = "Button103"
         Me.Button103.Size = New System.Drawing.Size(65, 28)
         Me.Button103.TabIndex = 150
-        Me.Button103.Text = "01266"
+        Me.Button103.Text = "DI 4 Page"
         Me.Button103.UseVisualStyleBackColor = False
         '
         'panlButton
@@ -1405,7 +1405,7 @@ Partial Class frmDigitalInputLight
         Me.Button136.Name = "Button136"
         Me.Button136.Size = New System.Drawing.Size(65, 28)
         Me.Button136.TabIndex = 183
-        Me.Button136.Text = "02122"
+        Me.Button136.Text = "DI 37 Page"
         Me.Button136.UseVisualStyleBackColor = False
         '
         'Button129
@@ -1417,7 +1417,7 @@ Partial Class frmDigitalInputLight
         Me.Button129.Name = "Button129"
         Me.Button129.Size = New System.Drawing.Size(65, 28)
         Me.Button129.TabIndex = 176
-        Me.Button129.Text = "01834"
+        Me.Button129.Text = "DI 30 Page"
         Me.Button129.UseVisualStyleBackColor = False
         '
         'Button128
@@ -1429,7 +1429,7 @@ Partial Class frmDigitalInputLight
         Me.Button128.Name = "Button128"
         Me.Button128.Size = New System.Drawing.Size(65, 28)
         Me.Button128.TabIndex = 175
-        Me.Button128.Text = "01816"
+        Me.Button128.Text = "DI 29 Page"
         Me.Button128.UseVisualStyleBackColor = False
         '
         'Button112
@@ -1441,7 +1441,7 @@ Partial Class frmDigitalInputLight
         Me.Button112.Name = "Button112"
         Me.Button112.Size = New System.Drawing.Size(65, 28)
         Me.Button112.TabIndex = 167
-        Me.Button112.Text = "01390"
+        Me.Button112.Text = "DI 13 Page"
         Me.Button112.UseVisualStyleBackColor = False
         '
         'Button108
@@ -1453,7 +1453,7 @@ Partial Class frmDigitalInputLight
         Me.Button108.Name = "Button108"
         Me.Button108.Size = New System.Drawing.Size(65, 28)
         Me.Button108.TabIndex = 163
-        Me.Button108.Text = "01408"
+        Me.Button108.Text = "DI 9 Page"
         Me.Button108.UseVisualStyleBackColor = False
         '
         'Button127
@@ -1465,7 +1465,7 @@ Partial Class frmDigitalInputLight
         Me.Button127.Name = "Button127"
         Me.Button127.Size = New System.Drawing.Size(65, 28)
         Me.Button127.TabIndex = 174
-        Me.Button127.Text = "01800"
+        Me.Button127.Text = "DI 28 Page"
         Me.Button127.UseVisualStyleBackColor = False
         '
         'Button115
@@ -1477,7 +1477,7 @@ Partial Class frmDigitalInputLight
         Me.Button115.Name = "Button115"
         Me.Button115.Size = New System.Drawing.Size(65, 28)
         Me.Button115.TabIndex = 157
-        Me.Button115.Text = "01934"
+        Me.Button115.Text = "DI 16 Page"
         Me.Button115.UseVisualStyleBackColor = False
         '
         'Button111
@@ -1489,7 +1489,7 @@ Partial Class frmDigitalInputLight
         Me.Button111.Name = "Button111"
         Me.Button111.Size = New System.Drawing.Size(65, 28)
         Me.Button111.TabIndex = 166
-        Me.Button111.Text = "01430"
+        Me.Button111.Text = "DI 12 Page"
         Me.Button111.UseVisualStyleBackColor = False
         '
         'Button126
@@ -1501,7 +1501,7 @@ Partial Class frmDigitalInputLight
         Me.Button126.Name = "Button126"
         Me.Button126.Size = New System.Drawing.Size(65, 28)
         Me.Button126.TabIndex = 173
-        Me.Button126.Text = "01754"
+        Me.Button126.Text = "DI 27 Page"
         Me.Button126.UseVisualStyleBackColor = False
         '
         'Button120
@@ -1513,7 +1513,7 @@ Partial Class frmDigitalInputLight
         Me.Button120.Name = "Button120"
         Me.Button120.Size = New System.Drawing.Size(65, 28)
         Me.Button120.TabIndex = 162
-        Me.Button120.Text = "01796"
+        Me.Button120.Text = "DI 21 Page"
         Me.Button120.UseVisualStyleBackColor = False
         '
         'Button119
@@ -1525,7 +1525,7 @@ Partial Class frmDigitalInputLight
         Me.Button119.Name = "Button119"
         Me.Button119.Size = New System.Drawing.Size(65, 28)
         Me.Button119.TabIndex = 161
-        Me.Button119.Text = "02214"
+        Me.Button119.Text = "DI 20 Page"
         Me.Button119.UseVisualStyleBackColor = False
         '
         'Button125
@@ -1537,7 +1537,7 @@ Partial Class frmDigitalInputLight
         Me.Button125.Name = "Button125"
         Me.Button125.Size = New System.Drawing.Size(65, 28)
         Me.Button125.TabIndex = 172
-        Me.Button125.Text = "01724"
+        Me.Button125.Text = "DI 26 Page"
         Me.Button125.UseVisualStyleBackColor = False
         '
         'Button118
@@ -1549,7 +1549,7 @@ Partial Class frmDigitalInputLight
         Me.Button118.Name = "Button118"
         Me.Button118.Size = New System.Drawing.Size(65, 28)
         Me.Button118.TabIndex = 160
-        Me.Button118.Text = "02162"
+        Me.Button118.Text = "DI 19 Page"
         Me.Button118.UseVisualStyleBackColor = False
         '
         'Button117
@@ -1561,7 +1561,7 @@ Partial Class frmDigitalInputLight
         Me.Button117.Name = "Button117"
         Me.Button117.Size = New System.Drawing.Size(65, 28)
         Me.Button117.TabIndex = 159
-        Me.Button117.Text = "02136"
+        Me.Button117.Text = "DI 18 Page"
         Me.Button117.UseVisualStyleBackColor = False
         '
         'Button124
@@ -1573,7 +1573,7 @@ Partial Class frmDigitalInputLight
         Me.Button124.Name = "Button124"
         Me.Button124.Size = New System.Drawing.Size(65, 28)
         Me.Button124.TabIndex = 171
-        Me.Button124.Text = "01742"
+        Me.Button124.Text = "DI 25 Page"
         Me.Button124.UseVisualStyleBackColor = False
         '
         'Button116
@@ -1585,7 +1585,7 @@ Partial Class frmDigitalInputLight
         Me.Button116.Name = "Button116"
         Me.Button116.Size = New System.Drawing.Size(65, 28)
         Me.Button116.TabIndex = 158
-        Me.Button116.Text = "02108"
+        Me.Button116.Text = "DI 17 Page"
         Me.Button116.UseVisualStyleBackColor = False
         '
         'Button101
@@ -1597,7 +1597,7 @@ Partial Class frmDigitalInputLight
         Me.Button101.Name = "Button101"
         Me.Button101.Size = New System.Drawing.Size(65, 28)
         Me.Button101.TabIndex = 148
-        Me.Button101.Text = "01130"
+        Me.Button101.Text = "DI 2 Page"
         Me.Button101.UseVisualStyleBackColor = False
         '
         'Button123
@@ -1609,7 +1609,7 @@ Partial Class frmDigitalInputLight
         Me.Button123.Name = "Button123"
         Me.Button123.Size = New System.Drawing.Size(65, 28)
         Me.Button123.TabIndex = 170
-        Me.Button123.Text = "01706"
+        Me.Button123.Text = "DI 24 Page"
         Me.Button123.UseVisualStyleBackColor = False
         '
         'Button114
@@ -1621,7 +1621,7 @@ Partial Class frmDigitalInputLight
         Me.Button114.Name = "Button114"
         Me.Button114.Size = New System.Drawing.Size(65, 28)
         Me.Button114.TabIndex = 156
-        Me.Button114.Text = "01372"
+        Me.Button114.Text = "DI 15 Page"
         Me.Button114.UseVisualStyleBackColor = False
         '
         'Button113
@@ -1633,7 +1633,7 @@ Partial Class frmDigitalInputLight
         Me.Button113.Name = "Button113"
         Me.Button113.Size = New System.Drawing.Size(65, 28)
         Me.Button113.TabIndex = 155
-        Me.Button113.Text = "01362"
+        Me.Button113.Text = "DI 14 Page"
         Me.Button113.UseVisualStyleBackColor = False
         '
         'Button122
@@ -1645,7 +1645,7 @@ Partial Class frmDigitalInputLight
         Me.Button122.Name = "Button122"
         Me.Button122.Size = New System.Drawing.Size(65, 28)
         Me.Button122.TabIndex = 169
-        Me.Button122.Text = "01688"
+        Me.Button122.Text = "DI 23 Page"
         Me.Button122.UseVisualStyleBackColor = False
         '
         'Button110
@@ -1657,7 +1657,7 @@ Partial Class frmDigitalInputLight
         Me.Button110.Name = "Button110"
         Me.Button110.Size = New System.Drawing.Size(65, 28)
         Me.Button110.TabIndex = 165
-        Me.Button110.Text = "01414"
+        Me.Button110.Text = "DI 11 Page"
         Me.Button110.UseVisualStyleBackColor = False
         '
         'Button102
@@ -1669,7 +1669,7 @@ Partial Class frmDigitalInputLight
         Me.Button102.Name = "Button102"
         Me.Button102.Size = New System.Drawing.Size(65, 28)
         Me.Button102.TabIndex = 149
-        Me.Button102.Text = "01138"
+        Me.Button102.Text = "DI 3 Page"
         Me.Button102.UseVisualStyleBackColor = False
         '
         'Button121
@@ -1681,7 +1681,7 @@ Partial Class frmDigitalInputLight
         Me.Button121.Name = "Button121"
         Me.Button121.Size = New System.Drawing.Size(65, 28)
         Me.Button121.TabIndex = 168
-        Me.Button121.Text = "01672"
+        Me.Button121.Text = "DI 22 Page"
         Me.Button121.UseVisualStyleBackColor = False
         '
         'Button100
@@ -1693,7 +1693,7 @@ Partial Class frmDigitalInputLight
         Me.Button100.Name = "Button100"
         Me.Button100.Size = New System.Drawing.Size(65, 28)
         Me.Button100.TabIndex = 147
-        Me.Button100.Text = "01122"
+        Me.Button100.Text = "DI 1 Page"
         Me.Button100.UseVisualStyleBackColor = False
         '
         'Button109
@@ -1705,7 +1705,7 @@ Partial Class frmDigitalInputLight
         Me.Button109.Name = "Button109"
         Me.Button109.Size = New System.Drawing.Size(65, 28)
         Me.Button109.TabIndex = 164
-        Me.Button109.Text = "01402"
+        Me.Button109.Text = "DI 10 Page"
         Me.Button109.UseVisualStyleBackColor = False
         '
         'BasicLabel8

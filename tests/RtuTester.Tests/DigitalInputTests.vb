@@ -1,0 +1,273 @@
+Imports System.Reflection
+Imports MfgControl.AdvancedHMI
+Imports MfgControl.AdvancedHMI.Drivers
+Imports AdvancedHMIControls
+
+''' <summary>
+''' The digital input pages: frmDigitalInputLight as MainForm's DI button opens it (Modbus TCP, port 502, on
+''' MainForm's IP), frmDigitalInput as the serial settings page's DI button opens it (TCP on MainForm's IP and port).
+''' </summary>
+Public Class DigitalInputTests
+    Implements IDisposable
+
+    Private ReadOnly _connection As String = Instance(Of MainForm)().TypeOfConnection
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Instance(Of MainForm)().TypeOfConnection = _connection
+    End Sub
+
+    Private Shared Function Instance(Of T As Form)() As T
+        Dim project = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject")
+        Dim forms = project.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    Private Shared Function Ctl(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Function MainTimer(main As MainForm) As Timer
+        Return CType(GetType(MainForm).GetProperty("ConnectionTimer", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), Timer)
+    End Function
+
+    ''' <summary>MainForm shown, on TCP to 127.0.0.1 with the device's input count, in the view its connection sets (page buttons enabled).</summary>
+    Private Shared Function ConnectedMain(inputs As String, Optional port As Integer = 502) As MainForm
+        Dim main = Instance(Of MainForm)()
+        main.Show()
+        Ctl(Of TextBox)(main, "txtIP").Text = "127.0.0.1"
+        Ctl(Of TextBox)(main, "txtPort").Text = port.ToString()
+        Ctl(Of BasicLabel)(main, "lblDI").Value = inputs
+        Ctl(Of Label)(main, "lblSituationConnection").Text = StringTable.GetString(195466)
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' Clicks MainForm's DI button and runs body on the page it opens (modal), then closes the page if body left it
+    ''' open. Its Load stops at the first page, named by a hidden string; that error is caught as the program's handler would.
+    ''' </summary>
+    Private Shared Sub InLightPage(main As MainForm, body As Action(Of frmDigitalInputLight))
+        Dim failure As Exception = Nothing
+        Dim loadErrors As New List(Of Exception)
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) loadErrors.Add(e.Exception)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of frmDigitalInputLight)().FirstOrDefault()
+                                   If f Is Nothing OrElse Not f.Visible Then Return
+                                   timer.Stop()
+                                   Try
+                                       body(f)
+                                   Catch ex As Exception
+                                       failure = ex
+                                   End Try
+                                   If Not f.IsDisposed Then f.Close()
+                               End Sub
+        AddHandler Application.ThreadException, onError
+        Try
+            timer.Start()
+            Ctl(Of Button)(main, "btnDigitalInput").PerformClick()
+            Assert.True(TestDevice.WaitFor(Function() Not timer.Enabled), "the page did not open")
+        Finally
+            RemoveHandler Application.ThreadException, onError
+            timer.Dispose()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(loadErrors.All(Function(e) TypeOf e Is FormatException))
+    End Sub
+
+    Private Shared Sub PressEnter(box As TextBox, text As String)
+        box.Text = text
+        GetType(TextBox).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    <Fact>
+    Public Sub LightPageOpensOnMainFormsConnectionWithAButtonPerSixteenInputs()
+        Using d As New TestDevice(502)
+            InLightPage(ConnectedMain("20"), Sub(f)
+                                                 Dim driver = CType(Ctl(Of BasicLabel)(f, "BasicLabel1").ComComponent, ModbusTCP)
+                                                 Assert.Equal("127.0.0.1", driver.IPAddress)
+                                                 Assert.Equal(502, CInt(driver.TcpipPort))
+                                                 Assert.True(Ctl(Of Button)(f, "Button101").Visible)
+                                                 Assert.False(Ctl(Of Button)(f, "Button102").Visible)
+                                             End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LightPageButtonsShowTheirRowsAndAddresses()
+        Using d As New TestDevice(502)
+            InLightPage(ConnectedMain("200"), Sub(f)
+                                                  Ctl(Of Button)(f, "Button111").PerformClick()
+                                                  Assert.Equal("12", Ctl(Of Label)(f, "lblNumberOfPage").Text)
+                                                  Assert.Equal("176", Ctl(Of Label)(f, "Label200").Text)
+                                                  Assert.Equal("10177", Ctl(Of BasicLabel)(f, "BasicLabel1").PLCAddressValue)
+                                                  Assert.False(Ctl(Of Button)(f, "Button113").Visible)
+                                                  Ctl(Of Button)(f, "Button112").PerformClick()
+                                                  Assert.Equal("199", Ctl(Of Label)(f, "Label207").Text)
+                                                  Assert.True(Ctl(Of Panel)(f, "Panel1007").Visible)
+                                                  Assert.False(Ctl(Of Panel)(f, "Panel1008").Visible)
+                                                  Assert.Equal("0", Ctl(Of BasicLabel)(f, "BasicLabel9").PLCAddressValue)
+                                              End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LightPageShowsEachInputAndItsStatusAsTheDeviceHoldsThem()
+        Dim device As New TestDevice(502, "10001=1", "10003=1", "10017=1", "40086=5", "40125=3")
+        Try
+            InLightPage(ConnectedMain("20"), Sub(f)
+                                                 Dim value = Function(n As Integer) Ctl(Of BasicLabel)(f, "BasicLabel" & n).Text
+                                                 Dim light = Ctl(Of PictureBox)(f, "PictureBox1")
+                                                 Ctl(Of Button)(f, "Button100").PerformClick()
+                                                 Assert.True(TestDevice.WaitFor(Function() value(1) = "1" AndAlso value(2) = "0" AndAlso value(3) = "1"))
+                                                 Assert.Equal({"OFF", "ON", "OFF", "No Connect"}, {100, 101, 102, 103}.Select(Function(n) Ctl(Of Label)(f, "Label" & n).Text))
+                                                 ' Input 16 is on as input 0 was: its light is set again on page 2.
+                                                 Ctl(Of Button)(f, "Button101").PerformClick()
+                                                 Dim cleared = light.Image
+                                                 Assert.True(TestDevice.WaitFor(Function() value(1) = "1" AndAlso light.Image IsNot cleared))
+                                                 device.Dispose()
+                                                 device = New TestDevice(502, "10018=1")
+                                                 Assert.True(TestDevice.WaitFor(Function() value(1) = "0" AndAlso value(2) = "1"))
+                                             End Sub)
+        Finally
+            device.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LightPagePollsAtTheChosenTime()
+        Using d As New TestDevice(502)
+            InLightPage(ConnectedMain("20"), Sub(f)
+                                                 Dim driver = CType(Ctl(Of BasicLabel)(f, "BasicLabel1").ComComponent, DriverBase)
+                                                 Ctl(Of ComboBox)(f, "cmbTime").SelectedIndex = 3
+                                                 Assert.Equal(5000, driver.PollRateOverride)
+                                                 Ctl(Of ComboBox)(f, "cmbTime").SelectedIndex = 0
+                                                 Assert.Equal(2000, driver.PollRateOverride)
+                                             End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LightPageSavesChannelNamesAndReadsThemBack()
+        Dim name = "DI17 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using d As New TestDevice(502)
+            Dim main = ConnectedMain("40")
+            InLightPage(main, Sub(f)
+                                  Ctl(Of Button)(f, "Button101").PerformClick()
+                                  PressEnter(Ctl(Of TextBox)(f, "TextBox101"), name)
+                              End Sub)
+            InLightPage(main, Sub(f)
+                                  Ctl(Of Button)(f, "Button100").PerformClick()
+                                  Assert.NotEqual(name, Ctl(Of TextBox)(f, "TextBox101").Text)
+                                  Ctl(Of Button)(f, "Button101").PerformClick()
+                                  Assert.Equal(name, Ctl(Of TextBox)(f, "TextBox101").Text)
+                              End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LightPageBlinksTheConnectionIconWhileTheDeviceAnswers()
+        Using d As New TestDevice(502, "10001=1")
+            InLightPage(ConnectedMain("20"), Sub(f)
+                                                 Dim icon = Ctl(Of PictureBox)(f, "imgConnect")
+                                                 Dim before = icon.Image
+                                                 Ctl(Of Button)(f, "Button100").PerformClick()
+                                                 Assert.True(TestDevice.WaitFor(Function() icon.Image IsNot before, 4000))
+                                             End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LightPageHomeGoesBackToMainForm()
+        Using d As New TestDevice(502)
+            Dim main = ConnectedMain("20")
+            Dim page As frmDigitalInputLight = Nothing
+            InLightPage(main, Sub(f)
+                                  page = f
+                                  Assert.False(MainTimer(main).Enabled)
+                                  Ctl(Of Button)(f, "btnHome").PerformClick()
+                              End Sub)
+            Assert.False(page.Visible)
+            Assert.True(main.Visible)
+            Assert.True(MainTimer(main).Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' frmSetting_Serial as MainForm opens it on Splash's serial choice, and frmDigitalInput from its DI button. The page
+    ''' takes MainForm's TCP address, as its connection type never reads "RTU".
+    ''' </summary>
+    Private Shared Function OpenPlainPage(port As Integer, inputs As String, ByRef settings As frmSetting_Serial) As frmDigitalInput
+        Dim main = ConnectedMain(inputs, port)
+        main.TypeOfConnection = "Serial"
+        settings = New frmSetting_Serial()
+        settings.Show()
+        Dim loadError As Exception = Nothing
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) loadError = e.Exception
+        AddHandler Application.ThreadException, onError
+        Try
+            Ctl(Of Button)(settings, "btnDigitalInput").PerformClick()
+        Finally
+            RemoveHandler Application.ThreadException, onError
+        End Try
+        Dim f = Application.OpenForms.OfType(Of frmDigitalInput)().Single()
+        If loadError IsNot Nothing Then f.Close() : settings.Close() : Throw New Exception("the page failed to load", loadError)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub PlainPageOpensWithPagesRowsAndNames()
+        Using d As New TestDevice(0)
+            Dim settings As frmSetting_Serial = Nothing
+            Dim f = OpenPlainPage(d.Port, "60", settings)
+            Try
+                Assert.True(Ctl(Of Button)(f, "Button101").Visible)
+                Assert.False(Ctl(Of Button)(f, "Butto102").Visible)
+                Assert.Equal("22", Ctl(Of TextBox)(f, "TextBox1").Text)
+                Ctl(Of Button)(f, "Button101").PerformClick()
+                Assert.Equal("48", Ctl(Of Label)(f, "Label200").Text)
+                Assert.True(Ctl(Of Panel)(f, "Panel1011").Visible)
+                Assert.False(Ctl(Of Panel)(f, "Panel1012").Visible)
+                Assert.Equal("", Ctl(Of TextBox)(f, "TextBox1").Text)
+            Finally
+                f.Close()
+                settings.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlainPageScansThePointsOfThePageAtTheChosenTime()
+        Using d As New TestDevice(0, "10001=1", "10005=1")
+            Dim settings As frmSetting_Serial = Nothing
+            Dim f = OpenPlainPage(d.Port, "5", settings)
+            Try
+                Ctl(Of Button)(f, "Button100").PerformClick()
+                Ctl(Of ComboBox)(f, "cmbTime").SelectedIndex = 0
+                Dim reset = Enumerable.Range(1, 6).Select(Function(n) Ctl(Of PictureBox)(f, "PictureBox" & n).Image).ToList()
+                Dim shown = Function(n As Integer) Ctl(Of PictureBox)(f, "PictureBox" & n).Image IsNot reset(n - 1)
+                Assert.True(TestDevice.WaitFor(Function() Enumerable.Range(1, 5).All(shown), 4000))
+                Assert.False(shown(6))
+            Finally
+                f.Close()
+                settings.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlainPageHasNoHomeButtonAndClosesBackToTheSettingsPage()
+        Using d As New TestDevice(0)
+            Dim settings As frmSetting_Serial = Nothing
+            Dim f = OpenPlainPage(d.Port, "20", settings)
+            Try
+                Assert.False(Ctl(Of Button)(f, "FormChangeButton1").Enabled)
+                f.Close()
+                Assert.True(f.IsDisposed)
+                Assert.True(settings.Visible)
+            Finally
+                settings.Close()
+            End Try
+        End Using
+    End Sub
+
+End Class
