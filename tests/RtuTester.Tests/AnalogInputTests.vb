@@ -6,13 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class AnalogInputTests
 
-    ''' <summary>The program's default instance of a form (My.Forms.X), the one its forms read.</summary>
-    Private Shared Function DefaultForm(Of T As Form)() As T
-        Dim project = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject")
-        Dim forms = project.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
-    End Function
-
     ''' <summary>MainForm shown and connected (TCP) to the device, which reports this many analog inputs.</summary>
     Private Shared Function ConnectedMain(port As Integer, inputs As Integer) As MainForm
         Dim main = DefaultForm(Of MainForm)()
@@ -22,10 +15,6 @@ Public Class AnalogInputTests
         Find(Of Control)(main, "lblAI").Text = inputs.ToString()
         Find(Of Control)(main, "lblSituationConnection").Text = StringTable.GetString(195466)
         Return main
-    End Function
-
-    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
     Private Shared Function Meter(f As Form, n As Integer) As AdvancedHMIControls.DigitalPanelMeter

@@ -13,9 +13,7 @@ Public Class AvrModulesTests
     ''' shown modeless and disposed: closing it would show Splash again, whose Load runs the licence check.
     ''' </summary>
     Private Shared Function OpenAvr() As frmAVRModules
-        Dim project = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject")
-        Dim forms = project.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Dim f = CType(forms.GetType().GetProperty("frmAVRModules").GetValue(forms), frmAVRModules)
+        Dim f = DefaultForm(Of frmAVRModules)()
         f.Show()
         Application.DoEvents()
         Return f

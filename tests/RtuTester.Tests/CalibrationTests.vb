@@ -8,8 +8,7 @@ Public Class CalibrationTests
 
     ''' <summary>MainForm's default instance, whose connection boxes frmCalibration reads.</summary>
     Private Shared Function TheMainForm() As MainForm
-        Dim forms = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty("MainForm").GetValue(forms), MainForm)
+        Return DefaultForm(Of MainForm)()
     End Function
 
     Private Shared Function C(owner As Control, name As String) As Object

@@ -10,21 +10,11 @@ Imports AdvancedHMIControls
 Public Class DigitalInputTests
     Implements IDisposable
 
-    Private ReadOnly _connection As String = Instance(Of MainForm)().TypeOfConnection
+    Private ReadOnly _connection As String = DefaultForm(Of MainForm)().TypeOfConnection
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Instance(Of MainForm)().TypeOfConnection = _connection
+        DefaultForm(Of MainForm)().TypeOfConnection = _connection
     End Sub
-
-    Private Shared Function Instance(Of T As Form)() As T
-        Dim project = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject")
-        Dim forms = project.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
-    End Function
-
-    Private Shared Function Ctl(Of T As Control)(f As Control, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
 
     Private Shared Function MainTimer(main As MainForm) As Timer
         Return CType(GetType(MainForm).GetProperty("ConnectionTimer", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), Timer)
@@ -32,12 +22,12 @@ Public Class DigitalInputTests
 
     ''' <summary>MainForm shown, on TCP to 127.0.0.1 with the device's input count, in the view its connection sets (page buttons enabled).</summary>
     Private Shared Function ConnectedMain(inputs As String, Optional port As Integer = 502) As MainForm
-        Dim main = Instance(Of MainForm)()
+        Dim main = DefaultForm(Of MainForm)()
         main.Show()
-        Ctl(Of TextBox)(main, "txtIP").Text = "127.0.0.1"
-        Ctl(Of TextBox)(main, "txtPort").Text = port.ToString()
-        Ctl(Of BasicLabel)(main, "lblDI").Value = inputs
-        Ctl(Of Label)(main, "lblSituationConnection").Text = StringTable.GetString(195466)
+        Find(Of TextBox)(main, "txtIP").Text = "127.0.0.1"
+        Find(Of TextBox)(main, "txtPort").Text = port.ToString()
+        Find(Of BasicLabel)(main, "lblDI").Value = inputs
+        Find(Of Label)(main, "lblSituationConnection").Text = StringTable.GetString(195466)
         Return main
     End Function
 
@@ -64,7 +54,7 @@ Public Class DigitalInputTests
         AddHandler Application.ThreadException, onError
         Try
             timer.Start()
-            Ctl(Of Button)(main, "btnDigitalInput").PerformClick()
+            Find(Of Button)(main, "btnDigitalInput").PerformClick()
             Assert.True(TestDevice.WaitFor(Function() Not timer.Enabled), "the page did not open")
         Finally
             RemoveHandler Application.ThreadException, onError
@@ -83,11 +73,11 @@ Public Class DigitalInputTests
     Public Sub LightPageOpensOnMainFormsConnectionWithAButtonPerSixteenInputs()
         Using d As New TestDevice(502)
             InLightPage(ConnectedMain("20"), Sub(f)
-                                                 Dim driver = CType(Ctl(Of BasicLabel)(f, "BasicLabel1").ComComponent, ModbusTCP)
+                                                 Dim driver = CType(Find(Of BasicLabel)(f, "BasicLabel1").ComComponent, ModbusTCP)
                                                  Assert.Equal("127.0.0.1", driver.IPAddress)
                                                  Assert.Equal(502, CInt(driver.TcpipPort))
-                                                 Assert.True(Ctl(Of Button)(f, "Button101").Visible)
-                                                 Assert.False(Ctl(Of Button)(f, "Button102").Visible)
+                                                 Assert.True(Find(Of Button)(f, "Button101").Visible)
+                                                 Assert.False(Find(Of Button)(f, "Button102").Visible)
                                              End Sub)
         End Using
     End Sub
@@ -96,16 +86,16 @@ Public Class DigitalInputTests
     Public Sub LightPageButtonsShowTheirRowsAndAddresses()
         Using d As New TestDevice(502)
             InLightPage(ConnectedMain("200"), Sub(f)
-                                                  Ctl(Of Button)(f, "Button111").PerformClick()
-                                                  Assert.Equal("12", Ctl(Of Label)(f, "lblNumberOfPage").Text)
-                                                  Assert.Equal("176", Ctl(Of Label)(f, "Label200").Text)
-                                                  Assert.Equal("10177", Ctl(Of BasicLabel)(f, "BasicLabel1").PLCAddressValue)
-                                                  Assert.False(Ctl(Of Button)(f, "Button113").Visible)
-                                                  Ctl(Of Button)(f, "Button112").PerformClick()
-                                                  Assert.Equal("199", Ctl(Of Label)(f, "Label207").Text)
-                                                  Assert.True(Ctl(Of Panel)(f, "Panel1007").Visible)
-                                                  Assert.False(Ctl(Of Panel)(f, "Panel1008").Visible)
-                                                  Assert.Equal("0", Ctl(Of BasicLabel)(f, "BasicLabel9").PLCAddressValue)
+                                                  Find(Of Button)(f, "Button111").PerformClick()
+                                                  Assert.Equal("12", Find(Of Label)(f, "lblNumberOfPage").Text)
+                                                  Assert.Equal("176", Find(Of Label)(f, "Label200").Text)
+                                                  Assert.Equal("10177", Find(Of BasicLabel)(f, "BasicLabel1").PLCAddressValue)
+                                                  Assert.False(Find(Of Button)(f, "Button113").Visible)
+                                                  Find(Of Button)(f, "Button112").PerformClick()
+                                                  Assert.Equal("199", Find(Of Label)(f, "Label207").Text)
+                                                  Assert.True(Find(Of Panel)(f, "Panel1007").Visible)
+                                                  Assert.False(Find(Of Panel)(f, "Panel1008").Visible)
+                                                  Assert.Equal("0", Find(Of BasicLabel)(f, "BasicLabel9").PLCAddressValue)
                                               End Sub)
         End Using
     End Sub
@@ -115,13 +105,13 @@ Public Class DigitalInputTests
         Dim device As New TestDevice(502, "10001=1", "10003=1", "10017=1", "40086=5", "40125=3")
         Try
             InLightPage(ConnectedMain("20"), Sub(f)
-                                                 Dim value = Function(n As Integer) Ctl(Of BasicLabel)(f, "BasicLabel" & n).Text
-                                                 Dim light = Ctl(Of PictureBox)(f, "PictureBox1")
-                                                 Ctl(Of Button)(f, "Button100").PerformClick()
+                                                 Dim value = Function(n As Integer) Find(Of BasicLabel)(f, "BasicLabel" & n).Text
+                                                 Dim light = Find(Of PictureBox)(f, "PictureBox1")
+                                                 Find(Of Button)(f, "Button100").PerformClick()
                                                  Assert.True(TestDevice.WaitFor(Function() value(1) = "1" AndAlso value(2) = "0" AndAlso value(3) = "1"))
-                                                 Assert.Equal({"OFF", "ON", "OFF", "No Connect"}, {100, 101, 102, 103}.Select(Function(n) Ctl(Of Label)(f, "Label" & n).Text))
+                                                 Assert.Equal({"OFF", "ON", "OFF", "No Connect"}, {100, 101, 102, 103}.Select(Function(n) Find(Of Label)(f, "Label" & n).Text))
                                                  ' Input 16 is on as input 0 was: its light is set again on page 2.
-                                                 Ctl(Of Button)(f, "Button101").PerformClick()
+                                                 Find(Of Button)(f, "Button101").PerformClick()
                                                  Dim cleared = light.Image
                                                  Assert.True(TestDevice.WaitFor(Function() value(1) = "1" AndAlso light.Image IsNot cleared))
                                                  device.Dispose()
@@ -137,10 +127,10 @@ Public Class DigitalInputTests
     Public Sub LightPagePollsAtTheChosenTime()
         Using d As New TestDevice(502)
             InLightPage(ConnectedMain("20"), Sub(f)
-                                                 Dim driver = CType(Ctl(Of BasicLabel)(f, "BasicLabel1").ComComponent, DriverBase)
-                                                 Ctl(Of ComboBox)(f, "cmbTime").SelectedIndex = 3
+                                                 Dim driver = CType(Find(Of BasicLabel)(f, "BasicLabel1").ComComponent, DriverBase)
+                                                 Find(Of ComboBox)(f, "cmbTime").SelectedIndex = 3
                                                  Assert.Equal(5000, driver.PollRateOverride)
-                                                 Ctl(Of ComboBox)(f, "cmbTime").SelectedIndex = 0
+                                                 Find(Of ComboBox)(f, "cmbTime").SelectedIndex = 0
                                                  Assert.Equal(2000, driver.PollRateOverride)
                                              End Sub)
         End Using
@@ -152,14 +142,14 @@ Public Class DigitalInputTests
         Using d As New TestDevice(502)
             Dim main = ConnectedMain("40")
             InLightPage(main, Sub(f)
-                                  Ctl(Of Button)(f, "Button101").PerformClick()
-                                  PressEnter(Ctl(Of TextBox)(f, "TextBox101"), name)
+                                  Find(Of Button)(f, "Button101").PerformClick()
+                                  PressEnter(Find(Of TextBox)(f, "TextBox101"), name)
                               End Sub)
             InLightPage(main, Sub(f)
-                                  Ctl(Of Button)(f, "Button100").PerformClick()
-                                  Assert.NotEqual(name, Ctl(Of TextBox)(f, "TextBox101").Text)
-                                  Ctl(Of Button)(f, "Button101").PerformClick()
-                                  Assert.Equal(name, Ctl(Of TextBox)(f, "TextBox101").Text)
+                                  Find(Of Button)(f, "Button100").PerformClick()
+                                  Assert.NotEqual(name, Find(Of TextBox)(f, "TextBox101").Text)
+                                  Find(Of Button)(f, "Button101").PerformClick()
+                                  Assert.Equal(name, Find(Of TextBox)(f, "TextBox101").Text)
                               End Sub)
         End Using
     End Sub
@@ -168,9 +158,9 @@ Public Class DigitalInputTests
     Public Sub LightPageBlinksTheConnectionIconWhileTheDeviceAnswers()
         Using d As New TestDevice(502, "10001=1")
             InLightPage(ConnectedMain("20"), Sub(f)
-                                                 Dim icon = Ctl(Of PictureBox)(f, "imgConnect")
+                                                 Dim icon = Find(Of PictureBox)(f, "imgConnect")
                                                  Dim before = icon.Image
-                                                 Ctl(Of Button)(f, "Button100").PerformClick()
+                                                 Find(Of Button)(f, "Button100").PerformClick()
                                                  Assert.True(TestDevice.WaitFor(Function() icon.Image IsNot before, 4000))
                                              End Sub)
         End Using
@@ -184,7 +174,7 @@ Public Class DigitalInputTests
             InLightPage(main, Sub(f)
                                   page = f
                                   Assert.False(MainTimer(main).Enabled)
-                                  Ctl(Of Button)(f, "btnHome").PerformClick()
+                                  Find(Of Button)(f, "btnHome").PerformClick()
                               End Sub)
             Assert.False(page.Visible)
             Assert.True(main.Visible)
@@ -205,7 +195,7 @@ Public Class DigitalInputTests
         Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) loadError = e.Exception
         AddHandler Application.ThreadException, onError
         Try
-            Ctl(Of Button)(settings, "btnDigitalInput").PerformClick()
+            Find(Of Button)(settings, "btnDigitalInput").PerformClick()
         Finally
             RemoveHandler Application.ThreadException, onError
         End Try
@@ -220,14 +210,14 @@ Public Class DigitalInputTests
             Dim settings As frmSetting_Serial = Nothing
             Dim f = OpenPlainPage(d.Port, "60", settings)
             Try
-                Assert.True(Ctl(Of Button)(f, "Button101").Visible)
-                Assert.False(Ctl(Of Button)(f, "Butto102").Visible)
-                Assert.Equal("22", Ctl(Of TextBox)(f, "TextBox1").Text)
-                Ctl(Of Button)(f, "Button101").PerformClick()
-                Assert.Equal("48", Ctl(Of Label)(f, "Label200").Text)
-                Assert.True(Ctl(Of Panel)(f, "Panel1011").Visible)
-                Assert.False(Ctl(Of Panel)(f, "Panel1012").Visible)
-                Assert.Equal("", Ctl(Of TextBox)(f, "TextBox1").Text)
+                Assert.True(Find(Of Button)(f, "Button101").Visible)
+                Assert.False(Find(Of Button)(f, "Butto102").Visible)
+                Assert.Equal("22", Find(Of TextBox)(f, "TextBox1").Text)
+                Find(Of Button)(f, "Button101").PerformClick()
+                Assert.Equal("48", Find(Of Label)(f, "Label200").Text)
+                Assert.True(Find(Of Panel)(f, "Panel1011").Visible)
+                Assert.False(Find(Of Panel)(f, "Panel1012").Visible)
+                Assert.Equal("", Find(Of TextBox)(f, "TextBox1").Text)
             Finally
                 f.Close()
                 settings.Close()
@@ -241,10 +231,10 @@ Public Class DigitalInputTests
             Dim settings As frmSetting_Serial = Nothing
             Dim f = OpenPlainPage(d.Port, "5", settings)
             Try
-                Ctl(Of Button)(f, "Button100").PerformClick()
-                Ctl(Of ComboBox)(f, "cmbTime").SelectedIndex = 0
-                Dim reset = Enumerable.Range(1, 6).Select(Function(n) Ctl(Of PictureBox)(f, "PictureBox" & n).Image).ToList()
-                Dim shown = Function(n As Integer) Ctl(Of PictureBox)(f, "PictureBox" & n).Image IsNot reset(n - 1)
+                Find(Of Button)(f, "Button100").PerformClick()
+                Find(Of ComboBox)(f, "cmbTime").SelectedIndex = 0
+                Dim reset = Enumerable.Range(1, 6).Select(Function(n) Find(Of PictureBox)(f, "PictureBox" & n).Image).ToList()
+                Dim shown = Function(n As Integer) Find(Of PictureBox)(f, "PictureBox" & n).Image IsNot reset(n - 1)
                 Assert.True(TestDevice.WaitFor(Function() Enumerable.Range(1, 5).All(shown), 4000))
                 Assert.False(shown(6))
             Finally
@@ -260,7 +250,7 @@ Public Class DigitalInputTests
             Dim settings As frmSetting_Serial = Nothing
             Dim f = OpenPlainPage(d.Port, "20", settings)
             Try
-                Assert.False(Ctl(Of Button)(f, "FormChangeButton1").Enabled)
+                Assert.False(Find(Of Button)(f, "FormChangeButton1").Enabled)
                 f.Close()
                 Assert.True(f.IsDisposed)
                 Assert.True(settings.Visible)

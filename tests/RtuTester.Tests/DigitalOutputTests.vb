@@ -10,16 +10,6 @@ Public Class DigitalOutputTests
 
     Private Const NamesFile As String = "Configuration/TestSteps.iniDO_Light_Curtain"
 
-    Private Shared Function DefaultForm(Of T As Form)() As T
-        Dim project = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject")
-        Dim forms = project.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
-    End Function
-
-    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     ''' <summary>MainForm with the count of outputs its lblDO read from the device; the Light form's folder.</summary>
     Private Shared Function Main(outputs As String) As MainForm
         ' The folder the form's hidden-string paths (LanguageResource.Digit_Value/Dout) stand for.

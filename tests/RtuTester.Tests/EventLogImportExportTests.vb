@@ -31,8 +31,7 @@ Public Class EventLogImportExportTests
     End Sub
 
     Private Shared Function Main() As MainForm
-        Dim forms = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty("MainForm").GetValue(forms), MainForm)
+        Return DefaultForm(Of MainForm)()
     End Function
 
     Private Shared Function Pick(owner As Control, name As String) As Object

@@ -57,20 +57,13 @@ Public Class MainFormTests
         RemoveHandler Application.ThreadException, AddressOf FormError
         ' Dispose, not Close: closing MainForm shows Splash, whose first Load asks for the licence.
         If _main IsNot Nothing Then _main.Dispose()
-        CType(Forms.Splash, Splash).Dispose() ' the next test starts from a new Splash
+        DefaultForm(Of Splash)().Dispose() ' the next test starts from a new Splash
         Directory.SetCurrentDirectory(_oldDirectory)
         Try
             Directory.Delete(_root, True)
         Catch ex As IOException
         End Try
     End Sub
-
-    ''' <summary>The program's default form instances (My.Forms), through which its forms reach each other.</summary>
-    Private Shared ReadOnly Property Forms As Object
-        Get
-            Return GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        End Get
-    End Property
 
     Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
         Return parent.Controls.Find(name, True).OfType(Of T)().First()
@@ -88,10 +81,10 @@ Public Class MainFormTests
 
     ''' <summary>The choice on Splash (Serial or TCP/IP), then Go: MainForm.Show() on the default instance.</summary>
     Private Function ShowMain(serial As Boolean, Optional connectionType As String = Nothing) As MainForm
-        Dim splash As Splash = Forms.Splash
+        Dim splash As Splash = DefaultForm(Of Splash)()
         Find(Of RadioButton)(splash, If(serial, "rbSerial", "rbTCP_IP")).Checked = True
         If connectionType IsNot Nothing Then splash.TypeOfConnection = connectionType
-        _main = Forms.MainForm
+        _main = DefaultForm(Of MainForm)()
         _main.Show()
         Return _main
     End Function
@@ -200,7 +193,7 @@ Public Class MainFormTests
     Public Sub ConnectReachesTheDeviceAtTheTypedAddressAndGivesUpWithoutAKnownId()
         Using d As New TestDevice(0, "40001=5")
             Dim m = ShowMain(serial:=False)
-            Dim splash As Splash = Forms.Splash
+            Dim splash As Splash = DefaultForm(Of Splash)()
             splash.timer = 29
             ConnectTo(m, d.Port)
             Assert.Equal(0, splash.timer)
@@ -374,7 +367,7 @@ Public Class MainFormTests
         Find(Of TextBox)(m, "txtIP").Text = "127.0.0.2"
         Item(m, "toolBarToolStripMenuItem").PerformClick()
         Assert.False(Find(Of ToolStrip)(m, "toolStrip").Visible)
-        Dim splash As Splash = Forms.Splash
+        Dim splash As Splash = DefaultForm(Of Splash)()
         ' The mark of a closing application keeps Splash hidden (it is compared with a hidden string).
         splash.TimeForClose = StringTable.GetString(195272)
         Try

@@ -19,9 +19,7 @@ Public Class SettingSerialTests
 
     ''' <summary>The program's MainForm (its default instance, the one the settings form talks to).</summary>
     Private Shared Function Main() As MainForm
-        Dim project = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject")
-        Dim forms = project.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty("MainForm").GetValue(forms), MainForm)
+        Return DefaultForm(Of MainForm)()
     End Function
 
     ''' <summary>MainForm connected on the serial line as the user sets it up, then its settings form shown.</summary>

@@ -7,12 +7,6 @@ Public Class SettingTcpipTests
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
-    Private Shared Function DefaultForm(Of T As Form)() As T
-        Dim project = GetType(MainForm).Assembly.GetType("MfgControl.AdvancedHMI.My.MyProject")
-        Dim forms = project.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
-    End Function
-
     ''' <summary>Points MainForm at the device, opens the settings page from its Settings menu and runs body while it is open.</summary>
     Private Shared Sub WhileOpen(d As TestDevice, body As Action(Of frmSetting_TCPIP))
         Dim main = DefaultForm(Of MainForm)()
