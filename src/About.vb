@@ -10,7 +10,7 @@ Public Class About
         ClientSize = New Size(300, 80)
         FormBorderStyle = FormBorderStyle.FixedDialog
         StartPosition = FormStartPosition.CenterParent
-        lblProduct.Text = My.Application.Info.ProductName & " " & Splash.Version
+        lblProduct.Text = "RTU Tester " & Splash.Version
         Controls.AddRange({lblProduct, btnOK})
         AcceptButton = btnOK
     End Sub

@@ -62,7 +62,7 @@ Partial Public Class MainForm
         ' directly.
         If (PortName = "" And TypeOfConnection = "Serial") Then
             MessageBox.Show("Veuillez d'abord choisir un port s'il vous plait !")
-        ElseIf TypeOfConnection = "TCPIP" And txtIP.Text = "" Then
+        ElseIf TypeOfConnection = "TCP / IP" And txtIP.Text = "" Then
             MessageBox.Show("Veuillez choisir un Adresse IP  valid svp !")
         Else
             Dim frmEventLogT As New frmEventLogTCPIP

@@ -1595,10 +1595,12 @@ Partial Class frmAVRModules
         'toolStripBtnSettingPort
         '
         Me.toolStripBtnSettingPort.Name = "toolStripBtnSettingPort"
+        Me.toolStripBtnSettingPort.Text = "Setting Port"
         '
         'toolStripBtnConnect
         '
         Me.toolStripBtnConnect.Name = "toolStripBtnConnect"
+        Me.toolStripBtnConnect.Text = "Connect"
         '
         'menuStrip
         '
@@ -1609,46 +1611,57 @@ Partial Class frmAVRModules
         '
         Me.fileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.settingPortToolStripMenuItem, Me.ConnectToolStripMenuItem, Me.exitToolStripMenuItem})
         Me.fileMenu.Name = "fileMenu"
+        Me.fileMenu.Text = "File"
         '
         'settingPortToolStripMenuItem
         '
         Me.settingPortToolStripMenuItem.Name = "settingPortToolStripMenuItem"
+        Me.settingPortToolStripMenuItem.Text = "Setting Port"
         '
         'ConnectToolStripMenuItem
         '
         Me.ConnectToolStripMenuItem.Name = "ConnectToolStripMenuItem"
+        Me.ConnectToolStripMenuItem.Text = "Connect"
         '
         'exitToolStripMenuItem
         '
         Me.exitToolStripMenuItem.Name = "exitToolStripMenuItem"
+        Me.exitToolStripMenuItem.Text = "Exit"
         '
         'windowsMenu
         '
         Me.windowsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PictuerToolStripMenuItem, Me.tileVerticalToolStripMenuItem, Me.tileHorizontalToolStripMenuItem, Me.closeAllToolStripMenuItem, Me.arrangeIconsToolStripMenuItem})
         Me.windowsMenu.Name = "windowsMenu"
+        Me.windowsMenu.Text = "Windows"
         '
         'PictuerToolStripMenuItem
         '
         Me.PictuerToolStripMenuItem.Name = "PictuerToolStripMenuItem"
+        Me.PictuerToolStripMenuItem.Text = "Picture"
         '
         'tileVerticalToolStripMenuItem
         '
         Me.tileVerticalToolStripMenuItem.Name = "tileVerticalToolStripMenuItem"
+        Me.tileVerticalToolStripMenuItem.Text = "AD-04X"
         '
         'tileHorizontalToolStripMenuItem
         '
         Me.tileHorizontalToolStripMenuItem.Name = "tileHorizontalToolStripMenuItem"
+        Me.tileHorizontalToolStripMenuItem.Text = "AD-04X"
         '
         'closeAllToolStripMenuItem
         '
         Me.closeAllToolStripMenuItem.Name = "closeAllToolStripMenuItem"
+        Me.closeAllToolStripMenuItem.Text = "ST-18X"
         '
         'arrangeIconsToolStripMenuItem
         '
         Me.arrangeIconsToolStripMenuItem.Name = "arrangeIconsToolStripMenuItem"
+        Me.arrangeIconsToolStripMenuItem.Text = "AX-16X"
         '
         'frmAVRModules
         '
+        Me.ClientSize = New System.Drawing.Size(1359, 701)
         Me.Controls.Add(Me.mainPanel)
         Me.Controls.Add(Me.MainPanelAVR)
         Me.Controls.Add(Me.statusStrip)

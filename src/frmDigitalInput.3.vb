@@ -22,14 +22,14 @@ Partial Public Class frmDigitalInput
 
         If (_hasActivated) Then
 
-            If _connectionType = "RTU" Then
+            If _connectionType = "Serial" Then
 
                 ModbusRtuComInti("", Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text) _
                                      , MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
             Else
 
 
-                ' 502 is the standard Modbus TCP port. Any value other than "RTU" in
+                ' 502 is the standard Modbus TCP port. Any value other than "Serial" in
                 ' _connectionType, including Nothing, takes this branch.
                 ModbusTCP_IPInti(502, "", 247)
             End If
@@ -53,7 +53,7 @@ Partial Public Class frmDigitalInput
             GetScanTimer().Stop()
             GetBackgroundWorker().Stop()
 
-            If _connectionType = "RTU" Then
+            If _connectionType = "Serial" Then
 
 
                 MainForm.ConnectionTimer.Start()
@@ -93,7 +93,7 @@ Partial Public Class frmDigitalInput
     Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.Load
 
         DB()
-        If _connectionType = "RTU" Then
+        If _connectionType = "Serial" Then
             ' Convert.ToInt32 throws on empty or non-numeric text, so the load handler fails
             ' before polling starts.
             ModbusRtuComInti(MainForm.cmbPorts.Text, Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text) _

@@ -188,7 +188,7 @@ Partial Public Class frmDigitalInput
         ' This turns off the cross-thread check so the polling thread can set PictureBox images
         ' directly.
         Control.CheckForIllegalCrossThreadCalls = False
-        If _connectionType = "ML" Then
+        If _connectionType = "Serial" Then
             _pollingThread = New Thread(AddressOf ShowDigitalInput)
             ' A background thread does not keep the process alive after the form closes.
             _pollingThread.IsBackground = True
@@ -236,7 +236,7 @@ Partial Public Class frmDigitalInput
         Dim bytesSkip As Integer = pageNumber * _registerStride - _registerStride
 
         Try
-            If _currentMode = "ML" Then
+            If _currentMode = "Serial" Then
                 For i = 0 To PageSize - 1
                     index = displayindex + pointsSkipIn8 + i
                     ' Points past MaxValue are skipped, so _itemNames can be shorter than

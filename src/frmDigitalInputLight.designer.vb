@@ -1231,7 +1231,7 @@ Partial Class frmDigitalInputLight
         Me.cmbTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTime.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbTime.FormattingEnabled = True
-        Me.cmbTime.Items.AddRange(New Object() {"1", "2", "5", "10"})
+        Me.cmbTime.Items.AddRange(New Object() {"2 S", "3 S", "4 S", "5 S"})
         Me.cmbTime.Location = New System.Drawing.Point(6, 81)
         Me.cmbTime.Name = "cmbTime"
         Me.cmbTime.Size = New System.Drawing.Size(140, 29)

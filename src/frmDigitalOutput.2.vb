@@ -47,7 +47,7 @@ Partial Public Class frmDigitalOutput
     ''' </summary>
     Private Sub OnFormVisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If _formInitialized = True Then
-            If _connectionType = "RTU/COM" Then
+            If _connectionType = "Serial" Then
                 ' Convert.ToInt32 throws FormatException if the baud rate or data bits text is not
                 ' a whole number.
                 ModbusRtuComInti("", Convert.ToInt32(My.Forms.MainForm.cmbBaudRate.Text), My.Forms.MainForm.setParity(My.Forms.MainForm.cmbParity.Text), My.Forms.MainForm.setStopBits(My.Forms.MainForm.cmbStopBits.Text), Convert.ToInt32(My.Forms.MainForm.cmbDatabits.Text), 247)
@@ -81,7 +81,7 @@ Partial Public Class frmDigitalOutput
     Private Sub OnConnectionStarted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         LoadOrCreateValues()
         cannectionState(_connectionType)
-        If _connectionType = "RTU/COM" Then
+        If _connectionType = "Serial" Then
             ModbusRtuComInti(My.Forms.MainForm.cmbPorts.Text, Convert.ToInt32(My.Forms.MainForm.cmbBaudRate.Text), My.Forms.MainForm.setParity(My.Forms.MainForm.cmbParity.Text), My.Forms.MainForm.setStopBits(My.Forms.MainForm.cmbStopBits.Text), Convert.ToInt32(My.Forms.MainForm.cmbDatabits.Text), 247)
         Else : ModbusTCP_IPInti(Convert.ToInt32(My.Forms.MainForm.txtPort.Text), My.Forms.MainForm.txtIP.Text, 247)
         End If
@@ -128,11 +128,11 @@ Partial Public Class frmDigitalOutput
     End Sub
     ''' <summary>
     ''' All 24 momentary buttons share one driver, so they always follow the same connection
-    ''' type. Any type other than "RTU/COM" selects TCP.
+    ''' type. Any type other than "Serial" selects TCP.
     ''' </summary>
     Public Sub cannectionState(ByVal type As String)
         Dim buttons() As AdvancedHMIControls.MomentaryButton = {MomentaryButton1, MomentaryButton2, MomentaryButton3, MomentaryButton4, MomentaryButton5, MomentaryButton6, MomentaryButton7, MomentaryButton8, MomentaryButton9, MomentaryButton10, MomentaryButton11, MomentaryButton12, MomentaryButton13, MomentaryButton14, MomentaryButton15, MomentaryButton16, MomentaryButton17, MomentaryButton18, MomentaryButton19, MomentaryButton20, MomentaryButton21, MomentaryButton22, MomentaryButton23, MomentaryButton24}
-        If type = "RTU/COM" Then
+        If type = "Serial" Then
             For i As Integer = 0 To buttons.Length - 1
                 buttons(i).ComComponent = GetModbusRtuCom()
             Next

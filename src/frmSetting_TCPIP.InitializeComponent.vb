@@ -12678,6 +12678,7 @@ Partial Class frmSetting_TCPIP
         '
         'frmSetting_TCPIP
         '
+        Me.ClientSize = New System.Drawing.Size(1024, 700)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "frmSetting_TCPIP"

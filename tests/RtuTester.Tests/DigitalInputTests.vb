@@ -5,7 +5,7 @@ Imports AdvancedHMIControls
 
 ''' <summary>
 ''' The digital input pages: frmDigitalInputLight as MainForm's DI button opens it (Modbus TCP, port 502, on
-''' MainForm's IP), frmDigitalInput as the serial settings page's DI button opens it (TCP on MainForm's IP and port).
+''' MainForm's IP), frmDigitalInput as the serial settings page's DI button opens it.
 ''' </summary>
 Public Class DigitalInputTests
     Implements IDisposable
@@ -183,12 +183,13 @@ Public Class DigitalInputTests
     End Sub
 
     ''' <summary>
-    ''' frmSetting_Serial as MainForm opens it on Splash's serial choice, and frmDigitalInput from its DI button. The page
-    ''' takes MainForm's TCP address, as its connection type never reads "RTU".
+    ''' frmSetting_Serial as MainForm opens it on Splash's serial choice, and frmDigitalInput from its DI button. On a
+    ''' serial session the page reads through MainForm's port, which Mono can't open; on any other it reads the same
+    ''' points through Modbus TCP on MainForm's address and port.
     ''' </summary>
-    Private Shared Function OpenPlainPage(port As Integer, inputs As String, ByRef settings As frmSetting_Serial) As frmDigitalInput
+    Private Shared Function OpenPlainPage(port As Integer, inputs As String, ByRef settings As frmSetting_Serial, Optional connection As String = "Serial") As frmDigitalInput
         Dim main = ConnectedMain(inputs, port)
-        main.TypeOfConnection = "Serial"
+        main.TypeOfConnection = connection
         settings = New frmSetting_Serial()
         settings.Show()
         Dim loadError As Exception = Nothing
@@ -229,7 +230,7 @@ Public Class DigitalInputTests
     Public Sub PlainPageScansThePointsOfThePageAtTheChosenTime()
         Using d As New TestDevice(0, "10001=1", "10005=1")
             Dim settings As frmSetting_Serial = Nothing
-            Dim f = OpenPlainPage(d.Port, "5", settings)
+            Dim f = OpenPlainPage(d.Port, "5", settings, "TCP / IP")
             Try
                 Find(Of Button)(f, "Button100").PerformClick()
                 Find(Of ComboBox)(f, "cmbTime").SelectedIndex = 0

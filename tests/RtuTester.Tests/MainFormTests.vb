@@ -360,10 +360,18 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub EventLogAsksForAnIpAddressOnTcp()
+        Dim m = ShowMain(serial:=False)
+        Find(Of TextBox)(m, "txtIP").Text = ""
+        Item(m, "toolStripBtnEventLog").PerformClick()
+        Assert.Equal({"Veuillez choisir un Adresse IP  valid svp !"}, _seen)
+    End Sub
+
+    <Fact>
     Public Sub ExitSavesTheConnectionSettingsThatTheNextStartReadsBack()
         Dim m = ShowMain(serial:=False)
         ' First start: the default settings, each in its own box.
-        Assert.Equal({"9600", "8", " "}, {Find(Of ComboBox)(m, "cmbBaudRate").Text, Find(Of ComboBox)(m, "cmbDatabits").Text, Find(Of TextBox)(m, "txtIP").Text})
+        Assert.Equal({"9600", "8", "None", " "}, {Find(Of ComboBox)(m, "cmbBaudRate").Text, Find(Of ComboBox)(m, "cmbDatabits").Text, Find(Of ComboBox)(m, "cmbParity").Text, Find(Of TextBox)(m, "txtIP").Text})
         Find(Of TextBox)(m, "txtIP").Text = "127.0.0.2"
         Item(m, "toolBarToolStripMenuItem").PerformClick()
         Assert.False(Find(Of ToolStrip)(m, "toolStrip").Visible)

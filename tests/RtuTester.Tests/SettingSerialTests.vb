@@ -296,6 +296,23 @@ Public Class SettingSerialTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DiAndDoPagesTakeMainFormsSerialPort()
+        Using f = Open()
+            CType(Pick(Main(), "lblDI"), BasicLabel).Value = "20"
+            CType(Pick(Main(), "lblDO"), BasicLabel).Value = "12"
+            CType(Pick(f, "btnDigitalInput"), Button).PerformClick()
+            Dim di = Application.OpenForms.OfType(Of frmDigitalInput)().Single()
+            Dim diDriver = CType(GetType(frmDigitalInput).GetProperty("ModbusRTU", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(di), AdvancedHMIDrivers.ModbusRTUCom)
+            Assert.Equal(Port, diDriver.PortName)
+            CType(Pick(f, "btnDigitalOutput"), Button).PerformClick()
+            Dim page = Application.OpenForms.OfType(Of frmDigitalOutput)().Single()
+            Assert.Equal(Port, CType(CType(Pick(page, "MomentaryButton1"), MomentaryButton).ComComponent, AdvancedHMIDrivers.ModbusRTUCom).PortName)
+            page.Close()
+            di.Close()
+        End Using
+    End Sub
+
     ''' <summary>Answers the next message box as the user's click on that button would.</summary>
     Private Shared Sub Answer(result As DialogResult)
         Dim t As New Timer With {.Interval = 50}
