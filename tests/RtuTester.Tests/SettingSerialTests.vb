@@ -285,21 +285,9 @@ Public Class SettingSerialTests
     End Sub
 
     <Fact>
-    Public Sub PageButtonOpensTheSerialPage()
+    Public Sub PageButtonsOpenTheSerialPagesOnMainFormsPort()
         Using f = Open()
-            CType(Pick(Main(), "lblDO"), BasicLabel).Value = "12" ' the DO count MainForm shows once connected
-            CType(Pick(f, "btnDigitalOutput"), Button).PerformClick()
-            Dim page = Application.OpenForms.OfType(Of frmDigitalOutput)().Single()
-            Assert.Equal("settingForm", page.SetingOrMainForm)
-            Assert.Equal(Color.Green, CType(Pick(f, "btnDigitalOutput"), Button).BackColor)
-            page.Close()
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub DiAndDoPagesTakeMainFormsSerialPort()
-        Using f = Open()
-            CType(Pick(Main(), "lblDI"), BasicLabel).Value = "20"
+            CType(Pick(Main(), "lblDI"), BasicLabel).Value = "20" ' the DI and DO counts MainForm shows once connected
             CType(Pick(Main(), "lblDO"), BasicLabel).Value = "12"
             CType(Pick(f, "btnDigitalInput"), Button).PerformClick()
             Dim di = Application.OpenForms.OfType(Of frmDigitalInput)().Single()
@@ -307,6 +295,8 @@ Public Class SettingSerialTests
             Assert.Equal(Port, diDriver.PortName)
             CType(Pick(f, "btnDigitalOutput"), Button).PerformClick()
             Dim page = Application.OpenForms.OfType(Of frmDigitalOutput)().Single()
+            Assert.Equal("settingForm", page.SetingOrMainForm)
+            Assert.Equal(Color.Green, CType(Pick(f, "btnDigitalOutput"), Button).BackColor)
             Assert.Equal(Port, CType(CType(Pick(page, "MomentaryButton1"), MomentaryButton).ComComponent, AdvancedHMIDrivers.ModbusRTUCom).PortName)
             page.Close()
             di.Close()
