@@ -147,7 +147,13 @@ Partial Public Class MainForm
 
                 ' Serial connections address station 247. The TCP branch below uses unit id 247 as
                 ' a string.
-                ModbusRtuComInti(PortName, Convert.ToInt32(cmbBaudRate.Text), setParity(cmbParity.Text), setStopBits(cmbStopBits.Text), Convert.ToInt32(cmbDatabits.Text), 247)
+                Dim baudRate As Integer
+                Dim dataBits As Integer
+                If Not Integer.TryParse(cmbBaudRate.Text, baudRate) OrElse Not Integer.TryParse(cmbDatabits.Text, dataBits) Then
+                    MessageBox.Show("Baud rate and data bits must be numbers.")
+                    Exit Sub
+                End If
+                ModbusRtuComInti(PortName, baudRate, setParity(cmbParity.Text), setStopBits(cmbStopBits.Text), dataBits, 247)
                 ' Stays disabled until ToRight gives up, which re-enables it. Otherwise it waits
                 ' for whatever handles the success text.
                 btnConnect.Enabled = False
@@ -157,8 +163,8 @@ Partial Public Class MainForm
                 btnConnect.Enabled = False
             End If
 
-            ' Turns off the cross-thread check so ToRight can set label and button properties from
-            ' its own thread without throwing.
+            ' Turns off the cross-thread check for the application. ToRight hands its label,
+            ' button and driver updates to the UI thread.
             System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
             _connectionThread = New Threading.Thread(AddressOf ToRight)
 
@@ -174,7 +180,7 @@ Partial Public Class MainForm
                 ConnectionTimer.Stop()
                 ' Disconnect re-initialises the driver with an empty port name, so it is no longer
                 ' tied to the serial port the user picked.
-                ModbusRtuComInti("", Convert.ToInt32(cmbBaudRate.Text), setParity(cmbParity.Text), setStopBits(cmbStopBits.Text), Convert.ToInt32(cmbDatabits.Text), Convert.ToInt32(StringTable.StringTable.GetString(195418)))
+                ModbusRtuComInti("", Val(cmbBaudRate.Text), setParity(cmbParity.Text), setStopBits(cmbStopBits.Text), Val(cmbDatabits.Text), Convert.ToInt32(StringTable.StringTable.GetString(195418)))
                 ResetConnectionUi()
                 _connectionLogMessage = StringTable.StringTable.GetString(195428)
                 WriteLogText(_logCategory, _connectionLogMessage)
@@ -197,40 +203,58 @@ Partial Public Class MainForm
     ''' never sets the success text itself; it only watches the label for it.
     ''' </summary>
     Public Sub ToRight()
-        For i As Integer = 0 To 4
-            If lblSituationConnection.Text = StringTable.StringTable.GetString(195466) Then
-                ' Setting the counter to its last value makes Next end the loop after this pass.
-                i = 4
+        Try
+            For i As Integer = 0 To 4
+                If GetSituationText() = StringTable.StringTable.GetString(195466) Then
+                    ' Setting the counter to its last value makes Next end the loop after this pass.
+                    i = 4
+                Else
+                    Me.Invoke(New MethodInvoker(Sub()
+                                                    lblSituationConnection.ForeColor = Color.Red
+                                                    lblSituationConnection.Text = StringTable.StringTable.GetString(195488)
+                                                End Sub))
+                    System.Threading.Thread.Sleep(250)
+                    Me.Invoke(New MethodInvoker(Sub() lblSituationConnection.Text = StringTable.StringTable.GetString(195512)))
+                    System.Threading.Thread.Sleep(250)
+                    Me.Invoke(New MethodInvoker(Sub() lblSituationConnection.Text = StringTable.StringTable.GetString(195538)))
+                    System.Threading.Thread.Sleep(250)
+                    Me.Invoke(New MethodInvoker(Sub() lblSituationConnection.Text = StringTable.StringTable.GetString(195566)))
+                    System.Threading.Thread.Sleep(250)
+                End If
+            Next
+            If GetSituationText() = StringTable.StringTable.GetString(195466) Then
             Else
-                lblSituationConnection.ForeColor = Color.Red
-                lblSituationConnection.Text = StringTable.StringTable.GetString(195488)
-                System.Threading.Thread.Sleep(250)
-                lblSituationConnection.Text = StringTable.StringTable.GetString(195512)
-                System.Threading.Thread.Sleep(250)
-                lblSituationConnection.Text = StringTable.StringTable.GetString(195538)
-                System.Threading.Thread.Sleep(250)
-                lblSituationConnection.Text = StringTable.StringTable.GetString(195566)
-                System.Threading.Thread.Sleep(250)
+                Me.Invoke(New MethodInvoker(Sub()
+                                                lblSituationConnection.ForeColor = Color.Red
+                                                lblSituationConnection.Text = StringTable.StringTable.GetString(195596)
+                                                btnConnect.Enabled = True
+                                            End Sub))
+                If TypeOfConnection = StringTable.StringTable.GetString(3136) Then
+                    Me.Invoke(New MethodInvoker(Sub()
+                                                    ModbusRtuComInti("", Convert.ToInt32(cmbBaudRate.Text), setParity(cmbParity.Text), setStopBits(cmbStopBits.Text), Convert.ToInt32(cmbDatabits.Text), Convert.ToInt32(StringTable.StringTable.GetString(195418)))
+                                                    btnConnect.Text = StringTable.StringTable.GetString(216)
+                                                End Sub))
+                    ' Abort is called on the thread running this method, so it ends here and nothing
+                    ' after it runs.
+                    _connectionThread.Abort()
+                Else
+                    Me.Invoke(New MethodInvoker(Sub()
+                                                    ModbusTCP_IPInti(500, "", CStr(248))
+                                                    btnConnect.Text = StringTable.StringTable.GetString(216)
+                                                End Sub))
+                    _connectionThread.Abort()
+                End If
             End If
-        Next
-        If lblSituationConnection.Text = StringTable.StringTable.GetString(195466) Then
-        Else
-            lblSituationConnection.ForeColor = Color.Red
-            lblSituationConnection.Text = StringTable.StringTable.GetString(195596)
-            btnConnect.Enabled = True
-            If TypeOfConnection = StringTable.StringTable.GetString(3136) Then
-                ModbusRtuComInti("", Convert.ToInt32(cmbBaudRate.Text), setParity(cmbParity.Text), setStopBits(cmbStopBits.Text), Convert.ToInt32(cmbDatabits.Text), Convert.ToInt32(StringTable.StringTable.GetString(195418)))
-                btnConnect.Text = StringTable.StringTable.GetString(216)
-                ' Abort is called on the thread running this method, so it ends here and nothing
-                ' after it runs.
-                _connectionThread.Abort()
-            Else
-                ModbusTCP_IPInti(500, "", CStr(248))
-                btnConnect.Text = StringTable.StringTable.GetString(216)
-                _connectionThread.Abort()
-            End If
-        End If
+        Catch ex As ObjectDisposedException
+            ' MainForm was closed while waiting, so no label or button is left to update.
+        Catch ex As InvalidOperationException
+            ' Invoke throws this once the window handle is gone.
+        End Try
     End Sub
+
+    Private Function GetSituationText() As String
+        Return CStr(Me.Invoke(New Func(Of String)(Function() lblSituationConnection.Text)))
+    End Function
 
     Private Sub ResetConnectionUi()
         btnConnect.Text = StringTable.StringTable.GetString(216)
