@@ -422,7 +422,7 @@ Partial Public Class MainForm
             panluserAndPassExport.Visible = False
             Dim Port As String = cmbPorts.Text
 
-            btnDigitalInput.Cursor = Cursors.AppStarting
+            btnImport_Export.Cursor = Cursors.AppStarting
 
             Dim openWiche = New frmImportAndExpourt()
             ConnectionTimer.Stop()
@@ -430,7 +430,7 @@ Partial Public Class MainForm
             _activeAccessLevel = StringTable.GetString(216)
             openWiche.ShowDialog()
             Me.WindowState = FormWindowState.Minimized
-            btnDigitalInput.Cursor = Cursors.Default
+            btnImport_Export.Cursor = Cursors.Default
             Me.WindowState = FormWindowState.Normal
         End If
     End Sub
