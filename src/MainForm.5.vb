@@ -39,11 +39,12 @@ Partial Public Class MainForm
                     GetModbusTcpCom().Write("Y44440", "1258")
                 End If
             Catch ex As Exception
-
+                WriteLogText(_logCategory, "Board " + cmbModem.Text + " not selected: " + ex.Message)
+                MessageBox.Show(ex.Message)
+                Return
             End Try
 
-            ' This line is written whether or not the writes succeeded, but only when the user
-            ' answered Yes.
+            ' This line is written only when the writes succeeded and the user answered Yes.
             WriteLogText(_logCategory, "Board " + cmbModem.Text + " selected")
         End If
 

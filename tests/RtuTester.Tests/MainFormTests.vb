@@ -316,11 +316,13 @@ Public Class MainFormTests
         modem.SelectedIndex = 1
         _answer = "Yes"
         modem.SelectedIndex = 2
-        Assert.Equal({"Are You Sure ??", "Are You Sure ??"}, _seen)
-        ' The profile's register addresses are hidden strings, so nothing reaches the device; the choice is logged.
+        ' The profile's register addresses are hidden strings, so the writes fail: the error is shown and logged.
+        Assert.Equal({"Are You Sure ??", "Are You Sure ??"}, _seen.Take(2))
+        Assert.Equal(3, _seen.Count)
         Dim log = File.ReadAllText(Directory.GetCurrentDirectory() & StringTable.GetString(7042) & m.LogFileName)
-        Assert.DoesNotContain("Board Slave selected", log)
-        Assert.Contains("Board Master selected", log)
+        Assert.DoesNotContain("Board Slave", log)
+        Assert.Contains("Board Master not selected", log)
+        Assert.DoesNotContain("Board Master selected", log)
     End Sub
 
     <Fact>
