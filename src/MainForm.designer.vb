@@ -445,7 +445,7 @@ Partial Class MainForm
         Me.cmbStopBits.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbStopBits.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbStopBits.FormattingEnabled = True
-        Me.cmbStopBits.Items.AddRange(New Object() {"None", "1.5", "2", "2.5"})
+        Me.cmbStopBits.Items.AddRange(New Object() {"One", "1.5", "2"})
         Me.cmbStopBits.Location = New System.Drawing.Point(152, 133)
         Me.cmbStopBits.Name = "cmbStopBits"
         Me.cmbStopBits.Size = New System.Drawing.Size(97, 27)
@@ -1499,7 +1499,7 @@ Partial Class MainForm
         '
         Me.exitToolStripMenuItem.Image = CType(resources.GetObject("exitToolStripMenuItem.Image"), System.Drawing.Image)
         Me.exitToolStripMenuItem.Name = "exitToolStripMenuItem"
-        Me.exitToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.exitToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Q), System.Windows.Forms.Keys)
         Me.exitToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
         Me.exitToolStripMenuItem.Text = "E&xit"
         '
