@@ -34,9 +34,9 @@ Partial Public Class frmAVRModules
             Case "NONE"
                 Parity = 0
             Case "EVEN"
-                Parity = 1
-            Case "ODD"
                 Parity = 2
+            Case "ODD"
+                Parity = 1
         End Select
         Return CType(Parity, System.IO.Ports.Parity)
     End Function
@@ -50,9 +50,9 @@ Partial Public Class frmAVRModules
             Case "ONE"
                 StopBits = 1
             Case "ONEPOINTFIVE"
-                StopBits = 2
-            Case "TWO"
                 StopBits = 3
+            Case "TWO"
+                StopBits = 2
         End Select
         Return CType(StopBits, System.IO.Ports.StopBits)
     End Function
@@ -73,7 +73,7 @@ Partial Public Class frmAVRModules
             selection = cmbModem.SelectedIndex
             ' The timer stops before the slave address is blanked, so no tick polls the new model
             ' with an empty address.
-            TimerForScan.Stop()
+            StopScan()
             ' SET NULL TEXT FOR SLAVE ADDRESS SERIAL
             txtSlaveAddressSerial.Text = ""
             'Set AVR Selection
@@ -180,8 +180,8 @@ Partial Public Class frmAVRModules
             End Select
 
             ' The box is filled only when the status text matches exactly. Since only UInt16 fills
-            ' str, any other format writes an empty address, and that disables mainPanel.
-            If _modbusClient.modbusStatus = "Respounce OK" Then
+            ' str, any other format leaves the box as it was.
+            If _modbusClient.modbusStatus = "Respounce OK" AndAlso str <> "" Then
                 txtSlaveAddressSerial.Text = str
 
             End If
@@ -217,15 +217,14 @@ Partial Public Class frmAVRModules
 
     Private Sub StartScan()
         _intValue1 = 0
-        ' The timer starts even when not connected. Only the button label and _flag1 depend on the
-        ' connection.
+        ' The timer, the button label and _flag1 all depend on the connection.
         If lblConection.Text = "Connected" Then
             BtnStartScan.Text = "Stop"
             ' _flag1 tells OnRefreshTick whether a scan must be resumed after the settings read.
             _flag1 = True
+            TimerForScan.Enabled = True
+            TimerForScan.Start()
         End If
-        TimerForScan.Enabled = True
-        TimerForScan.Start()
     End Sub
 
     Private Sub StopScan()
@@ -291,7 +290,7 @@ Partial Public Class frmAVRModules
             ' lblAI0 to lblAI5 show register offsets 0 to 5 in order.
             Dim LabelArray As Label() = {lblAI0, lblAI1, lblAI2, lblAI3, lblAI4, lblAI5}
 
-            For i As Integer = 0 To LabelArray.Length - 1
+            For i As Integer = 0 To Math.Min(LabelArray.Length, _diValues.Count) - 1
                 LabelArray(i).Text = ""
                 LabelArray(i).Text = _diValues(i)
             Next
@@ -383,7 +382,7 @@ Partial Public Class frmAVRModules
                 lblAI_Limit, lblAI_MB_Starting_add, lblAO_MB_Starting_add, lblCT_Ratio}
 
 
-            For i As Integer = 0 To LabelArray.Length - 1
+            For i As Integer = 0 To Math.Min(LabelArray.Length, _items.Count) - 1
                 LabelArray(i).Text = ""
                 LabelArray(i).Text = _items(i)
             Next
