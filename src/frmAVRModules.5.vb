@@ -45,7 +45,7 @@ Partial Public Class frmAVRModules
 
 
     Sub takePicAndSave()
-        ' Any failure while drawing or saving is swallowed, so the user sees no message at all.
+        ' Any failure while drawing or saving is reported to the user in a message box.
         Try
             ' Captures the whole form, including its border, at its current size. The file name is
             ' the serial number plus ".png".
@@ -55,7 +55,7 @@ Partial Public Class frmAVRModules
                 MessageBox.Show("Refer to desired locating")
             End Using
         Catch ex As Exception
-
+            MessageBox.Show("Picture could not be saved: " & ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
@@ -190,15 +190,22 @@ Partial Public Class frmAVRModules
         Dim c As String
         Dim value(0) As Integer
         ' Function 2 reads 16 discrete inputs packed into value(0), starting at the address taken
-        ' from the register at base+20. If the call throws, value(0) stays 0, which pads to
-        ' sixteen zeros and turns every lamp off.
+        ' from the register at base+20. MODBUS reports a failed read in modbusStatus. On any
+        ' failure polling stops, the lamps keep their last state and the error is shown.
         Dim Address As UInt32 = 0 + _diStartingAddress
         Dim numRegisters As UInt32 = 16
         Try
             _modbusClient.SendFc2(Convert.ToByte(txtSlaveAddressSerial.Text), Address, numRegisters, value)
         Catch ex As Exception
-
+            _modbusClient.modbusStatus = ex.Message
         End Try
+        If _modbusClient.modbusStatus <> ModbusStatu.com_ok_str Then
+            RefreshTimer().Stop()
+            StopScan()
+            btnScan.Text = "Scan DI"
+            MessageBox.Show("Digital input read failed: " & _modbusClient.modbusStatus, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         Select Case _dataFormat
             Case "Success"
                 For i = 0 To 0
@@ -335,11 +342,16 @@ Partial Public Class frmAVRModules
                                                                                         txtDI_Debounce4.KeyPress, txtDI_Debounce3.KeyPress, txtDI_Debounce2.KeyPress, txtDI_Debounce1.KeyPress, txtDI_Debounce0.KeyPress,
                                                                                         txtSB_ModeDI.KeyPress, txtParityDI.KeyPress, txtMB_AddressDI.KeyPress, txtDI_MB_Starting_add.KeyPress,
                                                                                         txtAI_MB_Starting_add_DI.KeyPress, txtAO_MB_Starting_add_DI.KeyPress
-        ' Only Enter commits a value. Convert.ToUInt32 throws on empty, non-numeric or negative
-        ' text, and nothing here catches it.
+        ' Only Enter commits a value. Empty, non-numeric or negative text is rejected with a
+        ' message and nothing is written.
         If e.KeyChar = Chr(13) Then
             Dim txt As TextBox = CType(sender, TextBox)
-            _enteredValue = Convert.ToUInt32(txt.Text)
+            Dim parsed As UInt32
+            If Not UInt32.TryParse(txt.Text, parsed) Then
+                MessageBox.Show("Enter a valid non-negative number", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
+            _enteredValue = parsed
             ' The text box's TabIndex selects which setting is written.
             RefreshDiSetting(txt.TabIndex)
         End If
