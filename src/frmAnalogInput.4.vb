@@ -113,17 +113,17 @@ Partial Public Class frmAnalogInput
     End Sub
 
     Private Sub UpdateButtonVisibility(ByRef totaint As Integer)
-        ' The second loop reads index desInt, so desInt must stay at 47 or below, since this array
+        ' The second loop reads index desInt - 1, so desInt must stay at 48 or below, since this array
         ' holds 48 buttons.
         Dim txctbox = {Button400, Button401, Button402, Button403, Button404, Button405, Button406, Button407, Button408, Button409, Button410, Button411, Button412, Button413, Button414, Button415, Button416, Button417, Button418, Button419, Button420, Button421, Button422, Button423, Button424, Button425, Button426, Button427, Button428, Button429, Button430, Button431, Button432, Button433, Button434, Button435, Button436, Button437, Button438, Button439, Button440, Button441, Button442, Button443, Button444, Button445, Button446, Button447}
         Dim desInt As Double = 0
-        desInt = totaint / _buttonCount
-        ' The division is floating-point, so a partial page still gets a button. For example, 100
-        ' / 25 = 4 shows Button400 to Button404, and 90 / 25 = 3.6 shows Button400 to Button403.
-        For i = 0 To desInt - 1
+        desInt = Math.Ceiling(totaint / _buttonCount)
+        ' The quotient is rounded up, so a partial page still gets a button. For example, 54
+        ' / 27 = 2 shows Button400 and Button401, and 30 / 27 = 1.1 shows the same two.
+        For i = 0 To txctbox.Length - 1
             txctbox(i).Visible = False
         Next
-        For i = 0 To desInt
+        For i = 0 To desInt - 1
             txctbox(i).Visible = True
         Next
     End Sub
