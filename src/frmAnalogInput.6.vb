@@ -278,9 +278,9 @@ Partial Public Class frmAnalogInput
         length = _channelLabels.Length
 
         For V = 0 To T_BOX.Length - 1
-            ' Only indexes below Length - 1 are copied. Boxes beyond that keep their existing
+            ' Only indexes below Length are copied. Boxes beyond that keep their existing
             ' text.
-            If _channelValues.Length - 1 > (V + T) Then
+            If _channelValues.Length > (V + T) Then
                 T_BOX(V).Text = _channelValues(V + T)
             End If
         Next
