@@ -338,7 +338,7 @@ Partial Public Class frmAnalogInputLight
 
             ' Boxes that are not copied keep their previous text. ClearTextBox is what resets
             ' them.
-            If ChannelNames.Length - 1 > i + CurrentAddressTxtBx Then
+            If ChannelNames.Length > i + CurrentAddressTxtBx Then
                 TxtBx(i).Text = ChannelNames(i + CurrentAddressTxtBx)
             End If
 
