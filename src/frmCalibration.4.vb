@@ -338,7 +338,7 @@ Partial Public Class frmCalibration
             GetModbusDriver().Write("48417", 1)
         End If
         _statusText = "Need Back"
-        LogPlcWrite(40016, "Back To Init Calibration Value")
+        LogPlcWrite(48417, "Back To Init Calibration Value")
     End Sub
 #Region "Reset Holding MAX"
     Private Sub OnHoldMaxResetClick(sender As Object, e As EventArgs) Handles lblHoldMax.Click
