@@ -55,13 +55,15 @@ Partial Public Class frmCalibration
         If Me.SecondaryUnit = "stop" Then
             If DAQ.Value <> "" Then
                 For i As Integer = 0 To arrylblDAQ.Length - 1
-                    ' Blank hold labels are skipped. Any hold or AI text that is not an integer
-                    ' makes Convert.ToInt32 throw out of this handler.
-                    If arrylblholdMaxValue(i).Text <> "" Then
-                        If Convert.ToInt32(arrylblholdMaxValue(i).Text) < Convert.ToInt32(arrylblDAQ(i).Value) Then
+                    ' Blank hold labels are skipped. A channel whose hold or AI text is not a
+                    ' number is skipped as well.
+                    Dim holdVal As Double
+                    Dim aiVal As Double
+                    If arrylblholdMaxValue(i).Text <> "" AndAlso Double.TryParse(arrylblholdMaxValue(i).Text, holdVal) AndAlso Double.TryParse(arrylblDAQ(i).Value, aiVal) Then
+                        If Convert.ToInt32(holdVal) < Convert.ToInt32(aiVal) Then
                             Dim channelName As String = arrylblDAQ(i).Name
                             ' A new higher reading replaces the hold value and turns it red.
-                            Call Me.SelectDigitalPanelMeter(channelName, Convert.ToInt32(arrylblDAQ(i).Value).ToString)
+                            Call Me.SelectDigitalPanelMeter(channelName, Convert.ToInt32(aiVal).ToString)
                         End If
                     End If
                 Next
@@ -149,8 +151,8 @@ Partial Public Class frmCalibration
     Private Sub OnScanTimerTick(sender As Object, e As EventArgs) Handles TimerForGainAndOffset.Tick
         RetryCount = RetryCount + 1
         If RetryCount = 1 Then
-            ' This is a process-wide setting. It is turned off so the worker thread started below
-            ' can write the gain and offset labels directly.
+            ' This is a process-wide setting. The worker thread started below hands its gain and
+            ' offset label updates to the UI thread.
             Control.CheckForIllegalCrossThreadCalls = False
             _auxThread = New Threading.Thread(AddressOf Me.ShowOffSetAndGainValu)
             _auxThread.IsBackground = True
@@ -204,9 +206,11 @@ Partial Public Class frmCalibration
 
                 ' No label is set until all 30 reads succeed. A failed read jumps to the empty
                 ' Catch, so the labels cleared at the start of the scan stay blank.
-                For b As Integer = 0 To ErrorList.Count - 1
-                    arryGainlbl(b).Value = ErrorList(b)
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For b As Integer = 0 To ErrorList.Count - 1
+                                                    arryGainlbl(b).Value = ErrorList(b)
+                                                Next
+                                            End Sub))
             Else
                 For a As Integer = 0 To arryGainlblonly.Length - 1
                     RegOffset = (40684 + a + 1).ToString
@@ -220,9 +224,11 @@ Partial Public Class frmCalibration
                     Thread.Sleep(20)
                 Next
 
-                For b As Integer = 0 To ErrorList.Count - 1
-                    arryGainlbl(b).Value = ErrorList(b)
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For b As Integer = 0 To ErrorList.Count - 1
+                                                    arryGainlbl(b).Value = ErrorList(b)
+                                                Next
+                                            End Sub))
             End If
 
             _auxThread.Abort()
@@ -287,7 +293,7 @@ Partial Public Class frmCalibration
                 Else
                     GetModbusDriver().Write((40684 + a + 1).ToString, 1000)
                 End If
-                Call LogPlcWrite(40684 + a + 1, "4")
+                Call LogPlcWrite(40684 + a + 1, "1000")
                 _statusText = "a"
                 ' Writes are spaced 20 ms apart, matching the spacing used for reads.
                 System.Threading.Thread.Sleep(20)
