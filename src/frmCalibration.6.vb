@@ -91,7 +91,7 @@ Partial Public Class frmCalibration
                                  lblDCOffset5, lblDCOffset6, lblDCOffset7, lblDCOffset8, lblDCOffset9,
                                  lblDCOffset10, lblDCOffset11, lblDCOffset12, lblDCOffset13, lblDCOffset14}
         For XI = 0 To arrXn.Length - 1
-            arrXn(XI).PLCAddressValue = "40703"
+            arrXn(XI).PLCAddressValue = (40701 + XI).ToString
             arrXn(XI).Value = GetDCoffsetValue(arrXm(XI).Value, Tolerance)
         Next
     End Sub
@@ -154,9 +154,11 @@ Partial Public Class frmCalibration
                     WarningList.Add(GetModbusRTU().Read(s1))
                     Thread.Sleep(10)
                 Next
-                For i = 0 To WarningList.Count - 1 'read value from the list store by the specifi address value
-                    X1M(i).Value = WarningList(i)
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For i = 0 To WarningList.Count - 1 'read value from the list store by the specifi address value
+                                                    X1M(i).Value = WarningList(i)
+                                                Next
+                                            End Sub))
             Else
                 For I = 0 To X1M.Length - 1 - SampleIndex
                     Dim dcofset1Addr As Integer = 40700 + I + 1
@@ -164,14 +166,19 @@ Partial Public Class frmCalibration
                     WarningList.Add(GetModbusDriver().Read(s1))
                     Thread.Sleep(10)
                 Next
-                For i = 0 To WarningList.Count - 1 'read value from the list store by the specifi address value
-                    X1M(i).Value = WarningList(i)
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For i = 0 To WarningList.Count - 1 'read value from the list store by the specifi address value
+                                                    X1M(i).Value = WarningList(i)
+                                                Next
+                                            End Sub))
             End If
 
             _displayThread.Abort()
         Catch ex As Exception
-
+            ' A failed read is shown on the UI thread. A stop, or a closed form, shows nothing.
+            If Not TypeOf ex Is ThreadAbortException AndAlso Me.IsHandleCreated AndAlso Not Me.IsDisposed Then
+                Me.BeginInvoke(New MethodInvoker(Sub() MessageBox.Show("DC offset read failed: " & ex.Message, "RTU", MessageBoxButtons.OK, MessageBoxIcon.Error)))
+            End If
         End Try
     End Sub
 
@@ -200,9 +207,9 @@ Partial Public Class frmCalibration
                                  txtDCOffset5, txtDCOffset6, txtDCOffset7, txtDCOffset8, txtDCOffset9,
                                  txtDCOffset10, txtDCOffset11, txtDCOffset12, txtDCOffset13, txtDCOffset14}
         Dim dcofsetAdrr As Integer = 40701
-        ' Only channel 0's box is checked. An empty box for any other channel makes
-        ' Convert.ToInt32 throw, once the channels before it have been written.
-        If String.IsNullOrEmpty(arrXt(0).Text) Then
+        ' Every channel's box is checked before any write. An empty or non-numeric box stops
+        ' the apply before anything is written.
+        If HasInvalidDCOffsetInput(arrXt) Then
             MessageBox.Show("the value can't be empty Must be calculated first", "Waring", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         Else
@@ -232,6 +239,15 @@ Partial Public Class frmCalibration
         End If
         _statusText = AI0
     End Sub
+    Private Function HasInvalidDCOffsetInput(ByVal inputs() As AdvancedHMIControls.KeyboardInput) As Boolean
+        For xi = 0 To inputs.Length - 1 - SampleIndex
+            Dim parsed As Integer
+            If Not Integer.TryParse(inputs(xi).Text, parsed) Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
     Public Function GetDCoffsetValue(ByVal AIVal As String, ByVal MulNum As Double) As String
         Dim signe As Integer
         ' A negative reading is turned back into its unsigned 16-bit form, e.g. -100 + 65536 =
