@@ -31,6 +31,7 @@ Partial Public Class frmCalibration
         strMeterReading = txtVoltageMin3.Text
         ' A blank box is ignored: Enter then captures no raw value and leaves focus where it is.
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         ' The raw value is read from lblAI3 at the moment Enter is pressed, so the input must
         ' still sit at the low point when the operator confirms the meter reading. Pressing Enter
@@ -53,6 +54,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax3.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel3MaxLabel = lblAI3.Value
         lblMaxDig3.Text = _channel3MaxLabel
@@ -95,6 +97,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin4.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel4MinLabel = lblAI4.Value
         lblMinDig4.Text = _channel4MinLabel
@@ -116,6 +119,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax4.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel4MaxLabel = lblAI4.Value
         lblMaxDig4.Text = _channel4MaxLabel
@@ -149,6 +153,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin5.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel5MinLabel = lblAI5.Value
         lblMinDig5.Text = _channel5MinLabel
@@ -166,6 +171,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax5.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel5MaxLabel = lblAI5.Value
         lblMaxDig5.Text = _channel5MaxLabel
@@ -199,6 +205,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin6.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel6MinLabel = lblAI6.Value
         lblMinDig6.Text = _channel6MinLabel
@@ -216,6 +223,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax6.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel6MaxLabel = lblAI6.Value
         lblMaxDig6.Text = _channel6MaxLabel
@@ -250,6 +258,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin7.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel7MinLabel = lblAI7.Value
         lblMinDig7.Text = _channel7MinLabel
@@ -267,6 +276,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax7.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _channel7MaxLabel = lblAI7.Value
         lblMaxDig7.Text = _channel7MaxLabel
@@ -302,6 +312,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin8.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText1 = lblAI8.Value
         lblMinDig8.Text = _aiText1
@@ -320,6 +331,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax8.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText2 = lblAI8.Value
         lblMaxDig8.Text = _aiText2
@@ -358,6 +370,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin9.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText3 = lblAI9.Value
         lblMinDig9.Text = _aiText3
@@ -375,6 +388,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax9.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText4 = lblAI9.Value
         lblMaxDig9.Text = _aiText4
@@ -409,6 +423,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin10.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText5 = lblAI10.Value
         lblMinDig10.Text = _aiText5
@@ -426,6 +441,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax10.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText6 = lblAI10.Value
         lblMaxDig10.Text = _aiText6
@@ -461,6 +477,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin11.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText7 = lblAI11.Value
         lblMinDig11.Text = _aiText7
@@ -478,6 +495,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax11.Text
         If strMeterReading = "" Then Exit Sub
+        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
 
         _aiText8 = lblAI11.Value
         lblMaxDig11.Text = _aiText8
