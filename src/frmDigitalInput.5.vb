@@ -230,13 +230,13 @@ Partial Public Class frmDigitalInput
     ''' </summary>
     Public Function FillArrayList(file As String) As Array
         Try
-            Dim Reader As New StreamReader(file & DataFileName)
-            ' Exactly FileLines.Length lines are read. If the file is shorter, ReadLine returns
-            ' Nothing for the missing lines.
-            For i As Integer = 0 To FileLines.Length - 1
-                FileLines(i) = Reader.ReadLine()
-            Next
-            Reader.Close()
+            Using Reader As New StreamReader(file & DataFileName)
+                ' Exactly FileLines.Length lines are read. If the file is shorter, ReadLine returns
+                ' Nothing for the missing lines.
+                For i As Integer = 0 To FileLines.Length - 1
+                    FileLines(i) = Reader.ReadLine()
+                Next
+            End Using
         Catch ex As IOException
         End Try
         ' On an IOException the entries not yet read keep their earlier contents. The array
@@ -257,9 +257,9 @@ Partial Public Class frmDigitalInput
         Dim Offset As Integer = pageNumber * PageSize - PageSize
         Dim Boxes() As TextBox = {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15, TextBox16, TextBox17, TextBox18, TextBox19, TextBox20, TextBox21, TextBox22, TextBox23, TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30, TextBox31, TextBox32, TextBox33, TextBox34, TextBox35, TextBox36, TextBox37, TextBox38, TextBox39, TextBox40, TextBox41, TextBox42, TextBox43, TextBox44, TextBox45, TextBox46, TextBox47, TextBox48}
         For i As Integer = 0 To Boxes.Length - 1
-            ' Only indexes below LoadedLines.Length - 1 are written; boxes past that keep their
+            ' Only indexes below LoadedLines.Length are written; boxes past that keep their
             ' previous text until ClearTextBox runs.
-            If LoadedLines.Length - 1 > i + Offset Then
+            If LoadedLines.Length > i + Offset Then
                 Boxes(i).Text = LoadedLines(i + Offset)
             End If
         Next
