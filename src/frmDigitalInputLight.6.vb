@@ -218,7 +218,7 @@ Partial Public Class frmDigitalInputLight
         For i As Integer = 0 To TextBox.Length - 1
             ' A box with no matching entry keeps its previous text. Call ClearTextBox before
             ' showing a page that may be shorter.
-            If DisplayValues.Length - 1 > i + Times Then
+            If DisplayValues.Length > i + Times Then
                 TextBox(i).Text = DisplayValues(i + Times) 'Update the info on the Text Box 
             End If
         Next
