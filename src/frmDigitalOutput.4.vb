@@ -126,9 +126,9 @@ Partial Public Class frmDigitalOutput
         Dim lenghtArraylist As Integer = _fileLines.Length
         Dim vTxtbx() As TextBox = {TextBox100, TextBox101, TextBox102, TextBox103, TextBox104, TextBox105, TextBox106, TextBox107, TextBox108, TextBox109, TextBox110, TextBox111}
         For i = 0 To vTxtbx.Length - 1
-            ' A box is written only when its index is below Length - 1. Other boxes keep whatever
+            ' A box is written only when its index is below Length. Other boxes keep whatever
             ' text they had, and ClearTextBox resets them.
-            If _outputNames.Length - 1 > i + tempcounter Then
+            If _outputNames.Length > i + tempcounter Then
                 vTxtbx(i).Text = _outputNames(i + tempcounter)
             End If
         Next
