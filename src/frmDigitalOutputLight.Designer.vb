@@ -296,7 +296,7 @@ Partial Class frmDigitalOutputLight
         Me.MomentaryButton17.MinimumHoldTime = 100
         Me.MomentaryButton17.Name = "MomentaryButton17"
         Me.MomentaryButton17.OutputType = MfgControl.AdvancedHMI.Controls.MomemtaryButton.OutputTypes.SetTrue
-        Me.MomentaryButton17.PLCAddressClick = "Coils.StationLight_2"
+        Me.MomentaryButton17.PLCAddressClick = "Coils.StationLight_24"
         Me.MomentaryButton17.PLCAddressVisible = ""
         Me.MomentaryButton17.Size = New System.Drawing.Size(53, 78)
         Me.MomentaryButton17.TabIndex = 95
@@ -332,7 +332,7 @@ Partial Class frmDigitalOutputLight
         Me.MomentaryButton18.MinimumHoldTime = 100
         Me.MomentaryButton18.Name = "MomentaryButton18"
         Me.MomentaryButton18.OutputType = MfgControl.AdvancedHMI.Controls.MomemtaryButton.OutputTypes.SetFalse
-        Me.MomentaryButton18.PLCAddressClick = "Coils.StationLight_2"
+        Me.MomentaryButton18.PLCAddressClick = "Coils.StationLight_24"
         Me.MomentaryButton18.PLCAddressVisible = ""
         Me.MomentaryButton18.Size = New System.Drawing.Size(53, 78)
         Me.MomentaryButton18.TabIndex = 96
