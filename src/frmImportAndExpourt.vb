@@ -241,8 +241,11 @@ Public Class frmImportAndExpourt
                 Catch ex As Exception
 
                 End Try
-                ' If the read throws, connectRegisters stays zero, no branch below matches and
-                ' both labels stay empty.
+                ' If the read fails, connectRegisters stays zero, no branch below matches and
+                ' both labels stay empty. MODBUS reports the failure in modbusStatus.
+                If sp.modbusStatus <> ModbusStatu.com_ok_str Then
+                    MessageBox.Show(StringTable.GetString(30004), StringTable.GetString(3152), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
                 Dim n As String = connectRegisters(0).ToString
                 Dim xx As Integer = n
                 Dim xx2 As Integer = connectRegisters(1).ToString
@@ -325,7 +328,7 @@ Public Class frmImportAndExpourt
 
             labelDirectionMove(StringTable.GetString(29748))
             ' startReg advances only after the block is appended. If anything above throws, the
-            ' Catch skips this line and the same block is read again on the next tick.
+            ' Catch skips this line; a failed TCP read has already stopped timerExOrIm.
             startReg = startReg + numreg
             ' listGetData holds one entry per register from address 0, so it is complete when its
             ' last index equals the end address (831 entries for 830). The test is for equality,
@@ -490,15 +493,22 @@ Public Class frmImportAndExpourt
             timerExOrIm.Stop()
             withoutMovePanel.Visible = True
             ModbusConnectorSend = 0
-            readAndViseSetValues(pathWithFileForSendData)
+            Try
+                readAndViseSetValues(pathWithFileForSendData)
+            Catch ex As Exception
+                movePanel.Location = New Point(-40, 0)
+                withoutMovePanel.Visible = False
+                MessageBox.Show(Me, ex.Message, StringTable.GetString(3152), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             dataFromModbusToFile = StringTable.GetString(29932)
             movePanel.Location = New Point(-40, 0)
             ' Once the device's current registers are all read, the file is loaded and compared.
             ' The same timer then drives the write phase at 500 ms, since the flag set above sends
             ' timerExOrIm_Tick to SendAndWriteValues.
             timerExOrIm.Interval = 500
-            wayToSend()
             timerExOrIm.Start()
+            wayToSend()
         End If
 
     End Sub
@@ -509,10 +519,13 @@ Public Class frmImportAndExpourt
     Private Sub readAndViseSetValues(ByVal path As String)
         listDataFormFile2.Clear()
         Dim reader As IO.StreamReader = New IO.StreamReader(path)
-        While Not reader.EndOfStream
-            listDataFormFile2.Add(reader.ReadLine)
-        End While
-        reader.Close()
+        Try
+            While Not reader.EndOfStream
+                listDataFormFile2.Add(reader.ReadLine)
+            End While
+        Finally
+            reader.Close()
+        End Try
     End Sub
 #End Region
 #Region "Send Data Form File"
@@ -752,7 +765,7 @@ Public Class frmImportAndExpourt
                 ' copy data in separated array;
                 Dim data(8 + countOfDataBytes) As Byte
                 ' Reached only when the reply carries function code 3. Otherwise, for example on a
-                ' Modbus exception reply (0x83), values keeps its previous content.
+                ' Modbus exception reply (0x83), the read fails.
                 Array.Copy(readBuffer, 0, data, 0, data.Length)
                 ' every register consist of 2 bytes;
                 ' The number of readed registers in num of bytes / 2;
@@ -771,13 +784,19 @@ Public Class frmImportAndExpourt
                     values(i) <<= 8
                     values(i) += data(2 * i + 10)
                 Next
+            Else
+                Throw New InvalidOperationException()
             End If
         Catch ex As Exception
             ' display error message;
             timerExOrIm.Stop()
             ' Stopping timerExOrIm ends the whole get or send loop, not just this request.
+            withoutMovePanel.Visible = False
+            btnGet.Enabled = True
+            btnSend.Enabled = True
+            ChbWriteCalibrationValues.Enabled = True
             MessageBox.Show(StringTable.GetString(30426), StringTable.GetString(30508), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-
+            Throw
         End Try
 
     End Sub
@@ -826,7 +845,10 @@ Public Class frmImportAndExpourt
 
         Catch ex As Exception
             ' display error message;
+            timerExOrIm.Stop()
+            withoutMovePanel.Visible = False
             MessageBox.Show(Me, ex.Message, StringTable.GetString(3152), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 #End Region
