@@ -58,10 +58,9 @@ Partial Public Class frmSetting_Serial
     Private Sub DoOpenStatusLabelValidate(sender As Object, e As EventArgs) Handles lblDO_OpenStatus.ValueChanged
 
         If lblDO_OpenStatus.Text <> "" Then
-            ' Empty text is skipped above, but any other non-numeric text makes Convert.ToInt32
-            ' throw here.
-            Dim value As Integer = Convert.ToInt32(lblDO_OpenStatus.Text)
-            If value < 0 Then
+            ' Empty text is skipped above, and any other non-numeric text is left as it is.
+            Dim value As Integer
+            If Integer.TryParse(lblDO_OpenStatus.Text, value) AndAlso value < 0 Then
                 ' A register read as a negative 16-bit value is shown as unsigned by adding 65536,
                 ' so -1 shows as 65535 and -32768 as 32768.
                 lblDO_OpenStatus.Text = CStr(value + 65536)
