@@ -28,7 +28,7 @@ Partial Public Class frmSetting_Serial
         ' In VB "+" binds tighter than "&", so numberOfSlave + 1 is added as a number before it is
         ' joined to the text. The zero-based index is shown one-based.
         lblDIStartMappingAddress.Text = "DI MAPPING START ADDRESS  : SLAVE" & numberOfSlave + 1 & "."
-        lblAIStartMappingAddress.Text = "DI MAPPING START ADDRESS  : SLAVE" & numberOfSlave + 1 & " Channel 1."
+        lblAIStartMappingAddress.Text = "AI MAPPING START ADDRESS  : SLAVE" & numberOfSlave + 1 & " Channel 1."
         Select Case numberOfSlave
             Case 17
                 ' Slaves 17 to 26 each get a pair of consecutive registers, 41858 + 2 *
