@@ -164,7 +164,8 @@ Partial Public Class frmSetting_Serial
     Public Function Convert16bitsString(Value As String) As String
         Dim Answer As String = ""
 
-        ' A length outside 1 to 16 matches no case, so Answer keeps the value it was first given.
+        ' A longer value keeps its last sixteen digits, which are the low sixteen bits. A length
+        ' of 0 matches no case, so Answer keeps the value it was first given.
         Select Case Value.Length
             Case 1
                 Answer = "000000000000000" & Value
@@ -199,6 +200,8 @@ Partial Public Class frmSetting_Serial
             ' Sixteen digits need no padding and pass through unchanged.
             Case 16
                 Answer = Value
+            Case Is > 16
+                Answer = Value.Substring(Value.Length - 16)
         End Select
         Return Answer
     End Function
