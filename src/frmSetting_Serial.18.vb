@@ -222,8 +222,8 @@ Partial Public Class frmSetting_Serial
     ''' Bit 2 matches the slot used by RadioButton69 and RadioButton70.
     ''' </summary>
     Private Sub RefreshSecondChannel34(sender As Object, e As EventArgs) Handles btnInv35.Click
+        _statusText = GetLabelText(34)
         If ideantifyInverce(_channelCodes(_secondChannelIndex), 2) = "si" Then
-            _statusText = GetLabelText(34)
             ReadAndWritevalueForDI_AI(_channelCodes(_secondChannelIndex), "si", HighValues(2))
 
         Else
@@ -333,8 +333,8 @@ Partial Public Class frmSetting_Serial
     ''' Bit 4 matches the slot used by RadioButton73 and RadioButton74.
     ''' </summary>
     Private Sub RefreshSecondChannel36(sender As Object, e As EventArgs) Handles btnInv37.Click
+        _statusText = GetLabelText(36)
         If ideantifyInverce(_channelCodes(_secondChannelIndex), 4) = "si" Then
-            _statusText = GetLabelText(36)
             ReadAndWritevalueForDI_AI(_channelCodes(_secondChannelIndex), "si", HighValues(4))
         Else
             ReadAndWritevalueForDI_AI(_channelCodes(_secondChannelIndex), "no", LowValues(4))
