@@ -50,9 +50,9 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput102.PLCAddressWriteValue.PLCAddress, KeyboardInput102.Text)
         Else
-            ' Prefills the next field with the selected value plus one, so 40 gives "41". Because
-            ' _selectedValue is shared, a later pick in another group changes this result.
-            KeyboardInput103.Text = _selectedValue + 1
+            ' Prefills the next field with the selected value plus one, so 40 gives "41". The value
+            ' is read from ComboBox1, so a pick in another group does not change this result.
+            KeyboardInput103.Text = Convert.ToInt32(ComboBox1.SelectedItem) + 1
             KeyboardInput103.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
