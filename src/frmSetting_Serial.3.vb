@@ -102,7 +102,7 @@ Partial Public Class frmSetting_Serial
     Private Sub HandleSaveSettingsClick(sender As Object, e As EventArgs) Handles btnSaveSitting.Click
         Try
             ' If this write throws, the log entry and the "Yes" status are skipped and the
-            ' exception is swallowed, so closing will not offer a reboot.
+            ' error is shown to the user, so closing will not offer a reboot.
             GetModbusRtu().Write(ModbusCrytoCurrentForceAddress, CStr(0))
             Splash.timer = 0
             _logEntry = "Save IO Mapping IO setting "
@@ -111,6 +111,7 @@ Partial Public Class frmSetting_Serial
             ' offers the reboot.
             _lastStatus = "Yes"
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save IO Mapping IO setting", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
