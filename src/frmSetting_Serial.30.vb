@@ -326,6 +326,7 @@ Partial Public Class frmSetting_Serial
             LblText.ForeColor = Color.Green
             LblText.Text = "EOB MESSAGE FOUNDED"
             _lastStatus = "OK"
+            LogAddressValue(KeyboardInput146.PLCAddressWriteValue.PLCAddress, KeyboardInput146.Text)
         End If
     End Sub
 
