@@ -23,7 +23,7 @@ Partial Public Class frmSetting_Serial
     Private Sub SaveSettingsGroup(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnLoad.Click
 
         ' Any exception from the write or from building the message ends the handler inside this
-        ' Try. The confirmation step is then skipped and nothing is reported from here.
+        ' Try. The confirmation step is then skipped and the error message is shown to the user.
         Try
             ' Set before the write so it holds this value even if the write below throws.
             _lastStatus = Resources_English.cst_ReadBackup
@@ -44,6 +44,7 @@ Partial Public Class frmSetting_Serial
             LogAddressValue(StrCaption, StrText1)
 
         Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
