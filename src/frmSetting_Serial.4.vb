@@ -216,67 +216,67 @@ Partial Public Class frmSetting_Serial
 
 #Region "Setting Selected condition"
     ''' <summary>
-    ''' Maps a tab caption to its register group and calls it with "ReadConfig". A caption that
-    ''' matches no case does nothing.
+    ''' Maps a tab caption to its register group and calls it with an empty condition, which
+    ''' clears that group's addresses. A caption that matches no case does nothing.
     ''' </summary>
     Private Sub ApplyTabConfiguration(ByVal e As String)
 
         Select Case e
             Case "Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 ScanSystemConfiguration(RequiredCondition)
 
             Case "Communication"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 CommunicationConfiguration(RequiredCondition)
             Case "DNP Setting"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
 
                 DNPConfiguration(RequiredCondition)
             Case "IEC870 Setting"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
 
                 IECConfiguration(RequiredCondition)
             Case "ModBus Setting"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
 
                 ModBusConfiguration(RequiredCondition)
 
             Case "LED Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
 
                 LEDConfiguration(RequiredCondition)
             Case "Local & GSHI Device I/O"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
 
                 LocalI_OConfiguration(RequiredCondition)
 
             Case "Local & GSHI Device I/O Tabel/Description"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 DI_AITabel(RequiredCondition)
 
             Case "Remote I/O Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 RemotI_OConfiguration(RequiredCondition)
 
             Case "Double Bit Status configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 DoubleBitsConfiguration(RequiredCondition)
 
             Case "Dead Band Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 DeadBandConfiguration(RequiredCondition)
 
             Case "Fault Detection Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 FaultDetectionConfiguration(RequiredCondition)
 
             Case "AI Scaling Factor Configuration"
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 AIScalingFactorConfiguration(RequiredCondition)
             Case "AI to Q Mapping Configuration"
 
-                Dim RequiredCondition As String = ("ReadConfig")
+                Dim RequiredCondition As String = ("")
                 LocalI_OMappingConfiguration(RequiredCondition)
 
 
