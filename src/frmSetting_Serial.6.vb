@@ -212,7 +212,7 @@ Partial Public Class frmSetting_Serial
         Try
             Threading.Thread.Sleep(100)
 
-            ' Any read or conversion error is swallowed, and the labels keep their previous text.
+            ' Any read or conversion error is swallowed, and the labels are cleared.
             _lastReadValue = Convert.ToInt32(GetModbusRtu().Read(PLCADDRESS))
             Dim newValue As Integer = _lastReadValue
             ' Turns the signed register value back into 0..65535, so -1 is shown as 65535.
@@ -221,6 +221,8 @@ Partial Public Class frmSetting_Serial
             End If
             WriteLables(newValue)
         Catch ex As Exception
+            lblValue.Text = ""
+            lblLedState.Text = ""
         End Try
     End Sub
 
@@ -236,9 +238,9 @@ Partial Public Class frmSetting_Serial
         lblValue.Text = value.ToString()
         ' 65535 must be tested first because it also satisfies the >= 60000 test.
         If value = 65535 Then
-            lblLedState.Text = RM_Invers
-        ElseIf value >= 60000 Then
             lblLedState.Text = RM_Disable
+        ElseIf value >= 60000 Then
+            lblLedState.Text = RM_Invers
         Else
             lblLedState.Text = RM_Normal
         End If
@@ -254,7 +256,7 @@ Partial Public Class frmSetting_Serial
 
     Public Sub InversLEDs(ByRef Value As Integer)
         ' For 65535 nothing is written and _outputValue keeps its earlier value. ToggleLeds then
-        ' logs that earlier value.
+        ' logs nothing.
         If Not Value = 65535 Then
             If Value >= 60000 Then
                 ' This removes the 60000 offset, so 60005 becomes 5.
@@ -361,7 +363,11 @@ btnInverse.Click, btnDisable.Click
     Private Sub ToggleLeds()
         Try
             Dim bitstring As String = ""
-            InversLEDs(Convert.ToInt32(lblValue.Text))
+            Dim shownValue As Integer = Convert.ToInt32(lblValue.Text)
+            InversLEDs(shownValue)
+            If shownValue = 65535 Then
+                Exit Sub
+            End If
             If _outputValue = -1 Then
                 bitstring = 65535
             ElseIf (_outputValue <= 32767) And (_outputValue >= 0) Then
