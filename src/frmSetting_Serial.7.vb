@@ -422,7 +422,7 @@ Partial Public Class frmSetting_Serial
                 _pendingAddress = "D14329"
                 ReadFromRTU(_pendingAddress)
             Case "picboxSR300_PLC_D14329H"
-                _pendingAddress = "D14330"
+                _pendingAddress = "D1432A"
                 ReadFromRTU(_pendingAddress)
 
             Case "picboxSR300_PLC_D1432BL"
