@@ -176,8 +176,8 @@ Partial Public Class frmSetting_TCPIP
     End Sub
 
     Private Sub ApplySlot2Auto(sender As Object, e As EventArgs) Handles btnInv35.Click
+        LastReadText = GetLabelText(34)
         If ideantifyInverce(ChannelIds(_currentSlot), 2) = "&H0" Then
-            LastReadText = GetLabelText(34)
             ReadAndWritevalueForDI_AI(ChannelIds(_currentSlot), "&H0", _onValues(2))
         Else
             ReadAndWritevalueForDI_AI(ChannelIds(_currentSlot), "&H1", _defaultValues(2))
@@ -250,8 +250,8 @@ Partial Public Class frmSetting_TCPIP
     End Sub
 
     Private Sub ApplySlot4Auto(sender As Object, e As EventArgs) Handles btnInv37.Click
+        LastReadText = GetLabelText(36)
         If ideantifyInverce(ChannelIds(_currentSlot), 4) = "&H0" Then
-            LastReadText = GetLabelText(36)
             ReadAndWritevalueForDI_AI(ChannelIds(_currentSlot), "&H0", _onValues(4))
         Else
             ReadAndWritevalueForDI_AI(ChannelIds(_currentSlot), "&H1", _defaultValues(4))
