@@ -118,6 +118,7 @@ Partial Public Class frmSetting_TCPIP
             Exit Sub
         Else
             KeyboardInput147.Text = _selectedValue + 1 : KeyboardInput147.Select() : LblText.ForeColor = Color.Green : LblText.Text = "OK" : _statusMessage = "Yes"
+            LogModbusAddress(KeyboardInput146.PLCAddressWriteValue.PLCAddress, KeyboardInput146.Text)
 
         End If
     End Sub
