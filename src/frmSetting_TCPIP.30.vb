@@ -275,11 +275,13 @@ Partial Class frmSetting_TCPIP
 
     '''Event that sets the read and write address when user selects a new item in the cmbReserved combo box.
     Private Sub cmbReserved_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbReserved.SelectedIndexChanged
-      ' Unlike the deadband and AIScaling handlers, this one does not clear lblReserved.Value. The
-      ' previous value stays on screen when the address changes.
+      ' Like the deadband and AIScaling handlers, this one clears lblReserved.Value before the
+      ' address changes.
       If (cmbReserved.SelectedIndex > (-1)) Then
         Dim selectedIndex As Integer = cmbReserved.SelectedIndex
         Dim selecteditem = cmbReserved.SelectedItem
+        '' Reserved Item clear value
+        lblReserved.Value = String.Empty
         '' Update the display for Reserved
         setFaultDetectionConfigurationForReserved(selectedIndex)
       End If
