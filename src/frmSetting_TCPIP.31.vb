@@ -221,7 +221,7 @@ Partial Class frmSetting_TCPIP
             Case StringTable.GetString(30664)
                 ' Each case closes open forms under two names from the table, a different pair per
                 ' case, before opening its own window.
-                For i As Integer = 0 To openForms.Count - 1
+                For i As Integer = openForms.Count - 1 To 0 Step -1
                     If openForms(i).Name = StringTable.GetString(175612) Or openForms(i).Name = StringTable.GetString(175644) Then
                         openForms(i).Close()
                     End If
@@ -232,7 +232,7 @@ Partial Class frmSetting_TCPIP
                 frm.SetingOrMainForm = StringTable.GetString(12548)
                 frm.Show()
             Case StringTable.GetString(30728)
-                For i As Integer = 0 To openForms.Count - 1
+                For i As Integer = openForms.Count - 1 To 0 Step -1
                     If openForms(i).Name = StringTable.GetString(175612) Or openForms(i).Name = StringTable.GetString(175680) Then
                         openForms(i).Close()
                     End If
@@ -241,7 +241,7 @@ Partial Class frmSetting_TCPIP
                 frm.SetingOrMainForm = StringTable.GetString(12548)
                 frm.Show()
             Case StringTable.GetString(30796)
-                For i As Integer = 0 To openForms.Count - 1
+                For i As Integer = openForms.Count - 1 To 0 Step -1
                     If openForms(i).Name = StringTable.GetString(175680) Or openForms(i).Name = StringTable.GetString(175644) Then
                         openForms(i).Close()
                     End If
