@@ -42,7 +42,7 @@ Partial Public Class frmSetting_TCPIP
             LogModbusAddress("182430", "Loading Setting from Device #" & lbSettingsGroup.Text & "...")
 
         Catch ex As Exception
-
+            MessageBox.Show("Loading Setting from Device failed: " & ex.Message)
         End Try
 
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class frmSetting_TCPIP
     ''' Rebuilds the dotted LAN address whenever a handled label reports a value. A blank value
     ''' leaves the earlier address in place.
     ''' </summary>
-    Private Sub UpdateLanIpFromLabel(sender As Object, e As EventArgs) Handles lblLanIP3.ValueChanged, lblLanIP2.ValueChanged, lblLanIP0.ValueChanged
+    Private Sub UpdateLanIpFromLabel(sender As Object, e As EventArgs) Handles lblLanIP3.ValueChanged, lblLanIP2.ValueChanged, lblLanIP1.ValueChanged, lblLanIP0.ValueChanged
         '================== Change LAN_IP 
         Dim a As AdvancedHMIControls.BasicLabel = CType(sender, AdvancedHMIControls.BasicLabel)
         If a.Value <> "" Then
