@@ -200,49 +200,49 @@ Partial Public Class frmSetting_TCPIP
 
                 Write(_plcAddress, cmbBaudRate1.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbBaudRate1.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbBaudRate1.Text & "]")
             Case "cmbParity1"
 
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbParity1.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbParity1.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbParity1.Text & "]")
             Case "cmbStopBits1"
 
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbStopBits1.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbStopBits1.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbStopBits1.Text & "]")
             Case "cmbProtocol1"
 
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbProtocol1.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbProtocol1.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbProtocol1.Text & "]")
             Case "cmbBaudRate2"
 
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbBaudRate2.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbBaudRate2.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbBaudRate2.Text & "]")
             Case "cmbParity2"
 
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbParity2.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbParity2.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbParity2.Text & "]")
             Case "cmbStopBits2"
 
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbStopBits2.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbStopBits2.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbStopBits2.Text & "]")
 
             Case "cmbProtocol2"
 
@@ -250,7 +250,7 @@ Partial Public Class frmSetting_TCPIP
 
                 Write(_plcAddress, cmbProtocol2.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbProtocol2.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbProtocol2.Text & "]")
 
 
             Case "cmbBaudRate3"
@@ -259,7 +259,7 @@ Partial Public Class frmSetting_TCPIP
 
                 Write(_plcAddress, cmbBaudRate3.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbBaudRate3.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbBaudRate3.Text & "]")
 
             Case "cmbParity3"
 
@@ -267,14 +267,14 @@ Partial Public Class frmSetting_TCPIP
 
                 Write(_plcAddress, cmbParity3.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbParity3.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbParity3.Text & "]")
             Case "cmbStopBits3"
 
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbStopBits3.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbStopBits3.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbStopBits3.Text & "]")
 
             Case "cmbProtocol3"
 
@@ -282,7 +282,7 @@ Partial Public Class frmSetting_TCPIP
 
                 Write(_plcAddress, cmbProtocol3.Text)
 
-                WriteLogText(_logSource, PrimaryModbusAddress & Convert.ToInt32(_plcAddress) - 40001 & " set to value [" & cmbProtocol3.Text & "]")
+                WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbProtocol3.Text & "]")
 
 
         End Select
@@ -319,7 +319,7 @@ Partial Public Class frmSetting_TCPIP
     Public Sub ReadFromRTU(ByRef PLCADDRESS As String)
 
 
-        ' Any read or conversion error is swallowed, so both labels keep their previous text.
+        ' Any read or conversion error is swallowed, and both labels are cleared.
         Try
             ' This blocks the calling thread for 100 ms before every read.
             Thread.Sleep(100)
@@ -336,7 +336,8 @@ Partial Public Class frmSetting_TCPIP
 
 
         Catch ex As Exception
-
+            lblValue.Text = ""
+            lblLedState.Text = ""
         End Try
 
     End Sub
