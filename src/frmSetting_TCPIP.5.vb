@@ -30,8 +30,8 @@ Partial Public Class frmSetting_TCPIP
     Private Sub HandleKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEdit.KeyPress
         Try
             If e.KeyChar = ControlChars.Cr Then
-                ' Non-numeric text throws here, and the catch below drops the entry without
-                ' writing or logging.
+                ' Non-numeric text throws here, and the catch below reports the error without
+                ' writing.
                 Dim value As Integer = Convert.ToInt32(txtEdit.Text)
                 ' Entries above 32767 go out as their two's-complement negative so the 16-bit
                 ' register gets the same bits, e.g. 40000 becomes -25536.
@@ -46,7 +46,7 @@ Partial Public Class frmSetting_TCPIP
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -97,7 +97,7 @@ Partial Public Class frmSetting_TCPIP
             ReadFromRTU(_plcAddress)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -109,6 +109,7 @@ Partial Public Class frmSetting_TCPIP
             Dim LedState As String = ""
 
             Dim Value As Integer = Convert.ToInt32(lblValue.Text)
+            _signedValue = Integer.MinValue
             InversLEDs(Value)
 
             ' Turns the signed value back into the 0-65535 form for the log, e.g. -5531 logs as
@@ -126,11 +127,11 @@ Partial Public Class frmSetting_TCPIP
                 End If
             End If
             _statusMessage = "Buttontext_Error_LedSetting"
-            LogModbusAddress(_plcAddress, LedState)
+            If _signedValue <> Integer.MinValue Then LogModbusAddress(_plcAddress, LedState)
             ReadFromRTU(_plcAddress)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
