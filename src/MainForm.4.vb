@@ -59,7 +59,7 @@ Partial Public Class MainForm
                     If lbPasswordLevel2.Text = password Then
                         panluserAndPassExport.Visible = False
                         Dim Comport = cmbPorts.Text
-                        btnDigitalInput.Cursor = Cursors.AppStarting
+                        btnImport_Export.Cursor = Cursors.AppStarting
                         Dim frmmCa As New frmImportAndExpourt()
 
                         GetPollTimer().Stop()
@@ -70,7 +70,7 @@ Partial Public Class MainForm
                         _activeLoginLevel = "No"
                         frmmCa.ShowDialog()
                         Me.WindowState = FormWindowState.Minimized
-                        btnDigitalInput.Cursor = System.Windows.Forms.Cursors.Default
+                        btnImport_Export.Cursor = System.Windows.Forms.Cursors.Default
                         Me.WindowState = FormWindowState.Normal
                     Else
                         _aiOffset = _aiOffset + 1

@@ -415,14 +415,14 @@ Partial Public Class MainForm
             panlcalibration.Visible = False
             panluserAndPassExport.Visible = False
             Dim selectedPort As String = cmbPorts.Text
-            btnDigitalInput.Cursor = Cursors.AppStarting
+            btnImport_Export.Cursor = Cursors.AppStarting
             Dim frmImExport As New frmImportAndExpourt
             ConnectionTimer.Stop()
             _activeUserName = ""
             _activeAccessLevel = "NAN"
             frmImExport.ShowDialog()
             WindowState = FormWindowState.Minimized
-            btnDigitalInput.Cursor = Cursors.Default
+            btnImport_Export.Cursor = Cursors.Default
             WindowState = FormWindowState.Normal
         End If
 #End Region
