@@ -247,15 +247,15 @@ Partial Public Class frmAnalogInput
     ''' </summary>
     Public Function FillArrayList(ByVal file As String) As Array
         Try
-            Dim objreadfile As StreamReader = New StreamReader(file + _dataFileName)
+            Using objreadfile As New StreamReader(file + _dataFileName)
 
-            For i = 0 To _channelLabels.Length - 1
+                For i = 0 To _channelLabels.Length - 1
 
-                _channelLabels(i) = objreadfile.ReadLine
+                    _channelLabels(i) = objreadfile.ReadLine
 
-            Next
+                Next
 
-            objreadfile.Close()
+            End Using
         Catch ex As IOException
         End Try
         Return _channelLabels

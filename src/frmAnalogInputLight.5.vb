@@ -302,14 +302,14 @@ Partial Public Class frmAnalogInputLight
 
 
         Try
-            Dim objreader As New System.IO.StreamReader(file & BackupPath)
-            ' Exactly ChannelDescriptions.Length lines are read. Lines past the end of the file
-            ' come back as Nothing.
-            For i As Integer = 0 To ChannelDescriptions.Length - 1
-                ChannelDescriptions(i) = objreader.ReadLine()
-            Next
+            Using objreader As New System.IO.StreamReader(file & BackupPath)
+                ' Exactly ChannelDescriptions.Length lines are read. Lines past the end of the file
+                ' come back as Nothing.
+                For i As Integer = 0 To ChannelDescriptions.Length - 1
+                    ChannelDescriptions(i) = objreader.ReadLine()
+                Next
 
-            objreader.Close()
+            End Using
         Catch ex As IO.IOException
         End Try
 

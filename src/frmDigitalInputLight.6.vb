@@ -172,11 +172,11 @@ Partial Public Class frmDigitalInputLight
         ' lines leave Nothing in the remaining entries.
         Try
             'this part is to fill the array from the file
-            Dim str As New System.IO.StreamReader(file & DataFileName)
-            For i As Integer = 0 To FileValues.Length - 1 'read one line of the file for each entry of the array
-                FileValues(i) = str.ReadLine
-            Next
-            str.Close()
+            Using str As New System.IO.StreamReader(file & DataFileName)
+                For i As Integer = 0 To FileValues.Length - 1 'read one line of the file for each entry of the array
+                    FileValues(i) = str.ReadLine
+                Next
+            End Using
             ' end
         Catch ex As IOException
 

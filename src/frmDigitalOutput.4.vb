@@ -99,14 +99,14 @@ Partial Public Class frmDigitalOutput
         Try
             ' The parameter is the folder prefix, and _defaultLabel is appended to form the file
             ' path.
-            Dim sr As StreamReader = New StreamReader(file & _defaultLabel)
-            ' Exactly _fileLines.Length lines are read, so _fileLines must already be allocated
-            ' and its size fixes how many names exist. A shorter file leaves Nothing in the
-            ' remaining slots, and extra lines are ignored.
-            For i = 0 To _fileLines.Length - 1
-                _fileLines(i) = sr.ReadLine
-            Next
-            sr.Close()
+            Using sr As New StreamReader(file & _defaultLabel)
+                ' Exactly _fileLines.Length lines are read, so _fileLines must already be allocated
+                ' and its size fixes how many names exist. A shorter file leaves Nothing in the
+                ' remaining slots, and extra lines are ignored.
+                For i = 0 To _fileLines.Length - 1
+                    _fileLines(i) = sr.ReadLine
+                Next
+            End Using
         Catch ex As IOException
         End Try
         ' On an IOException the array is returned as far as it was filled.

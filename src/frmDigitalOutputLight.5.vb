@@ -132,13 +132,13 @@ Partial Public Class frmDigitalOutputLight
 
     Public Function FillArrayList(file As String) As Array
         Try
-            Dim objReader As New System.IO.StreamReader(file + _connectionStatus2)
-            ' Exactly _readBuffer.Length lines are read. If the file is shorter, the remaining
-            ' slots become Nothing because ReadLine returns Nothing at end of file.
-            For i As Integer = 0 To _readBuffer.Length - 1
-                _readBuffer(i) = objReader.ReadLine
-            Next
-            objReader.Close()
+            Using objReader As New System.IO.StreamReader(file + _connectionStatus2)
+                ' Exactly _readBuffer.Length lines are read. If the file is shorter, the remaining
+                ' slots become Nothing because ReadLine returns Nothing at end of file.
+                For i As Integer = 0 To _readBuffer.Length - 1
+                    _readBuffer(i) = objReader.ReadLine
+                Next
+            End Using
         Catch ex As IO.IOException
 
         End Try
