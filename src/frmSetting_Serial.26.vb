@@ -267,7 +267,6 @@ Partial Public Class frmSetting_Serial
             Dim inx As Integer = ComboBox0.SelectedIndex
             Dim value As Object = ComboBox0.SelectedItem
             ' _selectedValue is kept even when the bit turns out to be taken.
-            ' ApplyKeyboardInput100 later builds on it.
             _selectedValue = Convert.ToInt32(value)
             CheckValue(_selectedValue)
             If (bit_for_check_valueitem = "false") Then
@@ -299,8 +298,8 @@ Partial Public Class frmSetting_Serial
 
         Else
             ' This prefills the next address one above the combo choice. For example, a selection
-            ' of 7 gives 8. With no selection made yet, _selectedValue is 0 and this gives 1.
-            KeyboardInput101.Text = _selectedValue + 1
+            ' of 7 gives 8. With no selection made yet, this gives 1.
+            KeyboardInput101.Text = Convert.ToInt32(ComboBox0.SelectedItem) + 1
             KeyboardInput101.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = ("بيت حدد مي توانيد تنظيم شود")

@@ -114,9 +114,8 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput104.PLCAddressWriteValue.PLCAddress, KeyboardInput104.Text)
         Else
-            ' Uses the shared _selectedValue, so the prefill comes from the last list changed in
-            ' any group.
-            KeyboardInput105.Text = _selectedValue + 1
+            ' Uses this group's own list, so a pick in another group does not change the prefill.
+            KeyboardInput105.Text = Convert.ToInt32(ComboBox2.SelectedItem) + 1
             KeyboardInput105.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -171,9 +170,8 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput106.PLCAddressWriteValue.PLCAddress, KeyboardInput106.Text)
         Else
-            ' Uses the shared _selectedValue, so the prefill comes from the last list changed in
-            ' any group.
-            KeyboardInput107.Text = _selectedValue + 1
+            ' Uses this group's own list, so a pick in another group does not change the prefill.
+            KeyboardInput107.Text = Convert.ToInt32(ComboBox3.SelectedItem) + 1
             KeyboardInput107.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -225,9 +223,8 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput108.PLCAddressWriteValue.PLCAddress, KeyboardInput108.Text)
         Else
-            ' Uses the shared _selectedValue, so the prefill comes from the last list changed in
-            ' any group.
-            KeyboardInput109.Text = _selectedValue + 1
+            ' Uses this group's own list, so a pick in another group does not change the prefill.
+            KeyboardInput109.Text = Convert.ToInt32(ComboBox4.SelectedItem) + 1
             KeyboardInput109.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -279,9 +276,8 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput110.PLCAddressWriteValue.PLCAddress, KeyboardInput110.Text)
         Else
-            ' Uses the shared _selectedValue, so the prefill comes from the last list changed in
-            ' any group.
-            KeyboardInput111.Text = _selectedValue + 1
+            ' Uses this group's own list, so a pick in another group does not change the prefill.
+            KeyboardInput111.Text = Convert.ToInt32(ComboBox5.SelectedItem) + 1
             KeyboardInput111.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -333,9 +329,8 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput112.PLCAddressWriteValue.PLCAddress, KeyboardInput112.Text)
         Else
-            ' Uses the shared _selectedValue, so the prefill comes from the last list changed in
-            ' any group.
-            KeyboardInput113.Text = _selectedValue + 1
+            ' Uses this group's own list, so a pick in another group does not change the prefill.
+            KeyboardInput113.Text = Convert.ToInt32(ComboBox6.SelectedItem) + 1
             KeyboardInput113.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)

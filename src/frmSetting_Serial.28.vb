@@ -42,8 +42,7 @@ Partial Public Class frmSetting_Serial
             Dim index As Int32 = Me.ComboBox7.SelectedIndex
             Dim SelItem As Object = Me.ComboBox7.SelectedItem
             ' Items must be numbers or numeric strings; a non-numeric string throws
-            ' FormatException here. The value is stored in the shared field so the following Enter
-            ' handler can prefill the next field with it plus one.
+            ' FormatException here.
             _selectedValue = Convert.ToInt32(SelItem)
 
             ' The outcome comes back through _checkResult, not a return value.
@@ -82,11 +81,9 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.StringTable.GetString(30596)
             LogAddressValue(Me.KeyboardInput114.PLCAddressWriteValue.PLCAddress, Me.KeyboardInput114.Text)
         Else
-            ' _selectedValue holds the last pick from whichever combo box changed most recently,
-            ' not necessarily ComboBox7. If nothing has been picked yet it is 0, so this shows
-            ' "1"; a pick of 19 shows "20". With VB's default overflow checking, a pick of
-            ' Int32.MaxValue throws OverflowException here.
-            Me.KeyboardInput115.Text = _selectedValue + 1
+            ' Uses ComboBox7's pick. If nothing has been picked yet this shows "1"; a pick of 19
+            ' shows "20".
+            Me.KeyboardInput115.Text = Convert.ToInt32(ComboBox7.SelectedItem) + 1
             Me.KeyboardInput115.Select()
             LblText.ForeColor = System.Drawing.Color.Green
             LblText.Text = "New value set successfully"
@@ -166,7 +163,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.StringTable.GetString(30596)
             LogAddressValue(Me.KeyboardInput116.PLCAddressWriteValue.PLCAddress, Me.KeyboardInput116.Text)
         Else
-            Me.KeyboardInput117.Text = _selectedValue + 1
+            Me.KeyboardInput117.Text = Convert.ToInt32(ComboBox8.SelectedItem) + 1
             Me.KeyboardInput117.Select()
             LblText.ForeColor = System.Drawing.Color.Green
             LblText.Text = "New value set successfully"
@@ -246,7 +243,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.StringTable.GetString(30596)
             LogAddressValue(Me.KeyboardInput118.PLCAddressWriteValue.PLCAddress, Me.KeyboardInput118.Text)
         Else
-            Me.KeyboardInput119.Text = _selectedValue + 1
+            Me.KeyboardInput119.Text = Convert.ToInt32(ComboBox9.SelectedItem) + 1
             Me.KeyboardInput119.Select()
             LblText.ForeColor = System.Drawing.Color.Green
             LblText.Text = "New value set successfully"
@@ -326,7 +323,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.StringTable.GetString(30596)
             LogAddressValue(Me.KeyboardInput120.PLCAddressWriteValue.PLCAddress, Me.KeyboardInput120.Text)
         Else
-            Me.KeyboardInput121.Text = _selectedValue + 1
+            Me.KeyboardInput121.Text = Convert.ToInt32(ComboBox10.SelectedItem) + 1
             Me.KeyboardInput121.Select()
             LblText.ForeColor = System.Drawing.Color.Green
             LblText.Text = "New value set successfully"
@@ -406,7 +403,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = StringTable.StringTable.GetString(30596)
             LogAddressValue(Me.KeyboardInput122.PLCAddressWriteValue.PLCAddress, Me.KeyboardInput122.Text)
         Else
-            Me.KeyboardInput123.Text = _selectedValue + 1
+            Me.KeyboardInput123.Text = Convert.ToInt32(ComboBox11.SelectedItem) + 1
             Me.KeyboardInput123.Select()
             LblText.ForeColor = System.Drawing.Color.Green
             LblText.Text = "New value set successfully"

@@ -18,7 +18,7 @@ Partial Class frmSetting_Serial
         Else
             ' The addition is overflow-checked, so a pick of Int32.MaxValue throws here. The sum
             ' reaches Text through implicit conversion.
-            KeyboardInput125.Text = _selectedValue + 1
+            KeyboardInput125.Text = Convert.ToInt32(ComboBox12.SelectedItem) + 1
             KeyboardInput125.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -92,9 +92,8 @@ Partial Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput126.PLCAddressWriteValue.PLCAddress, KeyboardInput126.Text)
         Else
-            ' This uses the shared _selectedValue, which may come from a different combo box than
-            ' 13.
-            KeyboardInput127.Text = _selectedValue + 1
+            ' This uses combo box 13's own pick.
+            KeyboardInput127.Text = Convert.ToInt32(ComboBox13.SelectedItem) + 1
             KeyboardInput127.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -156,7 +155,7 @@ Partial Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput128.PLCAddressWriteValue.PLCAddress, KeyboardInput128.Text)
         Else
-            KeyboardInput129.Text = _selectedValue + 1
+            KeyboardInput129.Text = Convert.ToInt32(ComboBox14.SelectedItem) + 1
             KeyboardInput129.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -218,7 +217,7 @@ Partial Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput130.PLCAddressWriteValue.PLCAddress, KeyboardInput130.Text)
         Else
-            KeyboardInput131.Text = _selectedValue + 1
+            KeyboardInput131.Text = Convert.ToInt32(ComboBox15.SelectedItem) + 1
             KeyboardInput131.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -280,7 +279,7 @@ Partial Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput132.PLCAddressWriteValue.PLCAddress, KeyboardInput132.Text)
         Else
-            KeyboardInput133.Text = _selectedValue + 1
+            KeyboardInput133.Text = Convert.ToInt32(ComboBox16.SelectedItem) + 1
             KeyboardInput133.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -342,7 +341,7 @@ Partial Class frmSetting_Serial
             _lastStatus = StringTable.GetString(30596)
             LogAddressValue(KeyboardInput134.PLCAddressWriteValue.PLCAddress, KeyboardInput134.Text)
         Else
-            KeyboardInput135.Text = _selectedValue + 1
+            KeyboardInput135.Text = Convert.ToInt32(ComboBox17.SelectedItem) + 1
             KeyboardInput135.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)

@@ -52,9 +52,8 @@ Partial Public Class frmSetting_Serial
             LogAddressValue(KeyboardInput136.PLCAddressWriteValue.PLCAddress, KeyboardInput136.Text)
         Else
             ' Prefills the next box with the selection plus one, e.g. picking 12 puts "13"
-            ' here. It uses whatever _selectedValue holds when Enter is pressed, which may
-            ' come from a later selection in another row.
-            KeyboardInput137.Text = _selectedValue + 1
+            ' here, whatever is picked later in another row.
+            KeyboardInput137.Text = Convert.ToInt32(ComboBox18.SelectedItem) + 1
             KeyboardInput137.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "EOB MESSAGE FOUNDED"
@@ -118,7 +117,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = "OK"
             LogAddressValue(KeyboardInput138.PLCAddressWriteValue.PLCAddress, KeyboardInput138.Text)
         Else
-            KeyboardInput139.Text = _selectedValue + 1
+            KeyboardInput139.Text = Convert.ToInt32(ComboBox19.SelectedItem) + 1
             KeyboardInput139.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "EOB MESSAGE FOUNDED"
@@ -171,7 +170,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = "OK"
             LogAddressValue(KeyboardInput140.PLCAddressWriteValue.PLCAddress, KeyboardInput140.Text)
         Else
-            KeyboardInput141.Text = _selectedValue + 1
+            KeyboardInput141.Text = Convert.ToInt32(ComboBox20.SelectedItem) + 1
             KeyboardInput141.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "EOB MESSAGE FOUNDED"
@@ -221,7 +220,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = "OK"
             LogAddressValue(KeyboardInput142.PLCAddressWriteValue.PLCAddress, KeyboardInput142.Text)
         Else
-            KeyboardInput143.Text = _selectedValue + 1
+            KeyboardInput143.Text = Convert.ToInt32(ComboBox21.SelectedItem) + 1
             KeyboardInput143.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "EOB MESSAGE FOUNDED"
@@ -271,7 +270,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = "OK"
             LogAddressValue(KeyboardInput144.PLCAddressWriteValue.PLCAddress, KeyboardInput144.Text)
         Else
-            KeyboardInput145.Text = _selectedValue + 1
+            KeyboardInput145.Text = Convert.ToInt32(ComboBox22.SelectedItem) + 1
             KeyboardInput145.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "EOB MESSAGE FOUNDED"
@@ -321,7 +320,7 @@ Partial Public Class frmSetting_Serial
             _lastStatus = "OK"
             LogAddressValue(KeyboardInput146.PLCAddressWriteValue.PLCAddress, KeyboardInput146.Text)
         Else
-            KeyboardInput147.Text = _selectedValue + 1
+            KeyboardInput147.Text = Convert.ToInt32(ComboBox23.SelectedItem) + 1
             KeyboardInput147.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "EOB MESSAGE FOUNDED"

@@ -132,7 +132,7 @@ Partial Public Class frmSetting_TCPIP
             ' A pick of 40 puts 41 in the second input. This branch runs whenever the typed text
             ' differs from _expectedText, and both branches log the first input's address and
             ' text.
-            KeyboardInput101.Text = _selectedValue + 1
+            KeyboardInput101.Text = Convert.ToInt32(ComboBox0.SelectedItem) + 1
             KeyboardInput101.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "select address by Keyboard or RBE "
@@ -199,7 +199,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "false"
             LogModbusAddress(KeyboardInput102.PLCAddressWriteValue.PLCAddress, KeyboardInput102.Text)
         Else
-            KeyboardInput103.Text = _selectedValue + 1
+            KeyboardInput103.Text = Convert.ToInt32(ComboBox1.SelectedItem) + 1
             KeyboardInput103.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "select address by Keyboard or RBE "
@@ -251,7 +251,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "false"
             LogModbusAddress(KeyboardInput104.PLCAddressWriteValue.PLCAddress, KeyboardInput104.Text)
         Else
-            KeyboardInput105.Text = _selectedValue + 1
+            KeyboardInput105.Text = Convert.ToInt32(ComboBox2.SelectedItem) + 1
             KeyboardInput105.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "select address by Keyboard or RBE "
@@ -300,7 +300,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "false"
             LogModbusAddress(KeyboardInput106.PLCAddressWriteValue.PLCAddress, KeyboardInput106.Text)
         Else
-            KeyboardInput107.Text = _selectedValue + 1
+            KeyboardInput107.Text = Convert.ToInt32(ComboBox3.SelectedItem) + 1
             KeyboardInput107.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "select address by Keyboard or RBE "

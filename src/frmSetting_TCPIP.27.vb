@@ -18,9 +18,8 @@ Partial Public Class frmSetting_TCPIP
         Else
             ' When the entry differs from _expectedText, the next box is prefilled with the last
             ' combo selection plus one. For example, a selection of 40 puts "41" into
-            ' KeyboardInput109. _selectedValue is shared by every combo box, so it follows
-            ' whichever list changed last.
-            KeyboardInput109.Text = _selectedValue + 1
+            ' KeyboardInput109. The selection is this group's own, ComboBox4.
+            KeyboardInput109.Text = Convert.ToInt32(ComboBox4.SelectedItem) + 1
             KeyboardInput109.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -84,7 +83,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput110.PLCAddressWriteValue.PLCAddress, KeyboardInput110.Text)
         Else
-            KeyboardInput111.Text = _selectedValue + 1
+            KeyboardInput111.Text = Convert.ToInt32(ComboBox5.SelectedItem) + 1
             KeyboardInput111.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -141,7 +140,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput112.PLCAddressWriteValue.PLCAddress, KeyboardInput112.Text)
         Else
-            KeyboardInput113.Text = _selectedValue + 1
+            KeyboardInput113.Text = Convert.ToInt32(ComboBox6.SelectedItem) + 1
             KeyboardInput113.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -198,7 +197,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput114.PLCAddressWriteValue.PLCAddress, KeyboardInput114.Text)
         Else
-            KeyboardInput115.Text = _selectedValue + 1
+            KeyboardInput115.Text = Convert.ToInt32(ComboBox7.SelectedItem) + 1
             KeyboardInput115.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -255,7 +254,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput116.PLCAddressWriteValue.PLCAddress, KeyboardInput116.Text)
         Else
-            KeyboardInput117.Text = _selectedValue + 1
+            KeyboardInput117.Text = Convert.ToInt32(ComboBox8.SelectedItem) + 1
             KeyboardInput117.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -312,7 +311,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput118.PLCAddressWriteValue.PLCAddress, KeyboardInput118.Text)
         Else
-            KeyboardInput119.Text = _selectedValue + 1
+            KeyboardInput119.Text = Convert.ToInt32(ComboBox9.SelectedItem) + 1
             KeyboardInput119.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -369,7 +368,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput120.PLCAddressWriteValue.PLCAddress, KeyboardInput120.Text)
         Else
-            KeyboardInput121.Text = _selectedValue + 1
+            KeyboardInput121.Text = Convert.ToInt32(ComboBox10.SelectedItem) + 1
             KeyboardInput121.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -418,7 +417,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput122.PLCAddressWriteValue.PLCAddress, KeyboardInput122.Text)
         Else
-            KeyboardInput123.Text = _selectedValue + 1
+            KeyboardInput123.Text = Convert.ToInt32(ComboBox11.SelectedItem) + 1
             KeyboardInput123.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -467,7 +466,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput124.PLCAddressWriteValue.PLCAddress, KeyboardInput124.Text)
         Else
-            KeyboardInput125.Text = _selectedValue + 1
+            KeyboardInput125.Text = Convert.ToInt32(ComboBox12.SelectedItem) + 1
             KeyboardInput125.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -516,7 +515,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput126.PLCAddressWriteValue.PLCAddress, KeyboardInput126.Text)
         Else
-            KeyboardInput127.Text = _selectedValue + 1
+            KeyboardInput127.Text = Convert.ToInt32(ComboBox13.SelectedItem) + 1
             KeyboardInput127.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -565,7 +564,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput128.PLCAddressWriteValue.PLCAddress, KeyboardInput128.Text)
         Else
-            KeyboardInput129.Text = _selectedValue + 1
+            KeyboardInput129.Text = Convert.ToInt32(ComboBox14.SelectedItem) + 1
             KeyboardInput129.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"
@@ -614,7 +613,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput130.PLCAddressWriteValue.PLCAddress, KeyboardInput130.Text)
         Else
-            KeyboardInput131.Text = _selectedValue + 1
+            KeyboardInput131.Text = Convert.ToInt32(ComboBox15.SelectedItem) + 1
             KeyboardInput131.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = "Please enter value !"

@@ -83,10 +83,9 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = StringTable.GetString(30596)
             LogModbusAddress(KeyboardInput132.PLCAddressWriteValue.PLCAddress, KeyboardInput132.Text)
         Else
-            ' The next input gets one more than the last combo box selection made anywhere on this
-            ' form, because _selectedValue is shared by every handler. Picking 40 writes "41"
-            ' here. At Int32.MaxValue the addition throws OverflowException.
-            KeyboardInput133.Text = _selectedValue + 1
+            ' The next input gets one more than this group's combo box selection. Picking 40
+            ' writes "41" here.
+            KeyboardInput133.Text = Convert.ToInt32(ComboBox16.SelectedItem) + 1
             KeyboardInput133.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -136,7 +135,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = StringTable.GetString(30596)
             LogModbusAddress(KeyboardInput134.PLCAddressWriteValue.PLCAddress, KeyboardInput134.Text)
         Else
-            KeyboardInput135.Text = _selectedValue + 1
+            KeyboardInput135.Text = Convert.ToInt32(ComboBox17.SelectedItem) + 1
             KeyboardInput135.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -185,7 +184,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = StringTable.GetString(30596)
             LogModbusAddress(KeyboardInput136.PLCAddressWriteValue.PLCAddress, KeyboardInput136.Text)
         Else
-            KeyboardInput137.Text = _selectedValue + 1
+            KeyboardInput137.Text = Convert.ToInt32(ComboBox18.SelectedItem) + 1
             KeyboardInput137.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -234,7 +233,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = StringTable.GetString(30596)
             LogModbusAddress(KeyboardInput138.PLCAddressWriteValue.PLCAddress, KeyboardInput138.Text)
         Else
-            KeyboardInput139.Text = _selectedValue + 1
+            KeyboardInput139.Text = Convert.ToInt32(ComboBox19.SelectedItem) + 1
             KeyboardInput139.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)
@@ -284,7 +283,7 @@ Partial Public Class frmSetting_TCPIP
             _statusMessage = StringTable.GetString(30596)
             LogModbusAddress(KeyboardInput140.PLCAddressWriteValue.PLCAddress, KeyboardInput140.Text)
         Else
-            KeyboardInput141.Text = _selectedValue + 1
+            KeyboardInput141.Text = Convert.ToInt32(ComboBox20.SelectedItem) + 1
             KeyboardInput141.Select()
             LblText.ForeColor = Color.Green
             LblText.Text = StringTable.GetString(175192)

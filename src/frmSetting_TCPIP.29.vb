@@ -11,9 +11,9 @@ Partial Public Class frmSetting_TCPIP
             LogModbusAddress(KeyboardInput142.PLCAddressWriteValue.PLCAddress, KeyboardInput142.Text)
             Exit Sub
         Else
-            ' Relies on implicit Integer-to-String conversion. With _selectedValue = 5,
+            ' Relies on implicit Integer-to-String conversion. With ComboBox21 at 5,
             ' KeyboardInput143 shows "6".
-            KeyboardInput143.Text = _selectedValue + 1 : KeyboardInput143.Select() : LblText.ForeColor = Color.Green : LblText.Text = "OK" : _statusMessage = "Yes"
+            KeyboardInput143.Text = Convert.ToInt32(ComboBox21.SelectedItem) + 1 : KeyboardInput143.Select() : LblText.ForeColor = Color.Green : LblText.Text = "OK" : _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput142.PLCAddressWriteValue.PLCAddress, KeyboardInput142.Text)
         End If
     End Sub
@@ -70,7 +70,7 @@ Partial Public Class frmSetting_TCPIP
             LogModbusAddress(KeyboardInput144.PLCAddressWriteValue.PLCAddress, KeyboardInput144.Text)
             Exit Sub
         Else
-            KeyboardInput145.Text = _selectedValue + 1 : KeyboardInput145.Select() : LblText.ForeColor = Color.Green : LblText.Text = "OK" : _statusMessage = "Yes"
+            KeyboardInput145.Text = Convert.ToInt32(ComboBox22.SelectedItem) + 1 : KeyboardInput145.Select() : LblText.ForeColor = Color.Green : LblText.Text = "OK" : _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput144.PLCAddressWriteValue.PLCAddress, KeyboardInput144.Text)
         End If
     End Sub
@@ -91,8 +91,7 @@ Partial Public Class frmSetting_TCPIP
         End If
     End Sub
     ''' <summary>
-    ''' Same flow as ComboBox22, but fills KeyboardInput146. _selectedValue is shared, so whichever
-    ''' combo changed last sets the value used by every "+ 1" prefill.
+    ''' Same flow as ComboBox22, but fills KeyboardInput146.
     ''' </summary>
     Private Sub OnCombo23SelectionChanged(sender As Object, e As EventArgs) Handles ComboBox23.SelectedIndexChanged
         If ComboBox23.SelectedIndex > -1 Then
@@ -117,7 +116,7 @@ Partial Public Class frmSetting_TCPIP
             LogModbusAddress(KeyboardInput146.PLCAddressWriteValue.PLCAddress, KeyboardInput146.Text)
             Exit Sub
         Else
-            KeyboardInput147.Text = _selectedValue + 1 : KeyboardInput147.Select() : LblText.ForeColor = Color.Green : LblText.Text = "OK" : _statusMessage = "Yes"
+            KeyboardInput147.Text = Convert.ToInt32(ComboBox23.SelectedItem) + 1 : KeyboardInput147.Select() : LblText.ForeColor = Color.Green : LblText.Text = "OK" : _statusMessage = "Yes"
             LogModbusAddress(KeyboardInput146.PLCAddressWriteValue.PLCAddress, KeyboardInput146.Text)
 
         End If
