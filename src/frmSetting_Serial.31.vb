@@ -496,7 +496,7 @@ Partial Public Class frmSetting_Serial
         If (cmbReserved.SelectedIndex > -1) Then
             Dim ind As Integer = cmbReserved.SelectedIndex
             Dim _item As Object = cmbReserved.SelectedItem
-
+            lblReserved.Value = ""
             setFaultDetectionConfigurationForReserved(ind)
 
 
