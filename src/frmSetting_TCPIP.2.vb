@@ -78,11 +78,11 @@ Partial Public Class frmSetting_TCPIP
             Splash.timer = 0
             _lastLogMessage = "Save Controller Memory to Flash"
             WriteLogText(IPAdressRTU, _lastLogMessage)
-            ' Set only when the write above succeeds. If it throws, the catch skips this line, so
-            ' closing will not offer a restart.
+            ' Set only when the write above succeeds. If it throws, the catch skips this line and
+            ' shows the error, so closing will not offer a restart.
             _statusMessage = "Yes"
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Controller Memory to Flash", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

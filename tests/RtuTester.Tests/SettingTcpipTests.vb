@@ -278,7 +278,9 @@ Public Class SettingTcpipTests
     Public Sub LoadDefaultsWrites40001ThenTheResetTagFails()
         Using d As New TestDevice(0, "40001=5")
             WhileOpen(d, Sub(f)
-                             C(Of Button)(f, "btnSaveSitting").PerformClick() ' "Reset Device" is no address: nothing sent, no restart flag
+                             Answer(DialogResult.OK)
+                             C(Of Button)(f, "btnSaveSitting").PerformClick() ' "Reset Device" is no address: nothing sent, no restart flag, the error shown
+                             Answer(DialogResult.OK)
                              C(Of Button)(f, "btnLoad").PerformClick() ' "182416" is no address either
                              Answer(DialogResult.Yes)
                              Assert.Throws(Of MfgControl.AdvancedHMI.Drivers.DriverException)(Sub() C(Of Button)(f, "btnDefault").PerformClick())
