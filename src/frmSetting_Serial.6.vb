@@ -283,8 +283,8 @@ Partial Public Class frmSetting_Serial
         Try
             ' Only Enter (character 13) sends the value.
             If e.KeyChar = Chr(13) Then
-                ' Empty or non-numeric text throws, the exception is swallowed, and the text stays
-                ' in the box.
+                ' Empty or non-numeric text throws, the error is shown, and the text stays in the
+                ' box.
                 Dim newvalue As Integer = Convert.ToInt32(txtEdit.Text)
                 If newvalue > 32767 Then
                     newvalue = newvalue - 65536
@@ -300,6 +300,7 @@ Partial Public Class frmSetting_Serial
                 txtEdit.Text = ""
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -353,6 +354,7 @@ btnInverse.Click, btnDisable.Click
             LogAddressValue(_pendingAddress, bitstring)
             ReadFromRTU(_pendingAddress)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -379,6 +381,7 @@ btnInverse.Click, btnDisable.Click
             LogAddressValue(_pendingAddress, bitstring)
             ReadFromRTU(_pendingAddress)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -250,6 +250,7 @@ Public Class SettingSerialTests
             Raise(Pick(f, "A"), "OnClick", EventArgs.Empty)
             Assert.Equal("A", CType(Pick(f, "lblLedText"), Label).Text)
             Assert.Equal("", CType(Pick(f, "lblValue"), Label).Text) ' its register is a hidden name: nothing is read
+            Answer(DialogResult.OK) ' the write to that name fails and is shown
             CType(Pick(f, "btnDisable"), Button).PerformClick()
             Assert.Equal(Color.Green, CType(Pick(f, "btnDisable"), Button).BackColor)
             Assert.Equal(Color.Silver, CType(Pick(f, "btnInverse"), Button).BackColor)
