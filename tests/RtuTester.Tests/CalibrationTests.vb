@@ -152,6 +152,7 @@ Public Class CalibrationTests
             Answer(Nothing, DialogResult.Yes)
             Assert.Contains("193742", Assert.Throws(Of DriverException)(Sub() C(f, "btnResetGain").PerformClick()).Message)
             Assert.Equal({"1000", "1000"}, {d.Read("40685"), d.Read("40699")})
+            Assert.EndsWith("Writing('400698': 1000", File.ReadAllLines(f.LogFileName).Last()) ' the log names the value written
             Answer(Nothing, DialogResult.Yes)
             Assert.Throws(Of DriverException)(Sub() C(f, "btnResetOffset").PerformClick())
             Assert.Equal({"0", "0"}, {d.Read("40717"), d.Read("40731")})
@@ -234,6 +235,7 @@ Public Class CalibrationTests
                 Using f = Open(d)
                     C(f, "BtnReset13").PerformClick()
                     Assert.Equal("1", d.Read("48417"))
+                    Assert.EndsWith("Writing('4008416': Back To Init Calibration Value", File.ReadAllLines(f.LogFileName).Last())
                     AddHandler Application.ThreadException, onError
                     Answer(Nothing, given)
                     C(f, "btnHome").PerformClick()

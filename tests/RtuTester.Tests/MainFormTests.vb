@@ -373,7 +373,7 @@ Public Class MainFormTests
     Public Sub ExitSavesTheConnectionSettingsThatTheNextStartReadsBack()
         Dim m = ShowMain(serial:=False)
         ' First start: the default settings, each in its own box.
-        Assert.Equal({"9600", "8", "None", " "}, {Find(Of ComboBox)(m, "cmbBaudRate").Text, Find(Of ComboBox)(m, "cmbDatabits").Text, Find(Of ComboBox)(m, "cmbParity").Text, Find(Of TextBox)(m, "txtIP").Text})
+        Assert.Equal({"9600", "8", "None", "One", " "}, {Find(Of ComboBox)(m, "cmbBaudRate").Text, Find(Of ComboBox)(m, "cmbDatabits").Text, Find(Of ComboBox)(m, "cmbParity").Text, Find(Of ComboBox)(m, "cmbStopBits").Text, Find(Of TextBox)(m, "txtIP").Text})
         Find(Of TextBox)(m, "txtIP").Text = "127.0.0.2"
         Item(m, "toolBarToolStripMenuItem").PerformClick()
         Assert.False(Find(Of ToolStrip)(m, "toolStrip").Visible)

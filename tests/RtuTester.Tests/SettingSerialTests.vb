@@ -104,6 +104,7 @@ Public Class SettingSerialTests
             Assert.Equal("40017", Bound(f, "BasicLabel8"))
             Tab(f, "DNP Setting")
             Assert.Equal("40062", Bound(f, "lblDNPMasterAddress"))
+            Assert.Equal("", Bound(f, "BasicLabel8")) ' the tab left stops reading
             Tab(f, "IEC870 Setting")
             Assert.Equal("40239", Bound(f, "lblIECLinkAddressSize"))
             Tab(f, "ModBus Setting")
@@ -254,6 +255,10 @@ Public Class SettingSerialTests
             CType(Pick(f, "btnDisable"), Button).PerformClick()
             Assert.Equal(Color.Green, CType(Pick(f, "btnDisable"), Button).BackColor)
             Assert.Equal(Color.Silver, CType(Pick(f, "btnInverse"), Button).BackColor)
+            f.WriteLables(65535) ' what a disabled indicator reads back
+            Assert.Equal("$Lang[RM_Disable]", CType(Pick(f, "lblLedState"), Label).Text)
+            f.WriteLables(60005) ' an inverted one
+            Assert.Equal("$Lang[RM_Invers]", CType(Pick(f, "lblLedState"), Label).Text)
         End Using
     End Sub
 

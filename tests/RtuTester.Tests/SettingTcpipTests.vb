@@ -202,6 +202,7 @@ Public Class SettingTcpipTests
                              Assert.True(TestDevice.WaitFor(Function() Enumerable.Range(600, 48).All(Function(n) C(Of BasicLabel)(f, "BasicLabel" & n).Value <> "")))
                              C(Of ComboBox)(f, "ComboBox10").SelectedItem = "40"
                              Assert.Equal("40", C(Of KeyboardInput)(f, "KeyboardInput120").Text)
+                             C(Of ComboBox)(f, "ComboBox11").SelectedItem = "44" ' a pick in another segment leaves this one's pair alone
                              TypeAndEnter(f, "KeyboardInput120", "40")
                              Assert.Equal("41", C(Of KeyboardInput)(f, "KeyboardInput121").Text)
                              TypeAndEnter(f, "KeyboardInput121", "41")
