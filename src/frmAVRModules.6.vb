@@ -305,7 +305,17 @@ Partial Public Class frmAVRModules
         Try
             _modbusClient.SendFcPMU2(Convert.ToByte(Me.txtSlaveAddressSerial.Text), address_From_Computer_To_Device, number_Of_Address, anArray)
         Catch ex As Exception
+            _modbusClient.modbusStatus = ex.Message
         End Try
+        ' On a failed read polling stops, the lamps keep their last state and the error is shown,
+        ' as ReadDigitalInputs does.
+        If _modbusClient.modbusStatus <> ModbusStatu.com_ok_str Then
+            RefreshTimer().Stop()
+            StopScan()
+            btnScanPMU.Text = BTN_SCAN
+            MessageBox.Show("Digital input read failed: " & _modbusClient.modbusStatus, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         Dim bin_DI As String
         Select Case _dataFormat
             Case "yes"
@@ -418,11 +428,11 @@ Partial Public Class frmAVRModules
         Me.ShowAnalogValues()
     End Sub
     Private Sub ShowAnalogValues()
-        ' Needs three entries in _pmuDataRegisters. If _analogReadMode is not "yes" the list is
-        ' empty and indexing throws when the status is OK.
+        ' Shows up to three entries of _pmuDataRegisters. If _analogReadMode is not "yes" the list
+        ' is empty and no label changes.
         If _modbusClient.modbusStatus = ModbusStatu.com_ok_str Then
             Dim uiTextBoxes() As Label = {lblBatteryvoltage, lbltemperature, lblNTC_Resistance}
-            For indexOfDataOnly As Integer = 0 To uiTextBoxes.Length - 1
+            For indexOfDataOnly As Integer = 0 To Math.Min(uiTextBoxes.Length, _pmuDataRegisters.Count) - 1
                 uiTextBoxes(indexOfDataOnly).Text = ""
                 uiTextBoxes(indexOfDataOnly).Text = _pmuDataRegisters(indexOfDataOnly)
             Next
@@ -469,11 +479,11 @@ Partial Public Class frmAVRModules
         ShowPmuValues()
     End Sub
     Private Sub ShowPmuValues()
-        ' Needs six entries in _analogValues. With _dataFormat not "yes" the list is empty and
-        ' indexing throws when the status is OK.
+        ' Shows up to six entries of _analogValues. With _dataFormat not "yes" the list is empty
+        ' and no label changes.
         If _modbusClient.modbusStatus = ModbusStatu.com_ok_str Then
             Dim textBoxConfigure() As Label = {lblBaudRatePMU, lblParityPMU, lblSB_ModePMU, lblMB_AddressPMU, lblResetBatteryHealth, lblOffsetPMU}
-            For i As Integer = 0 To textBoxConfigure.Length - 1
+            For i As Integer = 0 To Math.Min(textBoxConfigure.Length, _analogValues.Count) - 1
                 textBoxConfigure(i).Text = ""
                 textBoxConfigure(i).Text = _analogValues(i)
             Next
@@ -554,7 +564,12 @@ Partial Public Class frmAVRModules
                                                                                  txtDO_MB_Starting_add_DO.KeyPress, txtAI_MB_Starting_add_DO.KeyPress, txtAO_MB_Starting_add_DO.KeyPress
         If e.KeyChar = Chr(13) Then
             Dim txt As TextBox = CType(sender, TextBox)
-            _enteredValue = Convert.ToUInt32(txt.Text)
+            Dim parsed As UInt32
+            If Not UInt32.TryParse(txt.Text, parsed) Then
+                MessageBox.Show("Enter a valid non-negative number", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
+            _enteredValue = parsed
             _registerAddress2 = CUInt(txt.TabIndex + _baseRegister)
             ReadRegisterIntoLabel(DoSettingLabels()(txt.TabIndex))
             If _modbusClient.modbusStatus = ModbusStatu.com_ok_str Then
@@ -572,7 +587,12 @@ Partial Public Class frmAVRModules
                                                                                   txtResetBatteryHealth.KeyPress, txtOffsetPMU.KeyPress
         If e.KeyChar = Chr(13) Then
             Dim txt As TextBox = CType(sender, TextBox)
-            _enteredValue = Convert.ToUInt32(txt.Text)
+            Dim parsed As UInt32
+            If Not UInt32.TryParse(txt.Text, parsed) Then
+                MessageBox.Show("Enter a valid non-negative number", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
+            _enteredValue = parsed
             _registerAddress2 = CUInt(1925 + txt.TabIndex)
             Dim Lbls() As Label = {lblBaudRatePMU, lblParityPMU, lblSB_ModePMU, lblMB_AddressPMU, lblResetBatteryHealth, lblOffsetPMU}
             ReadRegisterIntoLabel(Lbls(txt.TabIndex))
@@ -597,6 +617,7 @@ Partial Public Class frmAVRModules
     ''' </summary>
     Private Sub OnMultimeterKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMoltiMetrValue.KeyPress
         If e.KeyChar = ChrW(Keys.Return) AndAlso txtMoltiMetrValue.Text <> "" Then
+            If Not Double.TryParse(txtMoltiMetrValue.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowThousands, CI, Nothing) Then Exit Sub
             _doubleValue25 = Convert.ToDouble(txtMoltiMetrValue.Text, CI)
             _batteryVoltageValue = Convert.ToDouble(lbBatteryvoltage.Text, CI)
             _doubleValue27 = _doubleValue25 - _batteryVoltageValue

@@ -148,6 +148,7 @@ Partial Public Class frmAVRModules
         Me.ToolStripType.Text = "Type: " + _currentModel
     End Sub
     Private Sub SelectModel320(ByVal sender As Object, e As EventArgs) Handles tileVerticalToolStripMenuItem.Click
+        StopScan()
         Me.panlPic.Visible = False
         Me.panl310.Visible = False
         Me.panl320.Visible = True
@@ -170,6 +171,7 @@ Partial Public Class frmAVRModules
     ''' This shows the same panel and sets the same model as SelectModel320.
     ''' </summary>
     Private Sub SelectModel320Alternate(sender As Object, e As EventArgs) Handles tileHorizontalToolStripMenuItem.Click
+        StopScan()
         Me.panlPic.Visible = False
         Me.panl310.Visible = False
         Me.panl320.Visible = True
@@ -187,6 +189,7 @@ Partial Public Class frmAVRModules
     End Sub
 
     Private Sub SelectModel330(sender As Object, e As EventArgs) Handles closeAllToolStripMenuItem.Click
+        StopScan()
         Me.panlPic.Visible = False
         Me.panl310.Visible = False
         Me.panl320.Visible = False
@@ -207,6 +210,7 @@ Partial Public Class frmAVRModules
     End Sub
 
     Private Sub SetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles arrangeIconsToolStripMenuItem.Click
+        StopScan()
         Me.panlPic.Visible = False
         Me.panl310.Visible = False
         Me.panl320.Visible = False
