@@ -268,8 +268,7 @@ Partial Public Class frmCalibration
 
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles TimerAI.Tick
-        ' This must be set before the thread starts, because ShowAIValues writes label values from
-        ' a background thread.
+        ' This is a process-wide setting. ShowAIValues hands its label updates to the UI thread.
         Control.CheckForIllegalCrossThreadCalls = False
         _aiValuesThread = New Thread(New ThreadStart(AddressOf Me.ShowAIValues))
         ' A background thread does not keep the process alive after the form closes.
@@ -300,9 +299,11 @@ Partial Public Class frmCalibration
                     ' the other path.
                     Thread.Sleep(20)
                 Next
-                For j As Integer = 0 To CapturedValues.Count - 1
-                    aTempLable(j).Value = CapturedValues(j)
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For j As Integer = 0 To CapturedValues.Count - 1
+                                                    aTempLable(j).Value = CapturedValues(j)
+                                                Next
+                                            End Sub))
             Else
                 For k As Integer = 0 To aTempLable.Length - 1
                     n = 30000 + k + 1
@@ -310,9 +311,11 @@ Partial Public Class frmCalibration
                     CapturedValues.Add(GetModbusDriver().Read(iRTU1))
                     Thread.Sleep(10)
                 Next
-                For j As Integer = 0 To CapturedValues.Count - 1
-                    aTempLable(j).Value = CapturedValues(j)
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For j As Integer = 0 To CapturedValues.Count - 1
+                                                    aTempLable(j).Value = CapturedValues(j)
+                                                Next
+                                            End Sub))
             End If
 
             ' Aborting the current thread ends it here. The catch below runs, and the abort is
