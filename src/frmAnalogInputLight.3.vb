@@ -50,7 +50,7 @@ Partial Public Class frmAnalogInputLight
 
     Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        ' When opened from the main form, that form was hidden at load. Its BackA1N5e6j is
+        ' When opened from the main form, that form was hidden at load. Its ConnectionTimer is
         ' restarted and the form shown again.
         If SetingOrMainForm = StringTable.GetString(12464) Then
             ConnectionTimer.Stop()
