@@ -267,7 +267,7 @@ Partial Public Class frmCalibration
     End Sub
 
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles TimerAI.Tick
+    Private Sub OnAiTimerTick(sender As Object, e As EventArgs) Handles TimerAI.Tick
         ' This is a process-wide setting. ShowAIValues hands its label updates to the UI thread.
         Control.CheckForIllegalCrossThreadCalls = False
         _aiValuesThread = New Thread(New ThreadStart(AddressOf Me.ShowAIValues))

@@ -184,7 +184,7 @@ Partial Public Class frmDigitalInput
         End Select
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles ScanTimer.Tick
+    Private Sub OnScanTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles ScanTimer.Tick
         ' This turns off the cross-thread check so the polling thread can set PictureBox images
         ' directly.
         Control.CheckForIllegalCrossThreadCalls = False
