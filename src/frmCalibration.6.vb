@@ -119,7 +119,7 @@ Partial Public Class frmCalibration
         ClearDCOffsetInputs()
         TimerDCOffset.Start()
     End Sub
-    Private Sub OnTogglePollClick(sender As Object, e As EventArgs) Handles TimerDCOffset.Tick
+    Private Sub OnDcOffsetTimerTick(sender As Object, e As EventArgs) Handles TimerDCOffset.Tick
         ' Odd clicks start the read thread, and even clicks stop the scan timer, re-enable the
         ' panel and end the thread.
         FailCount = FailCount + 1
