@@ -1,5 +1,5 @@
 ' Left out of the build (<Compile Remove="frmDigitalOutput.Repeat.vb" />): a repeat moved here from
-' frmDigitalOutput.2.vb:40. TotalItemCount is declared in frmDigitalOutput.vb:18 with its initializer
+' frmDigitalOutput.LifecycleAndDrivers.vb. TotalItemCount is declared in frmDigitalOutput.vb:18 with its initializer
 ' (the count read from MainForm.lblDO), which is the copy built.
 Partial Public Class frmDigitalOutput
 

@@ -69,7 +69,7 @@ Partial Public Class frmDigitalOutput
     Friend Function GetConnectionTimer() As System.Windows.Forms.Timer
         Return ConnectionTimer
     End Function
-    ' The hidden-string lookup under the name frmDigitalOutput.3.vb calls it by.
+    ' The hidden-string lookup under the name frmDigitalOutput.PagingAndMomentaryButtons.vb calls it by.
     Private Function Language_option(id As Integer) As String
         Return StringTable.GetString(id)
     End Function
