@@ -24,7 +24,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim strMin As String = txtVoltageMin12.Text
             If (strMin <> "") Then
-                If Not Double.TryParse(strMin, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(strMin) Then Exit Sub
 
                 ' The digital value is captured from lblAI12 at the moment Enter is pressed, so
                 ' the reference voltage must be applied before pressing Enter.
@@ -47,7 +47,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim strMAx As String = txtVoltageMax12.Text
             If (strMAx <> "") Then
-                If Not Double.TryParse(strMAx, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(strMAx) Then Exit Sub
 
                 Me._maxReading12 = lblAI12.Value
                 lblMaxDig12.Text = _maxReading12
@@ -87,7 +87,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim strMin As String = txtVoltageMin13.Text
             If (strMin <> "") Then
-                If Not Double.TryParse(strMin, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(strMin) Then Exit Sub
 
                 Me._minReading13 = lblAI13.Value
                 lblMinDig13.Text = _minReading13
@@ -108,7 +108,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim strMAx As String = txtVoltageMax13.Text
             If (strMAx <> "") Then
-                If Not Double.TryParse(strMAx, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(strMAx) Then Exit Sub
 
                 Me._maxReading13 = lblAI13.Value
                 lblMaxDig13.Text = _maxReading13
@@ -141,7 +141,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim strMin As String = txtVoltageMin14.Text
             If (strMin <> "") Then
-                If Not Double.TryParse(strMin, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(strMin) Then Exit Sub
 
                 Me._minReading14 = lblAI14.Value
                 lblMinDig14.Text = _minReading14
@@ -162,7 +162,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim strMAx As String = txtVoltageMax14.Text
             If (strMAx <> "") Then
-                If Not Double.TryParse(strMAx, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(strMAx) Then Exit Sub
 
                 Me._maxReading14 = lblAI14.Value
                 lblMaxDig14.Text = _maxReading14

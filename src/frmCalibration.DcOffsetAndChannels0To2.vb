@@ -295,7 +295,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim VzMin As String = txtVoltageMin0.Text
             If VzMin <> "" Then ' we check that we put in text box seme thing 
-                If Not Double.TryParse(VzMin, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(VzMin) Then Exit Sub
                 ' Pressing Enter in the min box takes the current live AI0 reading as the digital
                 ' minimum. The min box must be entered before the max box, or the calculation uses
                 ' stale or zero values.
@@ -315,7 +315,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim VzMax As String = txtVoltageMax0.Text
             If VzMax <> "" Then ' we check that we put in text box seme thing 
-                If Not Double.TryParse(VzMax, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(VzMax) Then Exit Sub
                 ' Pressing Enter in the max box takes the current AI0 reading as the digital
                 ' maximum and then computes gain and offset from both points.
                 _offsetText1 = lblAI0.Value
@@ -355,7 +355,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim VzMin As String = txtVoltageMin1.Text
             If VzMin <> "" Then ' we check that we put in text box seme thing 
-                If Not Double.TryParse(VzMin, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(VzMin) Then Exit Sub
                 _gainText2 = lblAI1.Value
                 lblMinDig1.Text = _gainText2
                 Dim VAIMin As String = lblMinDig1.Text
@@ -370,7 +370,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim VzMax As String = txtVoltageMax1.Text
             If VzMax <> "" Then ' we check that we put in text box seme thing 
-                If Not Double.TryParse(VzMax, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(VzMax) Then Exit Sub
                 _offsetText2 = lblAI1.Value
                 lblMaxDig1.Text = _offsetText2
                 Dim VLMax As String = lblMaxDig1.Text
@@ -400,7 +400,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim VzMin As String = txtVoltageMin2.Text
             If VzMin <> "" Then ' we check that we put in text box seme thing 
-                If Not Double.TryParse(VzMin, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(VzMin) Then Exit Sub
                 _gainText3 = lblAI2.Value
                 lblMinDig2.Text = _gainText3
                 Dim VAIMin As String = lblMinDig2.Text
@@ -415,7 +415,7 @@ Partial Public Class frmCalibration
         If e.KeyChar = ControlChars.Cr Then
             Dim VzMax As String = txtVoltageMax2.Text
             If VzMax <> "" Then ' we check that we put in text box seme thing 
-                If Not Double.TryParse(VzMax, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+                If Not IsMeterReading(VzMax) Then Exit Sub
                 _offsetText3 = lblAI2.Value
                 lblMaxDig2.Text = _offsetText3
                 Dim VLMax As String = lblMaxDig2.Text

@@ -6,6 +6,13 @@ Partial Public Class frmCalibration
 #Region "Voltage Calibration"
 
     ''' <summary>
+    ''' Whether a typed meter reading is a number as Convert.ToDouble(text, _culture) reads one.
+    ''' </summary>
+    Private Function IsMeterReading(text As String) As Boolean
+        Return Double.TryParse(text, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing)
+    End Function
+
+    ''' <summary>
     ''' Runs on Enter in the gain box. Focus moves to the offset box and the scan timer restarts
     ''' before the empty check, so both happen even when nothing is logged.
     ''' </summary>
@@ -31,7 +38,7 @@ Partial Public Class frmCalibration
         strMeterReading = txtVoltageMin3.Text
         ' A blank box is ignored: Enter then captures no raw value and leaves focus where it is.
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         ' The raw value is read from lblAI3 at the moment Enter is pressed, so the input must
         ' still sit at the low point when the operator confirms the meter reading. Pressing Enter
@@ -54,7 +61,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax3.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel3MaxLabel = lblAI3.Value
         lblMaxDig3.Text = _channel3MaxLabel
@@ -97,7 +104,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin4.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel4MinLabel = lblAI4.Value
         lblMinDig4.Text = _channel4MinLabel
@@ -119,7 +126,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax4.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel4MaxLabel = lblAI4.Value
         lblMaxDig4.Text = _channel4MaxLabel
@@ -153,7 +160,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin5.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel5MinLabel = lblAI5.Value
         lblMinDig5.Text = _channel5MinLabel
@@ -171,7 +178,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax5.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel5MaxLabel = lblAI5.Value
         lblMaxDig5.Text = _channel5MaxLabel
@@ -205,7 +212,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin6.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel6MinLabel = lblAI6.Value
         lblMinDig6.Text = _channel6MinLabel
@@ -223,7 +230,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax6.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel6MaxLabel = lblAI6.Value
         lblMaxDig6.Text = _channel6MaxLabel
@@ -258,7 +265,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin7.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel7MinLabel = lblAI7.Value
         lblMinDig7.Text = _channel7MinLabel
@@ -276,7 +283,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax7.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _channel7MaxLabel = lblAI7.Value
         lblMaxDig7.Text = _channel7MaxLabel
@@ -312,7 +319,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin8.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText1 = lblAI8.Value
         lblMinDig8.Text = _aiText1
@@ -331,7 +338,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax8.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText2 = lblAI8.Value
         lblMaxDig8.Text = _aiText2
@@ -370,7 +377,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin9.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText3 = lblAI9.Value
         lblMinDig9.Text = _aiText3
@@ -388,7 +395,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax9.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText4 = lblAI9.Value
         lblMaxDig9.Text = _aiText4
@@ -423,7 +430,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin10.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText5 = lblAI10.Value
         lblMinDig10.Text = _aiText5
@@ -441,7 +448,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax10.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText6 = lblAI10.Value
         lblMaxDig10.Text = _aiText6
@@ -477,7 +484,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMin11.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText7 = lblAI11.Value
         lblMinDig11.Text = _aiText7
@@ -495,7 +502,7 @@ Partial Public Class frmCalibration
 
         strMeterReading = txtVoltageMax11.Text
         If strMeterReading = "" Then Exit Sub
-        If Not Double.TryParse(strMeterReading, NumberStyles.Float Or NumberStyles.AllowThousands, _culture, Nothing) Then Exit Sub
+        If Not IsMeterReading(strMeterReading) Then Exit Sub
 
         _aiText8 = lblAI11.Value
         lblMaxDig11.Text = _aiText8
