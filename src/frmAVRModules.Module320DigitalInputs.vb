@@ -199,13 +199,7 @@ Partial Public Class frmAVRModules
         Catch ex As Exception
             _modbusClient.modbusStatus = ex.Message
         End Try
-        If _modbusClient.modbusStatus <> ModbusStatu.com_ok_str Then
-            RefreshTimer().Stop()
-            StopScan()
-            btnScan.Text = "Scan DI"
-            MessageBox.Show("Digital input read failed: " & _modbusClient.modbusStatus, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
+        If DiReadFailed(btnScan, "Scan DI") Then Exit Sub
         Select Case _dataFormat
             Case "Success"
                 For i = 0 To 0
@@ -215,6 +209,33 @@ Partial Public Class frmAVRModules
         c = Convert16bitsString(Convert.ToString(value(0), 2))
         AnalizePer16BitsForDI(c)
     End Sub
+
+    ''' <summary>
+    ''' After a digital input read. A failed one stops polling, puts the idle caption back on the
+    ''' scan button and shows the error, and True is returned; the lamps keep their last state.
+    ''' </summary>
+    Private Function DiReadFailed(scanButton As Button, idleCaption As String) As Boolean
+        If _modbusClient.modbusStatus = ModbusStatu.com_ok_str Then Return False
+        RefreshTimer().Stop()
+        StopScan()
+        scanButton.Text = idleCaption
+        MessageBox.Show("Digital input read failed: " & _modbusClient.modbusStatus, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Takes a setting box's text as the value to write. Empty, non-numeric or negative text is
+    ''' refused with a message, and False is returned.
+    ''' </summary>
+    Private Function TryTakeEnteredValue(txt As TextBox) As Boolean
+        Dim parsed As UInt32
+        If Not UInt32.TryParse(txt.Text, parsed) Then
+            MessageBox.Show("Enter a valid non-negative number", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return False
+        End If
+        _enteredValue = parsed
+        Return True
+    End Function
 
 
     ''' <summary>
@@ -346,12 +367,7 @@ Partial Public Class frmAVRModules
         ' message and nothing is written.
         If e.KeyChar = Chr(13) Then
             Dim txt As TextBox = CType(sender, TextBox)
-            Dim parsed As UInt32
-            If Not UInt32.TryParse(txt.Text, parsed) Then
-                MessageBox.Show("Enter a valid non-negative number", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                Exit Sub
-            End If
-            _enteredValue = parsed
+            If Not TryTakeEnteredValue(txt) Then Exit Sub
             ' The text box's TabIndex selects which setting is written.
             RefreshDiSetting(txt.TabIndex)
         End If

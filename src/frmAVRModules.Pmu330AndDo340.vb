@@ -309,13 +309,7 @@ Partial Public Class frmAVRModules
         End Try
         ' On a failed read polling stops, the lamps keep their last state and the error is shown,
         ' as ReadDigitalInputs does.
-        If _modbusClient.modbusStatus <> ModbusStatu.com_ok_str Then
-            RefreshTimer().Stop()
-            StopScan()
-            btnScanPMU.Text = BTN_SCAN
-            MessageBox.Show("Digital input read failed: " & _modbusClient.modbusStatus, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
+        If DiReadFailed(btnScanPMU, BTN_SCAN) Then Exit Sub
         Dim bin_DI As String
         Select Case _dataFormat
             Case "yes"
@@ -564,12 +558,7 @@ Partial Public Class frmAVRModules
                                                                                  txtDO_MB_Starting_add_DO.KeyPress, txtAI_MB_Starting_add_DO.KeyPress, txtAO_MB_Starting_add_DO.KeyPress
         If e.KeyChar = Chr(13) Then
             Dim txt As TextBox = CType(sender, TextBox)
-            Dim parsed As UInt32
-            If Not UInt32.TryParse(txt.Text, parsed) Then
-                MessageBox.Show("Enter a valid non-negative number", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                Exit Sub
-            End If
-            _enteredValue = parsed
+            If Not TryTakeEnteredValue(txt) Then Exit Sub
             _registerAddress2 = CUInt(txt.TabIndex + _baseRegister)
             ReadRegisterIntoLabel(DoSettingLabels()(txt.TabIndex))
             If _modbusClient.modbusStatus = ModbusStatu.com_ok_str Then
@@ -587,12 +576,7 @@ Partial Public Class frmAVRModules
                                                                                   txtResetBatteryHealth.KeyPress, txtOffsetPMU.KeyPress
         If e.KeyChar = Chr(13) Then
             Dim txt As TextBox = CType(sender, TextBox)
-            Dim parsed As UInt32
-            If Not UInt32.TryParse(txt.Text, parsed) Then
-                MessageBox.Show("Enter a valid non-negative number", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                Exit Sub
-            End If
-            _enteredValue = parsed
+            If Not TryTakeEnteredValue(txt) Then Exit Sub
             _registerAddress2 = CUInt(1925 + txt.TabIndex)
             Dim Lbls() As Label = {lblBaudRatePMU, lblParityPMU, lblSB_ModePMU, lblMB_AddressPMU, lblResetBatteryHealth, lblOffsetPMU}
             ReadRegisterIntoLabel(Lbls(txt.TabIndex))
