@@ -166,7 +166,7 @@ Partial Public Class frmDigitalOutputLight
 
             ' Boxes with no matching value keep the text they already had; they are not blanked
             ' here.
-            If _fileValues.Length - 1 >= i + Num Then
+            If _fileValues.Length > i + Num Then
                 TextAll(i).Text = _fileValues(i + Num)
             End If
         Next
