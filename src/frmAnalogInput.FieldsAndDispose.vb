@@ -30,7 +30,7 @@ Partial Public Class frmAnalogInput
     ''' <summary>
     ''' Both paths follow the current working directory, not the executable's folder.
     ''' </summary>
-    Private _inputFilePath As String = System.IO.Directory.GetCurrentDirectory() & "\RunTimeRevision.txt"
+    Private _inputFilePath As String = System.IO.Directory.GetCurrentDirectory() & StringTable.GetString(7042)
     Private _dataFolder As String = System.IO.Directory.GetCurrentDirectory() & "\Firmware.txt"
     Private _dataFileName As String = "512"
     ''' <summary>

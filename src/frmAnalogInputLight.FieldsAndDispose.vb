@@ -26,7 +26,7 @@ Partial Public Class frmAnalogInputLight
     ''' <summary>
     ''' Resolved against the process working directory at construction, not the executable's folder.
     ''' </summary>
-    Private ConfigPath As String = Directory.GetCurrentDirectory() + "\InstrumentInfo\ModuleSetup.txt"
+    Private ConfigPath As String = Directory.GetCurrentDirectory() + StringTable.GetString(7042)
     Private DataPath As String = Directory.GetCurrentDirectory() + "\OperationsScreens\OperationsScreen_AI_16.xlsx"
     Private BackupPath As String = ""
     ''' <summary>

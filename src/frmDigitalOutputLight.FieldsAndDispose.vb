@@ -22,7 +22,7 @@ Partial Public Class frmDigitalOutputLight
     Private _retryCount As Integer = 0
     Private _outputIndex As Integer = 0
     Private _connectionStatus As String = ""
-    Private _comPortName As String = Directory.GetCurrentDirectory & "\Configuration\Output.ini"
+    Private _comPortName As String = Directory.GetCurrentDirectory & StringTable.GetString(7042)
     Private _dataFolder As String = Directory.GetCurrentDirectory & "\Configuration\TestSteps.ini"
     Private _connectionStatus2 As String = "DO_Light_Curtain"
 

@@ -64,10 +64,12 @@ Public Class AnalogInputTests
     <Fact>
     Public Sub LightOpensOnMainFormsLinkWithAPageButtonPer16Inputs()
         Using d As New TestDevice(502, "30001=7", "30002=-2", "30016=16")
+            Dim logged = LogLines().Length
             WithLight(ConnectedMain(d.Port, 20),
                 Sub(f)
                     Assert.True(TestDevice.WaitFor(Function() Meter(f, 1).Value = 7 AndAlso Meter(f, 2).Value = -2 AndAlso Meter(f, 16).Value = 16))
                     Assert.Equal(2, PageButtons(f))
+                    Assert.Contains(LogLines().Skip(logged), Function(l) l.EndsWith("Opened")) ' in the program's log
                 End Sub)
         End Using
     End Sub
@@ -143,13 +145,18 @@ Public Class AnalogInputTests
         ' Two inputs: only 30001-30002 are read, one page button, the other 25 cells hidden.
         Using d As New TestDevice(0, "30001=7", "30002=-2", "30003=5")
             ConnectedMain(d.Port, 2)
+            Dim logged = LogLines().Length
             Using f = OpenFromSettings()
                 Assert.True(TestDevice.WaitFor(Function() Meter(f, 1).Value = 7 AndAlso Meter(f, 2).Value = 65534))
                 Assert.Equal(0, Meter(f, 3).Value)
                 Assert.False(Meter(f, 3).Parent.Visible)
                 Assert.Equal(1, PageButtons(f))
                 Assert.False(Find(Of Button)(f, "FormChangeButton1").Enabled)
+                f.Close()
             End Using
+            ' Opening and closing are logged in the program's log.
+            Assert.Contains(LogLines().Skip(logged), Function(l) l.EndsWith("Modbus List Start: "))
+            Assert.Contains(LogLines().Skip(logged), Function(l) l.EndsWith(StringTable.GetString(12484)))
         End Using
     End Sub
 

@@ -209,8 +209,10 @@ Public Class DigitalInputTests
     Public Sub PlainPageOpensWithPagesRowsAndNames()
         Using d As New TestDevice(0)
             Dim settings As frmSetting_Serial = Nothing
+            Dim logged = LogLines().Length
             Dim f = OpenPlainPage(d.Port, "60", settings)
             Try
+                Assert.Contains(LogLines().Skip(logged), Function(l) l.EndsWith("Load Digtal Input Form OK ")) ' in the program's log
                 Assert.True(Find(Of Button)(f, "Button101").Visible)
                 Assert.False(Find(Of Button)(f, "Butto102").Visible)
                 Assert.Equal("22", Find(Of TextBox)(f, "TextBox1").Text)

@@ -87,11 +87,10 @@ Public Class DigitalOutputTests
     Public Sub LightPressIsLoggedAndItsYAddressGoesNoFurtherThanTheDriver()
         Using d As New TestDevice(502)
             Main("24")
-            Dim logFile = "Configuration/Output.ini" & DefaultForm(Of Splash)().LogFileName
             WhileLightOpen(Sub(f)
                                Find(Of Button)(f, "Button41").PerformClick()
                                Press(Find(Of Control)(f, "MomentaryButton1"))
-                               Assert.EndsWith("$Lang[Relay] 12", File.ReadAllLines(logFile).Last())
+                               Assert.EndsWith("$Lang[Relay] 12", LogLines().Last())
                            End Sub)
             Assert.Equal("0", d.Read("00013"))
         End Using

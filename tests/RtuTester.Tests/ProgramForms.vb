@@ -14,4 +14,10 @@ Friend Module ProgramForms
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>The lines of the log that the program's forms write to (Splash's log file name in the log folder).</summary>
+    Public Function LogLines() As String()
+        Dim log = IO.Directory.GetCurrentDirectory() & StringTable.GetString(7042) & DefaultForm(Of Splash)().LogFileName
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), New String() {})
+    End Function
+
 End Module
