@@ -24,14 +24,14 @@ Partial Public Class frmDigitalInput
 
             If _connectionType = "Serial" Then
 
-                ModbusRtuComInti("", Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text) _
+                ModbusRtuComInti(MainForm.cmbPorts.Text, Convert.ToInt32(MainForm.cmbBaudRate.Text), MainForm.setParity(MainForm.cmbParity.Text) _
                                      , MainForm.setStopBits(MainForm.cmbStopBits.Text), Convert.ToInt32(MainForm.cmbDatabits.Text), 247)
             Else
 
 
-                ' 502 is the standard Modbus TCP port. Any value other than "Serial" in
-                ' _connectionType, including Nothing, takes this branch.
-                ModbusTCP_IPInti(502, "", 247)
+                ' Any value other than "Serial" in _connectionType, including Nothing, takes this
+                ' branch.
+                ModbusTCP_IPInti(CUShort(Convert.ToInt32(MainForm.txtPort.Text)), MainForm.txtIP.Text, 247)
             End If
 
 

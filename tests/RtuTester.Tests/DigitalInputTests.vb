@@ -234,6 +234,10 @@ Public Class DigitalInputTests
             Dim settings As frmSetting_Serial = Nothing
             Dim f = OpenPlainPage(d.Port, "5", settings, "TCP / IP")
             Try
+                ' Coming back to the page (activated again) keeps MainForm's address and port.
+                Dim activate = GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance)
+                activate.Invoke(f, {EventArgs.Empty})
+                activate.Invoke(f, {EventArgs.Empty})
                 Find(Of Button)(f, "Button100").PerformClick()
                 Find(Of ComboBox)(f, "cmbTime").SelectedIndex = 0
                 Dim reset = Enumerable.Range(1, 6).Select(Function(n) Find(Of PictureBox)(f, "PictureBox" & n).Image).ToList()
