@@ -47,9 +47,11 @@ Partial Public Class frmAnalogInput
                 ' Reads are added in tag order and only the tail of the page can be skipped, so
                 ' list index N always belongs to meter N. Meters past the list count keep their
                 ' previous values.
-                For indexx = 0 To _messageLog.Count - 1
-                    imeters1(indexx).Value = CDbl(_messageLog.Item(indexx))
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For indexx = 0 To _messageLog.Count - 1
+                                                    imeters1(indexx).Value = CDbl(_messageLog.Item(indexx))
+                                                Next
+                                            End Sub))
             Else
                 For count = 0 To 26
 
@@ -59,9 +61,11 @@ Partial Public Class frmAnalogInput
                         System.Threading.Thread.Sleep(20)
                     End If
                 Next
-                For indexx = 0 To _messageLog.Count - 1
-                    imeters1(indexx).Value = CDbl(_messageLog.Item(indexx))
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For indexx = 0 To _messageLog.Count - 1
+                                                    imeters1(indexx).Value = CDbl(_messageLog.Item(indexx))
+                                                Next
+                                            End Sub))
             End If
 
             ' Exceptions from a read or from CDbl are swallowed by the empty Catch, so a failure

@@ -247,8 +247,7 @@ Partial Public Class frmAnalogInput
     Private Sub OnFormLoad(sender As System.Object, e As System.EventArgs) Handles MyBase.Load, TimerForScan.Tick
         ' CheckForIllegalCrossThreadCalls is a shared property of Control, so this turns off the
         ' cross-thread check for every control in the application from here on, not just this
-        ' form. It is set before the thread starts so that the thread's first access to a control
-        ' is not reported.
+        ' form. The thread itself hands its meter updates to the UI thread through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
         ' A new Thread object is created on every call, and the field keeps only the newest one.
         ' If the method runs again, any earlier thread keeps running with no reference to it left

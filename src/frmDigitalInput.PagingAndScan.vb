@@ -185,8 +185,8 @@ Partial Public Class frmDigitalInput
     End Sub
 
     Private Sub OnScanTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles ScanTimer.Tick
-        ' This turns off the cross-thread check so the polling thread can set PictureBox images
-        ' directly.
+        ' This turns off the cross-thread check for the whole program. The polling thread hands its
+        ' PictureBox and label updates to the UI thread through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
         If _connectionType = "Serial" Then
             _pollingThread = New Thread(AddressOf ShowDigitalInput)
@@ -250,15 +250,17 @@ Partial Public Class frmDigitalInput
                 Next
                 ' Only boxes that received a reading change here. The remaining boxes keep the
                 ' image set by ResetDisplay.
-                For i = 0 To _itemNames.Count - 1
-                    ' A reading of "0" shows BitmapResource07 and any other text shows
-                    ' BitmapResource06, the same image ResetDisplay uses.
-                    If _itemNames(i) = "0" Then
-                        allPic(i).Image = App.Images.ImageResources.BitmapResource07()
-                    Else
-                        allPic(i).Image = App.Images.ImageResources.BitmapResource06()
-                    End If
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For i = 0 To _itemNames.Count - 1
+                                                    ' A reading of "0" shows BitmapResource07 and any other text shows
+                                                    ' BitmapResource06, the same image ResetDisplay uses.
+                                                    If _itemNames(i) = "0" Then
+                                                        allPic(i).Image = App.Images.ImageResources.BitmapResource07()
+                                                    Else
+                                                        allPic(i).Image = App.Images.ImageResources.BitmapResource06()
+                                                    End If
+                                                Next
+                                            End Sub))
                 ' AnalizeAndShow reads entries 0 to 2, so _currentPage below 3 leaves it short.
                 ' The resulting exception ends this pass in the Catch.
                 For i = 0 To _currentPage - 1
@@ -277,7 +279,7 @@ Partial Public Class frmDigitalInput
                     End If
                     _highWords.Add(high8bistInt)
                 Next
-                AnalizeAndShow()
+                Me.Invoke(New MethodInvoker(AddressOf AnalizeAndShow))
             Else
                 For i = 0 To PageSize - 1
                     index = displayindex + pointsSkipIn8 + i
@@ -286,13 +288,15 @@ Partial Public Class frmDigitalInput
                         Thread.Sleep(5)
                     End If
                 Next
-                For i = 0 To _itemNames.Count - 1
-                    If _itemNames(i) = "0" Then
-                        allPic(i).Image = App.Images.ImageResources.BitmapResource07()
-                    Else
-                        allPic(i).Image = App.Images.ImageResources.BitmapResource06()
-                    End If
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For i = 0 To _itemNames.Count - 1
+                                                    If _itemNames(i) = "0" Then
+                                                        allPic(i).Image = App.Images.ImageResources.BitmapResource07()
+                                                    Else
+                                                        allPic(i).Image = App.Images.ImageResources.BitmapResource06()
+                                                    End If
+                                                Next
+                                            End Sub))
                 For i = 0 To _currentPage - 1
                     Dim low8bitsInt = CInt(GetModbusTcp().Read(CStr(lowAddress + bytesSkip + i)))
                     Dim high8bistInt = CInt(GetModbusTcp().Read(CStr(hightAddress + bytesSkip + i)))
@@ -306,7 +310,7 @@ Partial Public Class frmDigitalInput
                     End If
                     _highWords.Add(high8bistInt)
                 Next
-                AnalizeAndShow()
+                Me.Invoke(New MethodInvoker(AddressOf AnalizeAndShow))
             End If
         Catch ex As Exception
 
