@@ -272,9 +272,9 @@ Partial Public Class frmAVRModules
     ''' </summary>
     Public Function MesuerGain(V_MoltiMetrMin As Double, V_AIMin As Double, Offset As Double) As Integer
         Dim Gain As Double
-        ' Any zero argument, including an offset of 0, shows the message and leaves Gain at 0, so
-        ' 0 is returned.
-        If V_MoltiMetrMin = 0 Or V_AIMin = 0 Or Offset = 0 Then
+        ' Any zero argument, including an offset of 0, or a zero divisor V_AIMin + Offset shows the
+        ' message and leaves Gain at 0, so 0 is returned.
+        If V_MoltiMetrMin = 0 Or V_AIMin = 0 Or Offset = 0 Or V_AIMin + Offset = 0 Then
             MessageBox.Show("Error op Division by zero", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         Else
@@ -293,8 +293,9 @@ Partial Public Class frmAVRModules
     ''' </summary>
     Public Function MesuerOffset(V_MoltiMetrMin As Double, V_MoltiMetrMax As Double, V_AIMin As Double, V_AIMax As Double) As Integer
         Dim _Offset As Double
-        ' If any single reading is 0, the message is shown, _Offset stays 0 and 0 is returned.
-        If V_MoltiMetrMin = 0 Or V_MoltiMetrMax = 0 Or V_AIMin = 0 Or V_AIMax = 0 Then
+        ' If any single reading is 0, or the two multimeter readings are equal, the message is
+        ' shown, _Offset stays 0 and 0 is returned.
+        If V_MoltiMetrMin = 0 Or V_MoltiMetrMax = 0 Or V_AIMin = 0 Or V_AIMax = 0 Or V_MoltiMetrMax = V_MoltiMetrMin Then
             MessageBox.Show("Error op Division by zero", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             ' The result is in hundredths. Example: multimeter 1 and 5, module 0.9 and 4.9 gives

@@ -274,6 +274,16 @@ Public Class AvrModulesTests
             C(f, "lblAI0").Text = "4.9"
             Assert.Equal(2, Answering(Sub() Enter(f, "txtVoltageMax0", "5")))
             Assert.Equal({"0", "0"}, Texts(f, "txtGain0", "txtOffset0"))
+            ' equal multimeter readings, and an unchanged module reading: each divisor is zero, warned
+            C(f, "lblAI1").Text = "0.9"
+            Enter(f, "txtVoltageMin1", "5")
+            C(f, "lblAI1").Text = "4.9"
+            Assert.Equal(2, Answering(Sub() Enter(f, "txtVoltageMax1", "5")))
+            Assert.Equal({"0", "0"}, Texts(f, "txtGain1", "txtOffset1"))
+            C(f, "lblAI2").Text = "0.9"
+            Enter(f, "txtVoltageMin2", "1")
+            Assert.Equal(1, Answering(Sub() Enter(f, "txtVoltageMax2", "5")))
+            Assert.Equal("0", C(f, "txtGain2").Text)
             ' a picture without a serial number
             Assert.Equal(1, Answering(Sub() CType(C(f, "btnTakePic"), Button).PerformClick(), Sub(d) Throw New Exception("no folder dialog expected")))
             Assert.Equal("", C(f, "lblLocation").Text)
