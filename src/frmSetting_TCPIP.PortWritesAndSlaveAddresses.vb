@@ -189,55 +189,56 @@ Partial Public Class frmSetting_TCPIP
         _statusMessage = "ComboBoxRead"
     End Sub
     Sub WriteToRTU(ByVal Name As String)
-        Dim PrimaryModbusAddress As String = "50036"
-        ' Every case writes to the same register 50036. A name that matches no case writes and
-        ' logs nothing.
+        Dim PrimaryModbusAddress As String
+        ' Each case writes to the register its port's label reads back (CommunicationConfiguration:
+        ' port 2 from 40017, port 3 from 40022, port 1 from 40026). A name that matches no case
+        ' writes and logs nothing.
         Select Case Name
 
             Case "cmbBaudRate1"
-
+                PrimaryModbusAddress = "40026"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbBaudRate1.Text)
 
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbBaudRate1.Text & "]")
             Case "cmbParity1"
-
+                PrimaryModbusAddress = "40027"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbParity1.Text)
 
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbParity1.Text & "]")
             Case "cmbStopBits1"
-
+                PrimaryModbusAddress = "40028"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbStopBits1.Text)
 
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbStopBits1.Text & "]")
             Case "cmbProtocol1"
-
+                PrimaryModbusAddress = "40029"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbProtocol1.Text)
 
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbProtocol1.Text & "]")
             Case "cmbBaudRate2"
-
+                PrimaryModbusAddress = "40017"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbBaudRate2.Text)
 
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbBaudRate2.Text & "]")
             Case "cmbParity2"
-
+                PrimaryModbusAddress = "40018"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbParity2.Text)
 
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbParity2.Text & "]")
             Case "cmbStopBits2"
-
+                PrimaryModbusAddress = "40019"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbStopBits2.Text)
@@ -245,7 +246,7 @@ Partial Public Class frmSetting_TCPIP
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbStopBits2.Text & "]")
 
             Case "cmbProtocol2"
-
+                PrimaryModbusAddress = "40020"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbProtocol2.Text)
@@ -254,7 +255,7 @@ Partial Public Class frmSetting_TCPIP
 
 
             Case "cmbBaudRate3"
-
+                PrimaryModbusAddress = "40022"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbBaudRate3.Text)
@@ -262,14 +263,14 @@ Partial Public Class frmSetting_TCPIP
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbBaudRate3.Text & "]")
 
             Case "cmbParity3"
-
+                PrimaryModbusAddress = "40023"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbParity3.Text)
 
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbParity3.Text & "]")
             Case "cmbStopBits3"
-
+                PrimaryModbusAddress = "40024"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbStopBits3.Text)
@@ -277,7 +278,7 @@ Partial Public Class frmSetting_TCPIP
                 WriteLogText(_logSource, PrimaryModbusAddress & " (" & (Convert.ToInt32(_plcAddress) - 40001) & ")" & " set to value [" & cmbStopBits3.Text & "]")
 
             Case "cmbProtocol3"
-
+                PrimaryModbusAddress = "40025"
                 _plcAddress = PrimaryModbusAddress
 
                 Write(_plcAddress, cmbProtocol3.Text)

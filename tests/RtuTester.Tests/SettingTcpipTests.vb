@@ -120,12 +120,15 @@ Public Class SettingTcpipTests
     End Sub
 
     <Fact>
-    Public Sub PortCombosWriteRegister50036WhichTheDriverRefuses()
+    Public Sub PortCombosWriteEachPortsBaudRateToTheRegisterItsLabelReads()
         Using d As New TestDevice(0)
             WhileOpen(d, Sub(f)
                              ChooseTab(f, "Communication Protocol")
-                             Dim ex = Assert.Throws(Of MfgControl.AdvancedHMI.Drivers.DriverException)(Sub() C(Of ComboBox)(f, "cmbBaudRate1").SelectedIndex = 2)
-                             Assert.Contains("50036", ex.Message)
+                             C(Of ComboBox)(f, "cmbBaudRate1").SelectedIndex = 2
+                             C(Of ComboBox)(f, "cmbBaudRate2").SelectedIndex = 1
+                             C(Of ComboBox)(f, "cmbBaudRate3").SelectedIndex = 0
+                             Assert.Equal({"19200", "9600", "1200"}, {d.Read("40026"), d.Read("40017"), d.Read("40022")})
+                             Assert.True(Shows(f, "BasicLabel17", "19200") AndAlso Shows(f, "BasicLabel8", "9600") AndAlso Shows(f, "BasicLabel12", "1200"))
                          End Sub)
         End Using
     End Sub
