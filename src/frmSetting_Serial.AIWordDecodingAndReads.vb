@@ -164,12 +164,12 @@ Partial Public Class frmSetting_Serial
 
     ''' <summary>
     ''' Reads nb enable registers from PLCAddressForEN upward, then nb invert registers from
-    ''' PLCAddressForINV upward. Values are appended to the lists and never cleared here, so
-    ''' repeated calls accumulate. Both lists must be assigned before the call.
+    ''' PLCAddressForINV upward. Values are appended to the lists and cleared here only on a
+    ''' failed read, so repeated calls accumulate. Both lists must be assigned before the call.
     ''' </summary>
     Public Sub GetDI_Date(ByVal PLCAddressForEN As Integer, ByVal PLCAddressForINV As Integer)
-        ' Any exception ends both loops without notice. If an enable read fails, no invert
-        ' registers are read, and the lists can end up with different lengths.
+        ' Any exception ends both loops, shows a message and empties both lists, so they never
+        ' end up with different lengths.
         Try
             Dim OutputData As Integer
             Dim OutputDataX As Integer
@@ -204,6 +204,9 @@ Partial Public Class frmSetting_Serial
             Next
 
         Catch ex As Exception
+            _enValues.Clear()
+            _invValues.Clear()
+            MessageBox.Show("Modbus Devise is Off Line", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub

@@ -125,8 +125,8 @@ Partial Public Class frmSetting_TCPIP
    ' hàm dưới lấy giá trị để tạo ra các giá trị tạm cho gía trị. dùng trong DI_EN
    Public Sub GetDI_Date(ByVal PLCAddressForEN As Integer, ByVal PLCAddressForINV As Integer) ' dùng trong di_en và di_inv
       Dim Value1, Value2 As Integer
-      ' One Try covers both loops, so the first failure ends all reading without a message. Values
-      ' already read stay in the lists, and _allowedValues may be empty or short.
+      ' One Try covers both loops, so the first failure ends all reading. It shows a message and
+      ' empties both lists, so no page is drawn from part of a read.
       Try
          For _i As Integer = 0 To _maxDigitCount - 1
             Value1 = Convert.ToInt32(GetModbusTcp().Read(PLCAddressForEN + _i))
@@ -135,8 +135,8 @@ Partial Public Class frmSetting_TCPIP
                ' restores the unsigned value, so -1 becomes 65535 and -32768 becomes 32768.
                Value1 = 65536 + Value1
             End If
-            ' Values are appended and the list is never cleared here, so a second call adds
-            ' another _maxDigitCount entries after the first set.
+            ' Values are appended and the list is cleared here only on a failed read, so a second
+            ' call adds another _maxDigitCount entries after the first set.
             _inputValues.Add(Value1)
          Next
 
@@ -148,6 +148,9 @@ Partial Public Class frmSetting_TCPIP
             _allowedValues.Add(Value2)
          Next
       Catch ex As Exception
+         _inputValues.Clear()
+         _allowedValues.Clear()
+         System.Windows.Forms.MessageBox.Show(" cant read to PLC", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
       End Try
    End Sub
    ' tương tự như hàm trên nhưgt không có hàm đảo

@@ -222,6 +222,26 @@ Public Class SettingSerialTests
     End Sub
 
     <Fact>
+    Public Sub DiPageThatCannotBeReadSaysSo()
+        Using f = Open()
+            Tab(f, "Local & GSHI Device I/O Tabel/Description")
+            CType(Pick(f, "btnDI"), Button).PerformClick()
+            Dim said = 0
+            Dim t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name = "MessageBoxForm")
+                                   If box Is Nothing Then Return
+                                   said += 1
+                                   box.DialogResult = DialogResult.OK
+                               End Sub
+            t.Start()
+            CType(Pick(f, "Button400"), Button).PerformClick() ' page "LastPage": its reads meet the serial port, which can't open here
+            t.Dispose()
+            Assert.True(said > 0)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DoubleBitTakesAFreeBitAndRefusesATakenOne()
         Using f = Open()
             Tab(f, "Double Bit Status configuration")

@@ -279,6 +279,32 @@ Public Class SettingTcpipTests
     End Sub
 
     <Fact>
+    Public Sub DigitalPageThatCannotBeReadSaysSo()
+        Using d As New TestDevice(0, "40086=3", "40125=2")
+            WhileOpen(d, Sub(f)
+                             ChooseTab(f, "DI/AI Table")
+                             C(Of Button)(f, "btnDI").Text = "Digital"
+                             ' The device goes off line: nothing answers on 127.0.0.2.
+                             CType(f.GetType().GetProperty("ModbusTCP_IP", Hidden).GetValue(f), AdvancedHMIDrivers.ModbusTCPCom).IPAddress = "127.0.0.2"
+                             Dim said As String = Nothing
+                             Dim t As New Timer With {.Interval = 50}
+                             AddHandler t.Tick, Sub()
+                                                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name = "MessageBoxForm")
+                                                    If box Is Nothing Then Return
+                                                    t.Dispose()
+                                                    said = String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text))
+                                                    box.DialogResult = DialogResult.OK
+                                                End Sub
+                             t.Start()
+                             C(Of Button)(f, "btnDI").PerformClick()
+                             t.Dispose()
+                             Assert.NotNull(said)
+                             Assert.Equal("", C(Of Label)(f, "label400").Text)
+                         End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LoadDefaultsWrites40001ThenTheResetTagFails()
         Using d As New TestDevice(0, "40001=5")
             WhileOpen(d, Sub(f)
