@@ -16,7 +16,7 @@ Partial Public Class frmSetting_Serial
     Dim sOperator As String = My.Forms.MainForm.lblId.Text
     Dim sPasswordLevel2 As String = My.Forms.MainForm.lbPasswordLevel2.Text
     Dim _settingPasswordTime As String = My.Forms.MainForm.TimeOfPassWordForSetting
-    Dim _expectedPassword As String = "X"
+    Dim _expectedPassword As String = My.Settings.SerialSettingsPanelPassword
     Dim _lookupTextB As String = "X"
     Dim _currentTabKey As String = ""
     Dim _lookupTextD As String = ""

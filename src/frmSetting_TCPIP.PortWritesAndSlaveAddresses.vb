@@ -153,7 +153,7 @@ Partial Public Class frmSetting_TCPIP
         ' and the second compares it with _expectedCode. A mode matching neither case does
         ' nothing, with no message.
         Select Case newPW
-            Case "SmartGrid2017"
+            Case My.Settings.SettingsPanelPassword
                 If enteredPassword = defaultPW Then
                     ' A correct entry hides the lock panel and enables the target. A wrong one
                     ' leaves both as they were.
