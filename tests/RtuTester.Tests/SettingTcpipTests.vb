@@ -62,18 +62,20 @@ Public Class SettingTcpipTests
         Return TestDevice.WaitFor(Function() C(Of BasicLabel)(f, label).Value = value)
     End Function
 
-    ''' <summary>Answers the message box the program shows within the next few seconds.</summary>
-    Private Shared Sub Answer(result As DialogResult)
+    ''' <summary>Answers the message box the program shows within the next few seconds; the function returned tells whether one came.</summary>
+    Private Shared Function Answer(result As DialogResult) As Func(Of Boolean)
         Dim t As New Timer With {.Interval = 50}
         Dim watch = Diagnostics.Stopwatch.StartNew()
+        Dim answered = False
         AddHandler t.Tick, Sub()
                                Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name = "MessageBoxForm")
                                If box Is Nothing AndAlso watch.ElapsedMilliseconds < 5000 Then Return
                                t.Dispose()
-                               If box IsNot Nothing Then box.DialogResult = result
+                               If box IsNot Nothing Then box.DialogResult = result : answered = True
                            End Sub
         t.Start()
-    End Sub
+        Return Function() answered
+    End Function
 
     <Fact>
     Public Sub OpensOnMainFormsConnectionAndHandsBackOnHome()
@@ -286,19 +288,9 @@ Public Class SettingTcpipTests
                              C(Of Button)(f, "btnDI").Text = "Digital"
                              ' The device goes off line: nothing answers on 127.0.0.2.
                              CType(f.GetType().GetProperty("ModbusTCP_IP", Hidden).GetValue(f), AdvancedHMIDrivers.ModbusTCPCom).IPAddress = "127.0.0.2"
-                             Dim said As String = Nothing
-                             Dim t As New Timer With {.Interval = 50}
-                             AddHandler t.Tick, Sub()
-                                                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name = "MessageBoxForm")
-                                                    If box Is Nothing Then Return
-                                                    t.Dispose()
-                                                    said = String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text))
-                                                    box.DialogResult = DialogResult.OK
-                                                End Sub
-                             t.Start()
+                             Dim said = Answer(DialogResult.OK)
                              C(Of Button)(f, "btnDI").PerformClick()
-                             t.Dispose()
-                             Assert.NotNull(said)
+                             Assert.True(said())
                              Assert.Equal("", C(Of Label)(f, "label400").Text)
                          End Sub)
         End Using
