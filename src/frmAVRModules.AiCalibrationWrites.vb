@@ -237,11 +237,11 @@ Partial Public Class frmAVRModules
             sendBuffer = BitConverter.GetBytes(values)
             ' Function code 6 writes one register. Because values is a UInt32, the buffer holds
             ' its four bytes. Convert.ToByte throws for a slave address outside 0 to 255 or for
-            ' non-numeric text, and the Catch below swallows that.
+            ' non-numeric text, and the Catch below leaves that in modbusStatus.
             _modbusClient.SendFc6(Convert.ToByte(txtSlaveAddressSerial.Text), 0, _registerAddress, sendBuffer, tempBuffer)
         Catch ex As Exception
+            _modbusClient.modbusStatus = ex.Message
         End Try
-        ' If the send threw, tempBuffer still holds its initial 0, so "0" is what gets formatted.
         intVal = ""
         ' Any format other than these two leaves intVal empty.
         Select Case _dataFormat
@@ -266,6 +266,13 @@ Partial Public Class frmAVRModules
 
         End If
     End Sub
+    ''' <summary>
+    ''' Whether a typed meter reading or a module reading shown by the scan is a number as
+    ''' Convert.ToDouble(text, CI) reads one; Enter in a voltage box does nothing until both are.
+    ''' </summary>
+    Private Function IsReading(text As String) As Boolean
+        Return Double.TryParse(text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowThousands, CI, Nothing)
+    End Function
     ''' <summary>
     ''' Gain is derived from the low multimeter reading, the module's low reading and the offset in
     ''' volts.
@@ -313,11 +320,11 @@ Partial Public Class frmAVRModules
             If V_MoltiMetrMin = "" Then
 
             Else
+                If Not IsReading(V_MoltiMetrMin) OrElse Not IsReading(lblAI0.Text) Then Exit Sub
                 ' The module's current AI0 reading is frozen in this label so it pairs with the
                 ' multimeter value typed now.
                 lblRtuAiMin0.Text = lblAI0.Text
                 Dim v_AIMin As String = lblRtuAiMin0.Text
-                ' Non-numeric text throws FormatException. Empty text was ignored above.
                 _doubleValue1 = Convert.ToDouble(V_MoltiMetrMin, ci)
                 _aiMin0 = Convert.ToDouble(v_AIMin, ci)
                 txtVoltageMax0.Select()
@@ -333,6 +340,7 @@ Partial Public Class frmAVRModules
             Dim V_MoltiMetrMax As String = txtVoltageMax0.Text
             If V_MoltiMetrMax = "" Then
             Else
+                If Not IsReading(V_MoltiMetrMax) OrElse Not IsReading(lblAI0.Text) Then Exit Sub
                 ' The module's current AI0 reading at the high point pairs with the multimeter max
                 ' typed now.
                 lblRtuAiMax0.Text = lblAI0.Text
@@ -366,6 +374,7 @@ Partial Public Class frmAVRModules
             If V_MoltiMetrMin = "" Then
 
             Else
+                If Not IsReading(V_MoltiMetrMin) OrElse Not IsReading(lblAI1.Text) Then Exit Sub
                 lblRtuAiMin1.Text = lblAI1.Text
                 Dim v_AIMin As String = lblRtuAiMin1.Text
                 _doubleValue5 = Convert.ToDouble(V_MoltiMetrMin, ci)
@@ -385,6 +394,7 @@ Partial Public Class frmAVRModules
             Dim V_MoltiMetrMax As String = txtVoltageMax1.Text
             If V_MoltiMetrMax = "" Then
             Else
+                If Not IsReading(V_MoltiMetrMax) OrElse Not IsReading(lblAI1.Text) Then Exit Sub
                 lblRtuAiMax1.Text = lblAI1.Text
                 Dim v_AIMax As String = lblRtuAiMax1.Text
                 _doubleValue6 = Convert.ToDouble(V_MoltiMetrMax, ci)
@@ -408,6 +418,7 @@ Partial Public Class frmAVRModules
             If V_MoltiMetrMin = "" Then
 
             Else
+                If Not IsReading(V_MoltiMetrMin) OrElse Not IsReading(lblAI2.Text) Then Exit Sub
                 lblRtuAiMin2.Text = lblAI2.Text
                 Dim v_AIMin As String = lblRtuAiMin2.Text
                 _doubleValue9 = Convert.ToDouble(V_MoltiMetrMin, ci)
@@ -427,6 +438,7 @@ Partial Public Class frmAVRModules
             Dim V_MoltiMetrMax As String = txtVoltageMax2.Text
             If V_MoltiMetrMax = "" Then
             Else
+                If Not IsReading(V_MoltiMetrMax) OrElse Not IsReading(lblAI2.Text) Then Exit Sub
                 lblRtuAiMax2.Text = lblAI2.Text
                 Dim v_AIMax As String = lblRtuAiMax2.Text
                 _doubleValue10 = Convert.ToDouble(V_MoltiMetrMax, ci)
@@ -450,6 +462,7 @@ Partial Public Class frmAVRModules
             If V_MoltiMetrMin = "" Then
 
             Else
+                If Not IsReading(V_MoltiMetrMin) OrElse Not IsReading(lblAI3.Text) Then Exit Sub
                 lblRtuAiMin3.Text = lblAI3.Text
                 Dim v_AIMin As String = lblRtuAiMin3.Text
                 _doubleValue13 = Convert.ToDouble(V_MoltiMetrMin, ci)
@@ -469,6 +482,7 @@ Partial Public Class frmAVRModules
             Dim V_MoltiMetrMax As String = txtVoltageMax3.Text
             If V_MoltiMetrMax = "" Then
             Else
+                If Not IsReading(V_MoltiMetrMax) OrElse Not IsReading(lblAI3.Text) Then Exit Sub
                 lblRtuAiMax3.Text = lblAI3.Text
                 Dim v_AIMax As String = lblRtuAiMax3.Text
                 _doubleValue14 = Convert.ToDouble(V_MoltiMetrMax, ci)
@@ -492,6 +506,7 @@ Partial Public Class frmAVRModules
             If V_MoltiMetrMin = "" Then
 
             Else
+                If Not IsReading(V_MoltiMetrMin) OrElse Not IsReading(lblAI4.Text) Then Exit Sub
                 lblRtuAiMin4.Text = lblAI4.Text
                 Dim v_AIMin As String = lblRtuAiMin4.Text
                 _doubleValue17 = Convert.ToDouble(V_MoltiMetrMin, ci)
@@ -511,6 +526,7 @@ Partial Public Class frmAVRModules
             Dim V_MoltiMetrMax As String = txtVoltageMax4.Text
             If V_MoltiMetrMax = "" Then
             Else
+                If Not IsReading(V_MoltiMetrMax) OrElse Not IsReading(lblAI4.Text) Then Exit Sub
                 lblRtuAiMax4.Text = lblAI4.Text
                 Dim v_AIMax As String = lblRtuAiMax4.Text
                 _doubleValue18 = Convert.ToDouble(V_MoltiMetrMax, ci)
@@ -534,6 +550,7 @@ Partial Public Class frmAVRModules
             If V_MoltiMetrMin = "" Then
 
             Else
+                If Not IsReading(V_MoltiMetrMin) OrElse Not IsReading(lblAI5.Text) Then Exit Sub
                 lblRtuAiMin5.Text = lblAI5.Text
                 Dim v_AIMin As String = lblRtuAiMin5.Text
                 _doubleValue21 = Convert.ToDouble(V_MoltiMetrMin, ci)
@@ -553,6 +570,7 @@ Partial Public Class frmAVRModules
             Dim V_MoltiMetrMax As String = txtVoltageMax5.Text
             If V_MoltiMetrMax = "" Then
             Else
+                If Not IsReading(V_MoltiMetrMax) OrElse Not IsReading(lblAI5.Text) Then Exit Sub
                 lblRtuAiMax5.Text = lblAI5.Text
                 Dim v_AIMax As String = lblRtuAiMax5.Text
                 _doubleValue22 = Convert.ToDouble(V_MoltiMetrMax, ci)

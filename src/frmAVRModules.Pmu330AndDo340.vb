@@ -163,8 +163,8 @@ Partial Public Class frmAVRModules
 
     ''' <summary>
     ''' Writes _enteredValue through function 6 at _registerAddress2 and shows the returned word.
-    ''' Exceptions, including a slave address text that is not a number from 0 to 255, are
-    ''' swallowed. The label changes only when modbusStatus reports success.
+    ''' An exception, such as a slave address text that is not a number from 0 to 255, is left in
+    ''' modbusStatus as its message. The label changes only when modbusStatus reports success.
     ''' </summary>
     Private Sub ReadRegisterIntoLabel(ByVal e As Label)
         Dim anArray(0) As Integer
@@ -175,6 +175,7 @@ Partial Public Class frmAVRModules
             address_From_Computer_To_Device = BitConverter.GetBytes(_enteredValue)
             _modbusClient.SendFc6(Convert.ToByte(Me.txtSlaveAddressSerial.Text), 0, _registerAddress2, address_From_Computer_To_Device, anArray)
         Catch ex As Exception
+            _modbusClient.modbusStatus = ex.Message
         End Try
         temp = ""
         ' The reply is copied only when _fc3Result is "yes"; otherwise a successful status writes
@@ -601,7 +602,7 @@ Partial Public Class frmAVRModules
     ''' </summary>
     Private Sub OnMultimeterKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMoltiMetrValue.KeyPress
         If e.KeyChar = ChrW(Keys.Return) AndAlso txtMoltiMetrValue.Text <> "" Then
-            If Not Double.TryParse(txtMoltiMetrValue.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowThousands, CI, Nothing) Then Exit Sub
+            If Not IsReading(txtMoltiMetrValue.Text) OrElse Not IsReading(lbBatteryvoltage.Text) Then Exit Sub
             _doubleValue25 = Convert.ToDouble(txtMoltiMetrValue.Text, CI)
             _batteryVoltageValue = Convert.ToDouble(lbBatteryvoltage.Text, CI)
             _doubleValue27 = _doubleValue25 - _batteryVoltageValue

@@ -157,7 +157,10 @@ Public Class AvrModulesTests
         Try
             CType(C(f, "cmbModem"), ComboBox).SelectedIndex = 0
             C(f, "txtSlaveAddressSerial").Text = "1"
+            Enter(f, "txtVoltageMin2", "1")     ' before the scan shows a reading, Enter is ignored
             C(f, "lblAI2").Text = "0.9"         ' the module's reading at the low point, as the scan shows it
+            Enter(f, "txtVoltageMax2", "5 V")   ' and so is a meter reading that is not a number
+            Assert.Equal({"", ""}, Texts(f, "lblRtuAiMin2", "lblRtuAiMax2"))
             Enter(f, "txtVoltageMin2", "1")
             C(f, "lblAI2").Text = "4.9"
             Enter(f, "txtVoltageMax2", "5")
@@ -216,6 +219,8 @@ Public Class AvrModulesTests
         Dim f = OpenAvr()
         Try
             CType(C(f, "cmbModem"), ComboBox).SelectedIndex = 2
+            Enter(f, "txtMoltiMetrValue", "1240")        ' before the scan has read the battery, Enter is ignored
+            Assert.Equal("", C(f, "txtOffsetPMU").Text)
             C(f, "lblBatteryvoltage").Text = "1210"      ' as the AI scan shows register 400
             Assert.Equal("1210", C(f, "lbBatteryvoltage").Text)
             Enter(f, "txtMoltiMetrValue", "1240")
