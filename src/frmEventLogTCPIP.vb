@@ -307,6 +307,9 @@ Public Class frmEventLogTCPIP
                 End If
 
             Else
+                ToolStripProgressBar.Visible = False
+                ControlPanel.Enabled = True
+                panlOpenDialog.Enabled = True
                 MessageBox.Show("ERROR: Read Status Not OK", "Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Else
@@ -325,6 +328,9 @@ Public Class frmEventLogTCPIP
                     MessageBox.Show("Total Bytes Empty ", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Else
+                ToolStripProgressBar.Visible = False
+                ControlPanel.Enabled = True
+                panlOpenDialog.Enabled = True
                 MessageBox.Show("ERROR: Read Status Not OK", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         End If
@@ -459,9 +465,8 @@ Public Class frmEventLogTCPIP
 
                 timerForScan.Stop()
 
-                ' The file name is the combo text, the dd-MM-yyyy date and _EVL.txt.
-                ' OpenTextFileWriter appends, so a second Get on the same day adds to the same
-                ' file.
+                ' The file name is the combo text, the dd-MM-yyyy date and _EVL.txt. A second Get
+                ' on the same day writes the file anew.
                 GeneratTextFaileDI(DirectoryDataAI, cmbEventLog.Text & "_" & _Date & fileFormatTXT)
                 TabControl.SelectedIndex = 0
                 ReadFile(DirectoryDataAI & "\" & cmbEventLog.Text & "_" & _Date & fileFormatTXT)
@@ -490,7 +495,8 @@ Public Class frmEventLogTCPIP
     Public Sub ScanDI_Serial()
         Try
             ' Same two-pass order as ScanDI_TCP, but the request goes through the MODBUS driver
-            ' and the result is judged by its modbusStatus.
+            ' and the result is judged by its modbusStatus: a failed read ends the Get in the Catch,
+            ' as a failed receive does in ScanDI_TCP.
             If fileIndex <= jByteCountIn Then
                 mb.SetReadLogFile(F, fileIndex, N, IRecordNumber, DIRecordData)
                 'format data to text file
@@ -499,6 +505,8 @@ Public Class frmEventLogTCPIP
                         Dim sData As String = DIRecordData(i).ToString()
                         DataToSaveDI.Add(sData)
                     Next
+                Else
+                    Throw New IOException(mb.modbusStatus)
                 End If
                 fileIndex += 1
             ElseIf jByteCountIn <> abort Then
@@ -510,6 +518,8 @@ Public Class frmEventLogTCPIP
                             Dim sData As String = DIRecordData(i).ToString()
                             DataToSaveDI.Add(sData)
                         Next
+                    Else
+                        Throw New IOException(mb.modbusStatus)
                     End If
                     DInputIndex += 1
                 Else
@@ -617,7 +627,7 @@ Public Class frmEventLogTCPIP
         'Generate text file
 
         'Writing Data to File
-        Dim fWriter As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path & "\" & Name, True)
+        Dim fWriter As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path & "\" & Name, False)
 
         For i As Integer = 0 To DataToSaveDI.Count - 1
             fWriter.WriteLine(DataToSaveDI(i))
@@ -644,7 +654,7 @@ Public Class frmEventLogTCPIP
         'Generate text file
 
         'Writing Data to File
-        Dim fWriter As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path & "\" & Name, True)
+        Dim fWriter As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path & "\" & Name, False)
 
         ' The list is written last line first. ReadFile fills each 15-line group back to front,
         ' which puts the bytes inside a record back in order, while the records appear in the grid
@@ -1155,7 +1165,7 @@ Public Class frmEventLogTCPIP
 
 
     Private Sub pnlGraphMouseClick(sender As Object, e As MouseEventArgs) Handles pnlGraph.MouseClick
-        If GraphBitmap.GetPixel(e.X, e.Y) <> Color.White Then
+        If GraphBitmap IsNot Nothing AndAlso GraphBitmap.GetPixel(e.X, e.Y) <> Color.White Then
             For iLoopCount As Int32 = 0 To pdisplay.Count - 1
                 ' 3 bigger is OK
                 If (e.X >= pdisplay(iLoopCount).iX) AndAlso (e.X <= pdisplay(iLoopCount).iX + 6) AndAlso _
@@ -1458,7 +1468,7 @@ Public Class frmEventLogTCPIP
             Return ReadBuffer
         Catch ex As Exception
             MessageBox.Show(ex.ToString())
-            Return ReadBuffer
+            Throw
         End Try
     End Function
 

@@ -143,9 +143,12 @@ Public Class EventLogImportExportTests
         Using d = LogDevice(), f As New frmEventLogTCPIP()
             f.Show()
             Dim seen As New List(Of String)
-            Answer(seen, "ok")
-            CType(Pick(f, "btnGet"), Button).PerformClick()
-            Assert.True(TestDevice.WaitFor(Function() seen.Count = 1))
+            For n = 1 To 2 ' a second Get on the same day writes the file anew
+                Dim boxes = n
+                Answer(seen, "ok")
+                CType(Pick(f, "btnGet"), Button).PerformClick()
+                Assert.True(TestDevice.WaitFor(Function() seen.Count = boxes))
+            Next
             Dim saved = Path.Combine(_folder, "run") & "$Lang[FolderEventLogAI]/Digital Input_" & Date.Now.ToString("dd-MM-yyyy") & "_EVL.txt" ' the folder the code names: a hidden string
             Dim lines = File.ReadAllLines(saved)
             Assert.Equal(45, lines.Length) ' 15 bytes a record, the last byte of the last record first
@@ -352,6 +355,21 @@ Public Class EventLogImportExportTests
             Assert.True(Pick(f, "ControlPanel").Enabled AndAlso Pick(f, "panlOpenDialog").Enabled)
             f.Close()
         End Using
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 502) ' a device that takes the connection and never answers
+        silent.Server.SetSocketOption(Net.Sockets.SocketOptionLevel.Socket, Net.Sockets.SocketOptionName.ReuseAddress, True)
+        silent.Start()
+        Try
+            Using f As New frmEventLogTCPIP()
+                f.Show()
+                Dim seen As New List(Of String)
+                Answer(seen, "ok", "ok", "ok")
+                CType(Pick(f, "btnGet"), Button).PerformClick()
+                Assert.Equal({"", "Message", "Warning"}, seen) ' the receive's timeout, the header read's error, the empty count
+                f.Close()
+            End Using
+        Finally
+            silent.Stop()
+        End Try
     End Sub
 
     <Fact>
