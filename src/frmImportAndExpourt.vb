@@ -313,6 +313,7 @@ Public Class frmImportAndExpourt
             End If
             If _typeOfConnection = "Serial" Then
                 sp.SendFc3(247, startReg, numreg, connectRegisters)
+                If SerialReadFailed() Then Exit Sub
                 For i = 0 To numreg - 1
                     ss = connectRegisters(i).ToString()
                     listGetData.Add(ss)
@@ -347,6 +348,22 @@ Public Class frmImportAndExpourt
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' After a serial block read of a get or send. A failed one (MODBUS reports it in
+    ''' modbusStatus) ends the run as a failed TCP read does in ReadHoldingRegistersWithoutShaw,
+    ''' and True is returned.
+    ''' </summary>
+    Private Function SerialReadFailed() As Boolean
+        If sp.modbusStatus = ModbusStatu.com_ok_str Then Return False
+        timerExOrIm.Stop()
+        withoutMovePanel.Visible = False
+        btnGet.Enabled = True
+        btnSend.Enabled = True
+        ChbWriteCalibrationValues.Enabled = True
+        MessageBox.Show(StringTable.GetString(30426), StringTable.GetString(30508), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Return True
+    End Function
 #End Region
 #Region "path"
     Public Sub GetPathAndGetDataWithoutSave()
@@ -469,6 +486,7 @@ Public Class frmImportAndExpourt
             End If
             If _typeOfConnection = "Serial" Then
                 sp.SendFc3(247, startReg, numreg, connectRegisters)
+                If SerialReadFailed() Then Exit Sub
                 For i = 0 To numreg - 1
                     Dim ss = connectRegisters(i).ToString()
                     listGetData.Add(ss)
