@@ -550,9 +550,9 @@ Public Class frmImportAndExpourt
     Private Sub wayToSend()
         If listDataFormFile2.Count <= listGetData.Count Then
             ' Register 3 also decides the map length in getStartEndAddressInData, so a file with a
-            ' different value there is refused. The file may be shorter than what was read from
-            ' the device, but not longer.
-            If listDataFormFile2(3) = listGetData(3) Then
+            ' different value there is refused, and so is a file too short to hold it. The file may
+            ' be shorter than what was read from the device, but not longer.
+            If listDataFormFile2.Count > 3 AndAlso listDataFormFile2(3) = listGetData(3) Then
 
                 ' Line index equals register address, since both lists start at register 0. Only
                 ' registers whose file value differs from the device's current value are queued.
@@ -605,6 +605,14 @@ Public Class frmImportAndExpourt
                             Dim connectRegisters(0) As Integer
                             Dim values() As Byte = BitConverter.GetBytes(listDifferenceWriteValues(ModbusConnectorSend))
                             sp.SendFc6(247, 0, listAddressForWriteValues(ModbusConnectorSend), values, connectRegisters)
+                            ' A failed write (MODBUS reports it in modbusStatus) stops the send as a
+                            ' failed TCP write does in WriteSingleRegisterWithoutShow.
+                            If sp.modbusStatus <> ModbusStatu.com_ok_str Then
+                                timerExOrIm.Stop()
+                                withoutMovePanel.Visible = False
+                                MessageBox.Show(Me, sp.modbusStatus, StringTable.GetString(3152), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                Exit Sub
+                            End If
                             numberWrites = numberWrites + 1
                             labelDirectionMove(StringTable.GetString(30358))
                             ModbusConnectorSend = ModbusConnectorSend + 1

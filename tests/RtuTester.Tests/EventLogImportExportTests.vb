@@ -331,6 +331,11 @@ Public Class EventLogImportExportTests
             Assert.Equal({"0", "0"}, {d.Read("40021"), d.Read("00032")})
             f.Close()
         End Using
+        Using d As New TestDevice(502, "40004=10"), f As New frmImportAndExpourt()
+            f.Show()
+            Assert.Equal({StringTable.GetString(3152)}, Send(f, {0, 0, 10}, False)) ' a file too short to name its map
+            f.Close()
+        End Using
     End Sub
 
     <Fact>
